@@ -2,6 +2,8 @@ Imports System.Reflection
 Imports Xunit
 Imports System.Threading
 
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Starts a program the way its exe starts (its own Sub Main), waits for its main window and runs a
 ''' check on that window's thread, then closes the window and returns what the run threw.

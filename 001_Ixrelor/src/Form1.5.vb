@@ -1,3 +1,5 @@
+Imports System.IO
+
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
@@ -5,5 +7,126 @@ Partial Public Class Form1
         ' Mono's ToolStripPanel keeps a single row and does not grow for ToolStrip1, which the
         ' designer puts on a second row: it goes beside ToolStrip2 so that it is seen.
         ToolStrip1.Location = New Point(ToolStrip2.Left + ToolStrip2.PreferredSize.Width, 0)
+
+        Tbl1A = DataSet1A.住所録
+        Idrow1 = Tbl1A.Rows.Count
+
+        '差出人1～差出人20　PrintPageとHyouji2は「差出人N」をN行目として読む
+        Dim i As Integer
+        For i = 1 To 20
+            Dim row As DataSet1.差出人Row = DataSet1B.差出人.New差出人Row
+            row.差出人登録名 = "差出人" & i
+            DataSet1B.差出人.Add差出人Row(row)
+        Next i
     End Sub
+
+#Region "ファイル　新規・開く・保存・連結・変換"
+    Private Sub 新規ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 新規ToolStripMenuItem1.Click
+        JyuushoClear()
+        TextBox20.Text = "新規住所録.XML"
+    End Sub
+
+    Private Sub 開くToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 開くToolStripMenuItem1.Click
+        If OpenFileDialog1.ShowDialog <> DialogResult.OK Then Exit Sub
+        FileOpen(OpenFileDialog1.FileName)
+    End Sub
+
+    Private Sub 上書き保存ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 上書き保存ToolStripMenuItem1.Click
+        ' A new book has no file yet.
+        If TextBox20.Text = "新規住所録.XML" Then
+            名前を付けて保存ToolStripMenuItem1_Click(sender, e)
+        Else
+            Tbl1A.WriteXml(TextBox20.Text)
+        End If
+    End Sub
+
+    Private Sub 名前を付けて保存ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 名前を付けて保存ToolStripMenuItem1.Click
+        If SaveFileDialog1.ShowDialog <> DialogResult.OK Then Exit Sub
+        Tbl1A.WriteXml(SaveFileDialog1.FileName)
+        TextBox20.Text = SaveFileDialog1.FileName
+    End Sub
+
+    Private Sub 連結ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 連結ToolStripMenuItem.Click
+        If OpenFileDialog1.ShowDialog <> DialogResult.OK Then Exit Sub
+        Dim ds As DataSet1 = FileRead(OpenFileDialog1.FileName)
+        If ds Is Nothing Then Exit Sub
+
+        ' Hyouji2 takes the card at ID - 1, so the appended cards are numbered on from the last.
+        Dim row As DataRow
+        For Each row In ds.住所録.Rows
+            Dim newrow As DataRow = Tbl1A.NewRow
+            newrow.ItemArray = row.ItemArray
+            newrow("ID") = Tbl1A.Rows.Count + 1
+            Tbl1A.Rows.Add(newrow)
+        Next row
+        Idrow1 = Tbl1A.Rows.Count
+    End Sub
+
+    Private Sub 変換ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 変換ToolStripMenuItem.Click
+        ' QuaroLia writes the path of the file it saved to DataConv.log in its working directory,
+        ' the same as this one. A log from an earlier conversion must not be taken for this one.
+        If File.Exists("DataConv.log") Then File.Delete("DataConv.log")
+        Process1.StartInfo.FileName = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "QuaroLia.exe")
+        Process1.StartInfo.UseShellExecute = False
+        Process1.EnableRaisingEvents = True
+        Process1.Start()
+    End Sub
+
+    Private Sub Process1_Exited(ByVal sender As Object, ByVal e As System.EventArgs) Handles Process1.Exited
+        ' Closed without saving: nothing changes.
+        If Not File.Exists("DataConv.log") Then Exit Sub
+        FileOpen(File.ReadAllText("DataConv.log", System.Text.Encoding.Default))
+    End Sub
+
+    ''' <summary>
+    ''' Replaces the address book with the cards of the file, IDs kept. A file that is not an
+    ''' address book leaves the open book as it was.
+    ''' </summary>
+    Private Sub FileOpen(ByVal FilePath As String)
+        Dim ds As DataSet1 = FileRead(FilePath)
+        If ds Is Nothing Then Exit Sub
+
+        JyuushoClear()
+        Dim row As DataRow
+        For Each row In ds.住所録.Rows
+            Tbl1A.ImportRow(row)
+        Next row
+        Idrow1 = Tbl1A.Rows.Count
+        TextBox20.Text = FilePath
+    End Sub
+
+    ''' <summary>
+    ''' Reads an address book file (住所録 as QuaroLia and Ixrelor write it). Returns Nothing, after a
+    ''' message, when the file holds no cards or cannot be read.
+    ''' </summary>
+    Private Function FileRead(ByVal FilePath As String) As DataSet1
+        Dim ds As New DataSet1
+        Try
+            ds.ReadXml(FilePath)
+        Catch ex As Exception
+            ds.住所録.Clear()
+        End Try
+        If ds.住所録.Rows.Count = 0 Then
+            My.Computer.Audio.PlaySystemSound(Media.SystemSounds.Beep)
+            MessageBox.Show("無効なファイルです")
+            Return Nothing
+        End If
+        Return ds
+    End Function
+
+    ''' <summary>
+    ''' Empties the address book; the next new card gets ID 1 again.
+    ''' </summary>
+    Private Sub JyuushoClear()
+        Tbl1A.Clear()
+        ' Setting the seed alone does not bring the counter back; turning the step round does.
+        With DataSet1A.住所録.IDColumn
+            .AutoIncrementStep = -1
+            .AutoIncrementSeed = -1
+            .AutoIncrementStep = 1
+            .AutoIncrementSeed = 1
+        End With
+        Idrow1 = Tbl1A.Rows.Count
+    End Sub
+#End Region
 End Class
