@@ -18,6 +18,8 @@ Partial Public Class Form1
             row.差出人登録名 = "差出人" & i
             DataSet1B.差出人.Add差出人Row(row)
         Next i
+
+        SettingsStart()
     End Sub
 
 #Region "ファイル　新規・開く・保存・連結・変換"
@@ -76,6 +78,10 @@ Partial Public Class Form1
         ' Closed without saving: nothing changes.
         If Not File.Exists("DataConv.log") Then Exit Sub
         FileOpen(File.ReadAllText("DataConv.log", System.Text.Encoding.Default))
+    End Sub
+
+    Private Sub Ixrelorの終了ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ixrelorの終了ToolStripMenuItem.Click
+        Me.Close()
     End Sub
 
     ''' <summary>

@@ -72,6 +72,222 @@ Namespace My
                 Me("IxrelorClientSize") = value
             End Set
         End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
+        Public Property CheckBox13() As Boolean
+            Get
+                Return CType(Me("CheckBox13"),Boolean)
+            End Get
+            Set
+                Me("CheckBox13") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
+        Public Property CheckBox15() As Boolean
+            Get
+                Return CType(Me("CheckBox15"),Boolean)
+            End Get
+            Set
+                Me("CheckBox15") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
+        Public Property CheckBox17() As Boolean
+            Get
+                Return CType(Me("CheckBox17"),Boolean)
+            End Get
+            Set
+                Me("CheckBox17") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
+        Public Property CheckBox18() As Boolean
+            Get
+                Return CType(Me("CheckBox18"),Boolean)
+            End Get
+            Set
+                Me("CheckBox18") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
+        Public Property CheckBox19() As Boolean
+            Get
+                Return CType(Me("CheckBox19"),Boolean)
+            End Get
+            Set
+                Me("CheckBox19") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("True")>  _
+        Public Property RadioButton16() As Boolean
+            Get
+                Return CType(Me("RadioButton16"),Boolean)
+            End Get
+            Set
+                Me("RadioButton16") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
+        Public Property RadioButton17() As Boolean
+            Get
+                Return CType(Me("RadioButton17"),Boolean)
+            End Get
+            Set
+                Me("RadioButton17") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
+        Public Property RadioButton18() As Boolean
+            Get
+                Return CType(Me("RadioButton18"),Boolean)
+            End Get
+            Set
+                Me("RadioButton18") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
+        Public Property CheckBox14() As Boolean
+            Get
+                Return CType(Me("CheckBox14"),Boolean)
+            End Get
+            Set
+                Me("CheckBox14") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
+        Public Property CheckBox16() As Boolean
+            Get
+                Return CType(Me("CheckBox16"),Boolean)
+            End Get
+            Set
+                Me("CheckBox16") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
+        Public Property CheckBox20() As Boolean
+            Get
+                Return CType(Me("CheckBox20"),Boolean)
+            End Get
+            Set
+                Me("CheckBox20") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
+        Public Property CheckBox21() As Boolean
+            Get
+                Return CType(Me("CheckBox21"),Boolean)
+            End Get
+            Set
+                Me("CheckBox21") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
+        Public Property CheckBox22() As Boolean
+            Get
+                Return CType(Me("CheckBox22"),Boolean)
+            End Get
+            Set
+                Me("CheckBox22") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("True")>  _
+        Public Property RadioButton19() As Boolean
+            Get
+                Return CType(Me("RadioButton19"),Boolean)
+            End Get
+            Set
+                Me("RadioButton19") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
+        Public Property RadioButton20() As Boolean
+            Get
+                Return CType(Me("RadioButton20"),Boolean)
+            End Get
+            Set
+                Me("RadioButton20") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
+        Public Property RadioButton21() As Boolean
+            Get
+                Return CType(Me("RadioButton21"),Boolean)
+            End Get
+            Set
+                Me("RadioButton21") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
+        Public Property CheckBox23() As Boolean
+            Get
+                Return CType(Me("CheckBox23"),Boolean)
+            End Get
+            Set
+                Me("CheckBox23") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
+        Public Property CheckBox9() As Boolean
+            Get
+                Return CType(Me("CheckBox9"),Boolean)
+            End Get
+            Set
+                Me("CheckBox9") = value
+            End Set
+        End Property
     End Class
 End Namespace
 
