@@ -14,7 +14,7 @@ Partial Class Form1
         'CheckBox2
         '
         Me.CheckBox2.AutoSize = True
-        Me.CheckBox2.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.住所録BindingSource1, "連1印刷", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.CheckBox2.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.住所録BindingSource1, "連1印刷", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CheckBox2.ForeColor = System.Drawing.Color.White
         Me.CheckBox2.Location = New System.Drawing.Point(261, 182)
         Me.CheckBox2.Name = "CheckBox2"
@@ -28,7 +28,7 @@ Partial Class Form1
         Me.CheckBox1.AutoSize = True
         Me.CheckBox1.Checked = True
         Me.CheckBox1.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.CheckBox1.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.住所録BindingSource1, "印刷", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.CheckBox1.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.住所録BindingSource1, "印刷", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CheckBox1.ForeColor = System.Drawing.Color.White
         Me.CheckBox1.Location = New System.Drawing.Point(261, 41)
         Me.CheckBox1.Name = "CheckBox1"

@@ -20,6 +20,37 @@ Partial Public Class Form1
         Next i
 
         SettingsStart()
+
+        '印刷タブ　用紙とグループ（PCheckとPrintPageは先頭の1文字をｸﾞﾙｰﾌﾟ列と比べる）
+        ComboBox11.SelectedIndex = 1
+        ComboBox7.Items.AddRange(New Object() {"1", "2", "3", "4", "5", "6", "7", "8"})
+
+        '宛名ウィンドウ　Hyouji2はVisibleを読む
+        KP2Prv = New Form2
+        AddHandler KP2Prv.PictureBox1.Paint, AddressOf PictureBox1_Paint
+        ' Nothing fills TextBox16 and TextBox18, which lie over PictureBox1 where Hyouji2 draws.
+        TextBox16.Visible = False
+        TextBox18.Visible = False
+    End Sub
+
+    Private Sub 住所録BindingSource1_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles 住所録BindingSource1.CurrentChanged
+        ' TextBox26 takes the new card's ID only after this event: the card is drawn when the
+        ' pictures are painted again.
+        If Idrow1 > 0 Then
+            PictureBox1.Invalidate()
+            KP2Prv.PictureBox1.Invalidate()
+        End If
+    End Sub
+
+    ' Hyouji2 draws through CreateGraphics, which keeps nothing: the card is drawn again each time
+    ' its picture is painted, on the form or in the 宛名 window, once the painted picture is on
+    ' the screen.
+    Private Sub PictureBox1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBox1.Paint
+        BeginInvoke(New MethodInvoker(AddressOf Hyouji2))
+    End Sub
+
+    Private Sub ToolStripButton30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton30.Click
+        KP2Prv.Show()
     End Sub
 
 #Region "ファイル　新規・開く・保存・連結・変換"
@@ -62,6 +93,7 @@ Partial Public Class Form1
             Tbl1A.Rows.Add(newrow)
         Next row
         Idrow1 = Tbl1A.Rows.Count
+        Hyouji2()
     End Sub
 
     Private Sub 変換ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 変換ToolStripMenuItem.Click
@@ -99,6 +131,7 @@ Partial Public Class Form1
         Next row
         Idrow1 = Tbl1A.Rows.Count
         TextBox20.Text = FilePath
+        Hyouji2()
     End Sub
 
     ''' <summary>

@@ -885,7 +885,7 @@ Partial Class Form1
         Me.CheckBox5.AutoSize = True
         Me.CheckBox5.Checked = True
         Me.CheckBox5.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.CheckBox5.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.住所録BindingSource1, "差出人印刷", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.CheckBox5.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.住所録BindingSource1, "差出人印刷", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CheckBox5.ForeColor = System.Drawing.Color.White
         Me.CheckBox5.Location = New System.Drawing.Point(261, 267)
         Me.CheckBox5.Name = "CheckBox5"
@@ -908,7 +908,7 @@ Partial Class Form1
         'CheckBox4
         '
         Me.CheckBox4.AutoSize = True
-        Me.CheckBox4.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.住所録BindingSource1, "連3印刷", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.CheckBox4.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.住所録BindingSource1, "連3印刷", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CheckBox4.ForeColor = System.Drawing.Color.White
         Me.CheckBox4.Location = New System.Drawing.Point(261, 234)
         Me.CheckBox4.Name = "CheckBox4"
@@ -920,7 +920,7 @@ Partial Class Form1
         'CheckBox3
         '
         Me.CheckBox3.AutoSize = True
-        Me.CheckBox3.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.住所録BindingSource1, "連2印刷", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.CheckBox3.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.住所録BindingSource1, "連2印刷", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CheckBox3.ForeColor = System.Drawing.Color.White
         Me.CheckBox3.Location = New System.Drawing.Point(261, 208)
         Me.CheckBox3.Name = "CheckBox3"

@@ -1,0 +1,134 @@
+Imports System.Drawing.Printing
+Imports System.IO
+Imports Xunit
+
+''' <summary>
+''' The 印刷 tab: PCheck and PrintDocument1's PrintPage run through 印刷開始 (Button10) into a
+''' PreviewPrintController, Hairetu and Henkan, and the card preview (Hyouji2).
+''' </summary>
+Public Class PrintTests
+    ''' <summary>
+    ''' Three cards: 1 checked (group 1, 差出人1), 2 unchecked (group 2, 差出人2), 3 checked (group 2,
+    ''' 差出人1), opened as a book the way a user opens one.
+    ''' </summary>
+    Private Function Ixrelor() As Ixrelor.Form1
+        Dim f As New Ixrelor.Form1()
+        f.Show()
+        Dim book As New Ixrelor.DataSet1()
+        Dim t = book.住所録
+        For Each card In {({"山田　太郎", "1000001", "東京都千代田区千代田１－１", "True", "1", "差出人1"}),
+                          ({"佐藤　花子", "5300001", "大阪府大阪市北区梅田３丁目", "False", "2", "差出人2"}),
+                          ({"鈴木　一郎", "0600001", "北海道札幌市中央区北一条西２", "True", "2", "差出人1"})}
+            Dim r = t.New住所録Row()
+            r.名前 = card(0) : r.郵便番号 = card(1) : r.住所1 = card(2) : r.印刷 = CBool(card(3)) : r.ｸﾞﾙｰﾌﾟ = card(4) : r.差出人 = card(5)
+            t.Add住所録Row(r)
+        Next
+        Dim file = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName() & ".xml")
+        t.WriteXml(file)
+        Using New Dialogs(file)
+            f.開くToolStripMenuItem1.PerformClick()
+        End Using
+        System.IO.File.Delete(file)
+        f.TabControl1.SelectedTab = f.TabPage2
+        Return f
+    End Function
+
+    ''' <summary>Clicks 印刷開始 with the pages going to a preview; returns how many were printed.</summary>
+    Private Function Pages(f As Ixrelor.Form1) As Integer
+        Dim preview As New PreviewPrintController()
+        f.PrintDocument1.PrintController = preview
+        f.Button10.PerformClick()
+        Return preview.GetPreviewPageInfo().Length
+    End Function
+
+    <Fact>
+    Public Sub EachModePrintsItsCardsOnAPostcardAndOnAnEnvelope()
+        Dim f = Ixrelor()
+        For Each paper In {"官製はがき", "長形3号"}
+            f.ComboBox11.Text = paper
+            f.RadioButton1.Checked = True
+            Assert.Equal(1, Pages(f))
+            f.RadioButton2.Checked = True
+            Assert.Equal(2, Pages(f))
+            f.RadioButton3.Checked = True
+            f.NumericUpDown10.Value = 2
+            f.NumericUpDown11.Value = 3
+            Assert.Equal(1, Pages(f))
+            f.RadioButton4.Checked = True
+            f.ComboBox7.Text = "2"
+            Assert.Equal(1, Pages(f))
+            f.RadioButton9.Checked = True
+            f.ComboBox12.Text = "差出人1"
+            Assert.Equal(2, Pages(f))
+        Next
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub EachRefusalSaysWhyAndPrintsNothing()
+        Dim f = Ixrelor()
+        Dim refusals As New List(Of String)
+        Dim refuse = Sub(check As RadioButton)
+                         check.Checked = True
+                         Using answers As New Dialogs()
+                             Assert.Equal(0, Pages(f))
+                             refusals.AddRange(answers.Messages)
+                         End Using
+                     End Sub
+        f.NumericUpDown10.Value = 3
+        f.NumericUpDown11.Value = 2
+        refuse(f.RadioButton3)
+        f.NumericUpDown10.Value = 1
+        f.NumericUpDown11.Value = 4
+        refuse(f.RadioButton3)
+        f.NumericUpDown11.Value = 2
+        f.Tbl1A.Rows(0)("印刷") = False
+        refuse(f.RadioButton3)
+        refuse(f.RadioButton4)
+        refuse(f.RadioButton9)
+        f.Tbl1A.Rows(2)("印刷") = False
+        refuse(f.RadioButton2)
+        Assert.Equal({"行の指定が無効です", "行の指定が無効です" & vbCrLf & "データの数より大きい数字は指定できません", "該当するデータがありません",
+                      "ｸﾞﾙｰﾌﾟを選択して下さい", "差出人を選択して下さい", "該当するデータがありません"}, refusals)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub HairetuKeepsEveryPlaceInsideTheSheetAndSetsPaperAndLayout()
+        Dim f As New Ixrelor.Form1()
+        f.Show()
+        For Each paper As String In f.ComboBox11.Items
+            For Each orientation In {f.RadioButton10, f.RadioButton11, f.RadioButton12}
+                f.ComboBox11.Text = paper
+                orientation.Checked = True
+                Dim data() As Integer = {0, 0}
+                f.Hairetu(data)
+                Dim across = If(orientation Is f.RadioButton11, data(1), data(0)) / 0.254
+                Dim down = If(orientation Is f.RadioButton11, data(0), data(1)) / 0.254
+                For i = 2 To 18 Step 2
+                    If i <> 16 Then Assert.InRange(data(i), 0, across)
+                    If i <> 16 Then Assert.InRange(data(i + 1), 0, down)
+                Next
+                Assert.InRange(data(17), 3, 99)
+                ' The name span runs along the text.
+                If orientation Is f.RadioButton10 Then Assert.True(data(6) = data(8) AndAlso data(9) > data(7)) Else Assert.True(data(7) = data(9) AndAlso data(8) > data(6))
+            Next
+        Next
+        f.ComboBox11.Text = "官製はがき"
+        f.RadioButton10.Checked = True
+        Dim card() As Integer = {0, 0}
+        f.Hairetu(card)
+        ' A postcard's printed boxes: 44 mm from the left, 12 mm down.
+        Assert.Equal({100, 148, 173, 47}, card.Take(4))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub HenkanWidensEachCharacterOnItsOwn()
+        Dim f As New Ixrelor.Form1()
+        Assert.Equal("", f.Henkan(""))
+        Assert.Equal("カ゛１　Ａｂ－ア゜", f.Henkan("ｶﾞ1 Ab-ｱﾟ"))
+        Assert.Equal("山田　太郎", f.Henkan("山田　太郎"))
+        f.Dispose()
+    End Sub
+End Class
