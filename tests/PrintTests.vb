@@ -131,4 +131,69 @@ Public Class PrintTests
         Assert.Equal("山田　太郎", f.Henkan("山田　太郎"))
         f.Dispose()
     End Sub
+
+    ''' <summary>What the screen shows of a control, after the program has drawn what it had to.</summary>
+    Private Function Shown(c As Control) As String
+        For i = 1 To 20
+            Application.DoEvents()
+            Threading.Thread.Sleep(25)
+        Next
+        Dim dark As New List(Of String)
+        Using b As New Bitmap(c.Width, c.Height), g = Graphics.FromImage(b)
+            g.CopyFromScreen(c.PointToScreen(Point.Empty), Point.Empty, c.Size)
+            For y = 0 To b.Height - 1 Step 2
+                For x = 0 To b.Width - 1 Step 2
+                    If b.GetPixel(x, y).GetBrightness() < 0.5 Then dark.Add(x & "," & y)
+                Next
+            Next
+        End Using
+        Return String.Join(" ", dark)
+    End Function
+
+    <Fact>
+    Public Sub TheCurrentCardIsDrawnOnTheFormAndInTheRecipientWindow()
+        Dim f = Ixrelor()
+        Dim first = Shown(f.PictureBox1)
+        Assert.NotEqual("", first)
+        f.住所録BindingSource1.MoveNext()
+        Dim second = Shown(f.PictureBox1)
+        Assert.NotEqual("", second)
+        Assert.NotEqual(first, second)
+
+        f.ToolStripButton30.PerformClick()
+        Dim window = Application.OpenForms.OfType(Of Ixrelor.Form2)().Single()
+        Assert.NotEqual("", Shown(window.PictureBox1))
+        window.Close()
+        Assert.False(window.Visible)
+        Assert.False(window.IsDisposed)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub PrintWritesTheCheckedCardsToThePdfPrinter()
+        Dim folder = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        Dim before = If(Directory.Exists(folder), Directory.GetFiles(folder), {})
+        Dim f = Ixrelor()
+        f.RadioButton2.Checked = True
+        f.Button10.PerformClick()
+        f.Close()
+        Dim pdf As String = Nothing
+        For i = 1 To 120
+            Threading.Thread.Sleep(500)
+            If Directory.Exists(folder) Then pdf = Directory.GetFiles(folder).Except(before).FirstOrDefault()
+            If pdf IsNot Nothing AndAlso New FileInfo(pdf).Length > 0 Then Exit For
+        Next
+        Assert.NotNull(pdf)
+        Threading.Thread.Sleep(1000)
+        Dim pages = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Process.Start("pdftoppm", "-r 50 -png """ & pdf & """ " & pages).WaitForExit()
+        Dim images = Directory.GetFiles(Path.GetDirectoryName(pages), Path.GetFileName(pages) & "*.png")
+        Assert.Equal(2, images.Length)
+        For Each image In images
+            Using page As New Bitmap(image)
+                Assert.Contains(Enumerable.Range(0, page.Width * page.Height), Function(p) page.GetPixel(p Mod page.Width, p \ page.Width).GetBrightness() < 0.5)
+            End Using
+            System.IO.File.Delete(image)
+        Next
+    End Sub
 End Class

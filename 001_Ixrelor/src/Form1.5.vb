@@ -24,6 +24,7 @@ Partial Public Class Form1
         '印刷タブ　用紙とグループ（PCheckとPrintPageは先頭の1文字をｸﾞﾙｰﾌﾟ列と比べる）
         ComboBox11.SelectedIndex = 1
         ComboBox7.Items.AddRange(New Object() {"1", "2", "3", "4", "5", "6", "7", "8"})
+        PrintDocument1.PrintController = New BitmapPrintController
 
         '宛名ウィンドウ　Hyouji2はVisibleを読む
         KP2Prv = New Form2
