@@ -7,28 +7,8 @@ Imports Xunit
 ''' PreviewPrintController, Hairetu and Henkan, and the card preview (Hyouji2).
 ''' </summary>
 Public Class PrintTests
-    ''' <summary>
-    ''' Three cards: 1 checked (group 1, 差出人1), 2 unchecked (group 2, 差出人2), 3 checked (group 2,
-    ''' 差出人1), opened as a book the way a user opens one.
-    ''' </summary>
     Private Function Ixrelor() As Ixrelor.Form1
-        Dim f As New Ixrelor.Form1()
-        f.Show()
-        Dim book As New Ixrelor.DataSet1()
-        Dim t = book.住所録
-        For Each card In {({"山田　太郎", "1000001", "東京都千代田区千代田１－１", "True", "1", "差出人1"}),
-                          ({"佐藤　花子", "5300001", "大阪府大阪市北区梅田３丁目", "False", "2", "差出人2"}),
-                          ({"鈴木　一郎", "0600001", "北海道札幌市中央区北一条西２", "True", "2", "差出人1"})}
-            Dim r = t.New住所録Row()
-            r.名前 = card(0) : r.郵便番号 = card(1) : r.住所1 = card(2) : r.印刷 = CBool(card(3)) : r.ｸﾞﾙｰﾌﾟ = card(4) : r.差出人 = card(5)
-            t.Add住所録Row(r)
-        Next
-        Dim file = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName() & ".xml")
-        t.WriteXml(file)
-        Using New Dialogs(file)
-            f.開くToolStripMenuItem1.PerformClick()
-        End Using
-        System.IO.File.Delete(file)
+        Dim f = Program.ThreeCards()
         f.TabControl1.SelectedTab = f.TabPage2
         Return f
     End Function
@@ -139,8 +119,9 @@ Public Class PrintTests
             Threading.Thread.Sleep(25)
         Next
         Dim dark As New List(Of String)
-        Using b As New Bitmap(c.Width, c.Height), g = Graphics.FromImage(b)
-            g.CopyFromScreen(c.PointToScreen(Point.Empty), Point.Empty, c.Size)
+        Dim seen = Rectangle.Intersect(New Rectangle(c.PointToScreen(Point.Empty), c.Size), Screen.PrimaryScreen.Bounds)
+        Using b As New Bitmap(seen.Width, seen.Height), g = Graphics.FromImage(b)
+            g.CopyFromScreen(seen.Location, Point.Empty, seen.Size)
             For y = 0 To b.Height - 1 Step 2
                 For x = 0 To b.Width - 1 Step 2
                     If b.GetPixel(x, y).GetBrightness() < 0.5 Then dark.Add(x & "," & y)

@@ -26,7 +26,7 @@ Friend Module Program
             Thread.Sleep(100)
             waited += 100
             For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
-                If f.GetType().Assembly Is program AndAlso f.Visible Then main = f
+                If f.GetType() Is program.EntryPoint.DeclaringType AndAlso f.Visible Then main = f
             Next
         Loop
         If main IsNot Nothing Then
@@ -41,4 +41,29 @@ Friend Module Program
         If failure IsNot Nothing Then Throw failure
         Assert.NotNull(main)
     End Sub
+
+    ''' <summary>
+    ''' Three cards: 1 checked (group 1, 差出人1), 2 unchecked (group 2, 差出人2), 3 checked (group 2,
+    ''' 差出人1), opened as a book the way a user opens one.
+    ''' </summary>
+    Friend Function ThreeCards() As Ixrelor.Form1
+        Dim f As New Ixrelor.Form1()
+        f.Show()
+        Dim book As New Ixrelor.DataSet1()
+        Dim t = book.住所録
+        For Each card In {({"山田　太郎", "1000001", "東京都千代田区千代田１－１", "True", "1", "差出人1"}),
+                          ({"佐藤　花子", "5300001", "大阪府大阪市北区梅田３丁目", "False", "2", "差出人2"}),
+                          ({"鈴木　一郎", "0600001", "北海道札幌市中央区北一条西２", "True", "2", "差出人1"})}
+            Dim r = t.New住所録Row()
+            r.名前 = card(0) : r.郵便番号 = card(1) : r.住所1 = card(2) : r.印刷 = CBool(card(3)) : r.ｸﾞﾙｰﾌﾟ = card(4) : r.差出人 = card(5)
+            t.Add住所録Row(r)
+        Next
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName() & ".xml")
+        t.WriteXml(file)
+        Using New Dialogs(file)
+            f.開くToolStripMenuItem1.PerformClick()
+        End Using
+        IO.File.Delete(file)
+        Return f
+    End Function
 End Module
