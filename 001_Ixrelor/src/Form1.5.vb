@@ -46,8 +46,9 @@ Partial Public Class Form1
     ' Hyouji2 draws through CreateGraphics, which keeps nothing: the card is drawn again each time
     ' its picture is painted, on the form or in the 宛名 window, once the painted picture is on
     ' the screen.
+    ' A group view with no card shows none (Hyouji2 would take the empty ID for a bad file).
     Private Sub PictureBox1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBox1.Paint
-        BeginInvoke(New MethodInvoker(AddressOf Hyouji2))
+        If 住所録BindingSource1.Count > 0 Then BeginInvoke(New MethodInvoker(AddressOf Hyouji2))
     End Sub
 
     Private Sub ToolStripButton30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton30.Click
