@@ -23,7 +23,8 @@ Partial Public Class Form1
         ElseIf page Is TabPage9 Then
             Return New ButtonBase() {CheckBox14, CheckBox16, CheckBox20, CheckBox21, CheckBox22, RadioButton19, RadioButton20, RadioButton21}
         Else
-            Return New ButtonBase() {CheckBox23, CheckBox9}
+            ' CheckBox9's own text says its setting cannot be saved.
+            Return New ButtonBase() {CheckBox23}
         End If
     End Function
 
@@ -33,7 +34,10 @@ Partial Public Class Form1
         Next page
     End Sub
 
+    ' 住所 is selected first: under Mono a page put in before the selected one does not move the
+    ' selection, and the selected page's body would stay on show. 住所 is always first on the strip.
     Private Sub SettingsShow(ByVal ParamArray pages() As TabPage)
+        TabControl1.SelectedTab = TabPage1
         For Each page As TabPage In pages
             KPtabPageManager.ShowPage(page)
         Next page
@@ -61,9 +65,11 @@ Partial Public Class Form1
     End Sub
 
     '戻る
+    ' 住所 is selected before the pages go: under Mono, taking off the selected page while its
+    ' button has the focus throws.
     Private Sub Modoru_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button20.Click, Button19.Click, Button18.Click, Button17.Click, Button16.Click, Button15.Click, Button9.Click
-        SettingsHide()
         TabControl1.SelectedTab = TabPage1
+        SettingsHide()
     End Sub
 
     Private Sub 住所入力ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 住所入力ToolStripMenuItem.Click

@@ -276,18 +276,6 @@ Namespace My
                 Me("CheckBox23") = value
             End Set
         End Property
-
-        <Global.System.Configuration.UserScopedSettingAttribute(),  _
-         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
-        Public Property CheckBox9() As Boolean
-            Get
-                Return CType(Me("CheckBox9"),Boolean)
-            End Get
-            Set
-                Me("CheckBox9") = value
-            End Set
-        End Property
     End Class
 End Namespace
 
