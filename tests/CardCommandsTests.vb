@@ -23,6 +23,8 @@ Public Class CardCommandsTests
         Assert.Equal(3, f.住所録BindingSource1.Count)
         f.反転ToolStripMenuItem.PerformClick()
         Assert.Equal({True, True, True}, Checks(f))
+        ' The current card's カード印刷 box shows its new check at once.
+        Assert.True(f.CheckBox1.Checked)
         f.Close()
     End Sub
 

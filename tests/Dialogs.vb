@@ -3,7 +3,7 @@ Imports System.Reflection
 ''' <summary>
 ''' Answers the modal dialogs that a program opens on this thread, as a user would: a file dialog
 ''' gets the next of the given paths typed in and its Open or Save button (Cancel when none is
-''' left), a message box its first button. Messages keeps what each message box said (Mono's
+''' left), a message box its first button, a print preview is closed. Messages keeps what each message box said (Mono's
 ''' file dialog adds its own, such as a missing Desktop folder).
 ''' </summary>
 Friend Class Dialogs
@@ -28,6 +28,8 @@ Friend Class Dialogs
             If f.GetType().Name = "MessageBoxForm" Then
                 Messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
                 Click(buttons(0))
+            ElseIf TypeOf f Is PrintPreviewDialog Then
+                f.BeginInvoke(New Action(AddressOf f.Close))
             ElseIf paths.Count = 0 Then
                 Click(buttons.First(Function(b) b.Text = "Cancel"))
             Else

@@ -13,12 +13,16 @@ Public Class PrintTests
         Return f
     End Function
 
-    ''' <summary>Clicks 印刷開始 with the pages going to a preview; returns how many were printed.</summary>
-    Private Function Pages(f As Ixrelor.Form1) As Integer
+    ''' <summary>Clicks 印刷開始 with the pages going to a preview; returns the pages printed.</summary>
+    Private Function Printed(f As Ixrelor.Form1) As PreviewPageInfo()
         Dim preview As New PreviewPrintController()
         f.PrintDocument1.PrintController = preview
         f.Button10.PerformClick()
-        Return preview.GetPreviewPageInfo().Length
+        Return preview.GetPreviewPageInfo()
+    End Function
+
+    Private Function Pages(f As Ixrelor.Form1) As Integer
+        Return Printed(f).Length
     End Function
 
     <Fact>
@@ -41,6 +45,27 @@ Public Class PrintTests
             f.ComboBox12.Text = "差出人1"
             Assert.Equal(2, Pages(f))
         Next
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub TheShownCardModePrintsTheCardShownInAGroupView()
+        Dim f = Ixrelor()
+        Dim page = Function()
+                       Using png As New MemoryStream()
+                           Printed(f).Single().Image.Save(png, Imaging.ImageFormat.Png)
+                           Return Convert.ToBase64String(png.ToArray())
+                       End Using
+                   End Function
+        ' Card 3 is the only checked card of group 2.
+        f.RadioButton4.Checked = True
+        f.ComboBox7.Text = "2"
+        Dim card3 = page()
+        f.G2表示ToolStripMenuItem.PerformClick()
+        f.RadioButton1.Checked = True
+        Assert.NotEqual(card3, page())
+        f.住所録BindingSource1.MoveLast()
+        Assert.Equal(card3, page())
         f.Close()
     End Sub
 
@@ -140,6 +165,12 @@ Public Class PrintTests
         Dim second = Shown(f.PictureBox1)
         Assert.NotEqual("", second)
         Assert.NotEqual(first, second)
+        ' Another layout, or a font chosen, is drawn at once.
+        f.RadioButton12.Checked = True
+        Dim across = Shown(f.PictureBox1)
+        Assert.NotEqual(second, across)
+        f.ComboBox9.SelectedItem = "IPAMincho"
+        Assert.NotEqual(across, Shown(f.PictureBox1))
 
         f.ToolStripButton30.PerformClick()
         Dim window = Application.OpenForms.OfType(Of Ixrelor.Form2)().Single()
@@ -151,11 +182,14 @@ Public Class PrintTests
     End Sub
 
     <Fact>
-    Public Sub PrintWritesTheCheckedCardsToThePdfPrinter()
+    Public Sub PrintAfterAPreviewWritesTheCheckedCardsToThePdfPrinter()
         Dim folder = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
         Dim before = If(Directory.Exists(folder), Directory.GetFiles(folder), {})
         Dim f = Ixrelor()
         f.RadioButton2.Checked = True
+        Using New Dialogs()
+            f.Button6.PerformClick()
+        End Using
         f.Button10.PerformClick()
         f.Close()
         Dim pdf As String = Nothing

@@ -220,10 +220,13 @@ Partial Public Class Form1
         ' HenSB must hold exactly one of the three strings set by the button handlers. Any other
         ' value does nothing after the checks.
         If HenSB = "プレビュー" Then
+            ' Mono's preview leaves its own controller on the document: the printer's is put back.
+            Dim Controller As PrintController = PrintDocument1.PrintController
             PrintPreviewDialog1.Document = PrintDocument1
             ' Only the height is fixed, at 600 pixels, and the width is left unchanged.
             PrintPreviewDialog1.Height = 600
             PrintPreviewDialog1.ShowDialog()
+            PrintDocument1.PrintController = Controller
         ElseIf HenSB = "設定" Then
             PrintDialog1.Document = PrintDocument1
             PrintDialog1.ShowDialog()

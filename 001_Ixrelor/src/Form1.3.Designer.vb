@@ -721,6 +721,7 @@ Partial Class Form1
         Me.ComboBox10.Location = New System.Drawing.Point(170, 66)
         Me.ComboBox10.Name = "ComboBox10"
         Me.ComboBox10.Size = New System.Drawing.Size(156, 28)
+        Me.ComboBox10.Sorted = True
         Me.ComboBox10.TabIndex = 41
         '
         'Button11
@@ -743,6 +744,7 @@ Partial Class Form1
         Me.ComboBox9.Location = New System.Drawing.Point(170, 34)
         Me.ComboBox9.Name = "ComboBox9"
         Me.ComboBox9.Size = New System.Drawing.Size(156, 28)
+        Me.ComboBox9.Sorted = True
         Me.ComboBox9.TabIndex = 40
         '
         'Label32

@@ -122,11 +122,11 @@ Partial Public Class Form1
                 End If
             End If
 
-            ' RadioButton1 prints only the row shown in the navigator. Its 1-based position
-            ' must be numeric. Filters and the column 1 check are bypassed, and IdrowZ = 1
+            ' RadioButton1 prints only the card shown: the row of Tbl1A at its ID (TextBox26),
+            ' as Hyouji2 finds it. Filters and the column 1 check are bypassed, and IdrowZ = 1
             ' makes the look-ahead stop after this row.
             If RadioButton1.Checked = True Then
-                Reco = BindingNavigatorPositionItem2.Text
+                Reco = TextBox26.Text
 
                 DrowSankakuZ = Tbl1A.Rows(Reco - 1) '20130428
 

@@ -25,6 +25,14 @@ Partial Public Class Form1
         ComboBox11.SelectedIndex = 1
         ComboBox7.Items.AddRange(New Object() {"1", "2", "3", "4", "5", "6", "7", "8"})
         PrintDocument1.PrintController = New BitmapPrintController
+        '印刷ﾚｲｱｳﾄ　フォント設定（PrintPageとHyouji2はTextでFontを作る）
+        For Each Family As FontFamily In FontFamily.Families
+            ' Mono lists a family once for each of its files.
+            If Not ComboBox9.Items.Contains(Family.Name) Then
+                ComboBox9.Items.Add(Family.Name)
+                ComboBox10.Items.Add(Family.Name)
+            End If
+        Next Family
 
         '宛名ウィンドウ　Hyouji2はVisibleを読む
         KP2Prv = New Form2
@@ -34,11 +42,16 @@ Partial Public Class Form1
         TextBox18.Visible = False
     End Sub
 
-    Private Sub 住所録BindingSource1_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles 住所録BindingSource1.CurrentChanged
-        ' TextBox26 takes the new card's ID only after this event: the card is drawn when the
+    ' Another card, layout (用紙の向き), paper or font: both pictures are painted again.
+    Private Sub Card_Changed(ByVal sender As Object, ByVal e As System.EventArgs) Handles 住所録BindingSource1.CurrentChanged,
+            RadioButton10.CheckedChanged, RadioButton11.CheckedChanged, RadioButton12.CheckedChanged, ComboBox11.SelectedIndexChanged, ComboBox9.SelectedIndexChanged, ComboBox10.SelectedIndexChanged
+        ' TextBox26 takes the new card's ID only after CurrentChanged: the card is drawn when the
         ' pictures are painted again.
         If Idrow1 > 0 Then
             PictureBox1.Invalidate()
+            ' The 宛名 window holds the largest sheet (about 390 by 740 pixels), on its side in 横置き.
+            KP2Prv.PictureBox1.Size = If(RadioButton11.Checked, New Size(740, 390), New Size(390, 740))
+            KP2Prv.ClientSize = KP2Prv.PictureBox1.Size
             KP2Prv.PictureBox1.Invalidate()
         End If
     End Sub
@@ -49,6 +62,17 @@ Partial Public Class Form1
     ' A group view with no card shows none (Hyouji2 would take the empty ID for a bad file).
     Private Sub PictureBox1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBox1.Paint
         If 住所録BindingSource1.Count > 0 Then BeginInvoke(New MethodInvoker(AddressOf Hyouji2))
+    End Sub
+
+    ' ComboBox9 and ComboBox10 are drawn by the owner.
+    Private Sub FontBox_DrawItem(ByVal sender As Object, ByVal e As System.Windows.Forms.DrawItemEventArgs) Handles ComboBox9.DrawItem, ComboBox10.DrawItem
+        e.DrawBackground()
+        If e.Index >= 0 Then
+            Using Brush As New SolidBrush(e.ForeColor)
+                e.Graphics.DrawString(CType(sender, ComboBox).Items(e.Index), e.Font, Brush, e.Bounds.X, e.Bounds.Y)
+            End Using
+        End If
+        e.DrawFocusRectangle()
     End Sub
 
     Private Sub ToolStripButton30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton30.Click

@@ -7,6 +7,8 @@ Partial Public Class Form1
         For Each card As DataRowView In 住所録BindingSource1.List
             card.Row("印刷") = True
         Next card
+        ' Mono's binding does not show the change on the current card's カード印刷 box by itself.
+        CheckBox1.DataBindings("Checked").ReadValue()
     End Sub
 
     '反転　表示中のカードの印刷チェックを反転
@@ -14,6 +16,7 @@ Partial Public Class Form1
         For Each card As DataRowView In 住所録BindingSource1.List
             card.Row("印刷") = Not CBool(card.Row("印刷"))
         Next card
+        CheckBox1.DataBindings("Checked").ReadValue()
     End Sub
 
     'G1表示～G8表示　その番号のｸﾞﾙｰﾌﾟのカードだけを表示（項目名は「G」の次が番号）
