@@ -88,6 +88,22 @@ Public Class AddressBookTests
     End Sub
 
     <Fact>
+    Public Sub QuaroLiaAsksForAFileFirstAndReadsMissingCellsAsEmpty()
+        Dim q As New QuaroLia.Form1()
+        q.Show()
+        Using answers As New Dialogs()
+            q.Button2.PerformClick()
+            Assert.Equal({"変換元ファイルを読み込んでください"}, answers.Messages)
+        End Using
+        q.Close()
+        Dim saved = Path.Combine(folder, "out.xml")
+        Convert(Csv("No.,名前,フリガナ,郵便番号,住所1", "1,山田"), saved)
+        Dim ds As New Ixrelor.DataSet1()
+        ds.ReadXml(saved)
+        Assert.Equal({"山田", "", "", ""}, {ds.住所録(0).名前, ds.住所録(0).ﾌﾘｶﾞﾅ, ds.住所録(0).郵便番号, ds.住所録(0).住所1})
+    End Sub
+
+    <Fact>
     Public Sub QuaroLiaRefusesAPostalCodeWithALetter()
         Dim saved = Path.Combine(folder, "out.xml")
         Dim answers = Convert(Csv("No.,名前,フリガナ,郵便番号,住所1", "1,山田,ヤマダ,A12-3456,東京都"), saved)

@@ -54,7 +54,11 @@ Public Class Form1
 
         kensu1 = DataSet1.Convert1.Rows.Count
 
-        ' Row 0 is read before any check, so a CSV with at least one row must already be loaded.
+        ' Nothing loaded yet: there is no row 0 to read.
+        If kensu1 = 0 Then
+            MessageBox.Show("変換元ファイルを読み込んでください")
+            Exit Sub
+        End If
         headerrow = DataSet1.Convert1.Rows(0)'見出し行を調べるため。
         Dim header As Integer'見出し行が無い場合0、ある場合1になる。
 
@@ -76,11 +80,11 @@ Public Class Form1
                 kaigyou2 = (ComboBox2.Text.Remove(0, 10))
                 ' A first cell containing 名前, 氏名 or 姓名 in the name column is taken as a title row;
                 ' otherwise the user is asked.
-                If CStr(headerrow(kaigyou2 - 1)).Contains("名前") Then
+                If headerrow(kaigyou2 - 1).ToString.Contains("名前") Then
                     header = 1
-                ElseIf CStr(headerrow(kaigyou2 - 1)).Contains("氏名") Then
+                ElseIf headerrow(kaigyou2 - 1).ToString.Contains("氏名") Then
                     header = 1
-                ElseIf CStr(headerrow(kaigyou2 - 1)).Contains("姓名") Then
+                ElseIf headerrow(kaigyou2 - 1).ToString.Contains("姓名") Then
                     header = 1
                 Else
                     Select Case MessageBox.Show("1行目はデータですか？" & vbCrLf & "データの場合「はい」" & vbCrLf & "列タイトル等の場合「いいえ」", "通知", MessageBoxButtons.YesNo)
@@ -97,7 +101,7 @@ Public Class Form1
             kaigyou1 = (ComboBox1.Text.Remove(0, 10))
             ' CChar keeps only the first character of the cell. A leading digit in the No. column
             ' means row 0 is already data.
-            If Char.IsNumber(CChar(headerrow(kaigyou1 - 1))) Then
+            If Char.IsNumber(CChar(headerrow(kaigyou1 - 1).ToString)) Then
                 header = 0
             Else
                 header = 1
@@ -137,7 +141,7 @@ Public Class Form1
                 Atena = ""
             Else
                 kaigyou2 = (ComboBox2.Text.Remove(0, 10))
-                Atena = datarow1(kaigyou2 - 1)
+                Atena = datarow1(kaigyou2 - 1).ToString
                 Atena = Atena.Replace("  ", "　")
                 Atena = Atena.Replace(" ", "　")
             End If
@@ -147,7 +151,7 @@ Public Class Form1
                 Furigana = ""
             Else
                 kaigyou3 = (ComboBox3.Text.Remove(0, 10))
-                Furigana = datarow1(kaigyou3 - 1)
+                Furigana = datarow1(kaigyou3 - 1).ToString
             End If
 
             ' This parses as (Atena = "") = False, meaning the name is not empty.
@@ -158,9 +162,9 @@ Public Class Form1
             Else '敬称項目がある場合
 
                 kaigyou4 = (ComboBox4.Text.Remove(0, 10))
-                keisyou = datarow1(kaigyou4 - 1)
-                ' An empty honorific cell always becomes 様 here, even when the name is empty.
-                If keisyou = "" Then
+                keisyou = datarow1(kaigyou4 - 1).ToString
+                ' An empty honorific cell becomes 様 only when the name itself is present.
+                If keisyou = "" And Atena = "" = False Then
                     keisyou = "様"
                 End If
             End If
@@ -170,16 +174,15 @@ Public Class Form1
                 zip = ""
             Else
                 kaigyou5 = (ComboBox5.Text.Remove(0, 10))
-                zip = datarow1(kaigyou5 - 1)
+                zip = datarow1(kaigyou5 - 1).ToString
                 ' The hyphen is taken to be the fourth character: "123-4567" becomes "1234567".
                 If zip.Contains("-") Then
                     zip = zip.Remove(3, 1)
                 End If
 
-                ' The string is converted to Char for IsNumber, so only its first character is
-                ' tested.
+                ' Every character must be a digit.
                 If zip = "" Then '何もない場合
-                ElseIf Char.IsNumber(zip) Then '数字の場合
+                ElseIf zip.All(AddressOf Char.IsNumber) Then '数字の場合
                 Else
                     ' This leaves mid-loop. Rows already added stay in 住所録 and nothing is saved.
                     MessageBox.Show("郵便番号に対応していない文字が含まれています")
@@ -192,7 +195,7 @@ Public Class Form1
                 address1 = ""
             Else
                 kaigyou6 = (ComboBox6.Text.Remove(0, 10))
-                address1 = datarow1(kaigyou6 - 1)
+                address1 = datarow1(kaigyou6 - 1).ToString
             End If
 
             '住所２の項目取得
@@ -200,7 +203,7 @@ Public Class Form1
                 address2 = ""
             Else
                 kaigyou7 = (ComboBox7.Text.Remove(0, 10))
-                address2 = datarow1(kaigyou7 - 1)
+                address2 = datarow1(kaigyou7 - 1).ToString
             End If
 
             '連名１の項目取得
@@ -208,7 +211,7 @@ Public Class Form1
                 renment = ""
             Else
                 kaigyou8 = (ComboBox8.Text.Remove(0, 10))
-                renment = datarow1(kaigyou8 - 1)
+                renment = datarow1(kaigyou8 - 1).ToString
 
                 If renment = "" Then
                     renmei1_print = False
@@ -222,7 +225,7 @@ Public Class Form1
                 renmen4 = ""
             Else
                 kaigyou9 = (ComboBox9.Text.Remove(0, 10))
-                renmen4 = datarow1(kaigyou9 - 1)
+                renmen4 = datarow1(kaigyou9 - 1).ToString
 
                 If renmen4 = "" Then
                     renmei2_print = False
@@ -236,7 +239,7 @@ Public Class Form1
                 renmei3 = ""
             Else
                 kaigyou10 = (ComboBox10.Text.Remove(0, 10))
-                renmei3 = datarow1(kaigyou10 - 1)
+                renmei3 = datarow1(kaigyou10 - 1).ToString
 
                 If renmei3 = "" Then
                     renmei3_print = False
@@ -253,7 +256,7 @@ Public Class Form1
                 renmei1atena = ""
             Else '敬称項目がある場合
                 kaigyou11 = (ComboBox11.Text.Remove(0, 10))
-                renmei1atena = datarow1(kaigyou11 - 1)
+                renmei1atena = datarow1(kaigyou11 - 1).ToString
                 ' With a chosen column, 様 fills an empty cell only when the joint name itself is
                 ' present.
                 If renmei1atena = "" And renment = "" = False Then
@@ -268,7 +271,7 @@ Public Class Form1
                 renmei2atena = ""
             Else '敬称項目がある場合
                 kaigyou12 = (ComboBox12.Text.Remove(0, 10))
-                renmei2atena = datarow1(kaigyou12 - 1)
+                renmei2atena = datarow1(kaigyou12 - 1).ToString
                 If renmei2atena = "" And renmen4 = "" = False Then
                     renmei2atena = "様"
                 End If
@@ -281,7 +284,7 @@ Public Class Form1
                 Atena3keisyou = ""
             Else '敬称項目がある場合
                 kaigyou13 = (ComboBox13.Text.Remove(0, 10))
-                Atena3keisyou = datarow1(kaigyou13 - 1)
+                Atena3keisyou = datarow1(kaigyou13 - 1).ToString
                 If Atena3keisyou = "" And renmei3 = "" = False Then
                     Atena3keisyou = "様"
                 End If
@@ -414,6 +417,8 @@ Public Class Form1
         ' Code page 932 is Shift_JIS.
         Dim parser As New FileIO.TextFieldParser(filePath, Encoding.GetEncoding(932))
         parser.Delimiters = {","}
+        ' A line that cannot be read closes the file and is named (Yomikomi below).
+        On Error GoTo Yomikomi
         While Not parser.EndOfData
             Dim fields() As String = parser.ReadFields
             list.Add(fields)
@@ -452,7 +457,11 @@ Public Class Form1
         DataGridView1.DataSource = data
 
         TextBox1.Text = "各項目に対応する列名を選択して" & vbCrLf & "ファイルを保存してください"
+        Exit Sub
 
+Yomikomi:
+        parser.Close()
+        MessageBox.Show(parser.ErrorLineNumber & "行目を読み込めませんでした")
     End Sub
 
 
