@@ -198,8 +198,9 @@ Partial Public Class Form1
             Exit Sub
         End If
 
-        ' Duplex is only ever assigned here and never reset, so a value from an earlier call stays
-        ' when this box is cleared or a postcard is chosen.
+        ' Each job starts from the printer's own duplex setting, so a cleared box or a postcard
+        ' prints as the first job did. Only a checked box on an envelope asks for two sides.
+        PrintDocument1.DefaultPageSettings.PrinterSettings.Duplex = Printing.Duplex.Default
         If CheckBox9.Checked = True Then
             If ComboBox11.Text = "年賀はがき" OrElse _
                 ComboBox11.Text = "官製はがき" Then

@@ -139,7 +139,8 @@ Partial Public Class Form1
                     GoTo SashidashiStart
                 End If
                 Exit Do
-            Else
+            ElseIf daren <= IdrowZ Then
+                ' A row is read only inside the bounds checked below.
                 DrowSankakuZ = Tbl1A.Rows(daren - 1)
             End If
 
@@ -151,8 +152,8 @@ Partial Public Class Form1
                 SSeitoStart = NumericUpDown10.Value
 
                 SSeitoEnd = NumericUpDown11.Value
-                DrowSankakuZ = Tbl1A.Rows(daren + SSeitoStart - 2)
                 IdrowZ = SSeitoEnd - SSeitoStart + 1
+                If daren <= IdrowZ Then DrowSankakuZ = Tbl1A.Rows(daren + SSeitoStart - 2)
 
             End If
 
@@ -595,7 +596,7 @@ PictureIC3:                    '20130330
             JuushoL1 = Henkan(JuushoL1Ato)
             JuushoL2 = Henkan(JuushoL2Ato)
             JuushoL3 = Henkan(JuushoL3Ato)
-        ElseIf TateYoko = 2 Or TateYoko = 3 And CheckBox15.Checked = False Then '20130312
+        ElseIf (TateYoko = 2 Or TateYoko = 3) And CheckBox15.Checked = False Then '20130312
 
             ' StrConv Wide turns half-width characters, the padding spaces included, into
             ' full-width ones. Each indent space then takes a full character cell.
@@ -1297,9 +1298,6 @@ PictureIC3:                    '20130330
                 Dim KaishaKazu As Integer = KaishaMei.Length
                 For i As Integer = 1 To KaishaKazu
                     ZureU = (NameEndY - NameStartY - NameSize * MaxKeishou * 2.1) / (KaishaWari * 2 - 1)
-                    If CheckBox8.Checked = True Then
-                        e.Graphics.DrawRectangle(Pens.Red, NameRectL2)
-                    End If
                     ' With other persons present, the company name shrinks to 80 % size over
                     ' 80 % of the span, starting half a cell early. Alone, it is spread evenly
                     ' over the span minus the honorific strip.
@@ -1309,6 +1307,9 @@ PictureIC3:                    '20130330
                     Else
                         NameRectL2 = New Rectangle(NameStartX - HardMergeZ - NameHaba + NameHaba / 2 * (NameGyou - 2), NameStartY - HardMergeY + (NameEndY - NameStartY - NameSize * MaxKeishou * 2.1) / KaishaKazu * (i - 1), NameHaba, (NameEndY - NameStartY - NameSize * MaxKeishou * 2.1) / KaishaKazu)
                         e.Graphics.DrawString(KaishaMei.Substring(i - 1, 1), KaishaFont, Brushes.Black, NameRectL2, NameFormat)
+                    End If
+                    If CheckBox8.Checked = True Then
+                        e.Graphics.DrawRectangle(Pens.Red, NameRectL2)
                     End If
                 Next
             End If
@@ -1349,9 +1350,6 @@ PictureIC3:                    '20130330
                 Dim KaishaKazu As Integer = KaishaMei.Length
                 For i As Integer = 1 To KaishaKazu
                     ZureU = (NameEndX - NameStartX - NameSize * MaxKeishou * 2.1) / (KaishaWari * 2 - 1)
-                    If CheckBox8.Checked = True Then
-                        e.Graphics.DrawRectangle(Pens.Red, NameRectL2)
-                    End If
                     If CBool(DrowSankakuZ(14)) = True OrElse CBool(DrowSankakuZ(15)) = True Then
                         NameRectL2 = New Rectangle(NameStartX - HardMergeZ + ((NameEndX - NameStartX) * 0.8 - KaishaSize * MaxKeishou * 2.1) / KaishaKazu * (i - 1.5) + ZureU, NameStartY - HardMergeY + NameHaba, ((NameEndX - NameStartX) * 0.8 - KaishaSize * MaxKeishou * 2.1) / KaishaKazu, NameHaba)
                         e.Graphics.DrawString(KaishaMei.Substring(i - 1, 1), KaishaFontS, Brushes.Black, NameRectL2, NameFormat)
@@ -1359,17 +1357,21 @@ PictureIC3:                    '20130330
                         NameRectL2 = New Rectangle(NameStartX - HardMergeZ + (NameEndX - NameStartX - NameSize * MaxKeishou * 2.1) / KaishaKazu * (i - 1), NameStartY - HardMergeY + NameHaba, (NameEndX - NameStartX - NameSize * MaxKeishou * 2.1) / KaishaKazu, NameHaba)
                         e.Graphics.DrawString(KaishaMei.Substring(i - 1, 1), KaishaFont, Brushes.Black, NameRectL2, NameFormat)
                     End If
+                    If CheckBox8.Checked = True Then
+                        e.Graphics.DrawRectangle(Pens.Red, NameRectL2)
+                    End If
                 Next
             End If
         End If
 
-        ' Person 3's placement depends on whether there are exactly 3 lines; see GyouIti.
+        ' Person 3's placement depends on whether there are exactly 3 lines; see GyouIti. For
+        ' persons 3 and 4 the given-name shift is left out when no line has a family part.
         If NameGyou = 3 Then
             If TateYoko = 1 Then
                 If NameType = "名前" OrElse KaishaMei.Length = 0 Then
                     If CBool(DrowSankakuZ(15)) = True Then
                         For i As Integer = 1 To NameKazu
-                            If NameKuuhaku = -1 AndAlso Name2Kuuhaku = -1 Then
+                            If MaxSei = 0 Then
                                 ZureT = 0
                                 ZureU = (NameEndY - NameStartY - NameSize * MaxKeishou * 2.1) / (NameWari * 2 - 1)
                             ElseIf i <= MaxSei Then
@@ -1409,7 +1411,7 @@ PictureIC3:                    '20130330
                 If NameType = "名前" OrElse KaishaMei.Length = 0 Then
                     If CBool(DrowSankakuZ(15)) = True Then
                         For i As Integer = 1 To NameKazu
-                            If NameKuuhaku = -1 AndAlso Name2Kuuhaku = -1 Then
+                            If MaxSei = 0 Then
                                 ZureT = 0
                                 ZureU = (NameEndX - NameStartX - NameSize * MaxKeishou * 2.1) / (NameWari * 2 - 1)
                             ElseIf i <= MaxSei Then
@@ -1450,7 +1452,7 @@ PictureIC3:                    '20130330
             If NameType = "名前" OrElse KaishaMei.Length = 0 Then
                 If CBool(DrowSankakuZ(15)) = True Then
                     For i As Integer = 1 To NameKazu
-                        If NameKuuhaku = -1 AndAlso Name2Kuuhaku = -1 Then
+                        If MaxSei = 0 Then
                             ZureT = 0
                             ZureU = (NameEndY - NameStartY - NameSize * MaxKeishou * 2.1) / (NameWari * 2 - 1)
                         ElseIf i <= MaxSei Then
@@ -1487,7 +1489,7 @@ PictureIC3:                    '20130330
             If NameType = "名前" OrElse KaishaMei.Length = 0 Then
                 If CBool(DrowSankakuZ(15)) = True Then
                     For i As Integer = 1 To NameKazu
-                        If NameKuuhaku = -1 AndAlso Name2Kuuhaku = -1 Then
+                        If MaxSei = 0 Then
                             ZureT = 0
                             ZureU = (NameEndX - NameStartX - NameSize * MaxKeishou * 2.1) / (NameWari * 2 - 1)
                         ElseIf i <= MaxSei Then
@@ -1528,7 +1530,7 @@ PictureIC3:                    '20130330
         If TateYoko = 1 Then
             If NameType = "名前" AndAlso CBool(DrowSankakuZ(16)) = True Then
                 For i As Integer = 1 To NameKazu
-                    If NameKuuhaku = -1 AndAlso Name2Kuuhaku = -1 Then
+                    If MaxSei = 0 Then
                         ZureT = 0
                         ZureU = (NameEndY - NameStartY - NameSize * MaxKeishou * 2.1) / (NameWari * 2 - 1)
                     ElseIf i <= MaxSei Then
@@ -1546,7 +1548,7 @@ PictureIC3:                    '20130330
                 Next
             ElseIf NameType = "会社名" AndAlso KaishaMei.Length > 0 AndAlso CBool(DrowSankakuZ(15)) = True Then
                 For i As Integer = 1 To NameKazu
-                    If NameKuuhaku = -1 AndAlso Name2Kuuhaku = -1 Then
+                    If MaxSei = 0 Then
                         ZureT = 0
                         ZureU = (NameEndY - NameStartY - NameSize * MaxKeishou * 2.1) / (NameWari * 2 - 1)
                     ElseIf i <= MaxSei Then
@@ -1563,7 +1565,7 @@ PictureIC3:                    '20130330
         ElseIf TateYoko = 2 Or TateYoko = 3 Then
             If NameType = "名前" AndAlso CBool(DrowSankakuZ(16)) = True Then
                 For i As Integer = 1 To NameKazu
-                    If NameKuuhaku = -1 AndAlso Name2Kuuhaku = -1 Then
+                    If MaxSei = 0 Then
                         ZureT = 0
                         ZureU = (NameEndX - NameStartX - NameSize * MaxKeishou * 2.1) / (NameWari * 2 - 1)
                     ElseIf i <= MaxSei Then
@@ -1581,7 +1583,7 @@ PictureIC3:                    '20130330
                 Next
             ElseIf NameType = "会社名" AndAlso KaishaMei.Length > 0 AndAlso CBool(DrowSankakuZ(15)) = True Then
                 For i As Integer = 1 To NameKazu
-                    If NameKuuhaku = -1 AndAlso Name2Kuuhaku = -1 Then
+                    If MaxSei = 0 Then
                         ZureT = 0
                         ZureU = (NameEndX - NameStartX - NameSize * MaxKeishou * 2.1) / (NameWari * 2 - 1)
                     ElseIf i <= MaxSei Then
@@ -1858,7 +1860,7 @@ SashidashiStart:
                 SJuushoL1 = Henkan(SJuushoL1Ato)
                 SJuushoL2 = Henkan(SJuushoL2Ato)
                 SJuushoL3 = Henkan(SJuushoL3Ato)
-            ElseIf TateYoko = 2 Or TateYoko = 3 AndAlso CheckBox16.Checked = False Then
+            ElseIf (TateYoko = 2 Or TateYoko = 3) AndAlso CheckBox16.Checked = False Then
                 SJuushoL1 = StrConv(SJuushoL1Ato, VbStrConv.Wide, 0)
                 SJuushoL2 = StrConv(SJuushoL2Ato, VbStrConv.Wide, 0)
                 SJuushoL3 = StrConv(SJuushoL3Ato, VbStrConv.Wide, 0)
@@ -2206,9 +2208,9 @@ SashidashiStart:
                 End If
             ElseIf TateYoko = 1 Then
                 For i As Integer = 1 To SNameKazu
-                    ' Given-name characters move back one unit of 210 / (2 * SNameWari - 1),
-                    ' as in the recipient spacing. The unit is always measured on 210.
-                    SZure = IIf(i <= SMaxSei, 0, 210 / (SNameWari * 2 - 1))
+                    ' Given-name characters move back one unit of SNameNagasa / (2 * SNameWari
+                    ' - 1), as in the recipient spacing.
+                    SZure = IIf(i <= SMaxSei, 0, SNameNagasa / (SNameWari * 2 - 1))
                     SNameRect1 = New Rectangle(SashiNameX - HardMergeZ - SNameHaba / 2 + SNameHaba / 2 * (SGyou - 1) + SJuushoBaiai * 4, SashiNameY - HardMergeY + SNameNagasa / (SNameWari * 2 - 1) * 2 * (i - 1) - SZure + SJuushoZen * 4, SNameHaba + 5, SNameNagasa / (SNameWari * 2 - 1) * 2)
                     If CheckBox8.Checked = True Then
                         e.Graphics.DrawRectangle(Pens.Red, SNameRect1)
@@ -2217,7 +2219,7 @@ SashidashiStart:
                 Next
             ElseIf TateYoko = 2 Or TateYoko = 3 Then
                 For i As Integer = 1 To SNameKazu
-                    SZure = IIf(i <= SMaxSei, 0, 210 / (SNameWari * 2 - 1))
+                    SZure = IIf(i <= SMaxSei, 0, SNameNagasa / (SNameWari * 2 - 1))
                     SNameRect1 = New Rectangle(SashiNameX - HardMergeZ + SNameNagasa / (SNameWari * 2 - 1) * 2 * (i - 1) - SZure + SJuushoBaiai * 4, SashiNameY - HardMergeY + 50 + SJuushoZen * 4, SNameNagasa / (SNameWari * 2 - 1) * 2, SNameHaba)
                     If CheckBox8.Checked = True Then
                         e.Graphics.DrawRectangle(Pens.Red, SNameRect1)
@@ -2229,7 +2231,7 @@ SashidashiStart:
             If CStr(DrowSankaku(6)) = "" Then
             ElseIf TateYoko = 1 Then
                 For i As Integer = 1 To SNameKazu
-                    SZure = IIf(i <= SMaxSei, 0, 210 / (SNameWari * 2 - 1))
+                    SZure = IIf(i <= SMaxSei, 0, SNameNagasa / (SNameWari * 2 - 1))
                     SNameRect2 = New Rectangle(SashiNameX - HardMergeZ - SNameHaba + SNameHaba / 2 * (SGyou - 2) + SJuushoBaiai * 4, SashiNameY - HardMergeY + SNameNagasa / (SNameWari * 2 - 1) * 2 * (i - 1) - SZure + SJuushoZen * 4, SNameHaba + 5, SNameNagasa / (SNameWari * 2 - 1) * 2)
                     If CheckBox8.Checked = True Then
                         e.Graphics.DrawRectangle(Pens.Red, SNameRect2)
@@ -2238,7 +2240,7 @@ SashidashiStart:
                 Next
             ElseIf TateYoko = 2 Or TateYoko = 3 Then
                 For i As Integer = 1 To SNameKazu
-                    SZure = IIf(i <= SMaxSei, 0, 210 / (SNameWari * 2 - 1))
+                    SZure = IIf(i <= SMaxSei, 0, SNameNagasa / (SNameWari * 2 - 1))
                     SNameRect2 = New Rectangle(SashiNameX - HardMergeZ + SNameNagasa / (SNameWari * 2 - 1) * 2 * (i - 1) - SZure + SJuushoBaiai * 4, SashiNameY - HardMergeY + 70 + SJuushoZen * 4, SNameNagasa / (SNameWari * 2 - 1) * 2, SNameHaba)
                     If CheckBox8.Checked = True Then
                         e.Graphics.DrawRectangle(Pens.Red, SNameRect2)
@@ -2256,7 +2258,7 @@ SashidashiStart:
             If CStr(DrowSankaku(7)) = "" Then
             ElseIf SGyou = 3 Then
                 For i As Integer = 1 To SNameKazu
-                    SZure = IIf(i <= SMaxSei, 0, 210 / (SNameWari * 2 - 1))
+                    SZure = IIf(i <= SMaxSei, 0, SNameNagasa / (SNameWari * 2 - 1))
                     SNameRect3 = New Rectangle(SashiNameX - HardMergeZ + SNameHaba / 2 * 3 - SNameHaba * SGyouIti + SJuushoBaiai * 4, SashiNameY - HardMergeY + SNameNagasa / (SNameWari * 2 - 1) * 2 * (i - 1) - SZure + SJuushoZen * 4, SNameHaba + 5, SNameNagasa / (SNameWari * 2 - 1) * 2)
                     If CheckBox8.Checked = True Then
                         e.Graphics.DrawRectangle(Pens.Red, SNameRect3)
@@ -2265,7 +2267,7 @@ SashidashiStart:
                 Next
             Else
                 For i As Integer = 1 To SNameKazu
-                    SZure = IIf(i <= SMaxSei, 0, 210 / (SNameWari * 2 - 1))
+                    SZure = IIf(i <= SMaxSei, 0, SNameNagasa / (SNameWari * 2 - 1))
                     SNameRect3 = New Rectangle(SashiNameX - HardMergeZ - SNameHaba + SJuushoBaiai * 4, SashiNameY - HardMergeY + SNameNagasa / (SNameWari * 2 - 1) * 2 * (i - 1) - SZure + SJuushoZen * 4, SNameHaba + 5, SNameNagasa / (SNameWari * 2 - 1) * 2)
                     If CheckBox8.Checked = True Then
                         e.Graphics.DrawRectangle(Pens.Red, SNameRect3)
@@ -2280,7 +2282,7 @@ SashidashiStart:
             End If
 
             For i As Integer = 1 To SNameKazu
-                SZure = IIf(i <= SMaxSei, 0, 210 / (SNameWari * 2 - 1))
+                SZure = IIf(i <= SMaxSei, 0, SNameNagasa / (SNameWari * 2 - 1))
                 SNameRect4 = New Rectangle(SashiNameX - HardMergeZ - SNameHaba / 2 * SGyou + SJuushoBaiai * 4, SashiNameY - HardMergeY + SNameNagasa / (SNameWari * 2 - 1) * 2 * (i - 1) - SZure + SJuushoZen * 4, SNameHaba + 5, SNameNagasa / (SNameWari * 2 - 1) * 2)
                 If CheckBox8.Checked = True Then
                     e.Graphics.DrawRectangle(Pens.Red, SNameRect4)
@@ -2290,9 +2292,9 @@ SashidashiStart:
         End If
 
 PageKakunin:
-        ' A front page in two-sided mode always has its sender side to follow, whatever rows
-        ' remain.
-        If CheckBox9.Checked = True AndAlso PrintCountUp Mod 2 = 1 Then
+        ' A front page in two-sided envelope mode always has its sender side to follow,
+        ' whatever rows remain.
+        If Yousi = "Fuutou" AndAlso CheckBox9.Checked = True AndAlso PrintCountUp Mod 2 = 1 Then
             NextPage = 1
         Else
             ' Looks ahead so the job ends right after the last printable row instead of

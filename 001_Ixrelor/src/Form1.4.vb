@@ -84,7 +84,8 @@ Partial Public Class Form1
 
         If KP2Prv.Visible = False Then
             ' CreateGraphics draws straight onto the control and keeps nothing. The next repaint
-            ' of the control erases this preview unless the method runs again.
+            ' of the control erases this preview unless the method runs again. Pab is disposed
+            ' at each way out below.
             Pab = PictureBox1.CreateGraphics
         Else
             Pab = KP2Prv.PictureBox1.CreateGraphics
@@ -463,7 +464,7 @@ Partial Public Class Form1
         D31 = E21 + D21 + E31
         ' More than 60 cells stops the method here. The 速達 image, the envelope text and the postal
         ' code are already drawn; the name, address and sender are not.
-        If D31 > 60 Then Exit Sub
+        If D31 > 60 Then Pab.Dispose() : Exit Sub
         ' With a single name line, the cell count is raised to cover the whole name plus
         ' honorific, including names with no full-width space.
         If D31 < Mojisuu + KeisyoSuu AndAlso D51 = 1 Then D31 = Mojisuu + KeisyoSuu
@@ -978,6 +979,8 @@ Partial Public Class Form1
         End If
 
         '3行目
+        ' For the third and fourth lines the given-name shift is left out when no line has a
+        ' surname part (E21 = 0).
         If D51 = 3 Then
             ' With three lines the column comes from P_status. With any other count the second
             ' joint name takes the column one Midasisisa before the name position.
@@ -985,7 +988,7 @@ Partial Public Class Form1
                 If Kaisyamei = "名前" OrElse Ikou.Length = 0 Then
                     If CBool(NewDRow1(15)) Then
                         For i = 1 To Ryou
-                            If Sei_Kugiri = -1 AndAlso Rensya1_Kugiri = -1 Then
+                            If E21 = 0 Then
                                 Kugiri_Zure = 0
                                 Kugiri_Zure2 = ((Atena_Y2 - Atena_Y1) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1) / (Jn * 2 - 1)
                             ElseIf i <= E21 Then
@@ -1019,7 +1022,7 @@ Partial Public Class Form1
                 If Kaisyamei = "名前" OrElse Ikou.Length = 0 Then
                     If CBool(NewDRow1(15)) Then
                         For i = 1 To Ryou
-                            If Sei_Kugiri = -1 AndAlso Rensya1_Kugiri = -1 Then
+                            If E21 = 0 Then
                                 Kugiri_Zure = 0
                                 Kugiri_Zure2 = ((Atena_X2 - Atena_X1) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1) / (Jn * 2 - 1)
                             ElseIf i <= E21 Then
@@ -1054,7 +1057,7 @@ Partial Public Class Form1
             If Kaisyamei = "名前" OrElse Ikou.Length = 0 Then
                 If CBool(NewDRow1(15)) Then
                     For i = 1 To Ryou
-                        If Sei_Kugiri = -1 AndAlso Rensya1_Kugiri = -1 Then
+                        If E21 = 0 Then
                             Kugiri_Zure = 0
                             Kugiri_Zure2 = ((Atena_Y2 - Atena_Y1) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1) / (Jn * 2 - 1)
                         ElseIf i <= E21 Then
@@ -1088,7 +1091,7 @@ Partial Public Class Form1
             If Kaisyamei = "名前" OrElse Ikou.Length = 0 Then
                 If CBool(NewDRow1(15)) Then
                     For i = 1 To Ryou
-                        If Sei_Kugiri = -1 AndAlso Rensya1_Kugiri = -1 Then
+                        If E21 = 0 Then
                             Kugiri_Zure = 0
                             Kugiri_Zure2 = ((Atena_X2 - Atena_X1) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1) / (Jn * 2 - 1)
                         ElseIf i <= E21 Then
@@ -1126,7 +1129,7 @@ Partial Public Class Form1
             ' holds the second joint name, Bunkatu_moji3.
             If Kaisyamei = "名前" AndAlso CBool(NewDRow1(16)) Then
                 For i = 1 To Ryou
-                    If Sei_Kugiri = -1 AndAlso Rensya1_Kugiri = -1 Then
+                    If E21 = 0 Then
                         Kugiri_Zure = 0
                         Kugiri_Zure2 = ((Atena_Y2 - Atena_Y1) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1) / (Jn * 2 - 1)
                     ElseIf i <= E21 Then
@@ -1141,7 +1144,7 @@ Partial Public Class Form1
                 Next
             ElseIf Kaisyamei = "会社名" AndAlso Ikou.Length > 0 AndAlso CBool(NewDRow1(15)) Then
                 For i = 1 To Ryou
-                    If Sei_Kugiri = -1 AndAlso Rensya1_Kugiri = -1 Then
+                    If E21 = 0 Then
                         Kugiri_Zure = 0
                         Kugiri_Zure2 = ((Atena_Y2 - Atena_Y1) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1) / (Jn * 2 - 1)
                     ElseIf i <= E21 Then
@@ -1158,7 +1161,7 @@ Partial Public Class Form1
         ElseIf TateYoko = 2 Or TateYoko = 3 Then
             If Kaisyamei = "名前" AndAlso CBool(NewDRow1(16)) Then
                 For i = 1 To Ryou
-                    If Sei_Kugiri = -1 AndAlso Rensya1_Kugiri = -1 Then
+                    If E21 = 0 Then
                         Kugiri_Zure = 0
                         Kugiri_Zure2 = ((Atena_X2 - Atena_X1) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1) / (Jn * 2 - 1)
                     ElseIf i <= E21 Then
@@ -1173,7 +1176,7 @@ Partial Public Class Form1
                 Next
             ElseIf Kaisyamei = "会社名" AndAlso Ikou.Length > 0 AndAlso CBool(NewDRow1(15)) Then
                 For i = 1 To Ryou
-                    If Sei_Kugiri = -1 AndAlso Rensya1_Kugiri = -1 Then
+                    If E21 = 0 Then
                         Kugiri_Zure = 0
                         Kugiri_Zure2 = ((Atena_X2 - Atena_X1) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1) / (Jn * 2 - 1)
                     ElseIf i <= E21 Then
@@ -1397,7 +1400,7 @@ Partial Public Class Form1
         End If
 
         ' Envelopes have no sender block.
-        If Yousi = "Fuutou" Then Exit Sub
+        If Yousi = "Fuutou" Then Pab.Dispose() : Exit Sub
 
 
         '差し出し人
@@ -1729,13 +1732,13 @@ Partial Public Class Form1
                     ' The same half-cell surname and given-name spacing as the recipient name,
                     ' applied over Sasi_Takasa.
                     For i = 1 To Sasi_Ryou
-                        Sasi_Zure = IIf(i <= HaitiMojisuMax1, 0, 160 / (Sasi_Jn * 2 - 1))
+                        Sasi_Zure = IIf(i <= HaitiMojisuMax1, 0, Sasi_Takasa / (Sasi_Jn * 2 - 1))
                         Sasi_Rec1 = New Rectangle((Sasidasi_Yk + 10) * 0.775 - Sasi_Haba / 2 + Sasi_Haba / 2 * (HaitiMojisu4_1_x - 1), (Sasidasi_Ty + 10) * 0.775 + Sasi_Takasa / (Sasi_Jn * 2 - 1) * 2 * (i - 1) - Sasi_Zure, Sasi_Haba + 3, Sasi_Takasa / (Sasi_Jn * 2 - 1) * 2)
                         Pab.DrawString(Sasi_Gyou1.Substring(i - 1, 1), Sasi_Font, Brushes.Black, Sasi_Rec1, sFormatNamae)
                     Next
                 ElseIf TateYoko = 2 Or TateYoko = 3 Then
                     For i = 1 To Sasi_Ryou
-                        Sasi_Zure = IIf(i <= HaitiMojisuMax1, 0, 160 / (Sasi_Jn * 2 - 1))
+                        Sasi_Zure = IIf(i <= HaitiMojisuMax1, 0, Sasi_Takasa / (Sasi_Jn * 2 - 1))
                         Sasi_Rec1 = New Rectangle((Sasidasi_Yk + 10) * 0.775 + Sasi_Takasa / (Sasi_Jn * 2 - 1) * 2 * (i - 1) - Sasi_Zure, (Sasidasi_Ty + 10) * 0.775 + 36, Sasi_Takasa / (Sasi_Jn * 2 - 1) * 2, Sasi_Haba)
                         Pab.DrawString(Sasi_Gyou1.Substring(i - 1, 1), Sasi_Font, Brushes.Black, Sasi_Rec1, sFormatNamae)
                     Next
@@ -1743,39 +1746,40 @@ Partial Public Class Form1
                 If CStr(SakidasiDRow1(6)) = "" Then
                 ElseIf TateYoko = 1 Then
                     For i = 1 To Sasi_Ryou
-                        Sasi_Zure = IIf(i <= HaitiMojisuMax1, 0, 160 / (Sasi_Jn * 2 - 1))
+                        Sasi_Zure = IIf(i <= HaitiMojisuMax1, 0, Sasi_Takasa / (Sasi_Jn * 2 - 1))
                         Sasi_Rec2 = New Rectangle((Sasidasi_Yk + 10) * 0.775 - Sasi_Haba + Sasi_Haba / 2 * (HaitiMojisu4_1_x - 2), (Sasidasi_Ty + 10) * 0.775 + Sasi_Takasa / (Sasi_Jn * 2 - 1) * 2 * (i - 1) - Sasi_Zure, Sasi_Haba + 3, Sasi_Takasa / (Sasi_Jn * 2 - 1) * 2)
                         Pab.DrawString(Sasi_Gyou2.Substring(i - 1, 1), Sasi_Font, Brushes.Black, Sasi_Rec2, sFormatNamae)
                     Next
                 ElseIf TateYoko = 2 Or TateYoko = 3 Then
                     For i = 1 To Sasi_Ryou
-                        Sasi_Zure = IIf(i <= HaitiMojisuMax1, 0, 160 / (Sasi_Jn * 2 - 1))
+                        Sasi_Zure = IIf(i <= HaitiMojisuMax1, 0, Sasi_Takasa / (Sasi_Jn * 2 - 1))
                         Sasi_Rec2 = New Rectangle((Sasidasi_Yk + 10) * 0.775 + Sasi_Takasa / (Sasi_Jn * 2 - 1) * 2 * (i - 1) - Sasi_Zure, (Sasidasi_Ty + 10) * 0.775 + 54, Sasi_Takasa / (Sasi_Jn * 2 - 1) * 2, Sasi_Haba)
                         Pab.DrawString(Sasi_Gyou2.Substring(i - 1, 1), Sasi_Font, Brushes.Black, Sasi_Rec2, sFormatNamae)
                     Next
                 End If
-                ' With RadioButton12 checked, only the first two sender lines are drawn.
-                If RadioButton12.Checked = False Then
+                ' In the 横書き layouts (RadioButton11, 12) only the first two sender lines are
+                ' drawn, as on the printed page.
+                If RadioButton11.Checked = False AndAlso RadioButton12.Checked = False Then
                     ' Sasi_Status shifts the third line one column further when the first joint
                     ' sender name exists.
                     Sasi_Status = IIf(CStr(SakidasiDRow1(6)) = "", 2, 3)
                     If CStr(SakidasiDRow1(7)) = "" Then
                     ElseIf HaitiMojisu4_1_x = 3 Then
                         For i = 1 To Sasi_Ryou
-                            Sasi_Zure = IIf(i <= HaitiMojisuMax1, 0, 160 / (Sasi_Jn * 2 - 1))
+                            Sasi_Zure = IIf(i <= HaitiMojisuMax1, 0, Sasi_Takasa / (Sasi_Jn * 2 - 1))
                             Sasi_Rec3 = New Rectangle((Sasidasi_Yk + 10) * 0.775 + Sasi_Haba / 2 * 3 - Sasi_Haba * Sasi_Status, (Sasidasi_Ty + 10) * 0.775 + Sasi_Takasa / (Sasi_Jn * 2 - 1) * 2 * (i - 1) - Sasi_Zure, Sasi_Haba + 3, Sasi_Takasa / (Sasi_Jn * 2 - 1) * 2)
                             Pab.DrawString(Sasi_Gyou3.Substring(i - 1, 1), Sasi_Font, Brushes.Black, Sasi_Rec3, sFormatNamae)
                         Next
                     Else
                         For i = 1 To Sasi_Ryou
-                            Sasi_Zure = IIf(i <= HaitiMojisuMax1, 0, 160 / (Sasi_Jn * 2 - 1))
+                            Sasi_Zure = IIf(i <= HaitiMojisuMax1, 0, Sasi_Takasa / (Sasi_Jn * 2 - 1))
                             Sasi_Rec3 = New Rectangle((Sasidasi_Yk + 10) * 0.775 - Sasi_Haba, (Sasidasi_Ty + 10) * 0.775 + Sasi_Takasa / (Sasi_Jn * 2 - 1) * 2 * (i - 1) - Sasi_Zure, Sasi_Haba + 3, Sasi_Takasa / (Sasi_Jn * 2 - 1) * 2)
                             Pab.DrawString(Sasi_Gyou3.Substring(i - 1, 1), Sasi_Font, Brushes.Black, Sasi_Rec3, sFormatNamae)
                         Next
                     End If
                     If CStr(SakidasiDRow1(8)) <> "" Then
                         For i = 1 To Sasi_Ryou
-                            Sasi_Zure = IIf(i <= HaitiMojisuMax1, 0, 160 / (Sasi_Jn * 2 - 1))
+                            Sasi_Zure = IIf(i <= HaitiMojisuMax1, 0, Sasi_Takasa / (Sasi_Jn * 2 - 1))
                             Sasi_Rec4 = New Rectangle((Sasidasi_Yk + 10) * 0.775 - Sasi_Haba / 2 * HaitiMojisu4_1_x, (Sasidasi_Ty + 10) * 0.775 + Sasi_Takasa / (Sasi_Jn * 2 - 1) * 2 * (i - 1) - Sasi_Zure, Sasi_Haba + 3, Sasi_Takasa / (Sasi_Jn * 2 - 1) * 2)
                             Pab.DrawString(Sasi_Gyou4.Substring(i - 1, 1), Sasi_Font, Brushes.Black, Sasi_Rec4, sFormatNamae)
                         Next
@@ -1951,6 +1955,7 @@ Partial Public Class Form1
             If CheckBox8.Checked = True Then Pab.DrawRectangle(Pens.Red, 印欄_Rec)
         End If
 
+        Pab.Dispose()
     End Sub
 
 End Class
