@@ -70,6 +70,43 @@ Public Class PrintTests
     End Sub
 
     <Fact>
+    Public Sub TheTwoSidedBoxWorksOnEnvelopesAndOnlyForItsOwnJob()
+        Dim f = Ixrelor()
+        f.CheckBox9.Checked = True
+        f.ComboBox11.Text = "長形3号"
+        Assert.Equal(2, Pages(f))
+        Assert.Equal(Duplex.Vertical, f.PrintDocument1.PrinterSettings.Duplex)
+        f.ComboBox11.Text = "官製はがき"
+        Assert.Equal(1, Pages(f))
+        Assert.Equal(Duplex.Default, f.PrintDocument1.PrinterSettings.Duplex)
+        f.RadioButton2.Checked = True
+        Assert.Equal(2, Pages(f))
+        f.Close()
+    End Sub
+
+    ''' <summary>Stops the job after its first page, as a printer's status dialog does on Cancel.</summary>
+    Private Class CancelledAfterOnePage
+        Inherits PreviewPrintController
+
+        Public Overrides Sub OnEndPage(document As PrintDocument, e As PrintPageEventArgs)
+            MyBase.OnEndPage(document, e)
+            e.Cancel = True
+        End Sub
+    End Class
+
+    <Fact>
+    Public Sub AJobThatFindsNoCardLeftEndsAndTheNextStartsAgain()
+        Dim f = Ixrelor()
+        f.RadioButton2.Checked = True
+        f.PrintDocument1.PrintController = New CancelledAfterOnePage()
+        f.Button10.PerformClick()
+        f.Tbl1A.Rows(2)("印刷") = False
+        Printed(f)
+        Assert.Equal(1, Pages(f))
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub EachRefusalSaysWhyAndPrintsNothing()
         Dim f = Ixrelor()
         Dim refusals As New List(Of String)
@@ -175,6 +212,15 @@ Public Class PrintTests
         f.ToolStripButton30.PerformClick()
         Dim window = Application.OpenForms.OfType(Of Ixrelor.Form2)().Single()
         Assert.NotEqual("", Shown(window.PictureBox1))
+        ' 横置き・横書き shows two sender lines of card 2's sender, as it prints: a second joint
+        ' name adds nothing.
+        f.RadioButton11.Checked = True
+        f.DataSet1B.差出人(1).名前 = "佐藤　一郎"
+        window.PictureBox1.Refresh()
+        Dim twoLines = Shown(window.PictureBox1)
+        f.DataSet1B.差出人(1).連名2 = "佐藤　花子"
+        window.PictureBox1.Refresh()
+        Assert.Equal(twoLines, Shown(window.PictureBox1))
         window.Close()
         Assert.False(window.Visible)
         Assert.False(window.IsDisposed)
