@@ -14,33 +14,32 @@ Public Class Form1
 
     End Sub
 
-    Private Sub Button1_Click_2(sender As Object, e As EventArgs) Handles Button2.Click
-        Dim tmr1 As Integer'行目カウント用
-        Dim Frw As Integer'取得データ配置行カウント用
-        Dim kensu As String'架空の変数。データ数を数える。
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        Dim rowNo As Integer'行目カウント用
+        Dim cardId As String'住所録のID
         Dim kensu1 As Integer
 
         '各項目の列番号
-        Dim kaigyou1 As Integer
-        Dim kaigyou2 As Integer
-        Dim kaigyou3 As Integer
-        Dim kaigyou4 As Integer
-        Dim kaigyou5 As Integer
-        Dim kaigyou6 As Integer
-        Dim kaigyou7 As Integer
-        Dim kaigyou8 As Integer
-        Dim kaigyou9 As Integer
-        Dim kaigyou10 As Integer
-        Dim kaigyou11 As Integer
-        Dim kaigyou12 As Integer
-        Dim kaigyou13 As Integer
+        Dim column1 As Integer
+        Dim column2 As Integer
+        Dim column3 As Integer
+        Dim column4 As Integer
+        Dim column5 As Integer
+        Dim column6 As Integer
+        Dim column7 As Integer
+        Dim column8 As Integer
+        Dim column9 As Integer
+        Dim column10 As Integer
+        Dim column11 As Integer
+        Dim column12 As Integer
+        Dim column13 As Integer
 
         Dim renmei3 As String'連名3
 
-        Dim renmei1atena As String
-        Dim renmei2atena As String
+        Dim renmei1keisyou As String
+        Dim renmei2keisyou As String
 
-        Dim Atena3keisyou As String
+        Dim renmei3keisyou As String
 
         ' These are declared outside the loop. They stay False when their column is not chosen,
         ' and each row reassigns them when it is.
@@ -48,8 +47,8 @@ Public Class Form1
         Dim renmei2_print As Boolean
         Dim renmei3_print As Boolean
 
-        Dim datarow1 As DataRow
-        Dim datarow2 As DataRow
+        Dim csvRow As DataRow
+        Dim bookRow As DataRow
         Dim headerrow As DataRow
 
         kensu1 = DataSet1.Convert1.Rows.Count
@@ -65,8 +64,7 @@ Public Class Form1
         'カウント始まりの数字を決めるための部分
         If ComboBox1.Text = "" Then
             If ComboBox2.Text = "" Then
-                Dim Hosuu As DialogResult = MessageBox.Show("1行目はデータですか？" & vbCrLf & "データの場合「はい」" & vbCrLf & "列タイトル等の場合「いいえ」", "通知", MessageBoxButtons.YesNo)
-                Select Case Hosuu
+                Select Case MessageBox.Show("1行目はデータですか？" & vbCrLf & "データの場合「はい」" & vbCrLf & "列タイトル等の場合「いいえ」", "通知", MessageBoxButtons.YesNo)
                     Case DialogResult.Yes
                         header = 0
                     Case DialogResult.No
@@ -77,14 +75,14 @@ Public Class Form1
                 ' ComboBox items are "DataColumn" plus a number. Remove(0, 10) strips the
                 ' 10-character prefix, so "DataColumn12" becomes 12, and index 11 after the minus
                 ' one. Text not of this form fails the integer conversion.
-                kaigyou2 = (ComboBox2.Text.Remove(0, 10))
+                column2 = (ComboBox2.Text.Remove(0, 10))
                 ' A first cell containing 名前, 氏名 or 姓名 in the name column is taken as a title row;
                 ' otherwise the user is asked.
-                If headerrow(kaigyou2 - 1).ToString.Contains("名前") Then
+                If headerrow(column2 - 1).ToString.Contains("名前") Then
                     header = 1
-                ElseIf headerrow(kaigyou2 - 1).ToString.Contains("氏名") Then
+                ElseIf headerrow(column2 - 1).ToString.Contains("氏名") Then
                     header = 1
-                ElseIf headerrow(kaigyou2 - 1).ToString.Contains("姓名") Then
+                ElseIf headerrow(column2 - 1).ToString.Contains("姓名") Then
                     header = 1
                 Else
                     Select Case MessageBox.Show("1行目はデータですか？" & vbCrLf & "データの場合「はい」" & vbCrLf & "列タイトル等の場合「いいえ」", "通知", MessageBoxButtons.YesNo)
@@ -98,10 +96,10 @@ Public Class Form1
         Else'No.の項目が空白ではない時
 
             '数字項目になんらかの記入がある場合
-            kaigyou1 = (ComboBox1.Text.Remove(0, 10))
+            column1 = (ComboBox1.Text.Remove(0, 10))
             ' CChar keeps only the first character of the cell. A leading digit in the No. column
             ' means row 0 is already data.
-            If Char.IsNumber(CChar(headerrow(kaigyou1 - 1).ToString)) Then
+            If Char.IsNumber(CChar(headerrow(column1 - 1).ToString)) Then
                 header = 0
             Else
                 header = 1
@@ -111,20 +109,19 @@ Public Class Form1
         'ここからデータを収集する
 
         DataSet1.住所録.Clear()
-        Frw = (kensu1 - header)
 
         ' Starting at header skips the title row. With a title row and 5 loaded rows, rows 1 to 4
         ' are converted.
-        For tmr1 = header To (kensu1 - 1)
-            datarow1 = DataSet1.Convert1.Rows(tmr1)
-            datarow2 = DataSet1.住所録.NewRow
+        For rowNo = header To (kensu1 - 1)
+            csvRow = DataSet1.Convert1.Rows(rowNo)
+            bookRow = DataSet1.住所録.NewRow
 
             ' IDs start at 1 either way. Without a title row, index 0 gets ID 1; with one, index 1
             ' gets ID 1.
             If header = 0 Then
-                kensu = tmr1 + 1
+                cardId = rowNo + 1
             Else
-                kensu = tmr1
+                cardId = rowNo
             End If
 
             Dim Atena As String
@@ -133,15 +130,15 @@ Public Class Form1
             Dim zip As String
             Dim address1 As String
             Dim address2 As String
-            Dim renment As String
-            Dim renmen4 As String
+            Dim renmei1 As String
+            Dim renmei2 As String
 
             '名前の項目取得
             If ComboBox2.Text = "" Then
                 Atena = ""
             Else
-                kaigyou2 = (ComboBox2.Text.Remove(0, 10))
-                Atena = datarow1(kaigyou2 - 1).ToString
+                column2 = (ComboBox2.Text.Remove(0, 10))
+                Atena = csvRow(column2 - 1).ToString
                 Atena = Atena.Replace("  ", "　")
                 Atena = Atena.Replace(" ", "　")
             End If
@@ -150,8 +147,8 @@ Public Class Form1
             If ComboBox3.Text = "" Then
                 Furigana = ""
             Else
-                kaigyou3 = (ComboBox3.Text.Remove(0, 10))
-                Furigana = datarow1(kaigyou3 - 1).ToString
+                column3 = (ComboBox3.Text.Remove(0, 10))
+                Furigana = csvRow(column3 - 1).ToString
             End If
 
             ' This parses as (Atena = "") = False, meaning the name is not empty.
@@ -161,8 +158,8 @@ Public Class Form1
                 keisyou = ""
             Else '敬称項目がある場合
 
-                kaigyou4 = (ComboBox4.Text.Remove(0, 10))
-                keisyou = datarow1(kaigyou4 - 1).ToString
+                column4 = (ComboBox4.Text.Remove(0, 10))
+                keisyou = csvRow(column4 - 1).ToString
                 ' An empty honorific cell becomes 様 only when the name itself is present.
                 If keisyou = "" And Atena = "" = False Then
                     keisyou = "様"
@@ -173,8 +170,8 @@ Public Class Form1
             If ComboBox5.Text = "" Then
                 zip = ""
             Else
-                kaigyou5 = (ComboBox5.Text.Remove(0, 10))
-                zip = datarow1(kaigyou5 - 1).ToString
+                column5 = (ComboBox5.Text.Remove(0, 10))
+                zip = csvRow(column5 - 1).ToString
                 ' The hyphen is taken to be the fourth character: "123-4567" becomes "1234567".
                 If zip.Contains("-") Then
                     zip = zip.Remove(3, 1)
@@ -194,26 +191,26 @@ Public Class Form1
             If ComboBox6.Text = "" Then
                 address1 = ""
             Else
-                kaigyou6 = (ComboBox6.Text.Remove(0, 10))
-                address1 = datarow1(kaigyou6 - 1).ToString
+                column6 = (ComboBox6.Text.Remove(0, 10))
+                address1 = csvRow(column6 - 1).ToString
             End If
 
             '住所２の項目取得
             If ComboBox7.Text = "" Then
                 address2 = ""
             Else
-                kaigyou7 = (ComboBox7.Text.Remove(0, 10))
-                address2 = datarow1(kaigyou7 - 1).ToString
+                column7 = (ComboBox7.Text.Remove(0, 10))
+                address2 = csvRow(column7 - 1).ToString
             End If
 
             '連名１の項目取得
             If ComboBox8.Text = "" Then
-                renment = ""
+                renmei1 = ""
             Else
-                kaigyou8 = (ComboBox8.Text.Remove(0, 10))
-                renment = datarow1(kaigyou8 - 1).ToString
+                column8 = (ComboBox8.Text.Remove(0, 10))
+                renmei1 = csvRow(column8 - 1).ToString
 
-                If renment = "" Then
+                If renmei1 = "" Then
                     renmei1_print = False
                 Else
                     renmei1_print = True
@@ -222,12 +219,12 @@ Public Class Form1
 
             '連名２の項目取得
             If ComboBox9.Text = "" Then
-                renmen4 = ""
+                renmei2 = ""
             Else
-                kaigyou9 = (ComboBox9.Text.Remove(0, 10))
-                renmen4 = datarow1(kaigyou9 - 1).ToString
+                column9 = (ComboBox9.Text.Remove(0, 10))
+                renmei2 = csvRow(column9 - 1).ToString
 
-                If renmen4 = "" Then
+                If renmei2 = "" Then
                     renmei2_print = False
                 Else
                     renmei2_print = True
@@ -238,8 +235,8 @@ Public Class Form1
             If ComboBox10.Text = "" Then
                 renmei3 = ""
             Else
-                kaigyou10 = (ComboBox10.Text.Remove(0, 10))
-                renmei3 = datarow1(kaigyou10 - 1).ToString
+                column10 = (ComboBox10.Text.Remove(0, 10))
+                renmei3 = csvRow(column10 - 1).ToString
 
                 If renmei3 = "" Then
                     renmei3_print = False
@@ -250,43 +247,43 @@ Public Class Form1
 
 
             '連名１敬称の項目取得
-            If ComboBox11.Text = "" And renment = "" = False Then '敬称項目がなく、なおかつ連名欄の記載がある場合
-                renmei1atena = "様"
-            ElseIf ComboBox11.Text = "" And renment = "" = True Then '敬称項目がなく、なおかつ連名欄の記載がない場合
-                renmei1atena = ""
+            If ComboBox11.Text = "" And renmei1 = "" = False Then '敬称項目がなく、なおかつ連名欄の記載がある場合
+                renmei1keisyou = "様"
+            ElseIf ComboBox11.Text = "" And renmei1 = "" = True Then '敬称項目がなく、なおかつ連名欄の記載がない場合
+                renmei1keisyou = ""
             Else '敬称項目がある場合
-                kaigyou11 = (ComboBox11.Text.Remove(0, 10))
-                renmei1atena = datarow1(kaigyou11 - 1).ToString
+                column11 = (ComboBox11.Text.Remove(0, 10))
+                renmei1keisyou = csvRow(column11 - 1).ToString
                 ' With a chosen column, 様 fills an empty cell only when the joint name itself is
                 ' present.
-                If renmei1atena = "" And renment = "" = False Then
-                    renmei1atena = "様"
+                If renmei1keisyou = "" And renmei1 = "" = False Then
+                    renmei1keisyou = "様"
                 End If
             End If
 
             '連名２敬称の項目取得
-            If ComboBox12.Text = "" And renmen4 = "" = False Then '敬称項目がなく、なおかつ連名欄の記載がある場合
-                renmei2atena = "様"
-            ElseIf ComboBox12.Text = "" And renmen4 = "" = True Then '敬称項目がなく、なおかつ連名欄の記載がない場合
-                renmei2atena = ""
+            If ComboBox12.Text = "" And renmei2 = "" = False Then '敬称項目がなく、なおかつ連名欄の記載がある場合
+                renmei2keisyou = "様"
+            ElseIf ComboBox12.Text = "" And renmei2 = "" = True Then '敬称項目がなく、なおかつ連名欄の記載がない場合
+                renmei2keisyou = ""
             Else '敬称項目がある場合
-                kaigyou12 = (ComboBox12.Text.Remove(0, 10))
-                renmei2atena = datarow1(kaigyou12 - 1).ToString
-                If renmei2atena = "" And renmen4 = "" = False Then
-                    renmei2atena = "様"
+                column12 = (ComboBox12.Text.Remove(0, 10))
+                renmei2keisyou = csvRow(column12 - 1).ToString
+                If renmei2keisyou = "" And renmei2 = "" = False Then
+                    renmei2keisyou = "様"
                 End If
             End If
 
             '連名３敬称の項目取得
             If ComboBox13.Text = "" And renmei3 = "" = False Then '敬称項目がなく、なおかつ連名欄の記載がある場合
-                Atena3keisyou = "様"
+                renmei3keisyou = "様"
             ElseIf ComboBox13.Text = "" And renmei3 = "" = True Then '敬称項目がなく、なおかつ連名欄の記載がない場合
-                Atena3keisyou = ""
+                renmei3keisyou = ""
             Else '敬称項目がある場合
-                kaigyou13 = (ComboBox13.Text.Remove(0, 10))
-                Atena3keisyou = datarow1(kaigyou13 - 1).ToString
-                If Atena3keisyou = "" And renmei3 = "" = False Then
-                    Atena3keisyou = "様"
+                column13 = (ComboBox13.Text.Remove(0, 10))
+                renmei3keisyou = csvRow(column13 - 1).ToString
+                If renmei3keisyou = "" And renmei3 = "" = False Then
+                    renmei3keisyou = "様"
                 End If
             End If
 
@@ -296,11 +293,11 @@ Public Class Form1
             Dim sa As New List(Of String)({"サ", "シ", "ス", "セ", "ソ", "ザ", "ジ", "ズ", "ゼ", "ゾ", "ｻ", "ｼ", "ｽ", "ｾ", "ｿ", "さ", "し", "す", "せ", "そ", "ざ", "じ", "ず", "ぜ", "ぞ"})
             Dim ta As New List(Of String)({"タ", "チ", "ツ", "テ", "ト", "ダ", "ヂ", "ヅ", "デ", "ド", "ﾀ", "ﾁ", "ﾂ", "ﾃ", "ﾄ", "た", "ち", "つ", "て", "と", "だ", "ぢ", "づ", "で", "ど"})
             Dim na As New List(Of String)({"ナ", "ニ", "ヌ", "ネ", "ノ", "ﾅ", "ﾆ", "ﾇ", "ﾈ", "ﾉ", "な", "に", "ぬ", "ね", "の"})
-            Dim ma As New List(Of String)({"ハ", "ヒ", "フ", "ヘ", "ホ", "バ", "ビ", "ブ", "ベ", "ボ", "パ", "ピ", "プ", "ペ", "ポ", "ﾊ", "ﾋ", "ﾌ", "ﾍ", "ﾎ", "は", "ひ", "ふ", "へ", "ほ", "ば", "び", "ぶ", "べ", "ぼ", "ぱ", "ぴ", "ぷ", "ぺ", "ぽ"})
-            Dim ya As New List(Of String)({"マ", "ミ", "ム", "メ", "モ", "ﾏ", "ﾐ", "ﾑ", "ﾒ", "ﾓ", "ま", "み", "む", "め", "も"})
-            Dim ra As New List(Of String)({"ヤ", "ユ", "ヨ", "ﾔ", "ﾕ", "ﾖ", "や", "ゆ", "よ"})
-            Dim wa As New List(Of String)({"ラ", "リ", "ル", "レ", "ロ", "ﾗ", "ﾘ", "ﾙ", "ﾚ", "ﾛ", "ら", "り", "る", "れ", "ろ"})
-            Dim da As New List(Of String)({"ワ", "ヲ", "ン", "ﾜ", "ｦ", "ﾝ", "わ", "を", "ん"})
+            Dim ha As New List(Of String)({"ハ", "ヒ", "フ", "ヘ", "ホ", "バ", "ビ", "ブ", "ベ", "ボ", "パ", "ピ", "プ", "ペ", "ポ", "ﾊ", "ﾋ", "ﾌ", "ﾍ", "ﾎ", "は", "ひ", "ふ", "へ", "ほ", "ば", "び", "ぶ", "べ", "ぼ", "ぱ", "ぴ", "ぷ", "ぺ", "ぽ"})
+            Dim ma As New List(Of String)({"マ", "ミ", "ム", "メ", "モ", "ﾏ", "ﾐ", "ﾑ", "ﾒ", "ﾓ", "ま", "み", "む", "め", "も"})
+            Dim ya As New List(Of String)({"ヤ", "ユ", "ヨ", "ﾔ", "ﾕ", "ﾖ", "や", "ゆ", "よ"})
+            Dim ra As New List(Of String)({"ラ", "リ", "ル", "レ", "ロ", "ﾗ", "ﾘ", "ﾙ", "ﾚ", "ﾛ", "ら", "り", "る", "れ", "ろ"})
+            Dim wa As New List(Of String)({"ワ", "ヲ", "ン", "ﾜ", "ｦ", "ﾝ", "わ", "を", "ん"})
 
             Dim gojyuon1 As String
             ' 11 marks an empty reading or a first character outside every list.
@@ -310,61 +307,56 @@ Public Class Form1
             If Furigana = "" = True Then
             Else
 
-                Dim sa1 As String
-                Dim sb1 As String
-                ' This rereads the same cell as Furigana, which is known to be non-empty here, so
-                ' Substring(0, 1) has a character to take.
-                sa1 = datarow1(kaigyou3 - 1)
-                sb1 = sa1.Substring(0, 1)
+                Dim firstKana As String
+                ' Furigana is known to be non-empty here, so Substring(0, 1) has a character to take.
+                firstKana = Furigana.Substring(0, 1)
 
                 ' Codes 1 to 10 follow the kana rows ア, カ, サ, タ, ナ, ハ, マ, ヤ, ラ, ワ in that order.
                 ' For example, "ヤマダ" starts with ヤ and gets "8".
-                If a.IndexOf(sb1) <> -1 Then
+                If a.IndexOf(firstKana) <> -1 Then
                     gojyuon1 = "1"
-                ElseIf ka.IndexOf(sb1) <> -1 Then
+                ElseIf ka.IndexOf(firstKana) <> -1 Then
                     gojyuon1 = "2"
-                ElseIf sa.IndexOf(sb1) <> -1 Then
+                ElseIf sa.IndexOf(firstKana) <> -1 Then
                     gojyuon1 = "3"
-                ElseIf ta.IndexOf(sb1) <> -1 Then
+                ElseIf ta.IndexOf(firstKana) <> -1 Then
                     gojyuon1 = "4"
-                ElseIf na.IndexOf(sb1) <> -1 Then
+                ElseIf na.IndexOf(firstKana) <> -1 Then
                     gojyuon1 = "5"
-                ElseIf ma.IndexOf(sb1) <> -1 Then
+                ElseIf ha.IndexOf(firstKana) <> -1 Then
                     gojyuon1 = "6"
-                ElseIf ya.IndexOf(sb1) <> -1 Then
+                ElseIf ma.IndexOf(firstKana) <> -1 Then
                     gojyuon1 = "7"
-                ElseIf ra.IndexOf(sb1) <> -1 Then
+                ElseIf ya.IndexOf(firstKana) <> -1 Then
                     gojyuon1 = "8"
-                ElseIf wa.IndexOf(sb1) <> -1 Then
+                ElseIf ra.IndexOf(firstKana) <> -1 Then
                     gojyuon1 = "9"
-                ElseIf da.IndexOf(sb1) <> -1 Then
+                ElseIf wa.IndexOf(firstKana) <> -1 Then
                     gojyuon1 = "10"
                 End If
             End If
 
-            datarow2("ID") = kensu
-            datarow2("名前") = Atena
-            datarow2("ﾌﾘｶﾞﾅ") = Furigana
-            datarow2("敬称") = keisyou
-            datarow2("郵便番号") = zip
-            datarow2("住所1") = address1
-            datarow2("住所2") = address2
-            datarow2("連名1") = renment
-            datarow2("連名2") = renmen4
-            datarow2("連名3") = renmei3
-            datarow2("敬称1") = renmei1atena
-            datarow2("敬称2") = renmei2atena
-            datarow2("敬称3") = Atena3keisyou
-            datarow2("連1印刷") = renmei1_print
-            datarow2("連2印刷") = renmei2_print
-            datarow2("連3印刷") = renmei3_print
-            datarow2("五十音") = gojyuon1
+            bookRow("ID") = cardId
+            bookRow("名前") = Atena
+            bookRow("ﾌﾘｶﾞﾅ") = Furigana
+            bookRow("敬称") = keisyou
+            bookRow("郵便番号") = zip
+            bookRow("住所1") = address1
+            bookRow("住所2") = address2
+            bookRow("連名1") = renmei1
+            bookRow("連名2") = renmei2
+            bookRow("連名3") = renmei3
+            bookRow("敬称1") = renmei1keisyou
+            bookRow("敬称2") = renmei2keisyou
+            bookRow("敬称3") = renmei3keisyou
+            bookRow("連1印刷") = renmei1_print
+            bookRow("連2印刷") = renmei2_print
+            bookRow("連3印刷") = renmei3_print
+            bookRow("五十音") = gojyuon1
 
-            DataSet1.住所録.Rows.Add(datarow2)
+            DataSet1.住所録.Rows.Add(bookRow)
         Next
 
-
-        Dim sb As New Text.StringBuilder
 
         ' Cancelling here leaves 住所録 already rebuilt but unsaved.
         If SaveFileDialog1.ShowDialog = DialogResult.Cancel Then Exit Sub
@@ -403,7 +395,7 @@ Public Class Form1
         End If
 
     End Sub
-    Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         TextBox1.Text = "データの読み込みには" & vbCrLf & "少し時間がかかります"
 
         If OpenFileDialog1.ShowDialog = DialogResult.Cancel Then Exit Sub
