@@ -15,27 +15,27 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
 
-        Dim IdrowZ As Integer
-        Dim daren As Integer
+        Dim CardCount As Integer
+        Dim CardNo As Integer
         Dim NextPage As Integer
         Dim NextRow As Integer
 
-        Dim DrowSankakuZ As DataRow
-        Dim DrowSankakuY As DataRow
-        Dim DrowSankaku As DataRow
+        Dim CardRow As DataRow
+        Dim NextCardRow As DataRow
+        Dim SenderRow As DataRow
 
         ' Page coordinates start at the printable corner, not at the paper edge. Every
         ' position below subtracts these hard margins so the layout numbers refer to the sheet
         ' itself.
-        Dim HardMergeZ As Integer = PrintDocument1.DefaultPageSettings.HardMarginX
-        Dim HardMergeY As Integer = PrintDocument1.DefaultPageSettings.HardMarginY
+        Dim HardMarginX As Integer = PrintDocument1.DefaultPageSettings.HardMarginX
+        Dim HardMarginY As Integer = PrintDocument1.DefaultPageSettings.HardMarginY
 
-        Dim Tate2 As Integer
-        Dim JuAre2 As Integer
-        Dim DrowBangouX As Integer
-        Dim DrowBangouY As Integer
-        Dim DrowBunyouX As Integer
-        Dim DrowBunyouY As Integer
+        Dim ShortSide As Integer
+        Dim LongSide As Integer
+        Dim ZipX As Integer
+        Dim ZipY As Integer
+        Dim JuushoX As Integer
+        Dim JuushoY As Integer
         Dim NameStartX As Integer
         Dim NameStartY As Integer
         Dim NameEndX As Integer
@@ -76,12 +76,12 @@ Partial Public Class Form1
         ' below, and anything shorter throws IndexOutOfRangeException.
         Call Hairetu(DATA)
 
-        Tate2 = DATA(0)
-        JuAre2 = DATA(1)
-        DrowBangouX = DATA(2)
-        DrowBangouY = DATA(3)
-        DrowBunyouX = DATA(4)
-        DrowBunyouY = DATA(5)
+        ShortSide = DATA(0)
+        LongSide = DATA(1)
+        ZipX = DATA(2)
+        ZipY = DATA(3)
+        JuushoX = DATA(4)
+        JuushoY = DATA(5)
         NameStartX = DATA(6)
         NameStartY = DATA(7)
         NameEndX = DATA(8)
@@ -97,7 +97,7 @@ Partial Public Class Form1
         SokudatuX = DATA(18)
         SokudatuY = DATA(19)
 
-        IdrowZ = Idrow1
+        CardCount = Idrow1
 
         ' Static, so the count survives between PrintPage calls of one print job. It is
         ' 1-based and counts pages, not rows. Only the PageEnd block sets it back to 1, which
@@ -107,7 +107,7 @@ Partial Public Class Form1
         Do
 
             If Yousi = "Hagaki" Then
-                daren = PrintCountUp
+                CardNo = PrintCountUp
             End If
 
             If Yousi = "Fuutou" Then
@@ -116,21 +116,21 @@ Partial Public Class Form1
                     ' counts 3 and 4 give row 2. Odd counts are the recipient side and even
                     ' counts are the sender side of the same row. Each rejected row below adds
                     ' only one to the count, so in this mode a skipped row takes two passes.
-                    daren = Math.Ceiling(PrintCountUp / 2)
+                    CardNo = Math.Ceiling(PrintCountUp / 2)
                 Else
-                    daren = PrintCountUp
+                    CardNo = PrintCountUp
                 End If
             End If
 
             ' RadioButton1 prints only the card shown: the row of Tbl1A at its ID (TextBox26),
-            ' as Hyouji2 finds it. Filters and the column 1 check are bypassed, and IdrowZ = 1
+            ' as Hyouji2 finds it. Filters and the column 1 check are bypassed, and CardCount = 1
             ' makes the look-ahead stop after this row.
             If RadioButton1.Checked = True Then
                 Reco = TextBox26.Text
 
-                DrowSankakuZ = Tbl1A.Rows(Reco - 1) '20130428
+                CardRow = Tbl1A.Rows(Reco - 1) '20130428
 
-                IdrowZ = 1
+                CardCount = 1
 
                 ' With CheckBox10 on and CheckBox9 off, this mode jumps straight to the sender
                 ' block. The page then carries the sender only: no background, mark, note,
@@ -139,33 +139,33 @@ Partial Public Class Form1
                     GoTo SashidashiStart
                 End If
                 Exit Do
-            ElseIf daren <= IdrowZ Then
+            ElseIf CardNo <= CardCount Then
                 ' A row is read only inside the bounds checked below.
-                DrowSankakuZ = Tbl1A.Rows(daren - 1)
+                CardRow = Tbl1A.Rows(CardNo - 1)
             End If
 
             ' Range mode covers rows NumericUpDown10 to NumericUpDown11, 1-based and
-            ' inclusive. daren counts from 1 inside the range. For example, with a range of 5
-            ' to 8, IdrowZ is 4 and daren 1 to 4 reads Rows(4) to Rows(7).
+            ' inclusive. CardNo counts from 1 inside the range. For example, with a range of 5
+            ' to 8, CardCount is 4 and CardNo 1 to 4 reads Rows(4) to Rows(7).
             If RadioButton3.Checked = True Then
                 'UpDown
                 SSeitoStart = NumericUpDown10.Value
 
                 SSeitoEnd = NumericUpDown11.Value
-                IdrowZ = SSeitoEnd - SSeitoStart + 1
-                If daren <= IdrowZ Then DrowSankakuZ = Tbl1A.Rows(daren + SSeitoStart - 2)
+                CardCount = SSeitoEnd - SSeitoStart + 1
+                If CardNo <= CardCount Then CardRow = Tbl1A.Rows(CardNo + SSeitoStart - 2)
 
             End If
 
             ' A row is printed only when it passes the sender filter (RadioButton9), the
             ' first-character filter on column 19 (RadioButton4) and has column 1 true. Every
             ' rejected row moves PrintCountUp on by one and the loop tries again.
-            If daren <= IdrowZ Then
-                If RadioButton9.Checked = True AndAlso ComboBox12.Text <> CStr(DrowSankakuZ(17)) Then
+            If CardNo <= CardCount Then
+                If RadioButton9.Checked = True AndAlso ComboBox12.Text <> CStr(CardRow(17)) Then
                     PrintCountUp = PrintCountUp + 1
-                ElseIf RadioButton4.Checked = True AndAlso ComboBox7.Text.Substring(0, 1) <> CStr(DrowSankakuZ(19)) Then
+                ElseIf RadioButton4.Checked = True AndAlso ComboBox7.Text.Substring(0, 1) <> CStr(CardRow(19)) Then
                     PrintCountUp = PrintCountUp + 1
-                ElseIf CBool(DrowSankakuZ(1)) = True Then
+                ElseIf CBool(CardRow(1)) = True Then
                     Exit Do
                 Else
                     PrintCountUp = PrintCountUp + 1
@@ -195,10 +195,10 @@ Partial Public Class Form1
             ' other text draws none.
             If ComboBox11.Text = "年賀はがき" Then
                 WakuImage = My.Resources.年賀はがき
-                e.Graphics.DrawImage(WakuImage, -10 - HardMergeZ, -10 - HardMergeY)
+                e.Graphics.DrawImage(WakuImage, -10 - HardMarginX, -10 - HardMarginY)
             ElseIf ComboBox11.Text = "官製はがき" Then
                 WakuImage = My.Resources.官製はがき
-                e.Graphics.DrawImage(WakuImage, -10 - HardMergeZ, -10 - HardMergeY)
+                e.Graphics.DrawImage(WakuImage, -10 - HardMarginX, -10 - HardMarginY)
             End If
 
         End If
@@ -234,13 +234,13 @@ Partial Public Class Form1
                 GoTo PictureIC3   ' 20130330
             End If
 
-            Dim TextXXX, TextYYY As Single
+            Dim TextZen, TextBaiai As Single
 
             Dim TextLen As Integer
             Dim TDC, KK As Integer
 
-            TextXXX = NumericUpDown14.Value
-            TextYYY = NumericUpDown15.Value
+            TextZen = NumericUpDown14.Value
+            TextBaiai = NumericUpDown15.Value
 
             ' T1 is the frame and TH the text box. They are built separately, so moving one
             ' does not move the other.
@@ -251,26 +251,26 @@ Partial Public Class Form1
             TextRectT1 = New Rectangle()
             TextRectTH = New Rectangle()
             If TateYoko = 1 Then
-                ' Layout 1: the note column starts JuAre2 * 2 units down and grows 30 units
-                ' per character. For example, 4 characters give a box 120 units tall. TextXXX
-                ' moves it along y and TextYYY along x.
-                TDC = (JuAre2 * 4) / 2
-                TextRectT1 = New Rectangle(30 + (TextYYY * 4) - 10, TDC + (TextXXX * 4) - 10, 45, TextLen * 30)
-                TextRectTH = New Rectangle(22 + (TextYYY * 4) - 10, TDC + (TextXXX * 4) - 10, 45, TextLen * 30)
+                ' Layout 1: the note column starts LongSide * 2 units down and grows 30 units
+                ' per character. For example, 4 characters give a box 120 units tall. TextZen
+                ' moves it along y and TextBaiai along x.
+                TDC = (LongSide * 4) / 2
+                TextRectT1 = New Rectangle(30 + (TextBaiai * 4) - 10, TDC + (TextZen * 4) - 10, 45, TextLen * 30)
+                TextRectTH = New Rectangle(22 + (TextBaiai * 4) - 10, TDC + (TextZen * 4) - 10, 45, TextLen * 30)
             ElseIf TateYoko = 2 Then
-                ' Layout 2: the note ends at the middle of JuAre2 * 4, so its left edge moves
+                ' Layout 2: the note ends at the middle of LongSide * 4, so its left edge moves
                 ' 30 units left for each character.
-                KK = JuAre2 * 4 / 2 - TextLen * 30 + (TextYYY * 4) - 10
+                KK = LongSide * 4 / 2 - TextLen * 30 + (TextBaiai * 4) - 10
 
-                TDC = Tate2 * 4 - 80 + (TextXXX * 4) - 10
+                TDC = ShortSide * 4 - 80 + (TextZen * 4) - 10
                 TextRectT1 = New Rectangle(KK, TDC - 10, TextLen * 30, 45)
                 TextRectTH = New Rectangle(KK, TDC, TextLen * 30, 55)
             ElseIf TateYoko = 3 Then
-                ' Layout 3 centres the note across Tate2 * 4. With Tate2 100 and 4 characters,
+                ' Layout 3 centres the note across ShortSide * 4. With ShortSide 100 and 4 characters,
                 ' KK = (400 - 120) / 2 = 140, so before the user offsets the text spans 140 to
                 ' 260, centred on 200.
-                KK = ((Tate2 * 4) - (TextLen * 30)) / 2 + (TextYYY * 4) - 10
-                TDC = JuAre2 * 4 - 80 + (TextXXX * 4) - 10
+                KK = ((ShortSide * 4) - (TextLen * 30)) / 2 + (TextBaiai * 4) - 10
+                TDC = LongSide * 4 - 80 + (TextZen * 4) - 10
                 TextRectT1 = New Rectangle(KK, TDC - 10, TextLen * 30, 45)
                 TextRectTH = New Rectangle(KK, TDC, TextLen * 30, 55)
             End If
@@ -303,39 +303,39 @@ PictureIC3:                    '20130330
 
         Dim formatL1 As New StringFormat
 
-        Dim XXX, YYY As Single
+        Dim ZipZen, ZipBaiai As Single
 
-        XXX = NumericUpDown1.Value
-        YYY = NumericUpDown2.Value
+        ZipZen = NumericUpDown1.Value
+        ZipBaiai = NumericUpDown2.Value
 
         ' Only a postal code of exactly 7 characters is printed, one per box. Any other
         ' length, including one with a hyphen, leaves out the whole block, boxes too.
-        If CStr(DrowSankakuZ(3)).Length = 7 Then
+        If CStr(CardRow(3)).Length = 7 Then
 
-            Dim yXX100, XX10, XX1, YY100, YY10, YY1, MM100 As String
+            Dim Zip1, Zip2, Zip3, Zip4, Zip5, Zip6, Zip7 As String
 
-            yXX100 = CStr(DrowSankakuZ(3)).Substring(0, 1)
-            XX10 = CStr(DrowSankakuZ(3)).Substring(1, 1)
-            XX1 = CStr(DrowSankakuZ(3)).Substring(2, 1)
-            YY100 = CStr(DrowSankakuZ(3)).Substring(3, 1)
-            YY10 = CStr(DrowSankakuZ(3)).Substring(4, 1)
-            YY1 = CStr(DrowSankakuZ(3)).Substring(5, 1)
-            MM100 = CStr(DrowSankakuZ(3)).Substring(6, 1)
+            Zip1 = CStr(CardRow(3)).Substring(0, 1)
+            Zip2 = CStr(CardRow(3)).Substring(1, 1)
+            Zip3 = CStr(CardRow(3)).Substring(2, 1)
+            Zip4 = CStr(CardRow(3)).Substring(3, 1)
+            Zip5 = CStr(CardRow(3)).Substring(4, 1)
+            Zip6 = CStr(CardRow(3)).Substring(5, 1)
+            Zip7 = CStr(CardRow(3)).Substring(6, 1)
 
-            Dim XX100Rect As Rectangle
-            Dim XX100RectL As Rectangle
-            Dim XX10Rect As Rectangle
-            Dim XX10RectL As Rectangle
-            Dim XX1Rect As Rectangle
-            Dim XX1RectL As Rectangle
-            Dim YY100Rect As Rectangle
-            Dim YY100RectL As Rectangle
-            Dim YY10Rect As Rectangle
-            Dim YY10RectL As Rectangle
-            Dim YY1Rect As Rectangle
-            Dim YY1RectL As Rectangle
-            Dim MM100Rect As Rectangle
-            Dim MM100RectL As Rectangle
+            Dim ZipRect1 As Rectangle
+            Dim ZipRectL1 As Rectangle
+            Dim ZipRect2 As Rectangle
+            Dim ZipRectL2 As Rectangle
+            Dim ZipRect3 As Rectangle
+            Dim ZipRectL3 As Rectangle
+            Dim ZipRect4 As Rectangle
+            Dim ZipRectL4 As Rectangle
+            Dim ZipRect5 As Rectangle
+            Dim ZipRectL5 As Rectangle
+            Dim ZipRect6 As Rectangle
+            Dim ZipRectL6 As Rectangle
+            Dim ZipRect7 As Rectangle
+            Dim ZipRectL7 As Rectangle
 
             Dim HyphenRect As Rectangle
 
@@ -344,58 +344,58 @@ PictureIC3:                    '20130330
                 ' Three larger boxes (24 by 34, step 28) come first, then four smaller ones
                 ' (22 by 32, step 27) starting at +85. Box 3 ends at +80, so the 5-unit hyphen
                 ' mark fills the gap from +80 to +85.
-                XX100Rect = New Rectangle(DrowBangouX - HardMergeZ + (YYY * 4), DrowBangouY - HardMergeY + (XXX * 4), 24, 34)
-                XX10Rect = New Rectangle(DrowBangouX + 28 - HardMergeZ + (YYY * 4), DrowBangouY - HardMergeY + (XXX * 4), 24, 34)
-                XX1Rect = New Rectangle(DrowBangouX + 56 - HardMergeZ + (YYY * 4), DrowBangouY - HardMergeY + (XXX * 4), 24, 34)
-                YY100Rect = New Rectangle(DrowBangouX + 85 - HardMergeZ + (YYY * 4), DrowBangouY - HardMergeY + 1 + (XXX * 4), 22, 32)
-                YY10Rect = New Rectangle(DrowBangouX + 112 - HardMergeZ + (YYY * 4), DrowBangouY - HardMergeY + 1 + (XXX * 4), 22, 32)
-                YY1Rect = New Rectangle(DrowBangouX + 139 - HardMergeZ + (YYY * 4), DrowBangouY - HardMergeY + 1 + (XXX * 4), 22, 32)
-                MM100Rect = New Rectangle(DrowBangouX + 166 - HardMergeZ + (YYY * 4), DrowBangouY - HardMergeY + 1 + (XXX * 4), 22, 32)
+                ZipRect1 = New Rectangle(ZipX - HardMarginX + (ZipBaiai * 4), ZipY - HardMarginY + (ZipZen * 4), 24, 34)
+                ZipRect2 = New Rectangle(ZipX + 28 - HardMarginX + (ZipBaiai * 4), ZipY - HardMarginY + (ZipZen * 4), 24, 34)
+                ZipRect3 = New Rectangle(ZipX + 56 - HardMarginX + (ZipBaiai * 4), ZipY - HardMarginY + (ZipZen * 4), 24, 34)
+                ZipRect4 = New Rectangle(ZipX + 85 - HardMarginX + (ZipBaiai * 4), ZipY - HardMarginY + 1 + (ZipZen * 4), 22, 32)
+                ZipRect5 = New Rectangle(ZipX + 112 - HardMarginX + (ZipBaiai * 4), ZipY - HardMarginY + 1 + (ZipZen * 4), 22, 32)
+                ZipRect6 = New Rectangle(ZipX + 139 - HardMarginX + (ZipBaiai * 4), ZipY - HardMarginY + 1 + (ZipZen * 4), 22, 32)
+                ZipRect7 = New Rectangle(ZipX + 166 - HardMarginX + (ZipBaiai * 4), ZipY - HardMarginY + 1 + (ZipZen * 4), 22, 32)
 
-                HyphenRect = New Rectangle(DrowBangouX + 80 - HardMergeZ + (YYY * 4), DrowBangouY - HardMergeY + 17 + (XXX * 4), 5, 1)
+                HyphenRect = New Rectangle(ZipX + 80 - HardMarginX + (ZipBaiai * 4), ZipY - HardMarginY + 17 + (ZipZen * 4), 5, 1)
 
                 ' Digit boxes start 7 units below the guide frames.
-                XX100RectL = New Rectangle(DrowBangouX - HardMergeZ + (YYY * 4), DrowBangouY - HardMergeY + (XXX * 4) + 7, 24, 32)
-                XX10RectL = New Rectangle(DrowBangouX + 28 - HardMergeZ + (YYY * 4), DrowBangouY - HardMergeY + (XXX * 4) + 7, 24, 32)
-                XX1RectL = New Rectangle(DrowBangouX + 56 - HardMergeZ + (YYY * 4), DrowBangouY - HardMergeY + (XXX * 4) + 7, 24, 32)
-                YY100RectL = New Rectangle(DrowBangouX + 85 - HardMergeZ + (YYY * 4), DrowBangouY - HardMergeY + (XXX * 4) + 7, 22, 32)
-                YY10RectL = New Rectangle(DrowBangouX + 112 - HardMergeZ + (YYY * 4), DrowBangouY - HardMergeY + (XXX * 4) + 7, 22, 32)
-                YY1RectL = New Rectangle(DrowBangouX + 139 - HardMergeZ + (YYY * 4), DrowBangouY - HardMergeY + (XXX * 4) + 7, 22, 32)
-                MM100RectL = New Rectangle(DrowBangouX + 166 - HardMergeZ + (YYY * 4), DrowBangouY - HardMergeY + (XXX * 4) + 7, 22, 32)
+                ZipRectL1 = New Rectangle(ZipX - HardMarginX + (ZipBaiai * 4), ZipY - HardMarginY + (ZipZen * 4) + 7, 24, 32)
+                ZipRectL2 = New Rectangle(ZipX + 28 - HardMarginX + (ZipBaiai * 4), ZipY - HardMarginY + (ZipZen * 4) + 7, 24, 32)
+                ZipRectL3 = New Rectangle(ZipX + 56 - HardMarginX + (ZipBaiai * 4), ZipY - HardMarginY + (ZipZen * 4) + 7, 24, 32)
+                ZipRectL4 = New Rectangle(ZipX + 85 - HardMarginX + (ZipBaiai * 4), ZipY - HardMarginY + (ZipZen * 4) + 7, 22, 32)
+                ZipRectL5 = New Rectangle(ZipX + 112 - HardMarginX + (ZipBaiai * 4), ZipY - HardMarginY + (ZipZen * 4) + 7, 22, 32)
+                ZipRectL6 = New Rectangle(ZipX + 139 - HardMarginX + (ZipBaiai * 4), ZipY - HardMarginY + (ZipZen * 4) + 7, 22, 32)
+                ZipRectL7 = New Rectangle(ZipX + 166 - HardMarginX + (ZipBaiai * 4), ZipY - HardMarginY + (ZipZen * 4) + 7, 22, 32)
 
             ElseIf TateYoko = 2 Then
 
                 ' Layout 2 stacks the same boxes downward. Widths and heights swap, and the 28
                 ' and 27 steps run along y.
-                XX100Rect = New Rectangle(DrowBangouX - HardMergeZ + (YYY * 4), DrowBangouY - HardMergeY + (XXX * 4), 34, 24)
-                XX10Rect = New Rectangle(DrowBangouX - HardMergeZ + (YYY * 4), DrowBangouY + 28 - HardMergeY + (XXX * 4), 34, 24)
-                XX1Rect = New Rectangle(DrowBangouX - HardMergeZ + (YYY * 4), DrowBangouY + 56 - HardMergeY + (XXX * 4), 34, 24)
-                YY100Rect = New Rectangle(DrowBangouX - HardMergeZ + 1 + (YYY * 4), DrowBangouY + 85 - HardMergeY + (XXX * 4), 32, 22)
-                YY10Rect = New Rectangle(DrowBangouX - HardMergeZ + 1 + (YYY * 4), DrowBangouY + 112 - HardMergeY + (XXX * 4), 32, 22)
-                YY1Rect = New Rectangle(DrowBangouX - HardMergeZ + 1 + (YYY * 4), DrowBangouY + 139 - HardMergeY + (XXX * 4), 32, 22)
-                MM100Rect = New Rectangle(DrowBangouX - HardMergeZ + 1 + (YYY * 4), DrowBangouY + 166 - HardMergeY + (XXX * 4), 32, 22)
-                HyphenRect = New Rectangle(DrowBangouX - HardMergeZ + 17 + (YYY * 4), DrowBangouY + 80 - HardMergeY + (XXX * 4), 1, 5)
+                ZipRect1 = New Rectangle(ZipX - HardMarginX + (ZipBaiai * 4), ZipY - HardMarginY + (ZipZen * 4), 34, 24)
+                ZipRect2 = New Rectangle(ZipX - HardMarginX + (ZipBaiai * 4), ZipY + 28 - HardMarginY + (ZipZen * 4), 34, 24)
+                ZipRect3 = New Rectangle(ZipX - HardMarginX + (ZipBaiai * 4), ZipY + 56 - HardMarginY + (ZipZen * 4), 34, 24)
+                ZipRect4 = New Rectangle(ZipX - HardMarginX + 1 + (ZipBaiai * 4), ZipY + 85 - HardMarginY + (ZipZen * 4), 32, 22)
+                ZipRect5 = New Rectangle(ZipX - HardMarginX + 1 + (ZipBaiai * 4), ZipY + 112 - HardMarginY + (ZipZen * 4), 32, 22)
+                ZipRect6 = New Rectangle(ZipX - HardMarginX + 1 + (ZipBaiai * 4), ZipY + 139 - HardMarginY + (ZipZen * 4), 32, 22)
+                ZipRect7 = New Rectangle(ZipX - HardMarginX + 1 + (ZipBaiai * 4), ZipY + 166 - HardMarginY + (ZipZen * 4), 32, 22)
+                HyphenRect = New Rectangle(ZipX - HardMarginX + 17 + (ZipBaiai * 4), ZipY + 80 - HardMarginY + (ZipZen * 4), 1, 5)
 
-                XX100RectL = New Rectangle(DrowBangouX - HardMergeZ + (YYY * 4) - 5, DrowBangouY - HardMergeY + (XXX * 4), 32, 24)
-                XX10RectL = New Rectangle(DrowBangouX - HardMergeZ + (YYY * 4) - 5, DrowBangouY + 28 - HardMergeY + (XXX * 4), 32, 24)
-                XX1RectL = New Rectangle(DrowBangouX - HardMergeZ + (YYY * 4) - 5, DrowBangouY + 56 - HardMergeY + (XXX * 4), 32, 24)
-                YY100RectL = New Rectangle(DrowBangouX - HardMergeZ + (YYY * 4) - 5, DrowBangouY + 85 - HardMergeY + (XXX * 4), 32, 22)
-                YY10RectL = New Rectangle(DrowBangouX - HardMergeZ + (YYY * 4) - 5, DrowBangouY + 112 - HardMergeY + (XXX * 4), 32, 22)
-                YY1RectL = New Rectangle(DrowBangouX - HardMergeZ + (YYY * 4) - 5, DrowBangouY + 139 - HardMergeY + (XXX * 4), 32, 22)
-                MM100RectL = New Rectangle(DrowBangouX - HardMergeZ + (YYY * 4) - 5, DrowBangouY + 166 - HardMergeY + (XXX * 4), 32, 22)
+                ZipRectL1 = New Rectangle(ZipX - HardMarginX + (ZipBaiai * 4) - 5, ZipY - HardMarginY + (ZipZen * 4), 32, 24)
+                ZipRectL2 = New Rectangle(ZipX - HardMarginX + (ZipBaiai * 4) - 5, ZipY + 28 - HardMarginY + (ZipZen * 4), 32, 24)
+                ZipRectL3 = New Rectangle(ZipX - HardMarginX + (ZipBaiai * 4) - 5, ZipY + 56 - HardMarginY + (ZipZen * 4), 32, 24)
+                ZipRectL4 = New Rectangle(ZipX - HardMarginX + (ZipBaiai * 4) - 5, ZipY + 85 - HardMarginY + (ZipZen * 4), 32, 22)
+                ZipRectL5 = New Rectangle(ZipX - HardMarginX + (ZipBaiai * 4) - 5, ZipY + 112 - HardMarginY + (ZipZen * 4), 32, 22)
+                ZipRectL6 = New Rectangle(ZipX - HardMarginX + (ZipBaiai * 4) - 5, ZipY + 139 - HardMarginY + (ZipZen * 4), 32, 22)
+                ZipRectL7 = New Rectangle(ZipX - HardMarginX + (ZipBaiai * 4) - 5, ZipY + 166 - HardMarginY + (ZipZen * 4), 32, 22)
 
             End If
 
             ' Frames are drawn only as a guide, with a card background (CheckBox8) or
             ' CheckBox12. The digits print either way.
             If CheckBox8.Checked = True Or CheckBox12.Checked = True Then
-                e.Graphics.DrawRectangle(New Pen(Color.Red, 2), XX100Rect)
-                e.Graphics.DrawRectangle(New Pen(Color.Red, 2), XX10Rect)
-                e.Graphics.DrawRectangle(New Pen(Color.Red, 2), XX1Rect)
-                e.Graphics.DrawRectangle(New Pen(Color.Red, 1.5), YY100Rect)
-                e.Graphics.DrawRectangle(New Pen(Color.Red, 1.5), YY10Rect)
-                e.Graphics.DrawRectangle(New Pen(Color.Red, 1.5), YY1Rect)
-                e.Graphics.DrawRectangle(New Pen(Color.Red, 1.5), MM100Rect)
+                e.Graphics.DrawRectangle(New Pen(Color.Red, 2), ZipRect1)
+                e.Graphics.DrawRectangle(New Pen(Color.Red, 2), ZipRect2)
+                e.Graphics.DrawRectangle(New Pen(Color.Red, 2), ZipRect3)
+                e.Graphics.DrawRectangle(New Pen(Color.Red, 1.5), ZipRect4)
+                e.Graphics.DrawRectangle(New Pen(Color.Red, 1.5), ZipRect5)
+                e.Graphics.DrawRectangle(New Pen(Color.Red, 1.5), ZipRect6)
+                e.Graphics.DrawRectangle(New Pen(Color.Red, 1.5), ZipRect7)
 
                 e.Graphics.DrawRectangle(New Pen(Color.Red, 1.5), HyphenRect)
             End If
@@ -414,13 +414,13 @@ PictureIC3:                    '20130330
                 formatL1.FormatFlags = StringFormatFlags.DirectionRightToLeft Or StringFormatFlags.DirectionVertical
             End If
 
-            e.Graphics.DrawString(yXX100, LongFont, Brushes.Black, XX100RectL, formatL1)
-            e.Graphics.DrawString(XX10, LongFont, Brushes.Black, XX10RectL, formatL1)
-            e.Graphics.DrawString(XX1, LongFont, Brushes.Black, XX1RectL, formatL1)
-            e.Graphics.DrawString(YY100, LongFont, Brushes.Black, YY100RectL, formatL1)
-            e.Graphics.DrawString(YY10, LongFont, Brushes.Black, YY10RectL, formatL1)
-            e.Graphics.DrawString(YY1, LongFont, Brushes.Black, YY1RectL, formatL1)
-            e.Graphics.DrawString(MM100, LongFont, Brushes.Black, MM100RectL, formatL1)
+            e.Graphics.DrawString(Zip1, LongFont, Brushes.Black, ZipRectL1, formatL1)
+            e.Graphics.DrawString(Zip2, LongFont, Brushes.Black, ZipRectL2, formatL1)
+            e.Graphics.DrawString(Zip3, LongFont, Brushes.Black, ZipRectL3, formatL1)
+            e.Graphics.DrawString(Zip4, LongFont, Brushes.Black, ZipRectL4, formatL1)
+            e.Graphics.DrawString(Zip5, LongFont, Brushes.Black, ZipRectL5, formatL1)
+            e.Graphics.DrawString(Zip6, LongFont, Brushes.Black, ZipRectL6, formatL1)
+            e.Graphics.DrawString(Zip7, LongFont, Brushes.Black, ZipRectL7, formatL1)
 
         End If
 
@@ -432,17 +432,17 @@ PictureIC3:                    '20130330
         JuushoL2Ato = ""
         JuushoL3Ato = ""
 
-        Dim JuushoL1Zenn As Integer = CStr(DrowSankakuZ(4)).Length
+        Dim JuushoL1Zenn As Integer = CStr(CardRow(4)).Length
 
-        Dim JJyou As Integer = CStr(DrowSankakuZ(4)).IndexOf("条")
-        Dim JJchou As Integer = CStr(DrowSankakuZ(4)).IndexOf("丁目")
+        Dim JJyou As Integer = CStr(CardRow(4)).IndexOf("条")
+        Dim JJchou As Integer = CStr(CardRow(4)).IndexOf("丁目")
 
-        Dim JJshi As Integer = CStr(DrowSankakuZ(4)).IndexOf("市")
-        Dim JJku As Integer = CStr(DrowSankakuZ(4)).IndexOf("区")
-        Dim JJtho As Integer = CStr(DrowSankakuZ(4)).IndexOf("町")
-        Dim JJmura As Integer = CStr(DrowSankakuZ(4)).IndexOf("村")
-        Dim JJgai As Integer = CStr(DrowSankakuZ(4)).IndexOf("＠")
-        Dim JuushoL2Zenn As Integer = CStr(DrowSankakuZ(5)).Length
+        Dim JJshi As Integer = CStr(CardRow(4)).IndexOf("市")
+        Dim JJku As Integer = CStr(CardRow(4)).IndexOf("区")
+        Dim JJtho As Integer = CStr(CardRow(4)).IndexOf("町")
+        Dim JJmura As Integer = CStr(CardRow(4)).IndexOf("村")
+        Dim JJgai As Integer = CStr(CardRow(4)).IndexOf("＠")
+        Dim JuushoL2Zenn As Integer = CStr(CardRow(5)).Length
 
         Dim PlusSpace As String
         Dim DaiFa As Integer
@@ -488,11 +488,11 @@ PictureIC3:                    '20130330
                 Dim AkiSpace As Integer = JJgai
                 Dim AkiLenn As Integer = JuushoL1Zenn - JJgai - 1
 
-                JuushoL1Ato = CStr(DrowSankakuZ(4)).Substring(0, AkiSpace) & CStr(DrowSankakuZ(4)).Substring(AkiSpace + 1, AkiLenn)
+                JuushoL1Ato = CStr(CardRow(4)).Substring(0, AkiSpace) & CStr(CardRow(4)).Substring(AkiSpace + 1, AkiLenn)
                 JuushoL2Ato = ""
 
             Else
-                JuushoL1Ato = CStr(DrowSankakuZ(4))
+                JuushoL1Ato = CStr(CardRow(4))
                 JuushoL2Ato = ""
 
             End If
@@ -505,24 +505,24 @@ PictureIC3:                    '20130330
                 Dim AkiSpace As Integer = JJgai
                 Dim AkiLenn As Integer = JuushoL1Zenn - JJgai - 1
 
-                JuushoL1Ato = CStr(DrowSankakuZ(4)).Substring(0, AkiSpace)
-                JuushoL2Ato = CStr(DrowSankakuZ(4)).Substring(AkiSpace + 1, AkiLenn)
+                JuushoL1Ato = CStr(CardRow(4)).Substring(0, AkiSpace)
+                JuushoL2Ato = CStr(CardRow(4)).Substring(AkiSpace + 1, AkiLenn)
                 ' PadLeft needs a whole number, so JuushoMozi * 0.8 is rounded to even at .5.
                 ' With JuushoMozi 20 the second line is right-aligned in 16 cells, so a
                 ' 5-character remainder gets 11 leading spaces.
                 JuushoL2Ato = JuushoL2Ato.PadLeft(JuushoMozi * 0.8)
 
             ElseIf JuushoL1Zenn < JuushoMozi * 0.9 Then
-                JuushoL1Ato = "　" & CStr(DrowSankakuZ(4))
+                JuushoL1Ato = "　" & CStr(CardRow(4))
                 JuushoL2Ato = ""
 
             ElseIf JuushoL1Zenn < JuushoMozi + 1 Then
 
-                JuushoL1Ato = CStr(DrowSankakuZ(4))
+                JuushoL1Ato = CStr(CardRow(4))
                 JuushoL2Ato = ""
 
             ElseIf (JJyou + JJchou + JJshi + JJku + JJtho + JJmura) = -6 Then
-                JuushoL1Ato = CStr(DrowSankakuZ(4))
+                JuushoL1Ato = CStr(CardRow(4))
                 JuushoL2Ato = ""
 
             ElseIf JuushoL1Zenn > JuushoMozi Then
@@ -533,14 +533,14 @@ PictureIC3:                    '20130330
                 Dim Lenn2 As Integer = JuushoL1Zenn - DaiFa - 2
 
                 If PlusSpace = "丁目" Then
-                    JuushoL1Ato = CStr(DrowSankakuZ(4)).Substring(0, Space2)
-                    JuushoL2Ato = CStr(DrowSankakuZ(4)).Substring(Space2, Lenn2)
+                    JuushoL1Ato = CStr(CardRow(4)).Substring(0, Space2)
+                    JuushoL2Ato = CStr(CardRow(4)).Substring(Space2, Lenn2)
                     JuushoL2Ato = JuushoL2Ato.PadLeft(JuushoMozi * 0.8)
 
                 Else
-                    JuushoL1Ato = CStr(DrowSankakuZ(4)).Substring(0, Space1)
+                    JuushoL1Ato = CStr(CardRow(4)).Substring(0, Space1)
 
-                    JuushoL2Ato = CStr(DrowSankakuZ(4)).Substring(Space1, Lenn1)
+                    JuushoL2Ato = CStr(CardRow(4)).Substring(Space1, Lenn1)
                     JuushoL2Ato = JuushoL2Ato.PadLeft(JuushoMozi * 0.8)
                 End If
 
@@ -548,22 +548,22 @@ PictureIC3:                    '20130330
 
         End If
 
-        If CStr(DrowSankakuZ(5)) = "" Then
+        If CStr(CardRow(5)) = "" Then
             JuushoL3Ato = ""
         ElseIf RadioButton16.Checked = True Then
-            JuushoL3Ato = "　　" & CStr(DrowSankakuZ(5))
+            JuushoL3Ato = "　　" & CStr(CardRow(5))
         ElseIf RadioButton17.Checked = True Then
             ' Centres the line by padding. With JuushoMozi 20 and an 8-character line, (20 -
             ' 8) / 2 + 8 = 14, so 6 spaces go in front.
-            JuushoL3Ato = CStr(DrowSankakuZ(5)).PadLeft((JuushoMozi - JuushoL2Zenn) / 2 + JuushoL2Zenn)
+            JuushoL3Ato = CStr(CardRow(5)).PadLeft((JuushoMozi - JuushoL2Zenn) / 2 + JuushoL2Zenn)
         ElseIf RadioButton18.Checked = True Then
-            JuushoL3Ato = CStr(DrowSankakuZ(5)).PadLeft(JuushoMozi * 0.8)
+            JuushoL3Ato = CStr(CardRow(5)).PadLeft(JuushoMozi * 0.8)
 
         End If
 
         Dim JuushonoMozisuuL1 As Integer = Math.Max(JuushoL1Ato.Length, JuushoL1Zenn - JuushoL1Ato.Length)
 
-        JuushonoMozisuuL1 = Math.Max(JuushonoMozisuuL1, CStr(DrowSankakuZ(5)).Length + 2)
+        JuushonoMozisuuL1 = Math.Max(JuushonoMozisuuL1, CStr(CardRow(5)).Length + 2)
 
         Dim JuushoSizeL1 As Single
 
@@ -623,15 +623,15 @@ PictureIC3:                    '20130330
         ' the rightmost column, then L3 (+17), then L23 (-5). L1 is only the guide frame. In
         ' layouts 2 and 3 the slots stack downward at +10, +30 and +50.
         If TateYoko = 1 Then
-            RectZennL1 = New Rectangle(DrowBunyouX - HardMergeZ + (DaiBaiai * 4), DrowBunyouY - HardMergeY + (DaiZen * 4), 90, JuushoNagasa)
-            RectZennL2 = New Rectangle(DrowBunyouX - HardMergeZ + (DaiBaiai * 4) + 39, DrowBunyouY - HardMergeY + (DaiZen * 4), 40, JuushoNagasa)
-            RectZennL3 = New Rectangle(DrowBunyouX - HardMergeZ + (DaiBaiai * 4) + 17, DrowBunyouY - HardMergeY + (DaiZen * 4), 40, JuushoNagasa)
-            RectZennL23 = New Rectangle(DrowBunyouX - HardMergeZ + (DaiBaiai * 4) - 5, DrowBunyouY - HardMergeY + (DaiZen * 4), 40, JuushoNagasa)
+            RectZennL1 = New Rectangle(JuushoX - HardMarginX + (DaiBaiai * 4), JuushoY - HardMarginY + (DaiZen * 4), 90, JuushoNagasa)
+            RectZennL2 = New Rectangle(JuushoX - HardMarginX + (DaiBaiai * 4) + 39, JuushoY - HardMarginY + (DaiZen * 4), 40, JuushoNagasa)
+            RectZennL3 = New Rectangle(JuushoX - HardMarginX + (DaiBaiai * 4) + 17, JuushoY - HardMarginY + (DaiZen * 4), 40, JuushoNagasa)
+            RectZennL23 = New Rectangle(JuushoX - HardMarginX + (DaiBaiai * 4) - 5, JuushoY - HardMarginY + (DaiZen * 4), 40, JuushoNagasa)
         ElseIf TateYoko = 2 Or TateYoko = 3 Then
-            RectZennL1 = New Rectangle(DrowBunyouX - HardMergeZ + (DaiBaiai * 4), DrowBunyouY - HardMergeY + (DaiZen * 4), JuushoNagasa, 90)
-            RectZennL2 = New Rectangle(DrowBunyouX - HardMergeZ + (DaiBaiai * 4), DrowBunyouY - HardMergeY + (DaiZen * 4) + 10, JuushoNagasa, 40)
-            RectZennL3 = New Rectangle(DrowBunyouX - HardMergeZ + (DaiBaiai * 4), DrowBunyouY - HardMergeY + (DaiZen * 4) + 30, JuushoNagasa, 40)
-            RectZennL23 = New Rectangle(DrowBunyouX - HardMergeZ + (DaiBaiai * 4), DrowBunyouY - HardMergeY + (DaiZen * 4) + 50, JuushoNagasa, 40)
+            RectZennL1 = New Rectangle(JuushoX - HardMarginX + (DaiBaiai * 4), JuushoY - HardMarginY + (DaiZen * 4), JuushoNagasa, 90)
+            RectZennL2 = New Rectangle(JuushoX - HardMarginX + (DaiBaiai * 4), JuushoY - HardMarginY + (DaiZen * 4) + 10, JuushoNagasa, 40)
+            RectZennL3 = New Rectangle(JuushoX - HardMarginX + (DaiBaiai * 4), JuushoY - HardMarginY + (DaiZen * 4) + 30, JuushoNagasa, 40)
+            RectZennL23 = New Rectangle(JuushoX - HardMarginX + (DaiBaiai * 4), JuushoY - HardMarginY + (DaiZen * 4) + 50, JuushoNagasa, 40)
 
         End If
 
@@ -668,48 +668,48 @@ PictureIC3:                    '20130330
 
         '宛名
         Dim NameType As String
-        Dim KaishaMei As String
         Dim BushoMei As String
+        Dim KatagakiMei As String
 
         ' Columns 21 to 23 may be DBNull and fall back to defaults here. The other columns go
         ' through CStr and CBool directly, and those throw InvalidCastException on DBNull.
-        If Not IsDBNull(DrowSankakuZ(21)) Then
-            NameType = CStr(DrowSankakuZ(21))
+        If Not IsDBNull(CardRow(21)) Then
+            NameType = CStr(CardRow(21))
         Else
             NameType = "名前"
         End If
-        If Not IsDBNull(DrowSankakuZ(22)) Then
-            KaishaMei = CStr(DrowSankakuZ(22))
-        Else
-            KaishaMei = ""
-        End If
-        If Not IsDBNull(DrowSankakuZ(23)) Then
-            BushoMei = CStr(DrowSankakuZ(23))
+        If Not IsDBNull(CardRow(22)) Then
+            BushoMei = CStr(CardRow(22))
         Else
             BushoMei = ""
         End If
+        If Not IsDBNull(CardRow(23)) Then
+            KatagakiMei = CStr(CardRow(23))
+        Else
+            KatagakiMei = ""
+        End If
 
-        ' The Integer target rounds Tate2 / 100 to even: 150 gives 2, 250 gives 2 and 260
+        ' The Integer target rounds ShortSide / 100 to even: 150 gives 2, 250 gives 2 and 260
         ' gives 3. Below 100 the factor is 1. Bairitu multiplies both size limits below.
-        Dim Bairitu As Integer = IIf(Tate2 < 100, 1, Tate2 / 100)
+        Dim Bairitu As Integer = IIf(ShortSide < 100, 1, ShortSide / 100)
 
-        Dim NameLen1 As Integer = CStr(DrowSankakuZ(2)).Length
+        Dim NameLen1 As Integer = CStr(CardRow(2)).Length
         Dim KeishouLen1 As Integer
         ' An empty honorific counts as 1 character and a 1-character honorific as 2. This
         ' keeps MaxKeishou, and so MaxMoji, MaxMoji1 and MaxMojiK, at 1 or more. That prevents
         ' a division by zero in SizeA1 to SizeA3.
-        If CStr(DrowSankakuZ(10)) = "" Then
+        If CStr(CardRow(10)) = "" Then
             KeishouLen1 = 1
-        ElseIf CStr(DrowSankakuZ(10)).Length = 1 Then
+        ElseIf CStr(CardRow(10)).Length = 1 Then
             KeishouLen1 = 2
         Else
-            KeishouLen1 = CStr(DrowSankakuZ(10)).Length
+            KeishouLen1 = CStr(CardRow(10)).Length
         End If
 
         ' The family part runs up to and including the first full-width space. For a
         ' 5-character name with the space at index 2, SeiLen1 is 3 and MeiLen1 is 2. In
         ' company mode, or without a space, both are 0.
-        Dim SeiLen1 As Integer = CStr(DrowSankakuZ(2)).IndexOf("　")
+        Dim SeiLen1 As Integer = CStr(CardRow(2)).IndexOf("　")
         Dim MeiLen1 As Integer
         If NameType = "名前" AndAlso SeiLen1 <> -1 Then
             SeiLen1 = SeiLen1 + 1
@@ -719,14 +719,14 @@ PictureIC3:                    '20130330
             MeiLen1 = 0
         End If
 
-        Dim NameLen2 As Integer = CStr(DrowSankakuZ(6)).Length
-        Dim SeiLen2 As Integer = CStr(DrowSankakuZ(6)).IndexOf("　")
+        Dim NameLen2 As Integer = CStr(CardRow(6)).Length
+        Dim SeiLen2 As Integer = CStr(CardRow(6)).IndexOf("　")
         Dim MeiLen2 As Integer
         Dim KeishouLen2 As Integer
         ' Columns 14 to 16 switch persons 2 to 4 on. A switched-off person gets zero lengths,
         ' so it cannot widen the shared columns.
-        If CBool(DrowSankakuZ(14)) = True Then
-            KeishouLen2 = CStr(DrowSankakuZ(11)).Length
+        If CBool(CardRow(14)) = True Then
+            KeishouLen2 = CStr(CardRow(11)).Length
             ' A second person without a space is treated as sharing the first person's family
             ' name. The whole entry lines up under the given-name part.
             If SeiLen2 = -1 Then
@@ -742,12 +742,12 @@ PictureIC3:                    '20130330
             KeishouLen2 = 0
         End If
 
-        Dim NameLen3 As Integer = CStr(DrowSankakuZ(7)).Length
-        Dim SeiLen3 As Integer = CStr(DrowSankakuZ(7)).IndexOf("　")
+        Dim NameLen3 As Integer = CStr(CardRow(7)).Length
+        Dim SeiLen3 As Integer = CStr(CardRow(7)).IndexOf("　")
         Dim MeiLen3 As Integer
         Dim KeishouLen3 As Integer
-        If CBool(DrowSankakuZ(15)) = True Then
-            KeishouLen3 = CStr(DrowSankakuZ(12)).Length
+        If CBool(CardRow(15)) = True Then
+            KeishouLen3 = CStr(CardRow(12)).Length
             If SeiLen3 = -1 Then
                 SeiLen3 = SeiLen1
                 MeiLen3 = NameLen3
@@ -761,12 +761,12 @@ PictureIC3:                    '20130330
             KeishouLen3 = 0
         End If
 
-        Dim NameLen4 As Integer = CStr(DrowSankakuZ(8)).Length
-        Dim SeiLen4 As Integer = CStr(DrowSankakuZ(8)).IndexOf("　")
+        Dim NameLen4 As Integer = CStr(CardRow(8)).Length
+        Dim SeiLen4 As Integer = CStr(CardRow(8)).IndexOf("　")
         Dim MeiLen4 As Integer
         Dim KeishouLen4 As Integer
-        If CBool(DrowSankakuZ(16)) = True Then
-            KeishouLen4 = CStr(DrowSankakuZ(13)).Length
+        If CBool(CardRow(16)) = True Then
+            KeishouLen4 = CStr(CardRow(13)).Length
             If SeiLen4 = -1 Then
                 SeiLen4 = SeiLen1
                 MeiLen4 = NameLen4
@@ -780,23 +780,23 @@ PictureIC3:                    '20130330
             KeishouLen4 = 0
         End If
 
-        Dim KaishaLen As Integer = KaishaMei.Length
         Dim BushoLen As Integer = BushoMei.Length
+        Dim KatagakiLen As Integer = KatagakiMei.Length
 
         ' Counts the name lines. There is one per switched-on person (person 4 only in 名前
-        ' mode) and one for a non-empty company name in 会社名 mode. The first line is added at
+        ' mode) and one for a non-empty department in 会社名 mode. The first line is added at
         ' the end, in either IIf branch.
-        Dim NameGyou As Integer = IIf(CBool(DrowSankakuZ(14)), 1, 0)
-        If CBool(DrowSankakuZ(15)) = True Then
+        Dim NameGyou As Integer = IIf(CBool(CardRow(14)), 1, 0)
+        If CBool(CardRow(15)) = True Then
             NameGyou = NameGyou + 1
         End If
-        If CBool(DrowSankakuZ(16)) = True AndAlso NameType = "名前" Then
+        If CBool(CardRow(16)) = True AndAlso NameType = "名前" Then
             NameGyou = NameGyou + 1
         End If
-        If NameType = "会社名" AndAlso KaishaMei.Length > 0 Then
+        If NameType = "会社名" AndAlso BushoMei.Length > 0 Then
             NameGyou = NameGyou + 1
         End If
-        NameGyou = IIf(CBool(DrowSankakuZ(1)), NameGyou + 1, NameGyou + 1)
+        NameGyou = IIf(CBool(CardRow(1)), NameGyou + 1, NameGyou + 1)
 
         Dim MaxSei As Integer = 0
         Dim MaxMei As Integer = 0
@@ -830,9 +830,9 @@ PictureIC3:                    '20130330
         End If
 
         ' MaxMoji1 covers a first line printed whole (company or no space). MaxMojiK covers
-        ' the company name.
+        ' the department.
         MaxMoji1 = IIf(MaxMoji < NameLen1, NameLen1, MaxMoji)
-        MaxMojiK = IIf(MaxMoji < KaishaLen, KaishaLen, MaxMoji)
+        MaxMojiK = IIf(MaxMoji < BushoLen, BushoLen, MaxMoji)
 
         Dim SizeA1, SizeA2, SizeA3 As Integer
         Dim SizeB1, SizeB2, SizeB3 As Integer
@@ -849,17 +849,17 @@ PictureIC3:                    '20130330
             SizeA3 = (NameEndX - NameStartX) / MaxMojiK * 0.5 * Bairitu
         End If
 
-        ' Size limited by line count: (28 - 2 * lines) scaled by Tate2 / 100 and Bairitu. For
-        ' example, 2 lines with Tate2 100 give 24. The smaller of the two limits is used, so
+        ' Size limited by line count: (28 - 2 * lines) scaled by ShortSide / 100 and Bairitu. For
+        ' example, 2 lines with ShortSide 100 give 24. The smaller of the two limits is used, so
         ' 24 beats the 50 above.
-        SizeB1 = (28 - NameGyou * 2) * (Tate2 * 0.01) * Bairitu
-        SizeB2 = (28 - NameGyou * 2) * (Tate2 * 0.01) * Bairitu
-        SizeB3 = (28 - NameGyou * 2) * (Tate2 * 0.01) * Bairitu
+        SizeB1 = (28 - NameGyou * 2) * (ShortSide * 0.01) * Bairitu
+        SizeB2 = (28 - NameGyou * 2) * (ShortSide * 0.01) * Bairitu
+        SizeB3 = (28 - NameGyou * 2) * (ShortSide * 0.01) * Bairitu
 
         Dim NameSize As Integer = IIf(SizeA1 < SizeB1, SizeA1, SizeB1)
         Dim NameSize1 As Integer = IIf(SizeA2 < SizeB2, SizeA2, SizeB2)
-        Dim KaishaSize As Integer = IIf(SizeA3 < SizeB3, SizeA3, SizeB3)
-        Dim BushoFontSize As Integer = 9
+        Dim BushoSize As Integer = IIf(SizeA3 < SizeB3, SizeA3, SizeB3)
+        Dim KatagakiFontSize As Integer = 9
         ' Width of one name line. All honorific and name rectangles step by this amount.
         Dim NameHaba As Integer = NameSize * 1.75
 
@@ -872,7 +872,7 @@ PictureIC3:                    '20130330
         Dim Keishou1, Keishou2, Keishou3, Keishou4 As String
 
         Keishou3 = ""
-        Dim NameKuuhaku As Integer = CStr(DrowSankakuZ(2)).IndexOf("　")
+        Dim NameKuuhaku As Integer = CStr(CardRow(2)).IndexOf("　")
 
         ' The first line gets no honorific when several lines follow and it is either a name
         ' without a space or a company line.
@@ -881,20 +881,20 @@ PictureIC3:                    '20130330
         ElseIf NameType = "会社名" AndAlso NameGyou > 1 Then
             Keishou1 = ""
         Else
-            Keishou1 = CStr(DrowSankakuZ(10))
+            Keishou1 = CStr(CardRow(10))
         End If
 
         If TateYoko = 1 Then
             NameFormat.FormatFlags = StringFormatFlags.DirectionRightToLeft Or StringFormatFlags.DirectionVertical
             NameFormat.Alignment = StringAlignment.Center
             NameFormat.LineAlignment = StringAlignment.Near
-            KeishouRect1 = New Rectangle(NameEndX - HardMergeZ - NameHaba / 2 + NameHaba / 2 * (NameGyou - 1) + DaiBaiai * 4, NameEndY - HardMergeY - NameSize * MaxKeishou * 2.1 + DaiZen * 4, NameHaba, NameSize * MaxKeishou * 2.1)
+            KeishouRect1 = New Rectangle(NameEndX - HardMarginX - NameHaba / 2 + NameHaba / 2 * (NameGyou - 1) + DaiBaiai * 4, NameEndY - HardMarginY - NameSize * MaxKeishou * 2.1 + DaiZen * 4, NameHaba, NameSize * MaxKeishou * 2.1)
         ElseIf TateYoko = 2 Or TateYoko = 3 Then
             NameFormat.Alignment = StringAlignment.Center
             NameFormat.LineAlignment = StringAlignment.Near
             ' In layouts 2 and 3 the name block takes DaiZen on x and DaiBaiai on y, the
             ' reverse of layout 1. Honorifics sit at the right end of each row.
-            KeishouRect1 = New Rectangle(NameEndX - HardMergeZ - NameSize * MaxKeishou * 2.1 + DaiZen * 4, NameEndY - HardMergeY + DaiBaiai * 4, NameSize * MaxKeishou * 2.1, NameHaba)
+            KeishouRect1 = New Rectangle(NameEndX - HardMarginX - NameSize * MaxKeishou * 2.1 + DaiZen * 4, NameEndY - HardMarginY + DaiBaiai * 4, NameSize * MaxKeishou * 2.1, NameHaba)
         End If
 
         If CheckBox8.Checked = True Then
@@ -902,122 +902,122 @@ PictureIC3:                    '20130330
         End If
         e.Graphics.DrawString(Keishou1, NameFont, Brushes.Black, KeishouRect1, NameFormat)
 
-        If NameType = "名前" OrElse KaishaMei.Length = 0 Then
-            If CBool(DrowSankakuZ(14)) = True Then
-                Keishou2 = CStr(DrowSankakuZ(11))
+        If NameType = "名前" OrElse BushoMei.Length = 0 Then
+            If CBool(CardRow(14)) = True Then
+                Keishou2 = CStr(CardRow(11))
                 If TateYoko = 1 Then
-                    KeishouRect2 = New Rectangle(NameEndX - HardMergeZ - NameHaba + NameHaba / 2 * (NameGyou - 2) + DaiBaiai * 4, NameEndY - HardMergeY - NameSize * MaxKeishou * 2.1 + DaiZen * 4, NameHaba, NameSize * MaxKeishou * 2.1)
+                    KeishouRect2 = New Rectangle(NameEndX - HardMarginX - NameHaba + NameHaba / 2 * (NameGyou - 2) + DaiBaiai * 4, NameEndY - HardMarginY - NameSize * MaxKeishou * 2.1 + DaiZen * 4, NameHaba, NameSize * MaxKeishou * 2.1)
                 ElseIf TateYoko = 2 Or TateYoko = 3 Then
-                    KeishouRect2 = New Rectangle(NameEndX - HardMergeZ - NameSize * MaxKeishou * 2.1 + DaiZen * 4, NameEndY - HardMergeY + NameHaba + DaiBaiai * 4, NameSize * MaxKeishou * 2.1, NameHaba)
+                    KeishouRect2 = New Rectangle(NameEndX - HardMarginX - NameSize * MaxKeishou * 2.1 + DaiZen * 4, NameEndY - HardMarginY + NameHaba + DaiBaiai * 4, NameSize * MaxKeishou * 2.1, NameHaba)
                 End If
                 If CheckBox8.Checked = True Then
                     e.Graphics.DrawRectangle(Pens.Red, KeishouRect2)
                 End If
                 e.Graphics.DrawString(Keishou2, NameFont, Brushes.Black, KeishouRect2, NameFormat)
             End If
-        ElseIf NameType = "会社名" AndAlso KaishaMei.Length > 0 Then
-            Keishou2 = CStr(DrowSankakuZ(10))
+        ElseIf NameType = "会社名" AndAlso BushoMei.Length > 0 Then
+            Keishou2 = CStr(CardRow(10))
             If TateYoko = 1 Then
-                KeishouRect2 = New Rectangle(NameEndX - HardMergeZ - NameHaba + NameHaba / 2 * (NameGyou - 2) + DaiBaiai * 4, NameEndY - HardMergeY - NameSize * MaxKeishou * 2.1 + DaiZen * 4, NameHaba, NameSize * MaxKeishou * 2.1)
+                KeishouRect2 = New Rectangle(NameEndX - HardMarginX - NameHaba + NameHaba / 2 * (NameGyou - 2) + DaiBaiai * 4, NameEndY - HardMarginY - NameSize * MaxKeishou * 2.1 + DaiZen * 4, NameHaba, NameSize * MaxKeishou * 2.1)
             ElseIf TateYoko = 2 Or TateYoko = 3 Then
-                KeishouRect2 = New Rectangle(NameEndX - HardMergeZ - NameSize * MaxKeishou * 2.1 + DaiZen * 4, NameEndY - HardMergeY + NameHaba + DaiBaiai * 4, NameSize * MaxKeishou * 2.1, NameHaba)
+                KeishouRect2 = New Rectangle(NameEndX - HardMarginX - NameSize * MaxKeishou * 2.1 + DaiZen * 4, NameEndY - HardMarginY + NameHaba + DaiBaiai * 4, NameSize * MaxKeishou * 2.1, NameHaba)
             End If
-            If CBool(DrowSankakuZ(14)) = False AndAlso CBool(DrowSankakuZ(15)) = False Then
+            If CBool(CardRow(14)) = False AndAlso CBool(CardRow(15)) = False Then
                 e.Graphics.DrawString(Keishou2, NameFont, Brushes.Black, KeishouRect2, NameFormat)
             End If
         End If
 
         ' Line index for person 3: 3 when person 2 is on, otherwise 2. This lets person 3 move
         ' up into the empty slot.
-        Dim GyouIti As Integer = IIf(CBool(DrowSankakuZ(14)), 3, 2)
+        Dim GyouIti As Integer = IIf(CBool(CardRow(14)), 3, 2)
 
-        If NameType = "名前" OrElse KaishaMei.Length = 0 Then
-            If CBool(DrowSankakuZ(15)) = True Then
-                Keishou3 = CStr(DrowSankakuZ(12))
+        If NameType = "名前" OrElse BushoMei.Length = 0 Then
+            If CBool(CardRow(15)) = True Then
+                Keishou3 = CStr(CardRow(12))
                 If NameGyou = 3 Then
                     If TateYoko = 1 Then
-                        KeishouRect3 = New Rectangle(NameEndX - HardMergeZ + NameHaba / 2 * 3 - NameHaba * GyouIti + DaiBaiai * 4, NameEndY - HardMergeY - NameSize * MaxKeishou * 2.1 + DaiZen * 4, NameHaba, NameSize * MaxKeishou * 2.1)
+                        KeishouRect3 = New Rectangle(NameEndX - HardMarginX + NameHaba / 2 * 3 - NameHaba * GyouIti + DaiBaiai * 4, NameEndY - HardMarginY - NameSize * MaxKeishou * 2.1 + DaiZen * 4, NameHaba, NameSize * MaxKeishou * 2.1)
                     ElseIf TateYoko = 2 Or TateYoko = 3 Then
-                        KeishouRect3 = New Rectangle(NameEndX - HardMergeZ - NameSize * MaxKeishou * 2.1 + DaiZen * 4, NameEndY - HardMergeY + NameHaba * (GyouIti - 1) + DaiBaiai * 4, NameSize * MaxKeishou * 2.1, NameHaba)
+                        KeishouRect3 = New Rectangle(NameEndX - HardMarginX - NameSize * MaxKeishou * 2.1 + DaiZen * 4, NameEndY - HardMarginY + NameHaba * (GyouIti - 1) + DaiBaiai * 4, NameSize * MaxKeishou * 2.1, NameHaba)
                     End If
                 ElseIf TateYoko = 1 Then
-                    KeishouRect3 = New Rectangle(NameEndX - HardMergeZ - NameHaba + DaiBaiai * 4, NameEndY - HardMergeY - NameSize * MaxKeishou * 2.1 + DaiZen * 4, NameHaba, NameSize * MaxKeishou * 2.1)
+                    KeishouRect3 = New Rectangle(NameEndX - HardMarginX - NameHaba + DaiBaiai * 4, NameEndY - HardMarginY - NameSize * MaxKeishou * 2.1 + DaiZen * 4, NameHaba, NameSize * MaxKeishou * 2.1)
                 ElseIf TateYoko = 2 Or TateYoko = 3 Then
-                    KeishouRect3 = New Rectangle(NameEndX - HardMergeZ - NameSize * MaxKeishou * 2.1 + DaiZen * 4, NameEndY - HardMergeY + NameHaba * (GyouIti - 1) + DaiBaiai * 4, NameSize * MaxKeishou * 2.1, NameHaba)
+                    KeishouRect3 = New Rectangle(NameEndX - HardMarginX - NameSize * MaxKeishou * 2.1 + DaiZen * 4, NameEndY - HardMarginY + NameHaba * (GyouIti - 1) + DaiBaiai * 4, NameSize * MaxKeishou * 2.1, NameHaba)
                 End If
                 If CheckBox8.Checked = True Then
                     e.Graphics.DrawRectangle(Pens.Red, KeishouRect3)
                 End If
                 e.Graphics.DrawString(Keishou3, NameFont, Brushes.Black, KeishouRect3, NameFormat)
             End If
-        ElseIf NameType = "会社名" AndAlso KaishaMei.Length > 0 AndAlso CBool(DrowSankakuZ(14)) = True Then
-            Keishou3 = CStr(DrowSankakuZ(11))
+        ElseIf NameType = "会社名" AndAlso BushoMei.Length > 0 AndAlso CBool(CardRow(14)) = True Then
+            Keishou3 = CStr(CardRow(11))
             If NameGyou = 3 Then
                 If TateYoko = 1 Then
-                    KeishouRect3 = New Rectangle(NameEndX - HardMergeZ + NameHaba / 2 * 3 - NameHaba * GyouIti + DaiBaiai * 4, NameEndY - HardMergeY - NameSize * MaxKeishou * 2.1 + DaiZen * 4, NameHaba, NameSize * MaxKeishou * 2.1)
+                    KeishouRect3 = New Rectangle(NameEndX - HardMarginX + NameHaba / 2 * 3 - NameHaba * GyouIti + DaiBaiai * 4, NameEndY - HardMarginY - NameSize * MaxKeishou * 2.1 + DaiZen * 4, NameHaba, NameSize * MaxKeishou * 2.1)
                 ElseIf TateYoko = 2 Or TateYoko = 3 Then
-                    KeishouRect3 = New Rectangle(NameEndX - HardMergeZ - NameSize * MaxKeishou * 2.1 + DaiZen * 4, NameEndY - HardMergeY + NameHaba * (GyouIti - 1) + DaiBaiai * 4, NameSize * MaxKeishou * 2.1, NameHaba)
+                    KeishouRect3 = New Rectangle(NameEndX - HardMarginX - NameSize * MaxKeishou * 2.1 + DaiZen * 4, NameEndY - HardMarginY + NameHaba * (GyouIti - 1) + DaiBaiai * 4, NameSize * MaxKeishou * 2.1, NameHaba)
                 End If
             ElseIf TateYoko = 1 Then
-                KeishouRect3 = New Rectangle(NameEndX - HardMergeZ - NameHaba + DaiBaiai * 4, NameEndY - HardMergeY - NameSize * MaxKeishou * 2.1 + DaiZen * 4, NameHaba, NameSize * MaxKeishou * 2.1)
+                KeishouRect3 = New Rectangle(NameEndX - HardMarginX - NameHaba + DaiBaiai * 4, NameEndY - HardMarginY - NameSize * MaxKeishou * 2.1 + DaiZen * 4, NameHaba, NameSize * MaxKeishou * 2.1)
             ElseIf TateYoko = 2 Or TateYoko = 3 Then
-                KeishouRect3 = New Rectangle(NameEndX - HardMergeZ - NameSize * MaxKeishou * 2.1 + DaiZen * 4, NameEndY - HardMergeY + NameHaba * (GyouIti - 1) + DaiBaiai * 4, NameSize * MaxKeishou * 2.1, NameHaba)
+                KeishouRect3 = New Rectangle(NameEndX - HardMarginX - NameSize * MaxKeishou * 2.1 + DaiZen * 4, NameEndY - HardMarginY + NameHaba * (GyouIti - 1) + DaiBaiai * 4, NameSize * MaxKeishou * 2.1, NameHaba)
             End If
             e.Graphics.DrawString(Keishou3, NameFont, Brushes.Black, KeishouRect3, NameFormat)
         End If
 
         If NameType = "名前" Then
-            If CBool(DrowSankakuZ(16)) = True Then
-                Keishou4 = CStr(DrowSankakuZ(13))
+            If CBool(CardRow(16)) = True Then
+                Keishou4 = CStr(CardRow(13))
                 If TateYoko = 1 Then
                     ' The last line always lies NameHaba/2 * NameGyou left of NameEndX,
                     ' whatever number it has.
-                    KeishouRect4 = New Rectangle(NameEndX - HardMergeZ - NameHaba / 2 * NameGyou + DaiBaiai * 4, NameEndY - HardMergeY - NameSize * MaxKeishou * 2.1 + DaiZen * 4, NameHaba, NameSize * MaxKeishou * 2.1)
+                    KeishouRect4 = New Rectangle(NameEndX - HardMarginX - NameHaba / 2 * NameGyou + DaiBaiai * 4, NameEndY - HardMarginY - NameSize * MaxKeishou * 2.1 + DaiZen * 4, NameHaba, NameSize * MaxKeishou * 2.1)
                 ElseIf TateYoko = 2 Or TateYoko = 3 Then
-                    KeishouRect4 = New Rectangle(NameEndX - HardMergeZ - NameSize * MaxKeishou * 2.1 + DaiZen * 4, NameEndY - HardMergeY + NameHaba * (NameGyou - 1) + DaiBaiai * 4, NameSize * MaxKeishou * 2.1, NameHaba)
+                    KeishouRect4 = New Rectangle(NameEndX - HardMarginX - NameSize * MaxKeishou * 2.1 + DaiZen * 4, NameEndY - HardMarginY + NameHaba * (NameGyou - 1) + DaiBaiai * 4, NameSize * MaxKeishou * 2.1, NameHaba)
                 End If
                 If CheckBox8.Checked = True Then
                     e.Graphics.DrawRectangle(Pens.Red, KeishouRect4)
                 End If
                 e.Graphics.DrawString(Keishou4, NameFont, Brushes.Black, KeishouRect4, NameFormat)
             End If
-        ElseIf NameType = "会社名" AndAlso KaishaMei.Length > 0 AndAlso CBool(DrowSankakuZ(15)) = True Then
-            Keishou4 = CStr(DrowSankakuZ(12))
+        ElseIf NameType = "会社名" AndAlso BushoMei.Length > 0 AndAlso CBool(CardRow(15)) = True Then
+            Keishou4 = CStr(CardRow(12))
             If TateYoko = 1 Then
-                KeishouRect4 = New Rectangle(NameEndX - HardMergeZ - NameHaba / 2 * NameGyou + DaiBaiai * 4, NameEndY - HardMergeY - NameSize * MaxKeishou * 2.1 + DaiZen * 4, NameHaba, NameSize * MaxKeishou * 2.1)
+                KeishouRect4 = New Rectangle(NameEndX - HardMarginX - NameHaba / 2 * NameGyou + DaiBaiai * 4, NameEndY - HardMarginY - NameSize * MaxKeishou * 2.1 + DaiZen * 4, NameHaba, NameSize * MaxKeishou * 2.1)
             ElseIf TateYoko = 2 Or TateYoko = 3 Then
-                KeishouRect4 = New Rectangle(NameEndX - HardMergeZ - NameSize * MaxKeishou * 2.1 + DaiZen * 4, NameEndY - HardMergeY + NameHaba * (NameGyou - 1) + DaiBaiai * 4, NameSize * MaxKeishou * 2.1, NameHaba)
+                KeishouRect4 = New Rectangle(NameEndX - HardMarginX - NameSize * MaxKeishou * 2.1 + DaiZen * 4, NameEndY - HardMarginY + NameHaba * (NameGyou - 1) + DaiBaiai * 4, NameSize * MaxKeishou * 2.1, NameHaba)
             End If
             e.Graphics.DrawString(Keishou4, NameFont, Brushes.Black, KeishouRect4, NameFormat)
         End If
 
         Dim NameL1Sei, NameL1Mei, SeiText1, MeiText1 As String
         If NameType = "会社名" OrElse NameKuuhaku = -1 Then
-            NameL1Sei = CStr(DrowSankakuZ(2))
+            NameL1Sei = CStr(CardRow(2))
             NameL1Mei = ""
         Else
             ' The family and given parts are padded to the widest of all lines. Every line
             ' then has MaxSei + MaxMei characters, and the parts start in the same cells on
             ' each line. The per-character loops below take Substring(i - 1, 1) up to that
             ' count, so the padding must stay.
-            SeiText1 = CStr(DrowSankakuZ(2)).Substring(0, SeiLen1)
+            SeiText1 = CStr(CardRow(2)).Substring(0, SeiLen1)
             NameL1Sei = SeiText1.PadRight(MaxSei)
-            MeiText1 = CStr(DrowSankakuZ(2)).Substring(SeiLen1, NameLen1 - SeiLen1)
+            MeiText1 = CStr(CardRow(2)).Substring(SeiLen1, NameLen1 - SeiLen1)
             NameL1Mei = MeiText1.PadRight(MaxMei)
         End If
 
         Dim NameL2Sei, NameL2Mei, SeiText2, MeiText2 As String
-        If CBool(DrowSankakuZ(14)) = True Then
-            Name2Kuuhaku = CStr(DrowSankakuZ(6)).IndexOf("　")
+        If CBool(CardRow(14)) = True Then
+            Name2Kuuhaku = CStr(CardRow(6)).IndexOf("　")
             If Name2Kuuhaku = -1 Then
                 SeiText2 = ""
                 NameL2Sei = SeiText2.PadRight(MaxSei)
-                MeiText2 = CStr(DrowSankakuZ(6))
+                MeiText2 = CStr(CardRow(6))
                 NameL2Mei = MeiText2.PadRight(MaxMei)
             Else
-                SeiText2 = CStr(DrowSankakuZ(6)).Substring(0, SeiLen2)
+                SeiText2 = CStr(CardRow(6)).Substring(0, SeiLen2)
                 NameL2Sei = SeiText2.PadRight(MaxSei)
-                MeiText2 = CStr(DrowSankakuZ(6)).Substring(SeiLen2, NameLen2 - SeiLen2)
+                MeiText2 = CStr(CardRow(6)).Substring(SeiLen2, NameLen2 - SeiLen2)
                 NameL2Mei = MeiText2.PadRight(MaxMei)
             End If
         Else
@@ -1026,17 +1026,17 @@ PictureIC3:                    '20130330
         End If
 
         Dim NameL3Sei, NameL3Mei, SeiText3, MeiText3 As String
-        If CBool(DrowSankakuZ(15)) = True Then
-            Name3Kuuhaku = CStr(DrowSankakuZ(7)).IndexOf("　")
+        If CBool(CardRow(15)) = True Then
+            Name3Kuuhaku = CStr(CardRow(7)).IndexOf("　")
             If Name3Kuuhaku = -1 Then
                 SeiText3 = ""
                 NameL3Sei = SeiText3.PadRight(MaxSei)
-                MeiText3 = CStr(DrowSankakuZ(7))
+                MeiText3 = CStr(CardRow(7))
                 NameL3Mei = MeiText3.PadRight(MaxMei)
             Else
-                SeiText3 = CStr(DrowSankakuZ(7)).Substring(0, SeiLen3)
+                SeiText3 = CStr(CardRow(7)).Substring(0, SeiLen3)
                 NameL3Sei = SeiText3.PadRight(MaxSei)
-                MeiText3 = CStr(DrowSankakuZ(7)).Substring(SeiLen3, NameLen3 - SeiLen3)
+                MeiText3 = CStr(CardRow(7)).Substring(SeiLen3, NameLen3 - SeiLen3)
                 NameL3Mei = MeiText3.PadRight(MaxMei)
             End If
         Else
@@ -1045,17 +1045,17 @@ PictureIC3:                    '20130330
         End If
 
         Dim NameL4Sei, NameL4Mei, SeiText4, MeiText4 As String
-        If CBool(DrowSankakuZ(16)) = True Then
-            Name4Kuuhaku = CStr(DrowSankakuZ(8)).IndexOf("　")
+        If CBool(CardRow(16)) = True Then
+            Name4Kuuhaku = CStr(CardRow(8)).IndexOf("　")
             If Name4Kuuhaku = -1 Then
                 SeiText4 = ""
                 NameL4Sei = SeiText4.PadRight(MaxSei)
-                MeiText4 = CStr(DrowSankakuZ(8))
+                MeiText4 = CStr(CardRow(8))
                 NameL4Mei = MeiText4.PadRight(MaxMei)
             Else
-                SeiText4 = CStr(DrowSankakuZ(8)).Substring(0, SeiLen4)
+                SeiText4 = CStr(CardRow(8)).Substring(0, SeiLen4)
                 NameL4Sei = SeiText4.PadRight(MaxSei)
-                MeiText4 = CStr(DrowSankakuZ(8)).Substring(SeiLen4, NameLen4 - SeiLen4)
+                MeiText4 = CStr(CardRow(8)).Substring(SeiLen4, NameLen4 - SeiLen4)
                 NameL4Mei = MeiText4.PadRight(MaxMei)
             End If
         Else
@@ -1063,116 +1063,116 @@ PictureIC3:                    '20130330
             NameL4Mei = ""
         End If
 
-        Dim NameL1, NameL2, NameL3, NameL4, KaishaText, BushoText As String
+        Dim NameL1, NameL2, NameL3, NameL4, BushoText, KatagakiText As String
         NameL1 = ""
         NameL2 = ""
         NameL3 = ""
         NameL4 = ""
-        KaishaText = ""
         BushoText = ""
+        KatagakiText = ""
         If TateYoko = 1 Then
             NameL1 = Henkan(NameL1Sei & NameL1Mei)
             NameL2 = Henkan(NameL2Sei & NameL2Mei)
             NameL3 = Henkan(NameL3Sei & NameL3Mei)
             NameL4 = Henkan(NameL4Sei & NameL4Mei)
-            KaishaText = Henkan(KaishaMei)
             BushoText = Henkan(BushoMei)
+            KatagakiText = Henkan(KatagakiMei)
         ElseIf TateYoko = 2 Or TateYoko = 3 Then
             NameL1 = NameL1Sei & NameL1Mei
             NameL2 = NameL2Sei & NameL2Mei
             NameL3 = NameL3Sei & NameL3Mei
             NameL4 = NameL4Sei & NameL4Mei
-            KaishaText = KaishaMei
             BushoText = BushoMei
+            KatagakiText = KatagakiMei
         End If
 
-        ' Department offset in page units is CInt(9 * 1.2) = 11 per character, so 4 characters
-        ' give 44. It is set back to 0 outside 会社名 mode, without a department, and for line
+        ' Title offset in page units is CInt(9 * 1.2) = 11 per character, so 4 characters
+        ' give 44. It is set back to 0 outside 会社名 mode, without a title, and for line
         ' counts other than 2 to 4.
-        Dim BushoHaba As Integer = CInt(BushoFontSize * 1.2) * BushoLen
-        Dim BushoFormat As New StringFormat
+        Dim KatagakiHaba As Integer = CInt(KatagakiFontSize * 1.2) * KatagakiLen
+        Dim KatagakiFormat As New StringFormat
         If TateYoko = 1 Then
-            BushoFormat.FormatFlags = StringFormatFlags.DirectionRightToLeft Or StringFormatFlags.DirectionVertical
-            BushoFormat.Alignment = StringAlignment.Center
-            BushoFormat.LineAlignment = StringAlignment.Near
+            KatagakiFormat.FormatFlags = StringFormatFlags.DirectionRightToLeft Or StringFormatFlags.DirectionVertical
+            KatagakiFormat.Alignment = StringAlignment.Center
+            KatagakiFormat.LineAlignment = StringAlignment.Near
         ElseIf TateYoko = 2 Or TateYoko = 3 Then
-            BushoFormat.Alignment = StringAlignment.Center
-            BushoFormat.LineAlignment = StringAlignment.Center
+            KatagakiFormat.Alignment = StringAlignment.Center
+            KatagakiFormat.LineAlignment = StringAlignment.Center
         End If
 
-        Dim BushoRect As Rectangle
-        Dim BushoFont As New Font(ComboBox10.Text, BushoFontSize)
+        Dim KatagakiRect As Rectangle
+        Dim KatagakiFont As New Font(ComboBox10.Text, KatagakiFontSize)
         If CheckBox19.Checked = True Then
-            BushoFont = New Font(ComboBox10.Text, BushoFontSize, FontStyle.Bold)
+            KatagakiFont = New Font(ComboBox10.Text, KatagakiFontSize, FontStyle.Bold)
         End If
 
-        Dim BushoKazu As Integer = BushoLen
+        Dim KatagakiKazu As Integer = KatagakiLen
 
-        ' Department text is drawn one character per 9 * 1.4 = 12.6 step. This happens only in
-        ' 会社名 mode with a department and with person 2 or 3 switched on. Longer texts start
+        ' Title text is drawn one character per 9 * 1.4 = 12.6 step. This happens only in
+        ' 会社名 mode with a title and with person 2 or 3 switched on. Longer texts start
         ' 1.5 units per character earlier.
-        If NameType = "会社名" AndAlso BushoMei.Length > 0 Then
+        If NameType = "会社名" AndAlso KatagakiMei.Length > 0 Then
             If NameGyou = 2 Then
-                If CBool(DrowSankakuZ(14)) = True OrElse CBool(DrowSankakuZ(15)) = True Then
+                If CBool(CardRow(14)) = True OrElse CBool(CardRow(15)) = True Then
                     If TateYoko = 1 Then
-                        For i As Integer = 1 To BushoKazu
-                            BushoRect = New Rectangle(NameStartX - HardMergeZ - NameHaba / 2 - 7 + DaiBaiai * 4, NameStartY - 10 - HardMergeY + BushoFontSize * 1.4 * (i - 1) + DaiZen * 4 - 1.5 * BushoLen, 16, BushoFontSize * 1.4)
-                            e.Graphics.DrawString(BushoText.Substring(i - 1, 1), BushoFont, Brushes.Black, BushoRect, BushoFormat)
+                        For i As Integer = 1 To KatagakiKazu
+                            KatagakiRect = New Rectangle(NameStartX - HardMarginX - NameHaba / 2 - 7 + DaiBaiai * 4, NameStartY - 10 - HardMarginY + KatagakiFontSize * 1.4 * (i - 1) + DaiZen * 4 - 1.5 * KatagakiLen, 16, KatagakiFontSize * 1.4)
+                            e.Graphics.DrawString(KatagakiText.Substring(i - 1, 1), KatagakiFont, Brushes.Black, KatagakiRect, KatagakiFormat)
                         Next
                     ElseIf TateYoko > 1 Then
-                        For i As Integer = 1 To BushoKazu
-                            BushoRect = New Rectangle(NameStartX - 10 - HardMergeZ + BushoFontSize * 1.4 * (i - 1) + DaiZen * 4 - 1.5 * BushoLen, NameStartY - HardMergeY + NameHaba + DaiBaiai * 4, BushoFontSize * 1.4, NameHaba)
-                            e.Graphics.DrawString(BushoText.Substring(i - 1, 1), BushoFont, Brushes.Black, BushoRect, BushoFormat)
+                        For i As Integer = 1 To KatagakiKazu
+                            KatagakiRect = New Rectangle(NameStartX - 10 - HardMarginX + KatagakiFontSize * 1.4 * (i - 1) + DaiZen * 4 - 1.5 * KatagakiLen, NameStartY - HardMarginY + NameHaba + DaiBaiai * 4, KatagakiFontSize * 1.4, NameHaba)
+                            e.Graphics.DrawString(KatagakiText.Substring(i - 1, 1), KatagakiFont, Brushes.Black, KatagakiRect, KatagakiFormat)
                         Next
                     End If
                 End If
             ElseIf NameGyou = 3 Then
-                If CBool(DrowSankakuZ(14)) = True OrElse CBool(DrowSankakuZ(15)) = True Then
-                    If KaishaMei.Length > 0 Then
+                If CBool(CardRow(14)) = True OrElse CBool(CardRow(15)) = True Then
+                    If BushoMei.Length > 0 Then
                         If TateYoko = 1 Then
-                            For i As Integer = 1 To BushoKazu
-                                BushoRect = New Rectangle(NameStartX - HardMergeZ - NameHaba - 7 + DaiBaiai * 4, NameStartY - 10 - HardMergeY + BushoFontSize * 1.4 * (i - 1) + DaiZen * 4 - 1.5 * BushoLen, 16, BushoFontSize * 1.4)
-                                e.Graphics.DrawString(BushoText.Substring(i - 1, 1), BushoFont, Brushes.Black, BushoRect, BushoFormat)
+                            For i As Integer = 1 To KatagakiKazu
+                                KatagakiRect = New Rectangle(NameStartX - HardMarginX - NameHaba - 7 + DaiBaiai * 4, NameStartY - 10 - HardMarginY + KatagakiFontSize * 1.4 * (i - 1) + DaiZen * 4 - 1.5 * KatagakiLen, 16, KatagakiFontSize * 1.4)
+                                e.Graphics.DrawString(KatagakiText.Substring(i - 1, 1), KatagakiFont, Brushes.Black, KatagakiRect, KatagakiFormat)
                             Next
                         ElseIf TateYoko > 1 Then
-                            For i As Integer = 1 To BushoKazu
-                                BushoRect = New Rectangle(NameStartX - 10 - HardMergeZ + BushoFontSize * 1.4 * (i - 1) + DaiZen * 4 - 1.5 * BushoLen, NameStartY - HardMergeY + NameHaba * 2 + DaiBaiai * 4, BushoFontSize * 1.4, NameHaba)
-                                e.Graphics.DrawString(BushoText.Substring(i - 1, 1), BushoFont, Brushes.Black, BushoRect, BushoFormat)
+                            For i As Integer = 1 To KatagakiKazu
+                                KatagakiRect = New Rectangle(NameStartX - 10 - HardMarginX + KatagakiFontSize * 1.4 * (i - 1) + DaiZen * 4 - 1.5 * KatagakiLen, NameStartY - HardMarginY + NameHaba * 2 + DaiBaiai * 4, KatagakiFontSize * 1.4, NameHaba)
+                                e.Graphics.DrawString(KatagakiText.Substring(i - 1, 1), KatagakiFont, Brushes.Black, KatagakiRect, KatagakiFormat)
                             Next
                         End If
-                    ElseIf KaishaMei.Length = 0 Then
+                    ElseIf BushoMei.Length = 0 Then
                         If TateYoko = 1 Then
-                            For i As Integer = 1 To BushoKazu
-                                BushoRect = New Rectangle(NameStartX - HardMergeZ - 7 + DaiBaiai * 4, NameStartY - 10 - HardMergeY + BushoFontSize * 1.4 * (i - 1) + DaiZen * 4 - 1.5 * BushoLen, 16, BushoFontSize * 1.4)
-                                e.Graphics.DrawString(BushoText.Substring(i - 1, 1), BushoFont, Brushes.Black, BushoRect, BushoFormat)
+                            For i As Integer = 1 To KatagakiKazu
+                                KatagakiRect = New Rectangle(NameStartX - HardMarginX - 7 + DaiBaiai * 4, NameStartY - 10 - HardMarginY + KatagakiFontSize * 1.4 * (i - 1) + DaiZen * 4 - 1.5 * KatagakiLen, 16, KatagakiFontSize * 1.4)
+                                e.Graphics.DrawString(KatagakiText.Substring(i - 1, 1), KatagakiFont, Brushes.Black, KatagakiRect, KatagakiFormat)
                             Next
                         ElseIf TateYoko > 1 Then
-                            For i As Integer = 1 To BushoKazu
-                                BushoRect = New Rectangle(NameStartX - 10 - HardMergeZ + BushoFontSize * 1.4 * (i - 1) + DaiZen * 4 - 1.5 * BushoLen, NameStartY - HardMergeY + NameHaba + DaiBaiai * 4, BushoFontSize * 1.4, NameHaba)
-                                e.Graphics.DrawString(BushoText.Substring(i - 1, 1), BushoFont, Brushes.Black, BushoRect, BushoFormat)
+                            For i As Integer = 1 To KatagakiKazu
+                                KatagakiRect = New Rectangle(NameStartX - 10 - HardMarginX + KatagakiFontSize * 1.4 * (i - 1) + DaiZen * 4 - 1.5 * KatagakiLen, NameStartY - HardMarginY + NameHaba + DaiBaiai * 4, KatagakiFontSize * 1.4, NameHaba)
+                                e.Graphics.DrawString(KatagakiText.Substring(i - 1, 1), KatagakiFont, Brushes.Black, KatagakiRect, KatagakiFormat)
                             Next
                         End If
                     End If
                 End If
             ElseIf NameGyou = 4 Then
-                If CBool(DrowSankakuZ(14)) = True OrElse CBool(DrowSankakuZ(15)) = True Then
+                If CBool(CardRow(14)) = True OrElse CBool(CardRow(15)) = True Then
                     If TateYoko = 1 Then
-                        For i As Integer = 1 To BushoKazu
-                            BushoRect = New Rectangle(NameStartX - HardMergeZ - NameHaba / 2 - 7 + DaiBaiai * 4, NameStartY - 10 - HardMergeY + BushoFontSize * 1.4 * (i - 1) + DaiZen * 4 - 1.5 * BushoLen, 16, BushoFontSize * 1.4)
-                            e.Graphics.DrawString(BushoText.Substring(i - 1, 1), BushoFont, Brushes.Black, BushoRect, BushoFormat)
+                        For i As Integer = 1 To KatagakiKazu
+                            KatagakiRect = New Rectangle(NameStartX - HardMarginX - NameHaba / 2 - 7 + DaiBaiai * 4, NameStartY - 10 - HardMarginY + KatagakiFontSize * 1.4 * (i - 1) + DaiZen * 4 - 1.5 * KatagakiLen, 16, KatagakiFontSize * 1.4)
+                            e.Graphics.DrawString(KatagakiText.Substring(i - 1, 1), KatagakiFont, Brushes.Black, KatagakiRect, KatagakiFormat)
                         Next
                     ElseIf TateYoko > 1 Then
-                        For i As Integer = 1 To BushoKazu
-                            BushoRect = New Rectangle(NameStartX - 10 - HardMergeZ + BushoFontSize * 1.4 * (i - 1) + DaiZen * 4 - 1.5 * BushoLen, NameStartY - HardMergeY + NameHaba * (GyouIti - 1) + DaiBaiai * 4, BushoFontSize * 1.4, NameHaba)
-                            e.Graphics.DrawString(BushoText.Substring(i - 1, 1), BushoFont, Brushes.Black, BushoRect, BushoFormat)
+                        For i As Integer = 1 To KatagakiKazu
+                            KatagakiRect = New Rectangle(NameStartX - 10 - HardMarginX + KatagakiFontSize * 1.4 * (i - 1) + DaiZen * 4 - 1.5 * KatagakiLen, NameStartY - HardMarginY + NameHaba * (GyouIti - 1) + DaiBaiai * 4, KatagakiFontSize * 1.4, NameHaba)
+                            e.Graphics.DrawString(KatagakiText.Substring(i - 1, 1), KatagakiFont, Brushes.Black, KatagakiRect, KatagakiFormat)
                         Next
                     End If
                 End If
             Else
-                BushoHaba = 0
+                KatagakiHaba = 0
             End If
         Else
-            BushoHaba = 0
+            KatagakiHaba = 0
         End If
 
         ' NameKazu characters are drawn per line. NameWari is the same count and is used in
@@ -1187,7 +1187,7 @@ PictureIC3:                    '20130330
                     ' An empty name gives a zero-length loop, so the division by NameMozi
                     ' never runs.
                     For i As Integer = 1 To NameMozi
-                        NameRectL1 = New Rectangle(NameStartX - HardMergeZ - NameHaba / 2 + DaiBaiai * 4, NameStartY - HardMergeY + (NameEndY - NameStartY - NameSize * MaxKeishou * 2.1) / NameMozi * (i - 1) + DaiZen * 4, NameHaba, (NameEndY - NameStartY - NameSize * MaxKeishou * 2.1) / NameMozi)
+                        NameRectL1 = New Rectangle(NameStartX - HardMarginX - NameHaba / 2 + DaiBaiai * 4, NameStartY - HardMarginY + (NameEndY - NameStartY - NameSize * MaxKeishou * 2.1) / NameMozi * (i - 1) + DaiZen * 4, NameHaba, (NameEndY - NameStartY - NameSize * MaxKeishou * 2.1) / NameMozi)
                         If CheckBox8.Checked = True Then
                             e.Graphics.DrawRectangle(Pens.Red, NameRectL1)
                         End If
@@ -1195,7 +1195,7 @@ PictureIC3:                    '20130330
                     Next
                 ElseIf TateYoko = 2 Or TateYoko = 3 Then
                     For i As Integer = 1 To NameMozi
-                        NameRectL1 = New Rectangle(NameStartX - HardMergeZ + (NameEndX - NameStartX - NameSize * MaxKeishou * 2.1) / NameMozi * (i - 1) + DaiZen * 4, NameStartY - HardMergeY + DaiBaiai * 4, (NameEndX - NameStartX - NameSize * MaxKeishou * 2.1) / NameMozi, NameHaba)
+                        NameRectL1 = New Rectangle(NameStartX - HardMarginX + (NameEndX - NameStartX - NameSize * MaxKeishou * 2.1) / NameMozi * (i - 1) + DaiZen * 4, NameStartY - HardMarginY + DaiBaiai * 4, (NameEndX - NameStartX - NameSize * MaxKeishou * 2.1) / NameMozi, NameHaba)
                         If CheckBox8.Checked = True Then
                             e.Graphics.DrawRectangle(Pens.Red, NameRectL1)
                         End If
@@ -1213,7 +1213,7 @@ PictureIC3:                    '20130330
                 End If
                 If TateYoko = 1 Then
                     For i As Integer = 1 To NameMozi
-                        NameRectL1 = New Rectangle(NameStartX - HardMergeZ - NameHaba / 2 + NameHaba / 2 * (NameGyou - 1) + DaiBaiai * 4, NameStartY - HardMergeY + ((NameEndY - NameStartY) * 0.8 - NameSize1 * MaxKeishou * 2.1) / NameMozi * (i - 1.5) + DaiZen * 4, NameHaba, ((NameEndY - NameStartY) * 0.8 - NameSize1 * MaxKeishou * 2.1) / NameMozi)
+                        NameRectL1 = New Rectangle(NameStartX - HardMarginX - NameHaba / 2 + NameHaba / 2 * (NameGyou - 1) + DaiBaiai * 4, NameStartY - HardMarginY + ((NameEndY - NameStartY) * 0.8 - NameSize1 * MaxKeishou * 2.1) / NameMozi * (i - 1.5) + DaiZen * 4, NameHaba, ((NameEndY - NameStartY) * 0.8 - NameSize1 * MaxKeishou * 2.1) / NameMozi)
                         If CheckBox8.Checked = True Then
                             e.Graphics.DrawRectangle(Pens.Red, NameRectL1)
                         End If
@@ -1221,7 +1221,7 @@ PictureIC3:                    '20130330
                     Next
                 ElseIf TateYoko = 2 Or TateYoko = 3 Then
                     For i As Integer = 1 To NameMozi
-                        NameRectL1 = New Rectangle(NameStartX - HardMergeZ + ((NameEndX - NameStartX) * 0.8 - NameSize1 * MaxKeishou * 2.1) / NameMozi * (i - 1.5) + DaiZen * 4, NameStartY - HardMergeY + DaiBaiai * 4, ((NameEndX - NameStartX) * 0.8 - NameSize1 * MaxKeishou * 2.1) / NameMozi, NameHaba)
+                        NameRectL1 = New Rectangle(NameStartX - HardMarginX + ((NameEndX - NameStartX) * 0.8 - NameSize1 * MaxKeishou * 2.1) / NameMozi * (i - 1.5) + DaiZen * 4, NameStartY - HardMarginY + DaiBaiai * 4, ((NameEndX - NameStartX) * 0.8 - NameSize1 * MaxKeishou * 2.1) / NameMozi, NameHaba)
                         If CheckBox8.Checked = True Then
                             e.Graphics.DrawRectangle(Pens.Red, NameRectL1)
                         End If
@@ -1238,7 +1238,7 @@ PictureIC3:                    '20130330
                 ' NameWari 5 and 9 units. Cells start at 0, 2, 4, then 5 and 7, and the last
                 ' one ends exactly at 9.
                 ZureT = IIf(i <= MaxSei, 0, (NameEndY - NameStartY - NameSize * MaxKeishou * 2.1) / (NameWari * 2 - 1))
-                NameRectL1 = New Rectangle(NameStartX - HardMergeZ - NameHaba / 2 + NameHaba / 2 * (NameGyou - 1) + DaiBaiai * 4, NameStartY - HardMergeY + (NameEndY - NameStartY - NameSize * MaxKeishou * 2.1) / (NameWari * 2 - 1) * 2 * (i - 1) - ZureT + DaiZen * 4, NameHaba, (NameEndY - NameStartY - NameSize * MaxKeishou * 2.1) / (NameWari * 2 - 1) * 2)
+                NameRectL1 = New Rectangle(NameStartX - HardMarginX - NameHaba / 2 + NameHaba / 2 * (NameGyou - 1) + DaiBaiai * 4, NameStartY - HardMarginY + (NameEndY - NameStartY - NameSize * MaxKeishou * 2.1) / (NameWari * 2 - 1) * 2 * (i - 1) - ZureT + DaiZen * 4, NameHaba, (NameEndY - NameStartY - NameSize * MaxKeishou * 2.1) / (NameWari * 2 - 1) * 2)
                 If CheckBox8.Checked = True Then
                     e.Graphics.DrawRectangle(Pens.Red, NameRectL1)
                 End If
@@ -1247,7 +1247,7 @@ PictureIC3:                    '20130330
         ElseIf TateYoko = 2 Or TateYoko = 3 Then
             For i As Integer = 1 To NameKazu
                 ZureT = IIf(i <= MaxSei, 0, (NameEndX - NameStartX - NameSize * MaxKeishou * 2.1) / (NameWari * 2 - 1))
-                NameRectL1 = New Rectangle(NameStartX - HardMergeZ + (NameEndX - NameStartX - NameSize * MaxKeishou * 2.1) / (NameWari * 2 - 1) * 2 * (i - 1) - ZureT + DaiZen * 4, NameStartY - HardMergeY + DaiBaiai * 4, (NameEndX - NameStartX - NameSize * MaxKeishou * 2.1) / (NameWari * 2 - 1) * 2, NameHaba)
+                NameRectL1 = New Rectangle(NameStartX - HardMarginX + (NameEndX - NameStartX - NameSize * MaxKeishou * 2.1) / (NameWari * 2 - 1) * 2 * (i - 1) - ZureT + DaiZen * 4, NameStartY - HardMarginY + DaiBaiai * 4, (NameEndX - NameStartX - NameSize * MaxKeishou * 2.1) / (NameWari * 2 - 1) * 2, NameHaba)
                 If CheckBox8.Checked = True Then
                     e.Graphics.DrawRectangle(Pens.Red, NameRectL1)
                 End If
@@ -1256,8 +1256,8 @@ PictureIC3:                    '20130330
         End If
 
         If TateYoko = 1 Then
-            If NameType = "名前" OrElse KaishaMei.Length = 0 Then
-                If CBool(DrowSankakuZ(14)) = True Then
+            If NameType = "名前" OrElse BushoMei.Length = 0 Then
+                If CBool(CardRow(14)) = True Then
                     For i As Integer = 1 To NameKazu
                         If NameKuuhaku = -1 AndAlso Name2Kuuhaku = -1 Then
                             ZureT = 0
@@ -1272,41 +1272,41 @@ PictureIC3:                    '20130330
                             ZureT = (NameEndY - NameStartY - NameSize * MaxKeishou * 2.1) / (NameWari * 2 - 1)
                             ZureU = 0
                         End If
-                        ' Lines after the first start BushoHaba later and lose that much
-                        ' length. This leaves room for the department text.
-                        NameRectL2 = New Rectangle(NameStartX - HardMergeZ - NameHaba + NameHaba / 2 * (NameGyou - 2) + DaiBaiai * 4, NameStartY + BushoHaba - HardMergeY + (NameEndY - NameStartY - BushoHaba - NameSize * MaxKeishou * 2.1 - ZureU) / (NameWari * 2 - 1) * 2 * (i - 1) - ZureT + DaiZen * 4, NameHaba, (NameEndY - NameStartY - BushoHaba - NameSize * MaxKeishou * 2.1) / (NameWari * 2 - 1) * 2)
+                        ' Lines after the first start KatagakiHaba later and lose that much
+                        ' length. This leaves room for the title text.
+                        NameRectL2 = New Rectangle(NameStartX - HardMarginX - NameHaba + NameHaba / 2 * (NameGyou - 2) + DaiBaiai * 4, NameStartY + KatagakiHaba - HardMarginY + (NameEndY - NameStartY - KatagakiHaba - NameSize * MaxKeishou * 2.1 - ZureU) / (NameWari * 2 - 1) * 2 * (i - 1) - ZureT + DaiZen * 4, NameHaba, (NameEndY - NameStartY - KatagakiHaba - NameSize * MaxKeishou * 2.1) / (NameWari * 2 - 1) * 2)
                         If CheckBox8.Checked = True Then
                             e.Graphics.DrawRectangle(Pens.Red, NameRectL2)
                         End If
                         e.Graphics.DrawString(NameL2.Substring(i - 1, 1), NameFont, Brushes.Black, NameRectL2, NameFormat)
                     Next
                 End If
-            ElseIf NameType = "会社名" AndAlso KaishaMei.Length > 0 Then
-                Dim KaishaFontS As New Font(ComboBox10.Text, CInt(KaishaSize * 0.8))
-                Dim KaishaFont As New Font(ComboBox10.Text, KaishaSize)
+            ElseIf NameType = "会社名" AndAlso BushoMei.Length > 0 Then
+                Dim BushoFontS As New Font(ComboBox10.Text, CInt(BushoSize * 0.8))
+                Dim BushoFont As New Font(ComboBox10.Text, BushoSize)
                 If CheckBox19.Checked = True Then
-                    KaishaFontS = New Font(ComboBox10.Text, CInt(KaishaSize * 0.8), FontStyle.Bold)
+                    BushoFontS = New Font(ComboBox10.Text, CInt(BushoSize * 0.8), FontStyle.Bold)
                 End If
                 If CheckBox19.Checked = True Then
-                    KaishaFont = New Font(ComboBox10.Text, KaishaSize, FontStyle.Bold)
+                    BushoFont = New Font(ComboBox10.Text, BushoSize, FontStyle.Bold)
                 End If
-                ' KaishaWari is kept at 2 or more, so 2 * KaishaWari - 1 is at least 3.
-                Dim KaishaWari As Integer = KaishaLen
-                If KaishaWari < 2 Then
-                    KaishaWari = 2
+                ' BushoWari is kept at 2 or more, so 2 * BushoWari - 1 is at least 3.
+                Dim BushoWari As Integer = BushoLen
+                If BushoWari < 2 Then
+                    BushoWari = 2
                 End If
-                Dim KaishaKazu As Integer = KaishaMei.Length
-                For i As Integer = 1 To KaishaKazu
-                    ZureU = (NameEndY - NameStartY - NameSize * MaxKeishou * 2.1) / (KaishaWari * 2 - 1)
-                    ' With other persons present, the company name shrinks to 80 % size over
+                Dim BushoKazu As Integer = BushoMei.Length
+                For i As Integer = 1 To BushoKazu
+                    ZureU = (NameEndY - NameStartY - NameSize * MaxKeishou * 2.1) / (BushoWari * 2 - 1)
+                    ' With other persons present, the department shrinks to 80 % size over
                     ' 80 % of the span, starting half a cell early. Alone, it is spread evenly
                     ' over the span minus the honorific strip.
-                    If CBool(DrowSankakuZ(14)) = True OrElse CBool(DrowSankakuZ(15)) = True Then
-                        NameRectL2 = New Rectangle(NameStartX - HardMergeZ - NameHaba + NameHaba / 2 * (NameGyou - 2), NameStartY - HardMergeY + ((NameEndY - NameStartY) * 0.8 - KaishaSize * MaxKeishou * 2.1) / KaishaKazu * (i - 1.5) + ZureU, NameHaba, ((NameEndY - NameStartY) * 0.8 - KaishaSize * MaxKeishou * 2.1) / KaishaKazu)
-                        e.Graphics.DrawString(KaishaMei.Substring(i - 1, 1), KaishaFontS, Brushes.Black, NameRectL2, NameFormat)
+                    If CBool(CardRow(14)) = True OrElse CBool(CardRow(15)) = True Then
+                        NameRectL2 = New Rectangle(NameStartX - HardMarginX - NameHaba + NameHaba / 2 * (NameGyou - 2), NameStartY - HardMarginY + ((NameEndY - NameStartY) * 0.8 - BushoSize * MaxKeishou * 2.1) / BushoKazu * (i - 1.5) + ZureU, NameHaba, ((NameEndY - NameStartY) * 0.8 - BushoSize * MaxKeishou * 2.1) / BushoKazu)
+                        e.Graphics.DrawString(BushoMei.Substring(i - 1, 1), BushoFontS, Brushes.Black, NameRectL2, NameFormat)
                     Else
-                        NameRectL2 = New Rectangle(NameStartX - HardMergeZ - NameHaba + NameHaba / 2 * (NameGyou - 2), NameStartY - HardMergeY + (NameEndY - NameStartY - NameSize * MaxKeishou * 2.1) / KaishaKazu * (i - 1), NameHaba, (NameEndY - NameStartY - NameSize * MaxKeishou * 2.1) / KaishaKazu)
-                        e.Graphics.DrawString(KaishaMei.Substring(i - 1, 1), KaishaFont, Brushes.Black, NameRectL2, NameFormat)
+                        NameRectL2 = New Rectangle(NameStartX - HardMarginX - NameHaba + NameHaba / 2 * (NameGyou - 2), NameStartY - HardMarginY + (NameEndY - NameStartY - NameSize * MaxKeishou * 2.1) / BushoKazu * (i - 1), NameHaba, (NameEndY - NameStartY - NameSize * MaxKeishou * 2.1) / BushoKazu)
+                        e.Graphics.DrawString(BushoMei.Substring(i - 1, 1), BushoFont, Brushes.Black, NameRectL2, NameFormat)
                     End If
                     If CheckBox8.Checked = True Then
                         e.Graphics.DrawRectangle(Pens.Red, NameRectL2)
@@ -1314,8 +1314,8 @@ PictureIC3:                    '20130330
                 Next
             End If
         ElseIf TateYoko = 2 Or TateYoko = 3 Then
-            If NameType = "名前" OrElse KaishaMei.Length = 0 Then
-                If CBool(DrowSankakuZ(14)) = True Then
+            If NameType = "名前" OrElse BushoMei.Length = 0 Then
+                If CBool(CardRow(14)) = True Then
                     For i As Integer = 1 To NameKazu
                         If NameKuuhaku = -1 AndAlso Name2Kuuhaku = -1 Then
                             ZureT = 0
@@ -1327,35 +1327,35 @@ PictureIC3:                    '20130330
                             ZureT = (NameEndX - NameStartX - NameSize * MaxKeishou * 2.1) / (NameWari * 2 - 1)
                             ZureU = 0
                         End If
-                        NameRectL2 = New Rectangle(NameStartX + BushoHaba - HardMergeZ + (NameEndX - NameStartX - BushoHaba - NameSize * MaxKeishou * 2.1 - ZureU) / (NameWari * 2 - 1) * 2 * (i - 1) - ZureT + DaiZen * 4, NameStartY - HardMergeY + NameHaba + DaiBaiai * 4, (NameEndX - NameStartX - BushoHaba - NameSize * MaxKeishou * 2.1) / (NameWari * 2 - 1) * 2, NameHaba)
+                        NameRectL2 = New Rectangle(NameStartX + KatagakiHaba - HardMarginX + (NameEndX - NameStartX - KatagakiHaba - NameSize * MaxKeishou * 2.1 - ZureU) / (NameWari * 2 - 1) * 2 * (i - 1) - ZureT + DaiZen * 4, NameStartY - HardMarginY + NameHaba + DaiBaiai * 4, (NameEndX - NameStartX - KatagakiHaba - NameSize * MaxKeishou * 2.1) / (NameWari * 2 - 1) * 2, NameHaba)
                         If CheckBox8.Checked = True Then
                             e.Graphics.DrawRectangle(Pens.Red, NameRectL2)
                         End If
                         e.Graphics.DrawString(NameL2.Substring(i - 1, 1), NameFont, Brushes.Black, NameRectL2, NameFormat)
                     Next
                 End If
-            ElseIf NameType = "会社名" AndAlso KaishaMei.Length > 0 Then
-                Dim KaishaFontS As New Font(ComboBox10.Text, CInt(KaishaSize * 0.8))
-                Dim KaishaFont As New Font(ComboBox10.Text, KaishaSize)
+            ElseIf NameType = "会社名" AndAlso BushoMei.Length > 0 Then
+                Dim BushoFontS As New Font(ComboBox10.Text, CInt(BushoSize * 0.8))
+                Dim BushoFont As New Font(ComboBox10.Text, BushoSize)
                 If CheckBox19.Checked = True Then
-                    KaishaFontS = New Font(ComboBox10.Text, CInt(KaishaSize * 0.8), FontStyle.Bold)
+                    BushoFontS = New Font(ComboBox10.Text, CInt(BushoSize * 0.8), FontStyle.Bold)
                 End If
                 If CheckBox19.Checked = True Then
-                    KaishaFont = New Font(ComboBox10.Text, KaishaSize, FontStyle.Bold)
+                    BushoFont = New Font(ComboBox10.Text, BushoSize, FontStyle.Bold)
                 End If
-                Dim KaishaWari As Integer = KaishaLen
-                If KaishaWari < 2 Then
-                    KaishaWari = 2
+                Dim BushoWari As Integer = BushoLen
+                If BushoWari < 2 Then
+                    BushoWari = 2
                 End If
-                Dim KaishaKazu As Integer = KaishaMei.Length
-                For i As Integer = 1 To KaishaKazu
-                    ZureU = (NameEndX - NameStartX - NameSize * MaxKeishou * 2.1) / (KaishaWari * 2 - 1)
-                    If CBool(DrowSankakuZ(14)) = True OrElse CBool(DrowSankakuZ(15)) = True Then
-                        NameRectL2 = New Rectangle(NameStartX - HardMergeZ + ((NameEndX - NameStartX) * 0.8 - KaishaSize * MaxKeishou * 2.1) / KaishaKazu * (i - 1.5) + ZureU, NameStartY - HardMergeY + NameHaba, ((NameEndX - NameStartX) * 0.8 - KaishaSize * MaxKeishou * 2.1) / KaishaKazu, NameHaba)
-                        e.Graphics.DrawString(KaishaMei.Substring(i - 1, 1), KaishaFontS, Brushes.Black, NameRectL2, NameFormat)
+                Dim BushoKazu As Integer = BushoMei.Length
+                For i As Integer = 1 To BushoKazu
+                    ZureU = (NameEndX - NameStartX - NameSize * MaxKeishou * 2.1) / (BushoWari * 2 - 1)
+                    If CBool(CardRow(14)) = True OrElse CBool(CardRow(15)) = True Then
+                        NameRectL2 = New Rectangle(NameStartX - HardMarginX + ((NameEndX - NameStartX) * 0.8 - BushoSize * MaxKeishou * 2.1) / BushoKazu * (i - 1.5) + ZureU, NameStartY - HardMarginY + NameHaba, ((NameEndX - NameStartX) * 0.8 - BushoSize * MaxKeishou * 2.1) / BushoKazu, NameHaba)
+                        e.Graphics.DrawString(BushoMei.Substring(i - 1, 1), BushoFontS, Brushes.Black, NameRectL2, NameFormat)
                     Else
-                        NameRectL2 = New Rectangle(NameStartX - HardMergeZ + (NameEndX - NameStartX - NameSize * MaxKeishou * 2.1) / KaishaKazu * (i - 1), NameStartY - HardMergeY + NameHaba, (NameEndX - NameStartX - NameSize * MaxKeishou * 2.1) / KaishaKazu, NameHaba)
-                        e.Graphics.DrawString(KaishaMei.Substring(i - 1, 1), KaishaFont, Brushes.Black, NameRectL2, NameFormat)
+                        NameRectL2 = New Rectangle(NameStartX - HardMarginX + (NameEndX - NameStartX - NameSize * MaxKeishou * 2.1) / BushoKazu * (i - 1), NameStartY - HardMarginY + NameHaba, (NameEndX - NameStartX - NameSize * MaxKeishou * 2.1) / BushoKazu, NameHaba)
+                        e.Graphics.DrawString(BushoMei.Substring(i - 1, 1), BushoFont, Brushes.Black, NameRectL2, NameFormat)
                     End If
                     If CheckBox8.Checked = True Then
                         e.Graphics.DrawRectangle(Pens.Red, NameRectL2)
@@ -1368,8 +1368,8 @@ PictureIC3:                    '20130330
         ' persons 3 and 4 the given-name shift is left out when no line has a family part.
         If NameGyou = 3 Then
             If TateYoko = 1 Then
-                If NameType = "名前" OrElse KaishaMei.Length = 0 Then
-                    If CBool(DrowSankakuZ(15)) = True Then
+                If NameType = "名前" OrElse BushoMei.Length = 0 Then
+                    If CBool(CardRow(15)) = True Then
                         For i As Integer = 1 To NameKazu
                             If MaxSei = 0 Then
                                 ZureT = 0
@@ -1381,14 +1381,14 @@ PictureIC3:                    '20130330
                                 ZureT = (NameEndY - NameStartY - NameSize * MaxKeishou * 2.1) / (NameWari * 2 - 1)
                                 ZureU = 0
                             End If
-                            NameRectL3 = New Rectangle(NameStartX - HardMergeZ + NameHaba / 2 * 3 - NameHaba * GyouIti + DaiBaiai * 4, NameStartY + BushoHaba - HardMergeY + (NameEndY - NameStartY - BushoHaba - NameSize * MaxKeishou * 2.1 - ZureU) / (NameWari * 2 - 1) * 2 * (i - 1) - ZureT + DaiZen * 4, NameHaba, (NameEndY - NameStartY - BushoHaba - NameSize * MaxKeishou * 2.1) / (NameWari * 2 - 1) * 2)
+                            NameRectL3 = New Rectangle(NameStartX - HardMarginX + NameHaba / 2 * 3 - NameHaba * GyouIti + DaiBaiai * 4, NameStartY + KatagakiHaba - HardMarginY + (NameEndY - NameStartY - KatagakiHaba - NameSize * MaxKeishou * 2.1 - ZureU) / (NameWari * 2 - 1) * 2 * (i - 1) - ZureT + DaiZen * 4, NameHaba, (NameEndY - NameStartY - KatagakiHaba - NameSize * MaxKeishou * 2.1) / (NameWari * 2 - 1) * 2)
                             If CheckBox8.Checked = True Then
                                 e.Graphics.DrawRectangle(Pens.Red, NameRectL3)
                             End If
                             e.Graphics.DrawString(NameL3.Substring(i - 1, 1), NameFont, Brushes.Black, NameRectL3, NameFormat)
                         Next
                     End If
-                ElseIf NameType = "会社名" AndAlso KaishaMei.Length > 0 AndAlso CBool(DrowSankakuZ(14)) = True Then
+                ElseIf NameType = "会社名" AndAlso BushoMei.Length > 0 AndAlso CBool(CardRow(14)) = True Then
                     For i As Integer = 1 To NameKazu
                         If NameKuuhaku = -1 AndAlso Name2Kuuhaku = -1 Then
                             ZureT = 0
@@ -1400,7 +1400,7 @@ PictureIC3:                    '20130330
                             ZureT = (NameEndY - NameStartY - NameSize * MaxKeishou * 2.1) / (NameWari * 2 - 1)
                             ZureU = 0
                         End If
-                        NameRectL3 = New Rectangle(NameStartX - HardMergeZ + NameHaba / 2 * 3 - NameHaba * GyouIti + DaiBaiai * 4, NameStartY + BushoHaba - HardMergeY + (NameEndY - NameStartY - BushoHaba - NameSize * MaxKeishou * 2.1 - ZureU) / (NameWari * 2 - 1) * 2 * (i - 1) - ZureT + DaiZen * 4, NameHaba, (NameEndY - NameStartY - BushoHaba - NameSize * MaxKeishou * 2.1) / (NameWari * 2 - 1) * 2)
+                        NameRectL3 = New Rectangle(NameStartX - HardMarginX + NameHaba / 2 * 3 - NameHaba * GyouIti + DaiBaiai * 4, NameStartY + KatagakiHaba - HardMarginY + (NameEndY - NameStartY - KatagakiHaba - NameSize * MaxKeishou * 2.1 - ZureU) / (NameWari * 2 - 1) * 2 * (i - 1) - ZureT + DaiZen * 4, NameHaba, (NameEndY - NameStartY - KatagakiHaba - NameSize * MaxKeishou * 2.1) / (NameWari * 2 - 1) * 2)
                         If CheckBox8.Checked = True Then
                             e.Graphics.DrawRectangle(Pens.Red, NameRectL3)
                         End If
@@ -1408,8 +1408,8 @@ PictureIC3:                    '20130330
                     Next
                 End If
             ElseIf TateYoko = 2 Or TateYoko = 3 Then
-                If NameType = "名前" OrElse KaishaMei.Length = 0 Then
-                    If CBool(DrowSankakuZ(15)) = True Then
+                If NameType = "名前" OrElse BushoMei.Length = 0 Then
+                    If CBool(CardRow(15)) = True Then
                         For i As Integer = 1 To NameKazu
                             If MaxSei = 0 Then
                                 ZureT = 0
@@ -1421,14 +1421,14 @@ PictureIC3:                    '20130330
                                 ZureT = (NameEndX - NameStartX - NameSize * MaxKeishou * 2.1) / (NameWari * 2 - 1)
                                 ZureU = 0
                             End If
-                            NameRectL3 = New Rectangle(NameStartX + BushoHaba - HardMergeZ + (NameEndX - NameStartX - BushoHaba - NameSize * MaxKeishou * 2.1 - ZureU) / (NameWari * 2 - 1) * 2 * (i - 1) - ZureT + DaiZen * 4, NameStartY - HardMergeY + NameHaba * (GyouIti - 1) + DaiBaiai * 4, (NameEndX - NameStartX - BushoHaba - NameSize * MaxKeishou * 2.1) / (NameWari * 2 - 1) * 2, NameHaba)
+                            NameRectL3 = New Rectangle(NameStartX + KatagakiHaba - HardMarginX + (NameEndX - NameStartX - KatagakiHaba - NameSize * MaxKeishou * 2.1 - ZureU) / (NameWari * 2 - 1) * 2 * (i - 1) - ZureT + DaiZen * 4, NameStartY - HardMarginY + NameHaba * (GyouIti - 1) + DaiBaiai * 4, (NameEndX - NameStartX - KatagakiHaba - NameSize * MaxKeishou * 2.1) / (NameWari * 2 - 1) * 2, NameHaba)
                             If CheckBox8.Checked = True Then
                                 e.Graphics.DrawRectangle(Pens.Red, NameRectL3)
                             End If
                             e.Graphics.DrawString(NameL3.Substring(i - 1, 1), NameFont, Brushes.Black, NameRectL3, NameFormat)
                         Next
                     End If
-                ElseIf NameType = "会社名" AndAlso KaishaMei.Length > 0 AndAlso CBool(DrowSankakuZ(14)) = True Then
+                ElseIf NameType = "会社名" AndAlso BushoMei.Length > 0 AndAlso CBool(CardRow(14)) = True Then
                     For i As Integer = 1 To NameKazu
                         If NameKuuhaku = -1 AndAlso Name2Kuuhaku = -1 Then
                             ZureT = 0
@@ -1440,7 +1440,7 @@ PictureIC3:                    '20130330
                             ZureT = (NameEndX - NameStartX - NameSize * MaxKeishou * 2.1) / (NameWari * 2 - 1)
                             ZureU = 0
                         End If
-                        NameRectL3 = New Rectangle(NameStartX + BushoHaba - HardMergeZ + (NameEndX - NameStartX - BushoHaba - NameSize * MaxKeishou * 2.1 - ZureU) / (NameWari * 2 - 1) * 2 * (i - 1) - ZureT + DaiZen * 4, NameStartY - HardMergeY + NameHaba * (GyouIti - 1) + DaiBaiai * 4, (NameEndX - NameStartX - BushoHaba - NameSize * MaxKeishou * 2.1) / (NameWari * 2 - 1) * 2, NameHaba)
+                        NameRectL3 = New Rectangle(NameStartX + KatagakiHaba - HardMarginX + (NameEndX - NameStartX - KatagakiHaba - NameSize * MaxKeishou * 2.1 - ZureU) / (NameWari * 2 - 1) * 2 * (i - 1) - ZureT + DaiZen * 4, NameStartY - HardMarginY + NameHaba * (GyouIti - 1) + DaiBaiai * 4, (NameEndX - NameStartX - KatagakiHaba - NameSize * MaxKeishou * 2.1) / (NameWari * 2 - 1) * 2, NameHaba)
                         If CheckBox8.Checked = True Then
                             e.Graphics.DrawRectangle(Pens.Red, NameRectL3)
                         End If
@@ -1449,8 +1449,8 @@ PictureIC3:                    '20130330
                 End If
             End If
         ElseIf TateYoko = 1 Then
-            If NameType = "名前" OrElse KaishaMei.Length = 0 Then
-                If CBool(DrowSankakuZ(15)) = True Then
+            If NameType = "名前" OrElse BushoMei.Length = 0 Then
+                If CBool(CardRow(15)) = True Then
                     For i As Integer = 1 To NameKazu
                         If MaxSei = 0 Then
                             ZureT = 0
@@ -1462,14 +1462,14 @@ PictureIC3:                    '20130330
                             ZureT = (NameEndY - NameStartY - NameSize * MaxKeishou * 2.1) / (NameWari * 2 - 1)
                             ZureU = 0
                         End If
-                        NameRectL3 = New Rectangle(NameStartX - HardMergeZ - NameHaba + DaiBaiai * 4, NameStartY + BushoHaba - HardMergeY + (NameEndY - NameStartY - BushoHaba - NameSize * MaxKeishou * 2.1 - ZureU) / (NameWari * 2 - 1) * 2 * (i - 1) - ZureT + DaiZen * 4, NameHaba, (NameEndY - NameStartY - BushoHaba - NameSize * MaxKeishou * 2.1) / (NameWari * 2 - 1) * 2)
+                        NameRectL3 = New Rectangle(NameStartX - HardMarginX - NameHaba + DaiBaiai * 4, NameStartY + KatagakiHaba - HardMarginY + (NameEndY - NameStartY - KatagakiHaba - NameSize * MaxKeishou * 2.1 - ZureU) / (NameWari * 2 - 1) * 2 * (i - 1) - ZureT + DaiZen * 4, NameHaba, (NameEndY - NameStartY - KatagakiHaba - NameSize * MaxKeishou * 2.1) / (NameWari * 2 - 1) * 2)
                         If CheckBox8.Checked = True Then
                             e.Graphics.DrawRectangle(Pens.Red, NameRectL3)
                         End If
                         e.Graphics.DrawString(NameL3.Substring(i - 1, 1), NameFont, Brushes.Black, NameRectL3, NameFormat)
                     Next
                 End If
-            ElseIf NameType = "会社名" AndAlso KaishaMei.Length > 0 AndAlso CBool(DrowSankakuZ(14)) = True Then
+            ElseIf NameType = "会社名" AndAlso BushoMei.Length > 0 AndAlso CBool(CardRow(14)) = True Then
                 For i As Integer = 1 To NameKazu
                     If NameKuuhaku = -1 AndAlso Name2Kuuhaku = -1 Then
                         ZureT = 0
@@ -1481,13 +1481,13 @@ PictureIC3:                    '20130330
                         ZureT = (NameEndY - NameStartY - NameSize * MaxKeishou * 2.1) / (NameWari * 2 - 1)
                         ZureU = 0
                     End If
-                    NameRectL3 = New Rectangle(NameStartX - HardMergeZ - NameHaba + DaiBaiai * 4, NameStartY + BushoHaba - HardMergeY + (NameEndY - NameStartY - BushoHaba - NameSize * MaxKeishou * 2.1 - ZureU) / (NameWari * 2 - 1) * 2 * (i - 1) - ZureT + DaiZen * 4, NameHaba, (NameEndY - NameStartY - BushoHaba - NameSize * MaxKeishou * 2.1) / (NameWari * 2 - 1) * 2)
+                    NameRectL3 = New Rectangle(NameStartX - HardMarginX - NameHaba + DaiBaiai * 4, NameStartY + KatagakiHaba - HardMarginY + (NameEndY - NameStartY - KatagakiHaba - NameSize * MaxKeishou * 2.1 - ZureU) / (NameWari * 2 - 1) * 2 * (i - 1) - ZureT + DaiZen * 4, NameHaba, (NameEndY - NameStartY - KatagakiHaba - NameSize * MaxKeishou * 2.1) / (NameWari * 2 - 1) * 2)
                     e.Graphics.DrawString(NameL2.Substring(i - 1, 1), NameFont, Brushes.Black, NameRectL3, NameFormat)
                 Next
             End If
         ElseIf TateYoko = 2 Or TateYoko = 3 Then
-            If NameType = "名前" OrElse KaishaMei.Length = 0 Then
-                If CBool(DrowSankakuZ(15)) = True Then
+            If NameType = "名前" OrElse BushoMei.Length = 0 Then
+                If CBool(CardRow(15)) = True Then
                     For i As Integer = 1 To NameKazu
                         If MaxSei = 0 Then
                             ZureT = 0
@@ -1499,14 +1499,14 @@ PictureIC3:                    '20130330
                             ZureT = (NameEndX - NameStartX - NameSize * MaxKeishou * 2.1) / (NameWari * 2 - 1)
                             ZureU = 0
                         End If
-                        NameRectL3 = New Rectangle(NameStartX + BushoHaba - HardMergeZ + (NameEndX - NameStartX - BushoHaba - NameSize * MaxKeishou * 2.1 - ZureU) / (NameWari * 2 - 1) * 2 * (i - 1) - ZureT + DaiZen * 4, NameStartY - HardMergeY + NameHaba * (GyouIti - 1) + DaiBaiai * 4, (NameEndX - NameStartX - BushoHaba - NameSize * MaxKeishou * 2.1) / (NameWari * 2 - 1) * 2, NameHaba)
+                        NameRectL3 = New Rectangle(NameStartX + KatagakiHaba - HardMarginX + (NameEndX - NameStartX - KatagakiHaba - NameSize * MaxKeishou * 2.1 - ZureU) / (NameWari * 2 - 1) * 2 * (i - 1) - ZureT + DaiZen * 4, NameStartY - HardMarginY + NameHaba * (GyouIti - 1) + DaiBaiai * 4, (NameEndX - NameStartX - KatagakiHaba - NameSize * MaxKeishou * 2.1) / (NameWari * 2 - 1) * 2, NameHaba)
                         If CheckBox8.Checked = True Then
                             e.Graphics.DrawRectangle(Pens.Red, NameRectL3)
                         End If
                         e.Graphics.DrawString(NameL3.Substring(i - 1, 1), NameFont, Brushes.Black, NameRectL3, NameFormat)
                     Next
                 End If
-            ElseIf NameType = "会社名" AndAlso KaishaMei.Length > 0 AndAlso CBool(DrowSankakuZ(14)) = True Then
+            ElseIf NameType = "会社名" AndAlso BushoMei.Length > 0 AndAlso CBool(CardRow(14)) = True Then
                 For i As Integer = 1 To NameKazu
                     If NameKuuhaku = -1 AndAlso Name2Kuuhaku = -1 Then
                         ZureT = 0
@@ -1518,7 +1518,7 @@ PictureIC3:                    '20130330
                         ZureT = (NameEndX - NameStartX - NameSize * MaxKeishou * 2.1) / (NameWari * 2 - 1)
                         ZureU = 0
                     End If
-                    NameRectL3 = New Rectangle(NameStartX + BushoHaba - HardMergeZ + (NameEndX - NameStartX - BushoHaba - NameSize * MaxKeishou * 2.1 - ZureU) / (NameWari * 2 - 1) * 2 * (i - 1) - ZureT + DaiZen * 4, NameStartY - HardMergeY + NameHaba * (GyouIti - 1) + DaiBaiai * 4, (NameEndX - NameStartX - BushoHaba - NameSize * MaxKeishou * 2.1) / (NameWari * 2 - 1) * 2, NameHaba)
+                    NameRectL3 = New Rectangle(NameStartX + KatagakiHaba - HardMarginX + (NameEndX - NameStartX - KatagakiHaba - NameSize * MaxKeishou * 2.1 - ZureU) / (NameWari * 2 - 1) * 2 * (i - 1) - ZureT + DaiZen * 4, NameStartY - HardMarginY + NameHaba * (GyouIti - 1) + DaiBaiai * 4, (NameEndX - NameStartX - KatagakiHaba - NameSize * MaxKeishou * 2.1) / (NameWari * 2 - 1) * 2, NameHaba)
                     If CheckBox8.Checked = True Then
                         e.Graphics.DrawRectangle(Pens.Red, NameRectL3)
                     End If
@@ -1528,7 +1528,7 @@ PictureIC3:                    '20130330
         End If
 
         If TateYoko = 1 Then
-            If NameType = "名前" AndAlso CBool(DrowSankakuZ(16)) = True Then
+            If NameType = "名前" AndAlso CBool(CardRow(16)) = True Then
                 For i As Integer = 1 To NameKazu
                     If MaxSei = 0 Then
                         ZureT = 0
@@ -1540,13 +1540,13 @@ PictureIC3:                    '20130330
                         ZureT = (NameEndY - NameStartY - NameSize * MaxKeishou * 2.1) / (NameWari * 2 - 1)
                         ZureU = 0
                     End If
-                    NameRectL4 = New Rectangle(NameStartX - HardMergeZ - NameHaba / 2 * NameGyou + DaiBaiai * 4, NameStartY + BushoHaba - HardMergeY + (NameEndY - NameStartY - BushoHaba - NameSize * MaxKeishou * 2.1 - ZureU) / (NameWari * 2 - 1) * 2 * (i - 1) - ZureT + DaiZen * 4, NameHaba, (NameEndY - NameStartY - BushoHaba - NameSize * MaxKeishou * 2.1) / (NameWari * 2 - 1) * 2)
+                    NameRectL4 = New Rectangle(NameStartX - HardMarginX - NameHaba / 2 * NameGyou + DaiBaiai * 4, NameStartY + KatagakiHaba - HardMarginY + (NameEndY - NameStartY - KatagakiHaba - NameSize * MaxKeishou * 2.1 - ZureU) / (NameWari * 2 - 1) * 2 * (i - 1) - ZureT + DaiZen * 4, NameHaba, (NameEndY - NameStartY - KatagakiHaba - NameSize * MaxKeishou * 2.1) / (NameWari * 2 - 1) * 2)
                     If CheckBox8.Checked = True Then
                         e.Graphics.DrawRectangle(Pens.Red, NameRectL4)
                     End If
                     e.Graphics.DrawString(NameL4.Substring(i - 1, 1), NameFont, Brushes.Black, NameRectL4, NameFormat)
                 Next
-            ElseIf NameType = "会社名" AndAlso KaishaMei.Length > 0 AndAlso CBool(DrowSankakuZ(15)) = True Then
+            ElseIf NameType = "会社名" AndAlso BushoMei.Length > 0 AndAlso CBool(CardRow(15)) = True Then
                 For i As Integer = 1 To NameKazu
                     If MaxSei = 0 Then
                         ZureT = 0
@@ -1558,12 +1558,12 @@ PictureIC3:                    '20130330
                         ZureT = (NameEndY - NameStartY - NameSize * MaxKeishou * 2.1) / (NameWari * 2 - 1)
                         ZureU = 0
                     End If
-                    NameRectL4 = New Rectangle(NameStartX - HardMergeZ - NameHaba / 2 * NameGyou + DaiBaiai * 4, NameStartY + BushoHaba - HardMergeY + (NameEndY - NameStartY - BushoHaba - NameSize * MaxKeishou * 2.1 - ZureU) / (NameWari * 2 - 1) * 2 * (i - 1) - ZureT + DaiZen * 4, NameHaba, (NameEndY - NameStartY - BushoHaba - NameSize * MaxKeishou * 2.1) / (NameWari * 2 - 1) * 2)
+                    NameRectL4 = New Rectangle(NameStartX - HardMarginX - NameHaba / 2 * NameGyou + DaiBaiai * 4, NameStartY + KatagakiHaba - HardMarginY + (NameEndY - NameStartY - KatagakiHaba - NameSize * MaxKeishou * 2.1 - ZureU) / (NameWari * 2 - 1) * 2 * (i - 1) - ZureT + DaiZen * 4, NameHaba, (NameEndY - NameStartY - KatagakiHaba - NameSize * MaxKeishou * 2.1) / (NameWari * 2 - 1) * 2)
                     e.Graphics.DrawString(NameL3.Substring(i - 1, 1), NameFont, Brushes.Black, NameRectL4, NameFormat)
                 Next
             End If
         ElseIf TateYoko = 2 Or TateYoko = 3 Then
-            If NameType = "名前" AndAlso CBool(DrowSankakuZ(16)) = True Then
+            If NameType = "名前" AndAlso CBool(CardRow(16)) = True Then
                 For i As Integer = 1 To NameKazu
                     If MaxSei = 0 Then
                         ZureT = 0
@@ -1575,13 +1575,13 @@ PictureIC3:                    '20130330
                         ZureT = (NameEndX - NameStartX - NameSize * MaxKeishou * 2.1) / (NameWari * 2 - 1)
                         ZureU = 0
                     End If
-                    NameRectL4 = New Rectangle(NameStartX + BushoHaba - HardMergeZ + (NameEndX - NameStartX - BushoHaba - NameSize * MaxKeishou * 2.1 - ZureU) / (NameWari * 2 - 1) * 2 * (i - 1) - ZureT + DaiZen * 4, NameStartY - HardMergeY + NameHaba * (NameGyou - 1) + DaiBaiai * 4, (NameEndX - NameStartX - BushoHaba - NameSize * MaxKeishou * 2.1) / (NameWari * 2 - 1) * 2, NameHaba)
+                    NameRectL4 = New Rectangle(NameStartX + KatagakiHaba - HardMarginX + (NameEndX - NameStartX - KatagakiHaba - NameSize * MaxKeishou * 2.1 - ZureU) / (NameWari * 2 - 1) * 2 * (i - 1) - ZureT + DaiZen * 4, NameStartY - HardMarginY + NameHaba * (NameGyou - 1) + DaiBaiai * 4, (NameEndX - NameStartX - KatagakiHaba - NameSize * MaxKeishou * 2.1) / (NameWari * 2 - 1) * 2, NameHaba)
                     If CheckBox8.Checked = True Then
                         e.Graphics.DrawRectangle(Pens.Red, NameRectL4)
                     End If
                     e.Graphics.DrawString(NameL4.Substring(i - 1, 1), NameFont, Brushes.Black, NameRectL4, NameFormat)
                 Next
-            ElseIf NameType = "会社名" AndAlso KaishaMei.Length > 0 AndAlso CBool(DrowSankakuZ(15)) = True Then
+            ElseIf NameType = "会社名" AndAlso BushoMei.Length > 0 AndAlso CBool(CardRow(15)) = True Then
                 For i As Integer = 1 To NameKazu
                     If MaxSei = 0 Then
                         ZureT = 0
@@ -1593,7 +1593,7 @@ PictureIC3:                    '20130330
                         ZureT = (NameEndX - NameStartX - NameSize * MaxKeishou * 2.1) / (NameWari * 2 - 1)
                         ZureU = 0
                     End If
-                    NameRectL4 = New Rectangle(NameStartX + BushoHaba - HardMergeZ + (NameEndX - NameStartX - BushoHaba - NameSize * MaxKeishou * 2.1 - ZureU) / (NameWari * 2 - 1) * 2 * (i - 1) - ZureT + DaiZen * 4, NameStartY - HardMergeY + NameHaba * (NameGyou - 1) + DaiBaiai * 4, (NameEndX - NameStartX - BushoHaba - NameSize * MaxKeishou * 2.1) / (NameWari * 2 - 1) * 2, NameHaba)
+                    NameRectL4 = New Rectangle(NameStartX + KatagakiHaba - HardMarginX + (NameEndX - NameStartX - KatagakiHaba - NameSize * MaxKeishou * 2.1 - ZureU) / (NameWari * 2 - 1) * 2 * (i - 1) - ZureT + DaiZen * 4, NameStartY - HardMarginY + NameHaba * (NameGyou - 1) + DaiBaiai * 4, (NameEndX - NameStartX - KatagakiHaba - NameSize * MaxKeishou * 2.1) / (NameWari * 2 - 1) * 2, NameHaba)
                     If CheckBox8.Checked = True Then
                         e.Graphics.DrawRectangle(Pens.Red, NameRectL4)
                     End If
@@ -1622,14 +1622,14 @@ SashidashiStart:
         ' a 1-based row number of the 差出人 table. It must be numeric and in range, or the
         ' lookup throws. For example, a tail of 2 reads Rows(1). The same column is compared
         ' with ComboBox12 by the sender filter.
-        Dim SashiNo As String = CStr(DrowSankakuZ(17)).Remove(0, 3)
-        DrowSankaku = DataSet1B.Tables("差出人").Rows(SashiNo - 1)
+        Dim SashiNo As String = CStr(CardRow(17)).Remove(0, 3)
+        SenderRow = DataSet1B.Tables("差出人").Rows(SashiNo - 1)
 
         Dim SashiZipZen As Single = NumericUpDown5.Value
         Dim SashiZipBaiai As Single = NumericUpDown6.Value
 
         ' Column 18 switches the sender block on for this row.
-        If CBool(DrowSankakuZ(18)) = True Then
+        If CBool(CardRow(18)) = True Then
             Dim SZipRect1 As Rectangle
             Dim SZipRectL1 As Rectangle
             Dim SZipRect2 As Rectangle
@@ -1648,7 +1648,7 @@ SashidashiStart:
             Dim SHyphenRectL As Rectangle
 
             ' The sender postal code follows the same 7-character rule as the recipient's.
-            If CStr(DrowSankaku(3)).Length = 7 Then
+            If CStr(SenderRow(3)).Length = 7 Then
                 ' On envelopes, boxes 2, 3 and 5 to 7 move left by 8 units per step. Postcard
                 ' boxes at 0, 16, 32, 50, 66, 82, 98 become 0, 8, 16, 50, 58, 66, 74 on
                 ' envelopes. The hyphen text at 32 is drawn only on envelopes. Its guide frame
@@ -1659,30 +1659,30 @@ SashidashiStart:
                     SZipFont = New Font(ComboBox9.Text, 9, FontStyle.Bold)
                 End If
 
-                Dim SZip1 As String = CStr(DrowSankaku(3)).Substring(0, 1)
-                SZipRect1 = New Rectangle(SashiZipX - HardMergeZ + SashiZipBaiai * 4, SashiZipY - HardMergeY + SashiZipZen * 4, 14, 25)
-                SZipRectL1 = New Rectangle(SashiZipX - HardMergeZ + SashiZipBaiai * 4, SashiZipY - HardMergeY + SashiZipZen * 4 + 3, 14, 25)
-                Dim SZip2 As String = CStr(DrowSankaku(3)).Substring(1, 1)
-                SZipRect2 = New Rectangle(SashiZipX + 16 - SZipSukima - HardMergeZ + SashiZipBaiai * 4, SashiZipY - HardMergeY + SashiZipZen * 4, 14, 25)
-                SZipRectL2 = New Rectangle(SashiZipX + 16 - SZipSukima - HardMergeZ + SashiZipBaiai * 4, SashiZipY - HardMergeY + SashiZipZen * 4 + 3, 14, 25)
-                Dim SZip3 As String = CStr(DrowSankaku(3)).Substring(2, 1)
-                SZipRect3 = New Rectangle(SashiZipX + 32 - SZipSukima * 2 - HardMergeZ + SashiZipBaiai * 4, SashiZipY - HardMergeY + SashiZipZen * 4, 14, 25)
-                SZipRectL3 = New Rectangle(SashiZipX + 32 - SZipSukima * 2 - HardMergeZ + SashiZipBaiai * 4, SashiZipY - HardMergeY + SashiZipZen * 4 + 3, 14, 25)
-                Dim SZip4 As String = CStr(DrowSankaku(3)).Substring(3, 1)
-                SZipRect4 = New Rectangle(SashiZipX + 50 - HardMergeZ + SashiZipBaiai * 4, SashiZipY - HardMergeY + SashiZipZen * 4, 14, 25)
-                SZipRectL4 = New Rectangle(SashiZipX + 50 - HardMergeZ + SashiZipBaiai * 4, SashiZipY - HardMergeY + SashiZipZen * 4 + 3, 14, 25)
-                Dim SZip5 As String = CStr(DrowSankaku(3)).Substring(4, 1)
-                SZipRect5 = New Rectangle(SashiZipX + 66 - SZipSukima - HardMergeZ + SashiZipBaiai * 4, SashiZipY - HardMergeY + SashiZipZen * 4, 14, 25)
-                SZipRectL5 = New Rectangle(SashiZipX + 66 - SZipSukima - HardMergeZ + SashiZipBaiai * 4, SashiZipY - HardMergeY + SashiZipZen * 4 + 3, 14, 25)
-                Dim SZip6 As String = CStr(DrowSankaku(3)).Substring(5, 1)
-                SZipRect6 = New Rectangle(SashiZipX + 82 - SZipSukima * 2 - HardMergeZ + SashiZipBaiai * 4, SashiZipY - HardMergeY + SashiZipZen * 4, 14, 25)
-                SZipRectL6 = New Rectangle(SashiZipX + 82 - SZipSukima * 2 - HardMergeZ + SashiZipBaiai * 4, SashiZipY - HardMergeY + SashiZipZen * 4 + 3, 14, 25)
-                Dim SZip7 As String = CStr(DrowSankaku(3)).Substring(6, 1)
-                SZipRect7 = New Rectangle(SashiZipX + 98 - SZipSukima * 3 - HardMergeZ + SashiZipBaiai * 4, SashiZipY - HardMergeY + SashiZipZen * 4, 14, 25)
-                SZipRectL7 = New Rectangle(SashiZipX + 98 - SZipSukima * 3 - HardMergeZ + SashiZipBaiai * 4, SashiZipY - HardMergeY + SashiZipZen * 4 + 3, 14, 25)
+                Dim SZip1 As String = CStr(SenderRow(3)).Substring(0, 1)
+                SZipRect1 = New Rectangle(SashiZipX - HardMarginX + SashiZipBaiai * 4, SashiZipY - HardMarginY + SashiZipZen * 4, 14, 25)
+                SZipRectL1 = New Rectangle(SashiZipX - HardMarginX + SashiZipBaiai * 4, SashiZipY - HardMarginY + SashiZipZen * 4 + 3, 14, 25)
+                Dim SZip2 As String = CStr(SenderRow(3)).Substring(1, 1)
+                SZipRect2 = New Rectangle(SashiZipX + 16 - SZipSukima - HardMarginX + SashiZipBaiai * 4, SashiZipY - HardMarginY + SashiZipZen * 4, 14, 25)
+                SZipRectL2 = New Rectangle(SashiZipX + 16 - SZipSukima - HardMarginX + SashiZipBaiai * 4, SashiZipY - HardMarginY + SashiZipZen * 4 + 3, 14, 25)
+                Dim SZip3 As String = CStr(SenderRow(3)).Substring(2, 1)
+                SZipRect3 = New Rectangle(SashiZipX + 32 - SZipSukima * 2 - HardMarginX + SashiZipBaiai * 4, SashiZipY - HardMarginY + SashiZipZen * 4, 14, 25)
+                SZipRectL3 = New Rectangle(SashiZipX + 32 - SZipSukima * 2 - HardMarginX + SashiZipBaiai * 4, SashiZipY - HardMarginY + SashiZipZen * 4 + 3, 14, 25)
+                Dim SZip4 As String = CStr(SenderRow(3)).Substring(3, 1)
+                SZipRect4 = New Rectangle(SashiZipX + 50 - HardMarginX + SashiZipBaiai * 4, SashiZipY - HardMarginY + SashiZipZen * 4, 14, 25)
+                SZipRectL4 = New Rectangle(SashiZipX + 50 - HardMarginX + SashiZipBaiai * 4, SashiZipY - HardMarginY + SashiZipZen * 4 + 3, 14, 25)
+                Dim SZip5 As String = CStr(SenderRow(3)).Substring(4, 1)
+                SZipRect5 = New Rectangle(SashiZipX + 66 - SZipSukima - HardMarginX + SashiZipBaiai * 4, SashiZipY - HardMarginY + SashiZipZen * 4, 14, 25)
+                SZipRectL5 = New Rectangle(SashiZipX + 66 - SZipSukima - HardMarginX + SashiZipBaiai * 4, SashiZipY - HardMarginY + SashiZipZen * 4 + 3, 14, 25)
+                Dim SZip6 As String = CStr(SenderRow(3)).Substring(5, 1)
+                SZipRect6 = New Rectangle(SashiZipX + 82 - SZipSukima * 2 - HardMarginX + SashiZipBaiai * 4, SashiZipY - HardMarginY + SashiZipZen * 4, 14, 25)
+                SZipRectL6 = New Rectangle(SashiZipX + 82 - SZipSukima * 2 - HardMarginX + SashiZipBaiai * 4, SashiZipY - HardMarginY + SashiZipZen * 4 + 3, 14, 25)
+                Dim SZip7 As String = CStr(SenderRow(3)).Substring(6, 1)
+                SZipRect7 = New Rectangle(SashiZipX + 98 - SZipSukima * 3 - HardMarginX + SashiZipBaiai * 4, SashiZipY - HardMarginY + SashiZipZen * 4, 14, 25)
+                SZipRectL7 = New Rectangle(SashiZipX + 98 - SZipSukima * 3 - HardMarginX + SashiZipBaiai * 4, SashiZipY - HardMarginY + SashiZipZen * 4 + 3, 14, 25)
                 Dim SHyphen As String = "-"
-                SHyphenRect = New Rectangle(SashiZipX + 32 - HardMergeZ + SashiZipBaiai * 4, SashiZipY - HardMergeY + SashiZipZen * 4, 14, 25)
-                SHyphenRectL = New Rectangle(SashiZipX + 32 - HardMergeZ + SashiZipBaiai * 4, SashiZipY - HardMergeY + SashiZipZen * 4 + 3, 14, 25)
+                SHyphenRect = New Rectangle(SashiZipX + 32 - HardMarginX + SashiZipBaiai * 4, SashiZipY - HardMarginY + SashiZipZen * 4, 14, 25)
+                SHyphenRectL = New Rectangle(SashiZipX + 32 - HardMarginX + SashiZipBaiai * 4, SashiZipY - HardMarginY + SashiZipZen * 4 + 3, 14, 25)
 
                 If CheckBox8.Checked = True Then
                     e.Graphics.DrawRectangle(Pens.Red, SZipRect1)
@@ -1723,15 +1723,15 @@ SashidashiStart:
             ' as for the recipient, including ＠ as a forced break.
             Dim SJuushoMozi As Integer = 19
 
-            Dim SJuushoLen As Integer = CStr(DrowSankaku(4)).Length
-            Dim SJyou As Integer = CStr(DrowSankaku(4)).IndexOf("条")
-            Dim SChou As Integer = CStr(DrowSankaku(4)).IndexOf("丁目")
-            Dim SShi As Integer = CStr(DrowSankaku(4)).IndexOf("市")
-            Dim SKu As Integer = CStr(DrowSankaku(4)).IndexOf("区")
-            Dim STho As Integer = CStr(DrowSankaku(4)).IndexOf("町")
-            Dim SMura As Integer = CStr(DrowSankaku(4)).IndexOf("村")
-            Dim SGai As Integer = CStr(DrowSankaku(4)).IndexOf("＠")
-            Dim SJuushoL2Len As Integer = CStr(DrowSankaku(5)).Length
+            Dim SJuushoLen As Integer = CStr(SenderRow(4)).Length
+            Dim SJyou As Integer = CStr(SenderRow(4)).IndexOf("条")
+            Dim SChou As Integer = CStr(SenderRow(4)).IndexOf("丁目")
+            Dim SShi As Integer = CStr(SenderRow(4)).IndexOf("市")
+            Dim SKu As Integer = CStr(SenderRow(4)).IndexOf("区")
+            Dim STho As Integer = CStr(SenderRow(4)).IndexOf("町")
+            Dim SMura As Integer = CStr(SenderRow(4)).IndexOf("村")
+            Dim SGai As Integer = CStr(SenderRow(4)).IndexOf("＠")
+            Dim SJuushoL2Len As Integer = CStr(SenderRow(5)).Length
 
             Dim SPlusSpace As String
             Dim SDaiFa As Integer
@@ -1768,10 +1768,10 @@ SashidashiStart:
                     Dim SAkiSpace As Integer = SGai
                     Dim SAkiLenn As Integer = SJuushoLen - SGai - 1
 
-                    SJuushoL1Ato = CStr(DrowSankaku(4)).Substring(0, SAkiSpace) & CStr(DrowSankaku(4)).Substring(SAkiSpace + 1, SAkiLenn)
+                    SJuushoL1Ato = CStr(SenderRow(4)).Substring(0, SAkiSpace) & CStr(SenderRow(4)).Substring(SAkiSpace + 1, SAkiLenn)
                     SJuushoL2Ato = ""
                 Else
-                    SJuushoL1Ato = CStr(DrowSankaku(4))
+                    SJuushoL1Ato = CStr(SenderRow(4))
                     SJuushoL2Ato = ""
                 End If
 
@@ -1781,20 +1781,20 @@ SashidashiStart:
                     Dim SAkiSpace As Integer = SGai
                     Dim SAkiLenn As Integer = SJuushoLen - SGai - 1
 
-                    SJuushoL1Ato = CStr(DrowSankaku(4)).Substring(0, SAkiSpace)
-                    SJuushoL2Ato = CStr(DrowSankaku(4)).Substring(SAkiSpace + 1, SAkiLenn)
+                    SJuushoL1Ato = CStr(SenderRow(4)).Substring(0, SAkiSpace)
+                    SJuushoL2Ato = CStr(SenderRow(4)).Substring(SAkiSpace + 1, SAkiLenn)
                     SJuushoL2Ato = SJuushoL2Ato.PadLeft(SJuushoMozi * 0.8)
 
                 ElseIf SJuushoLen < SJuushoMozi * 0.9 Then
-                    SJuushoL1Ato = "　" & CStr(DrowSankaku(4))
+                    SJuushoL1Ato = "　" & CStr(SenderRow(4))
                     SJuushoL2Ato = ""
 
                 ElseIf SJuushoLen < SJuushoMozi + 1 Then
-                    SJuushoL1Ato = CStr(DrowSankaku(4))
+                    SJuushoL1Ato = CStr(SenderRow(4))
                     SJuushoL2Ato = ""
 
                 ElseIf (SJyou + SChou + SShi + SKu + STho + SMura) = -6 Then
-                    SJuushoL1Ato = CStr(DrowSankaku(4))
+                    SJuushoL1Ato = CStr(SenderRow(4))
                     SJuushoL2Ato = ""
 
                 ElseIf SJuushoLen > SJuushoMozi Then
@@ -1805,12 +1805,12 @@ SashidashiStart:
                     Dim SLenn2 As Integer = SJuushoLen - SDaiFa - 2
 
                     If SPlusSpace = "丁目" Then
-                        SJuushoL1Ato = CStr(DrowSankaku(4)).Substring(0, SSpace2)
-                        SJuushoL2Ato = CStr(DrowSankaku(4)).Substring(SSpace2, SLenn2)
+                        SJuushoL1Ato = CStr(SenderRow(4)).Substring(0, SSpace2)
+                        SJuushoL2Ato = CStr(SenderRow(4)).Substring(SSpace2, SLenn2)
                         SJuushoL2Ato = SJuushoL2Ato.PadLeft(SJuushoMozi * 0.8)
                     Else
-                        SJuushoL1Ato = CStr(DrowSankaku(4)).Substring(0, SSpace1)
-                        SJuushoL2Ato = CStr(DrowSankaku(4)).Substring(SSpace1, SLenn1)
+                        SJuushoL1Ato = CStr(SenderRow(4)).Substring(0, SSpace1)
+                        SJuushoL2Ato = CStr(SenderRow(4)).Substring(SSpace1, SLenn1)
                         SJuushoL2Ato = SJuushoL2Ato.PadLeft(SJuushoMozi * 0.8)
                     End If
 
@@ -1818,19 +1818,19 @@ SashidashiStart:
 
             End If
 
-            If CStr(DrowSankaku(5)) = "" Then
+            If CStr(SenderRow(5)) = "" Then
                 SJuushoL3Ato = ""
             ElseIf RadioButton19.Checked = True Then
-                SJuushoL3Ato = "　　" & CStr(DrowSankaku(5))
+                SJuushoL3Ato = "　　" & CStr(SenderRow(5))
             ElseIf RadioButton20.Checked = True Then
-                SJuushoL3Ato = CStr(DrowSankaku(5)).PadLeft((SJuushoMozi - SJuushoL2Len) / 2 + SJuushoL2Len)
+                SJuushoL3Ato = CStr(SenderRow(5)).PadLeft((SJuushoMozi - SJuushoL2Len) / 2 + SJuushoL2Len)
             ElseIf RadioButton21.Checked = True Then
-                SJuushoL3Ato = CStr(DrowSankaku(5)).PadLeft(SJuushoMozi * 0.8)
+                SJuushoL3Ato = CStr(SenderRow(5)).PadLeft(SJuushoMozi * 0.8)
             End If
 
             Dim SJuushoMaxMozi As Integer = Math.Max(SJuushoL1Ato.Length, SJuushoLen - SJuushoL1Ato.Length)
 
-            SJuushoMaxMozi = Math.Max(SJuushoMaxMozi, CStr(DrowSankaku(5)).Length + 2)
+            SJuushoMaxMozi = Math.Max(SJuushoMaxMozi, CStr(SenderRow(5)).Length + 2)
 
             Dim SJuushoSize As Single = 8.5
 
@@ -1879,15 +1879,15 @@ SashidashiStart:
             Dim SRectL23 As Rectangle
 
             If TateYoko = 1 Then
-                SRectL1 = New Rectangle(SashiJuushoX - HardMergeZ + SJuushoBaiai * 4, SashiJuushoY - HardMergeY + SJuushoZen * 4, 55, 245)
-                SRectL2 = New Rectangle(SashiJuushoX - HardMergeZ + SJuushoBaiai * 4 + 22, SashiJuushoY - HardMergeY + SJuushoZen * 4, 30, 245)
-                SRectL3 = New Rectangle(SashiJuushoX - HardMergeZ + SJuushoBaiai * 4 + 8, SashiJuushoY - HardMergeY + SJuushoZen * 4, 30, 245)
-                SRectL23 = New Rectangle(SashiJuushoX - HardMergeZ + SJuushoBaiai * 4 - 6, SashiJuushoY - HardMergeY + SJuushoZen * 4, 30, 245)
+                SRectL1 = New Rectangle(SashiJuushoX - HardMarginX + SJuushoBaiai * 4, SashiJuushoY - HardMarginY + SJuushoZen * 4, 55, 245)
+                SRectL2 = New Rectangle(SashiJuushoX - HardMarginX + SJuushoBaiai * 4 + 22, SashiJuushoY - HardMarginY + SJuushoZen * 4, 30, 245)
+                SRectL3 = New Rectangle(SashiJuushoX - HardMarginX + SJuushoBaiai * 4 + 8, SashiJuushoY - HardMarginY + SJuushoZen * 4, 30, 245)
+                SRectL23 = New Rectangle(SashiJuushoX - HardMarginX + SJuushoBaiai * 4 - 6, SashiJuushoY - HardMarginY + SJuushoZen * 4, 30, 245)
             ElseIf TateYoko = 2 Or TateYoko = 3 Then
-                SRectL1 = New Rectangle(SashiJuushoX - HardMergeZ + SJuushoBaiai * 4, SashiJuushoY - HardMergeY + SJuushoZen * 4, 245, 55)
-                SRectL2 = New Rectangle(SashiJuushoX - HardMergeZ + SJuushoBaiai * 4, SashiJuushoY - HardMergeY + SJuushoZen * 4 + 4, 245, 30)
-                SRectL3 = New Rectangle(SashiJuushoX - HardMergeZ + SJuushoBaiai * 4, SashiJuushoY - HardMergeY + SJuushoZen * 4 + 18, 245, 30)
-                SRectL23 = New Rectangle(SashiJuushoX - HardMergeZ + SJuushoBaiai * 4, SashiJuushoY - HardMergeY + SJuushoZen * 4 + 32, 245, 30)
+                SRectL1 = New Rectangle(SashiJuushoX - HardMarginX + SJuushoBaiai * 4, SashiJuushoY - HardMarginY + SJuushoZen * 4, 245, 55)
+                SRectL2 = New Rectangle(SashiJuushoX - HardMarginX + SJuushoBaiai * 4, SashiJuushoY - HardMarginY + SJuushoZen * 4 + 4, 245, 30)
+                SRectL3 = New Rectangle(SashiJuushoX - HardMarginX + SJuushoBaiai * 4, SashiJuushoY - HardMarginY + SJuushoZen * 4 + 18, 245, 30)
+                SRectL23 = New Rectangle(SashiJuushoX - HardMarginX + SJuushoBaiai * 4, SashiJuushoY - HardMarginY + SJuushoZen * 4 + 32, 245, 30)
             End If
 
             Dim SJuushoFormat As New StringFormat
@@ -1918,8 +1918,8 @@ SashidashiStart:
                 e.Graphics.DrawString(SJuushoL3, SJuushoFont, Brushes.Black, SRectL23, SJuushoFormat)
             End If
 
-            Dim SNameLen1 As Integer = CStr(DrowSankaku(2)).Length
-            Dim SSeiLen1 As Integer = CStr(DrowSankaku(2)).IndexOf("　")
+            Dim SNameLen1 As Integer = CStr(SenderRow(2)).Length
+            Dim SSeiLen1 As Integer = CStr(SenderRow(2)).IndexOf("　")
             Dim SMeiLen1 As Integer
             If SSeiLen1 <> -1 Then
                 SSeiLen1 = SSeiLen1 + 1
@@ -1929,10 +1929,10 @@ SashidashiStart:
                 SMeiLen1 = 0
             End If
 
-            Dim SNameLen2 As Integer = CStr(DrowSankaku(6)).Length
-            Dim SSeiLen2 As Integer = CStr(DrowSankaku(6)).IndexOf("　")
+            Dim SNameLen2 As Integer = CStr(SenderRow(6)).Length
+            Dim SSeiLen2 As Integer = CStr(SenderRow(6)).IndexOf("　")
             Dim SMeiLen2 As Integer
-            If CStr(DrowSankaku(6)) = "" Then
+            If CStr(SenderRow(6)) = "" Then
                 SSeiLen2 = 0
                 SMeiLen2 = 0
             ElseIf SSeiLen2 = -1 Then
@@ -1943,10 +1943,10 @@ SashidashiStart:
                 SMeiLen2 = SNameLen2 - SSeiLen2
             End If
 
-            Dim SNameLen3 As Integer = CStr(DrowSankaku(7)).Length
-            Dim SSeiLen3 As Integer = CStr(DrowSankaku(7)).IndexOf("　")
+            Dim SNameLen3 As Integer = CStr(SenderRow(7)).Length
+            Dim SSeiLen3 As Integer = CStr(SenderRow(7)).IndexOf("　")
             Dim SMeiLen3 As Integer
-            If CStr(DrowSankaku(7)) = "" Then
+            If CStr(SenderRow(7)) = "" Then
                 SSeiLen3 = 0
                 SMeiLen3 = 0
             ElseIf SSeiLen3 = -1 Then
@@ -1957,10 +1957,10 @@ SashidashiStart:
                 SMeiLen3 = SNameLen3 - SSeiLen3
             End If
 
-            Dim SNameLen4 As Integer = CStr(DrowSankaku(8)).Length
-            Dim SSeiLen4 As Integer = CStr(DrowSankaku(8)).IndexOf("　")
+            Dim SNameLen4 As Integer = CStr(SenderRow(8)).Length
+            Dim SSeiLen4 As Integer = CStr(SenderRow(8)).IndexOf("　")
             Dim SMeiLen4 As Integer
-            If CStr(DrowSankaku(8)) = "" Then
+            If CStr(SenderRow(8)) = "" Then
                 SSeiLen4 = 0
                 SMeiLen4 = 0
             ElseIf SSeiLen4 = -1 Then
@@ -1990,25 +1990,25 @@ SashidashiStart:
 
             Dim SGyou As Integer
             Dim SGyouKazu As Integer
-            If CStr(DrowSankaku(6)) = "" Then
+            If CStr(SenderRow(6)) = "" Then
                 SGyou = 0
                 SGyouKazu = 0
             Else
                 SGyou = 1
                 SGyouKazu = 1
             End If
-            If CStr(DrowSankaku(7)) <> "" Then
+            If CStr(SenderRow(7)) <> "" Then
                 SGyou = SGyou + 1
                 SGyouKazu = SGyouKazu + 1
             End If
-            If CStr(DrowSankaku(8)) <> "" Then
+            If CStr(SenderRow(8)) <> "" Then
                 SGyou = SGyou + 1
                 SGyouKazu = SGyouKazu + 1
             End If
 
             ' An empty sender name ends the page here. This also keeps 131.25 / SMaxMoji below
             ' from running with SMaxMoji 0.
-            If CStr(DrowSankaku(2)) = "" Then
+            If CStr(SenderRow(2)) = "" Then
                 GoTo PageKakunin
             End If
 
@@ -2036,71 +2036,71 @@ SashidashiStart:
             ' not change it.
             Dim SNameHaba As Integer = SNameSize * 1.6
 
-            Dim SNameKuuhaku As Integer = CStr(DrowSankaku(2)).IndexOf("　")
+            Dim SNameKuuhaku As Integer = CStr(SenderRow(2)).IndexOf("　")
             Dim SNameL1Sei, SNameL1Mei, SSeiText1, SMeiText1 As String
             If SNameKuuhaku = -1 Then
-                SNameL1Sei = CStr(DrowSankaku(2))
+                SNameL1Sei = CStr(SenderRow(2))
                 SNameL1Mei = ""
             Else
-                SSeiText1 = CStr(DrowSankaku(2)).Substring(0, SSeiLen1)
+                SSeiText1 = CStr(SenderRow(2)).Substring(0, SSeiLen1)
                 SNameL1Sei = SSeiText1.PadRight(SMaxSei)
-                SMeiText1 = CStr(DrowSankaku(2)).Substring(SSeiLen1, SNameLen1 - SSeiLen1)
+                SMeiText1 = CStr(SenderRow(2)).Substring(SSeiLen1, SNameLen1 - SSeiLen1)
                 SNameL1Mei = SMeiText1.PadRight(SMaxMei)
             End If
 
             Dim SNameL2Sei, SNameL2Mei, SSeiText2, SMeiText2 As String
-            If CStr(DrowSankaku(6)) = "" Then
+            If CStr(SenderRow(6)) = "" Then
                 SNameL2Sei = ""
                 SNameL2Mei = ""
             Else
-                Dim SName2Kuuhaku As Integer = CStr(DrowSankaku(6)).IndexOf("　")
+                Dim SName2Kuuhaku As Integer = CStr(SenderRow(6)).IndexOf("　")
                 If SName2Kuuhaku = -1 Then
                     SSeiText2 = ""
                     SNameL2Sei = SSeiText2.PadRight(SMaxSei)
-                    SMeiText2 = CStr(DrowSankaku(6))
+                    SMeiText2 = CStr(SenderRow(6))
                     SNameL2Mei = SMeiText2.PadRight(SMaxMei)
                 Else
-                    SSeiText2 = CStr(DrowSankaku(6)).Substring(0, SSeiLen2)
+                    SSeiText2 = CStr(SenderRow(6)).Substring(0, SSeiLen2)
                     SNameL2Sei = SSeiText2.PadRight(SMaxSei)
-                    SMeiText2 = CStr(DrowSankaku(6)).Substring(SSeiLen2, SNameLen2 - SSeiLen2)
+                    SMeiText2 = CStr(SenderRow(6)).Substring(SSeiLen2, SNameLen2 - SSeiLen2)
                     SNameL2Mei = SMeiText2.PadRight(SMaxMei)
                 End If
             End If
 
             Dim SNameL3Sei, SNameL3Mei, SSeiText3, SMeiText3 As String
-            If CStr(DrowSankaku(7)) = "" Then
+            If CStr(SenderRow(7)) = "" Then
                 SNameL3Sei = ""
                 SNameL3Mei = ""
             Else
-                Dim SName3Kuuhaku As Integer = CStr(DrowSankaku(7)).IndexOf("　")
+                Dim SName3Kuuhaku As Integer = CStr(SenderRow(7)).IndexOf("　")
                 If SName3Kuuhaku = -1 Then
                     SSeiText3 = ""
                     SNameL3Sei = SSeiText3.PadRight(SMaxSei)
-                    SMeiText3 = CStr(DrowSankaku(7))
+                    SMeiText3 = CStr(SenderRow(7))
                     SNameL3Mei = SMeiText3.PadRight(SMaxMei)
                 Else
-                    SSeiText3 = CStr(DrowSankaku(7)).Substring(0, SSeiLen3)
+                    SSeiText3 = CStr(SenderRow(7)).Substring(0, SSeiLen3)
                     SNameL3Sei = SSeiText3.PadRight(SMaxSei)
-                    SMeiText3 = CStr(DrowSankaku(7)).Substring(SSeiLen3, SNameLen3 - SSeiLen3)
+                    SMeiText3 = CStr(SenderRow(7)).Substring(SSeiLen3, SNameLen3 - SSeiLen3)
                     SNameL3Mei = SMeiText3.PadRight(SMaxMei)
                 End If
             End If
 
             Dim SNameL4Sei, SNameL4Mei, SSeiText4, SMeiText4 As String
-            If CStr(DrowSankaku(8)) = "" Then
+            If CStr(SenderRow(8)) = "" Then
                 SNameL4Sei = ""
                 SNameL4Mei = ""
             Else
-                Dim SName4Kuuhaku As Integer = CStr(DrowSankaku(8)).IndexOf("　")
+                Dim SName4Kuuhaku As Integer = CStr(SenderRow(8)).IndexOf("　")
                 If SName4Kuuhaku = -1 Then
                     SSeiText4 = ""
                     SNameL4Sei = SSeiText4.PadRight(SMaxSei)
-                    SMeiText4 = CStr(DrowSankaku(8))
+                    SMeiText4 = CStr(SenderRow(8))
                     SNameL4Mei = SMeiText4.PadRight(SMaxMei)
                 Else
-                    SSeiText4 = CStr(DrowSankaku(8)).Substring(0, SSeiLen4)
+                    SSeiText4 = CStr(SenderRow(8)).Substring(0, SSeiLen4)
                     SNameL4Sei = SSeiText4.PadRight(SMaxSei)
-                    SMeiText4 = CStr(DrowSankaku(8)).Substring(SSeiLen4, SNameLen4 - SSeiLen4)
+                    SMeiText4 = CStr(SenderRow(8)).Substring(SSeiLen4, SNameLen4 - SSeiLen4)
                     SNameL4Mei = SMeiText4.PadRight(SMaxMei)
                 End If
             End If
@@ -2166,7 +2166,7 @@ SashidashiStart:
                     Dim SNameMozi As Integer = SNameLen1
                     If TateYoko = 1 Then
                         For i As Integer = 1 To SNameMozi
-                            SNameRect1 = New Rectangle(SashiNameX - HardMergeZ - SNameHaba / 2 + SNameHaba / 2 * (SGyou - 1) + SJuushoBaiai * 4, SashiNameY - HardMergeY + SNameNagasa / SNameMozi * (i - 1) + SJuushoZen * 4, SNameHaba + 5, SNameNagasa / SNameMozi)
+                            SNameRect1 = New Rectangle(SashiNameX - HardMarginX - SNameHaba / 2 + SNameHaba / 2 * (SGyou - 1) + SJuushoBaiai * 4, SashiNameY - HardMarginY + SNameNagasa / SNameMozi * (i - 1) + SJuushoZen * 4, SNameHaba + 5, SNameNagasa / SNameMozi)
                             If CheckBox8.Checked = True Then
                                 e.Graphics.DrawRectangle(Pens.Red, SNameRect1)
                             End If
@@ -2174,7 +2174,7 @@ SashidashiStart:
                         Next
                     ElseIf TateYoko = 2 Or TateYoko = 3 Then
                         For i As Integer = 1 To SNameMozi
-                            SNameRect1 = New Rectangle(SashiNameX - HardMergeZ + SNameNagasa / SNameMozi * (i - 1) + SJuushoBaiai * 4, SashiNameY - HardMergeY + 50 + SJuushoZen * 4, SNameNagasa / SNameMozi, SNameHaba)
+                            SNameRect1 = New Rectangle(SashiNameX - HardMarginX + SNameNagasa / SNameMozi * (i - 1) + SJuushoBaiai * 4, SashiNameY - HardMarginY + 50 + SJuushoZen * 4, SNameNagasa / SNameMozi, SNameHaba)
                             If CheckBox8.Checked = True Then
                                 e.Graphics.DrawRectangle(Pens.Red, SNameRect1)
                             End If
@@ -2190,7 +2190,7 @@ SashidashiStart:
                     End If
                     If TateYoko = 1 Then
                         For i As Integer = 1 To SNameMozi
-                            SNameRect1 = New Rectangle(SashiNameX - HardMergeZ - SNameHaba / 2 + SNameHaba / 2 * (SGyou - 1) + SJuushoBaiai * 4, SashiNameY - HardMergeY + SNameNagasa * 0.8 / SNameMozi * (i - 1.5) + SJuushoZen * 4, SNameHaba + 5, SNameNagasa * 0.8 / SNameMozi)
+                            SNameRect1 = New Rectangle(SashiNameX - HardMarginX - SNameHaba / 2 + SNameHaba / 2 * (SGyou - 1) + SJuushoBaiai * 4, SashiNameY - HardMarginY + SNameNagasa * 0.8 / SNameMozi * (i - 1.5) + SJuushoZen * 4, SNameHaba + 5, SNameNagasa * 0.8 / SNameMozi)
                             If CheckBox8.Checked = True Then
                                 e.Graphics.DrawRectangle(Pens.Red, SNameRect1)
                             End If
@@ -2198,7 +2198,7 @@ SashidashiStart:
                         Next
                     ElseIf TateYoko = 2 Or TateYoko = 3 Then
                         For i As Integer = 1 To SNameMozi
-                            SNameRect1 = New Rectangle(SashiNameX - HardMergeZ + SNameNagasa * 0.8 / SNameMozi * (i - 1.5) + SJuushoBaiai * 4, SashiNameY - HardMergeY + 50 + SJuushoZen * 4, SNameNagasa * 0.8 / SNameMozi, SNameHaba)
+                            SNameRect1 = New Rectangle(SashiNameX - HardMarginX + SNameNagasa * 0.8 / SNameMozi * (i - 1.5) + SJuushoBaiai * 4, SashiNameY - HardMarginY + 50 + SJuushoZen * 4, SNameNagasa * 0.8 / SNameMozi, SNameHaba)
                             If CheckBox8.Checked = True Then
                                 e.Graphics.DrawRectangle(Pens.Red, SNameRect1)
                             End If
@@ -2211,7 +2211,7 @@ SashidashiStart:
                     ' Given-name characters move back one unit of SNameNagasa / (2 * SNameWari
                     ' - 1), as in the recipient spacing.
                     SZure = IIf(i <= SMaxSei, 0, SNameNagasa / (SNameWari * 2 - 1))
-                    SNameRect1 = New Rectangle(SashiNameX - HardMergeZ - SNameHaba / 2 + SNameHaba / 2 * (SGyou - 1) + SJuushoBaiai * 4, SashiNameY - HardMergeY + SNameNagasa / (SNameWari * 2 - 1) * 2 * (i - 1) - SZure + SJuushoZen * 4, SNameHaba + 5, SNameNagasa / (SNameWari * 2 - 1) * 2)
+                    SNameRect1 = New Rectangle(SashiNameX - HardMarginX - SNameHaba / 2 + SNameHaba / 2 * (SGyou - 1) + SJuushoBaiai * 4, SashiNameY - HardMarginY + SNameNagasa / (SNameWari * 2 - 1) * 2 * (i - 1) - SZure + SJuushoZen * 4, SNameHaba + 5, SNameNagasa / (SNameWari * 2 - 1) * 2)
                     If CheckBox8.Checked = True Then
                         e.Graphics.DrawRectangle(Pens.Red, SNameRect1)
                     End If
@@ -2220,7 +2220,7 @@ SashidashiStart:
             ElseIf TateYoko = 2 Or TateYoko = 3 Then
                 For i As Integer = 1 To SNameKazu
                     SZure = IIf(i <= SMaxSei, 0, SNameNagasa / (SNameWari * 2 - 1))
-                    SNameRect1 = New Rectangle(SashiNameX - HardMergeZ + SNameNagasa / (SNameWari * 2 - 1) * 2 * (i - 1) - SZure + SJuushoBaiai * 4, SashiNameY - HardMergeY + 50 + SJuushoZen * 4, SNameNagasa / (SNameWari * 2 - 1) * 2, SNameHaba)
+                    SNameRect1 = New Rectangle(SashiNameX - HardMarginX + SNameNagasa / (SNameWari * 2 - 1) * 2 * (i - 1) - SZure + SJuushoBaiai * 4, SashiNameY - HardMarginY + 50 + SJuushoZen * 4, SNameNagasa / (SNameWari * 2 - 1) * 2, SNameHaba)
                     If CheckBox8.Checked = True Then
                         e.Graphics.DrawRectangle(Pens.Red, SNameRect1)
                     End If
@@ -2228,11 +2228,11 @@ SashidashiStart:
                 Next
             End If
 
-            If CStr(DrowSankaku(6)) = "" Then
+            If CStr(SenderRow(6)) = "" Then
             ElseIf TateYoko = 1 Then
                 For i As Integer = 1 To SNameKazu
                     SZure = IIf(i <= SMaxSei, 0, SNameNagasa / (SNameWari * 2 - 1))
-                    SNameRect2 = New Rectangle(SashiNameX - HardMergeZ - SNameHaba + SNameHaba / 2 * (SGyou - 2) + SJuushoBaiai * 4, SashiNameY - HardMergeY + SNameNagasa / (SNameWari * 2 - 1) * 2 * (i - 1) - SZure + SJuushoZen * 4, SNameHaba + 5, SNameNagasa / (SNameWari * 2 - 1) * 2)
+                    SNameRect2 = New Rectangle(SashiNameX - HardMarginX - SNameHaba + SNameHaba / 2 * (SGyou - 2) + SJuushoBaiai * 4, SashiNameY - HardMarginY + SNameNagasa / (SNameWari * 2 - 1) * 2 * (i - 1) - SZure + SJuushoZen * 4, SNameHaba + 5, SNameNagasa / (SNameWari * 2 - 1) * 2)
                     If CheckBox8.Checked = True Then
                         e.Graphics.DrawRectangle(Pens.Red, SNameRect2)
                     End If
@@ -2241,7 +2241,7 @@ SashidashiStart:
             ElseIf TateYoko = 2 Or TateYoko = 3 Then
                 For i As Integer = 1 To SNameKazu
                     SZure = IIf(i <= SMaxSei, 0, SNameNagasa / (SNameWari * 2 - 1))
-                    SNameRect2 = New Rectangle(SashiNameX - HardMergeZ + SNameNagasa / (SNameWari * 2 - 1) * 2 * (i - 1) - SZure + SJuushoBaiai * 4, SashiNameY - HardMergeY + 70 + SJuushoZen * 4, SNameNagasa / (SNameWari * 2 - 1) * 2, SNameHaba)
+                    SNameRect2 = New Rectangle(SashiNameX - HardMarginX + SNameNagasa / (SNameWari * 2 - 1) * 2 * (i - 1) - SZure + SJuushoBaiai * 4, SashiNameY - HardMarginY + 70 + SJuushoZen * 4, SNameNagasa / (SNameWari * 2 - 1) * 2, SNameHaba)
                     If CheckBox8.Checked = True Then
                         e.Graphics.DrawRectangle(Pens.Red, SNameRect2)
                     End If
@@ -2253,13 +2253,13 @@ SashidashiStart:
                 GoTo PageKakunin
             End If
 
-            Dim SGyouIti As Integer = IIf(CStr(DrowSankaku(6)) = "", 2, 3)
+            Dim SGyouIti As Integer = IIf(CStr(SenderRow(6)) = "", 2, 3)
 
-            If CStr(DrowSankaku(7)) = "" Then
+            If CStr(SenderRow(7)) = "" Then
             ElseIf SGyou = 3 Then
                 For i As Integer = 1 To SNameKazu
                     SZure = IIf(i <= SMaxSei, 0, SNameNagasa / (SNameWari * 2 - 1))
-                    SNameRect3 = New Rectangle(SashiNameX - HardMergeZ + SNameHaba / 2 * 3 - SNameHaba * SGyouIti + SJuushoBaiai * 4, SashiNameY - HardMergeY + SNameNagasa / (SNameWari * 2 - 1) * 2 * (i - 1) - SZure + SJuushoZen * 4, SNameHaba + 5, SNameNagasa / (SNameWari * 2 - 1) * 2)
+                    SNameRect3 = New Rectangle(SashiNameX - HardMarginX + SNameHaba / 2 * 3 - SNameHaba * SGyouIti + SJuushoBaiai * 4, SashiNameY - HardMarginY + SNameNagasa / (SNameWari * 2 - 1) * 2 * (i - 1) - SZure + SJuushoZen * 4, SNameHaba + 5, SNameNagasa / (SNameWari * 2 - 1) * 2)
                     If CheckBox8.Checked = True Then
                         e.Graphics.DrawRectangle(Pens.Red, SNameRect3)
                     End If
@@ -2268,7 +2268,7 @@ SashidashiStart:
             Else
                 For i As Integer = 1 To SNameKazu
                     SZure = IIf(i <= SMaxSei, 0, SNameNagasa / (SNameWari * 2 - 1))
-                    SNameRect3 = New Rectangle(SashiNameX - HardMergeZ - SNameHaba + SJuushoBaiai * 4, SashiNameY - HardMergeY + SNameNagasa / (SNameWari * 2 - 1) * 2 * (i - 1) - SZure + SJuushoZen * 4, SNameHaba + 5, SNameNagasa / (SNameWari * 2 - 1) * 2)
+                    SNameRect3 = New Rectangle(SashiNameX - HardMarginX - SNameHaba + SJuushoBaiai * 4, SashiNameY - HardMarginY + SNameNagasa / (SNameWari * 2 - 1) * 2 * (i - 1) - SZure + SJuushoZen * 4, SNameHaba + 5, SNameNagasa / (SNameWari * 2 - 1) * 2)
                     If CheckBox8.Checked = True Then
                         e.Graphics.DrawRectangle(Pens.Red, SNameRect3)
                     End If
@@ -2277,13 +2277,13 @@ SashidashiStart:
             End If
 
             ' Person 4 takes the leftmost column, SNameHaba/2 * SGyou left of SashiNameX.
-            If CStr(DrowSankaku(8)) = "" Then
+            If CStr(SenderRow(8)) = "" Then
                 GoTo PageKakunin
             End If
 
             For i As Integer = 1 To SNameKazu
                 SZure = IIf(i <= SMaxSei, 0, SNameNagasa / (SNameWari * 2 - 1))
-                SNameRect4 = New Rectangle(SashiNameX - HardMergeZ - SNameHaba / 2 * SGyou + SJuushoBaiai * 4, SashiNameY - HardMergeY + SNameNagasa / (SNameWari * 2 - 1) * 2 * (i - 1) - SZure + SJuushoZen * 4, SNameHaba + 5, SNameNagasa / (SNameWari * 2 - 1) * 2)
+                SNameRect4 = New Rectangle(SashiNameX - HardMarginX - SNameHaba / 2 * SGyou + SJuushoBaiai * 4, SashiNameY - HardMarginY + SNameNagasa / (SNameWari * 2 - 1) * 2 * (i - 1) - SZure + SJuushoZen * 4, SNameHaba + 5, SNameNagasa / (SNameWari * 2 - 1) * 2)
                 If CheckBox8.Checked = True Then
                     e.Graphics.DrawRectangle(Pens.Red, SNameRect4)
                 End If
@@ -2298,31 +2298,31 @@ PageKakunin:
             NextPage = 1
         Else
             ' Looks ahead so the job ends right after the last printable row instead of
-            ' emitting an empty page. daren is 1-based and Rows() is 0-based, so Rows(daren)
+            ' emitting an empty page. CardNo is 1-based and Rows() is 0-based, so Rows(CardNo)
             ' is the row after the current one. NextPage becomes 1 as soon as column 1 is
-            ' true, but a filter miss keeps the scan going. Reaching IdrowZ sets NextPage back
+            ' true, but a filter miss keeps the scan going. Reaching CardCount sets NextPage back
             ' to 0.
-            NextRow = daren
+            NextRow = CardNo
             Do
-                If NextRow >= IdrowZ Then
+                If NextRow >= CardCount Then
                     NextPage = 0
                     Exit Do
                 End If
 
-                DrowSankakuY = Tbl1A.Rows(NextRow)
+                NextCardRow = Tbl1A.Rows(NextRow)
                 If RadioButton3.Checked = True Then
-                    ' Range mode reads with the same offset as the main loop. The next daren,
+                    ' Range mode reads with the same offset as the main loop. The next CardNo,
                     ' d + 1, maps to Rows(d + SSeitoStart - 1).
-                    DrowSankakuY = Tbl1A.Rows(NextRow + SSeitoStart - 1)
+                    NextCardRow = Tbl1A.Rows(NextRow + SSeitoStart - 1)
                 End If
 
-                If CBool(DrowSankakuY(1)) = False Then
+                If CBool(NextCardRow(1)) = False Then
                     NextRow = NextRow + 1
                 Else
                     NextPage = 1
-                    If RadioButton9.Checked = True AndAlso ComboBox12.Text <> CStr(DrowSankakuY(17)) Then
+                    If RadioButton9.Checked = True AndAlso ComboBox12.Text <> CStr(NextCardRow(17)) Then
                         NextRow = NextRow + 1
-                    ElseIf RadioButton4.Checked = True AndAlso ComboBox7.Text.Substring(0, 1) <> CStr(DrowSankakuY(19)) Then
+                    ElseIf RadioButton4.Checked = True AndAlso ComboBox7.Text.Substring(0, 1) <> CStr(NextCardRow(19)) Then
                         NextRow = NextRow + 1
                     Else
                         Exit Do
