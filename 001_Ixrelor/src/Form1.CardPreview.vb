@@ -15,7 +15,7 @@ Partial Public Class Form1
     Sub Hyouji2() '表示
 
         Dim i As Integer
-        Dim Pab As Graphics
+        Dim CardGraphics As Graphics
 
         ' Idrow1 = 0 means there is nothing to preview, so nothing is drawn.
         If Idrow1 = 0 Then
@@ -23,7 +23,7 @@ Partial Public Class Form1
         End If
 
         Dim DataN2 As Integer
-        Dim NewDRow1, SakidasiDRow1 As DataRow
+        Dim CardRow, SenderRow As DataRow
 
         Try
 
@@ -40,22 +40,22 @@ Partial Public Class Form1
         Try
             ' Rows is 0-based and the text box is 1-based. A number outside the table, including
             ' 0, ends the method silently.
-            NewDRow1 = Tbl1A.Rows(DataN2 - 1)
+            CardRow = Tbl1A.Rows(DataN2 - 1)
         Catch ex As Exception
             Exit Sub
         End Try
 
-        Dim Tokki3, Tokki4, Yubin_Yk, Yubin_Ty, Jyusyo_Yk, Jyusyo_Ty, Atena_X1, Atena_Y1, Atena_X2, Atena_Y2 As Integer
-        Dim Yusibangou_Yk, Yusibangou_Ty, 小印座標Yoko, 小印座標, Sasidasi_Yk, Sasidasi_Ty, Jyusyo_Nagasa, Tate_hali32, Yobi_Zahyou, Yazirusi As Integer
-        Dim Yoko_hali1, Tate_hali11 As Integer
+        Dim ShortSide, LongSide, Yubin_Yk, Yubin_Ty, Jyusyo_Yk, Jyusyo_Ty, Atena_X1, Atena_Y1, Atena_X2, Atena_Y2 As Integer
+        Dim Yusibangou_Yk, Yusibangou_Ty, SasiJyusyo_Yk, SasiJyusyo_Ty, Sasidasi_Yk, Sasidasi_Ty, Jyusyo_Nagasa, Jyusyo_Mojisuu, Sokutatu_Yk, Sokutatu_Ty As Integer
+        Dim Yoko_Px, Tate_Px As Integer
 
         ' Indexes 0 to 19 are read right after the call, so Hairetu must leave at least 20 entries
         ' in this array. A read past its end throws IndexOutOfRangeException.
         Dim HairetuNum() As Integer = {0, 0}
         Hairetu(HairetuNum)
 
-        Tokki3 = HairetuNum(0)
-        Tokki4 = HairetuNum(1)
+        ShortSide = HairetuNum(0)
+        LongSide = HairetuNum(1)
         Yubin_Yk = HairetuNum(2)
         Yubin_Ty = HairetuNum(3)
         Jyusyo_Yk = HairetuNum(4)
@@ -66,29 +66,29 @@ Partial Public Class Form1
         Atena_Y2 = HairetuNum(9)
         Yusibangou_Yk = HairetuNum(10)
         Yusibangou_Ty = HairetuNum(11)
-        小印座標Yoko = HairetuNum(12)
-        小印座標 = HairetuNum(13)
+        SasiJyusyo_Yk = HairetuNum(12)
+        SasiJyusyo_Ty = HairetuNum(13)
         Sasidasi_Yk = HairetuNum(14)
         Sasidasi_Ty = HairetuNum(15)
         Jyusyo_Nagasa = HairetuNum(16)
-        Tate_hali32 = HairetuNum(17)
-        Yobi_Zahyou = HairetuNum(18)
-        Yazirusi = HairetuNum(19)
+        Jyusyo_Mojisuu = HairetuNum(17)
+        Sokutatu_Yk = HairetuNum(18)
+        Sokutatu_Ty = HairetuNum(19)
 
-        ' CInt rounds half to even. Example: Tokki3 = 100 gives 319 + 29/6 = 323.83, so 324. Every
+        ' CInt rounds half to even. Example: ShortSide = 100 gives 319 + 29/6 = 323.83, so 324. Every
         ' horizontal position of the 速達 image and of the envelope text is taken from this value.
-        Yoko_hali1 = CInt(Tokki3 * 3.19 - (Tokki3 - 129) / 6)
+        Yoko_Px = CInt(ShortSide * 3.19 - (ShortSide - 129) / 6)
 
-        ' Same rounding. Example: Tokki4 = 100 gives 317 + 67/7 = 326.57, so 327.
-        Tate_hali11 = CInt(Tokki4 * 3.17 - (Tokki4 - 167) / 7)
+        ' Same rounding. Example: LongSide = 100 gives 317 + 67/7 = 326.57, so 327.
+        Tate_Px = CInt(LongSide * 3.17 - (LongSide - 167) / 7)
 
         If KP2Prv.Visible = False Then
             ' CreateGraphics draws straight onto the control and keeps nothing. The next repaint
-            ' of the control erases this preview unless the method runs again. Pab is disposed
+            ' of the control erases this preview unless the method runs again. CardGraphics is disposed
             ' at each way out below.
-            Pab = PictureBox1.CreateGraphics
+            CardGraphics = PictureBox1.CreateGraphics
         Else
-            Pab = KP2Prv.PictureBox1.CreateGraphics
+            CardGraphics = KP2Prv.PictureBox1.CreateGraphics
         End If
 
         '速達
@@ -98,28 +98,28 @@ Partial Public Class Form1
         If CheckBox24.Checked = True Then
             If TateYoko = 1 Or TateYoko = 3 Then
                 If Yousi = "Hagaki" Then
-                    Pab.DrawImage(速達zu, Yoko_hali1 - 212, 15, 180, 10)
+                    CardGraphics.DrawImage(速達zu, Yoko_Px - 212, 15, 180, 10)
                 Else
-                    Pab.DrawImage(速達zu, Yoko_hali1 - 212, 30, 180, 10)
+                    CardGraphics.DrawImage(速達zu, Yoko_Px - 212, 30, 180, 10)
                 End If
             ElseIf TateYoko = 2 Then
                 速達zu.RotateFlip(RotateFlipType.Rotate90FlipNone)
-                Pab.DrawImage(速達zu, Tate_hali11 - 40, Yoko_hali1 - 212, 10, 180)
+                CardGraphics.DrawImage(速達zu, Tate_Px - 40, Yoko_Px - 212, 10, 180)
             End If
         ElseIf CheckBox24.Checked = False Then
             ' With the box unchecked, the spot where the image would be is painted white, so a
             ' mark from an earlier preview does not remain. The second fill also clears the band
-            ' at Yazirusi.
+            ' at Sokutatu_Ty.
             If TateYoko = 1 Or TateYoko = 3 Then
                 If Yousi = "Hagaki" Then
-                    Pab.FillRectangle(Brushes.White, Yoko_hali1 - 212, 15, 180, 10)
+                    CardGraphics.FillRectangle(Brushes.White, Yoko_Px - 212, 15, 180, 10)
                 Else
-                    Pab.FillRectangle(Brushes.White, Yoko_hali1 - 212, 30, 180, 10)
+                    CardGraphics.FillRectangle(Brushes.White, Yoko_Px - 212, 30, 180, 10)
                 End If
 
-                Pab.FillRectangle(Brushes.White, Yoko_hali1 - 212, Yazirusi, 180, 10)
+                CardGraphics.FillRectangle(Brushes.White, Yoko_Px - 212, Sokutatu_Ty, 180, 10)
             ElseIf TateYoko = 2 Then
-                Pab.FillRectangle(Brushes.White, Tate_hali11 - 40, Yoko_hali1 - 212, 10, 180)
+                CardGraphics.FillRectangle(Brushes.White, Tate_Px - 40, Yoko_Px - 212, 10, 180)
             End If
         End If
 
@@ -130,14 +130,14 @@ Partial Public Class Form1
             ' same area is blanked and the text is drawn there.
             If ComboBox20.Text = "" Then
                 If TateYoko = 1 Then
-                    ' Integer assignment rounds half to even. Example: Tate_hali11 = 327 gives
+                    ' Integer assignment rounds half to even. Example: Tate_Px = 327 gives
                     ' 163.5, so 164.
-                    Dim Bubusaisyo_Sisa_Zahyou_Y1 As Integer = Tate_hali11 / 2
-                    Pab.FillRectangle(Brushes.White, 12, Bubusaisyo_Sisa_Zahyou_Y1 - 3, 48, Bubusaisyo_Sisa_Zahyou_Y1 + 3)
+                    Dim Bubusaisyo_Sisa_Zahyou_Y1 As Integer = Tate_Px / 2
+                    CardGraphics.FillRectangle(Brushes.White, 12, Bubusaisyo_Sisa_Zahyou_Y1 - 3, 48, Bubusaisyo_Sisa_Zahyou_Y1 + 3)
                 ElseIf TateYoko = 2 Then
-                    Pab.FillRectangle(Brushes.White, 0, Yoko_hali1 - 63, CInt(Tate_hali11 / 2 + 3), 48)
+                    CardGraphics.FillRectangle(Brushes.White, 0, Yoko_Px - 63, CInt(Tate_Px / 2 + 3), 48)
                 ElseIf TateYoko = 3 Then
-                    Pab.FillRectangle(Brushes.White, 0, Tate_hali11 - 63, Yoko_hali1, 48)
+                    CardGraphics.FillRectangle(Brushes.White, 0, Tate_Px - 63, Yoko_Px, 48)
                 End If
             Else
 
@@ -146,8 +146,8 @@ Partial Public Class Form1
                 Dim Bubusiyotoyokoubun_Rec2 As Rectangle = Nothing
 
                 If TateYoko = 1 Then
-                    Dim Bubusaisyo_Sisa_Zahyou_Y1 As Integer = Tate_hali11 / 2
-                    Pab.FillRectangle(Brushes.White, 12, Bubusaisyo_Sisa_Zahyou_Y1 - 3, 48, Bubusaisyo_Sisa_Zahyou_Y1 + 3)
+                    Dim Bubusaisyo_Sisa_Zahyou_Y1 As Integer = Tate_Px / 2
+                    CardGraphics.FillRectangle(Brushes.White, 12, Bubusaisyo_Sisa_Zahyou_Y1 - 3, 48, Bubusaisyo_Sisa_Zahyou_Y1 + 3)
 
                     ' Each character of the ComboBox20 text gets 25 px along the text direction.
                     ' Example: 4 characters give a 100 px long box.
@@ -155,19 +155,19 @@ Partial Public Class Form1
                     Bubusiyotoyokoubun_Rec2 = New Rectangle(8, Bubusaisyo_Sisa_Zahyou_Y1, 38, Bubusiyo_MojiSuu * 25)
 
                 ElseIf TateYoko = 2 Then
-                    Dim Bubusaisyo_Sisa_Zahyou_X1 As Integer = Tate_hali11 / 2 - Bubusiyo_MojiSuu * 25
-                    Dim Bubusaisyo_Sisa_Zahyou_Y1 As Integer = Yoko_hali1 - 60
-                    Pab.FillRectangle(Brushes.White, 0, Bubusaisyo_Sisa_Zahyou_Y1 - 3, CInt(Tate_hali11 / 2 + 3), 48)
+                    Dim Bubusaisyo_Sisa_Zahyou_X1 As Integer = Tate_Px / 2 - Bubusiyo_MojiSuu * 25
+                    Dim Bubusaisyo_Sisa_Zahyou_Y1 As Integer = Yoko_Px - 60
+                    CardGraphics.FillRectangle(Brushes.White, 0, Bubusaisyo_Sisa_Zahyou_Y1 - 3, CInt(Tate_Px / 2 + 3), 48)
 
                     Bubusiyotoyokoubun_Rec1 = New Rectangle(Bubusaisyo_Sisa_Zahyou_X1, Bubusaisyo_Sisa_Zahyou_Y1, Bubusiyo_MojiSuu * 25, 35)
                     Bubusiyotoyokoubun_Rec2 = New Rectangle(Bubusaisyo_Sisa_Zahyou_X1, Bubusaisyo_Sisa_Zahyou_Y1 + 6, Bubusiyo_MojiSuu * 25, 39)
 
                 ElseIf TateYoko = 3 Then
-                    ' Centres the text across the width. Example: Yoko_hali1 = 324 and 4
+                    ' Centres the text across the width. Example: Yoko_Px = 324 and 4
                     ' characters give (324 - 100) / 2 = 112.
-                    Dim Bubusaisyo_Sisa_Zahyou_X1 As Integer = (Yoko_hali1 - Bubusiyo_MojiSuu * 25) / 2
-                    Dim Bubusaisyo_Sisa_Zahyou_Y1 As Integer = Tate_hali11 - 60
-                    Pab.FillRectangle(Brushes.White, 0, Bubusaisyo_Sisa_Zahyou_Y1 - 3, Yoko_hali1, 48)
+                    Dim Bubusaisyo_Sisa_Zahyou_X1 As Integer = (Yoko_Px - Bubusiyo_MojiSuu * 25) / 2
+                    Dim Bubusaisyo_Sisa_Zahyou_Y1 As Integer = Tate_Px - 60
+                    CardGraphics.FillRectangle(Brushes.White, 0, Bubusaisyo_Sisa_Zahyou_Y1 - 3, Yoko_Px, 48)
 
                     Bubusiyotoyokoubun_Rec1 = New Rectangle(Bubusaisyo_Sisa_Zahyou_X1, Bubusaisyo_Sisa_Zahyou_Y1, Bubusiyo_MojiSuu * 25, 35)
                     Bubusiyotoyokoubun_Rec2 = New Rectangle(Bubusaisyo_Sisa_Zahyou_X1, Bubusaisyo_Sisa_Zahyou_Y1 + 6, Bubusiyo_MojiSuu * 25, 39)
@@ -184,23 +184,23 @@ Partial Public Class Form1
                 ' RadioButton5 draws in red and RadioButton6 in black. If neither is checked, the
                 ' area stays blank.
                 If RadioButton5.Checked = True Then
-                    If CheckBox25.Checked Then Pab.DrawRectangle(New Pen(Color.Red, 2), Bubusiyotoyokoubun_Rec1)
-                    Pab.DrawString(ComboBox20.Text, Bubusiyo_Font, Brushes.Red, Bubusiyotoyokoubun_Rec2, sf)
+                    If CheckBox25.Checked Then CardGraphics.DrawRectangle(New Pen(Color.Red, 2), Bubusiyotoyokoubun_Rec1)
+                    CardGraphics.DrawString(ComboBox20.Text, Bubusiyo_Font, Brushes.Red, Bubusiyotoyokoubun_Rec2, sf)
                 ElseIf RadioButton6.Checked = True Then
-                    If CheckBox25.Checked Then Pab.DrawRectangle(Pens.Black, Bubusiyotoyokoubun_Rec1)
-                    Pab.DrawString(ComboBox20.Text, Bubusiyo_Font, Brushes.Black, Bubusiyotoyokoubun_Rec2, sf)
+                    If CheckBox25.Checked Then CardGraphics.DrawRectangle(Pens.Black, Bubusiyotoyokoubun_Rec1)
+                    CardGraphics.DrawString(ComboBox20.Text, Bubusiyo_Font, Brushes.Black, Bubusiyotoyokoubun_Rec2, sf)
                 End If
             End If
         End If
 
 
         '宛先郵便番号
-        Dim Zahyou As String
+        Dim Yubinbangou As String
 
         ' Column 3 is read with CStr, so it must not be DBNull; CStr throws InvalidCastException
         ' on it. Digits are drawn only when it has exactly 7 characters, one per box. Any other
         ' length leaves the boxes painted white and empty.
-        Zahyou = CStr(NewDRow1(3))
+        Yubinbangou = CStr(CardRow(3))
 
         Dim sFormat1B3 As New StringFormat
         Dim ken_rec1 As Rectangle = Nothing
@@ -217,7 +217,7 @@ Partial Public Class Form1
         Dim waku_rec6 As Rectangle = Nothing
         Dim ken_rec7 As Rectangle = Nothing
         Dim waku_rec7 As Rectangle = Nothing
-        Dim Rec差異 As Rectangle = Nothing
+        Dim Hyphen_Rec As Rectangle = Nothing
 
 
         If TateYoko = 1 Or TateYoko = 3 Then
@@ -241,7 +241,7 @@ Partial Public Class Form1
             waku_rec7 = New Rectangle((Yubin_Yk + 10) * 0.775 + 129, (Yubin_Ty + 13) * 0.775, 16, 24)
             ' A 5 x 1 dash sits in the wider gap between the third and fourth boxes. It is drawn
             ' only on envelopes.
-            Rec差異 = New Rectangle((Yubin_Yk + 10) * 0.775 + 61, (Yubin_Ty + 25) * 0.775, 5, 1)
+            Hyphen_Rec = New Rectangle((Yubin_Yk + 10) * 0.775 + 61, (Yubin_Ty + 25) * 0.775, 5, 1)
 
         ElseIf TateYoko = 2 Then
             ' For TateYoko 2 the same seven boxes are stacked vertically, so the width and height
@@ -260,39 +260,39 @@ Partial Public Class Form1
             waku_rec5 = New Rectangle((Yubin_Yk + 10) * 0.775, (Yubin_Ty + 12) * 0.775 + 85, 24, 16)
             waku_rec6 = New Rectangle((Yubin_Yk + 10) * 0.775, (Yubin_Ty + 12) * 0.775 + 106, 24, 16)
             waku_rec7 = New Rectangle((Yubin_Yk + 10) * 0.775, (Yubin_Ty + 12) * 0.775 + 127, 24, 16)
-            Rec差異 = New Rectangle((Yubin_Yk + 26) * 0.775, (Yubin_Ty + 12) * 0.775 + 59, 1, 5)
+            Hyphen_Rec = New Rectangle((Yubin_Yk + 26) * 0.775, (Yubin_Ty + 12) * 0.775 + 59, 1, 5)
         End If
 
 
-        Pab.FillRectangle(Brushes.White, ken_rec1)
-        Pab.FillRectangle(Brushes.White, ken_rec2)
-        Pab.FillRectangle(Brushes.White, ken_rec3)
-        Pab.FillRectangle(Brushes.White, ken_rec4)
-        Pab.FillRectangle(Brushes.White, ken_rec5)
-        Pab.FillRectangle(Brushes.White, ken_rec6)
-        Pab.FillRectangle(Brushes.White, ken_rec7)
+        CardGraphics.FillRectangle(Brushes.White, ken_rec1)
+        CardGraphics.FillRectangle(Brushes.White, ken_rec2)
+        CardGraphics.FillRectangle(Brushes.White, ken_rec3)
+        CardGraphics.FillRectangle(Brushes.White, ken_rec4)
+        CardGraphics.FillRectangle(Brushes.White, ken_rec5)
+        CardGraphics.FillRectangle(Brushes.White, ken_rec6)
+        CardGraphics.FillRectangle(Brushes.White, ken_rec7)
 
-        If Zahyou.Length = 7 Then
+        If Yubinbangou.Length = 7 Then
             Dim ken_font As New Font(ComboBox9.Text, 10)
             If CheckBox17.Checked = True Then ken_font = New Font(ComboBox9.Text, 10, FontStyle.Bold)
-            Dim 県1, 県2, 県3, 県4, 県5, 県6, 県7 As String
-            県1 = Zahyou.Substring(0, 1)
-            県2 = Zahyou.Substring(1, 1)
-            県3 = Zahyou.Substring(2, 1)
+            Dim Yubin1, Yubin2, Yubin3, Yubin4, Yubin5, Yubin6, Yubin7 As String
+            Yubin1 = Yubinbangou.Substring(0, 1)
+            Yubin2 = Yubinbangou.Substring(1, 1)
+            Yubin3 = Yubinbangou.Substring(2, 1)
 
-            県4 = Zahyou.Substring(3, 1)
-            県5 = Zahyou.Substring(4, 1)
-            県6 = Zahyou.Substring(5, 1)
-            県7 = Zahyou.Substring(6, 1)
+            Yubin4 = Yubinbangou.Substring(3, 1)
+            Yubin5 = Yubinbangou.Substring(4, 1)
+            Yubin6 = Yubinbangou.Substring(5, 1)
+            Yubin7 = Yubinbangou.Substring(6, 1)
 
             If CheckBox8.Checked = True Then
-                Pab.DrawRectangle(Pens.Red, ken_rec1)
-                Pab.DrawRectangle(Pens.Red, ken_rec2)
-                Pab.DrawRectangle(Pens.Red, ken_rec3)
-                Pab.DrawRectangle(Pens.Red, ken_rec4)
-                Pab.DrawRectangle(Pens.Red, ken_rec5)
-                Pab.DrawRectangle(Pens.Red, ken_rec6)
-                Pab.DrawRectangle(Pens.Red, ken_rec7)
+                CardGraphics.DrawRectangle(Pens.Red, ken_rec1)
+                CardGraphics.DrawRectangle(Pens.Red, ken_rec2)
+                CardGraphics.DrawRectangle(Pens.Red, ken_rec3)
+                CardGraphics.DrawRectangle(Pens.Red, ken_rec4)
+                CardGraphics.DrawRectangle(Pens.Red, ken_rec5)
+                CardGraphics.DrawRectangle(Pens.Red, ken_rec6)
+                CardGraphics.DrawRectangle(Pens.Red, ken_rec7)
             End If
 
             sFormat1B3.Alignment = StringAlignment.Center              '中央揃え(表示位置の水平位置)
@@ -301,81 +301,81 @@ Partial Public Class Form1
             ' written sideways to match the stacked boxes.
             If TateYoko = 2 Then sFormat1B3.FormatFlags = StringFormatFlags.DirectionVertical + StringFormatFlags.DirectionRightToLeft
 
-            Pab.DrawString(県1, ken_font, Brushes.Black, ken_rec1, sFormat1B3)
-            Pab.DrawString(県2, ken_font, Brushes.Black, ken_rec2, sFormat1B3)
-            Pab.DrawString(県3, ken_font, Brushes.Black, ken_rec3, sFormat1B3)
-            Pab.DrawString(県4, ken_font, Brushes.Black, ken_rec4, sFormat1B3)
-            Pab.DrawString(県5, ken_font, Brushes.Black, ken_rec5, sFormat1B3)
-            Pab.DrawString(県6, ken_font, Brushes.Black, ken_rec6, sFormat1B3)
-            Pab.DrawString(県7, ken_font, Brushes.Black, ken_rec7, sFormat1B3)
+            CardGraphics.DrawString(Yubin1, ken_font, Brushes.Black, ken_rec1, sFormat1B3)
+            CardGraphics.DrawString(Yubin2, ken_font, Brushes.Black, ken_rec2, sFormat1B3)
+            CardGraphics.DrawString(Yubin3, ken_font, Brushes.Black, ken_rec3, sFormat1B3)
+            CardGraphics.DrawString(Yubin4, ken_font, Brushes.Black, ken_rec4, sFormat1B3)
+            CardGraphics.DrawString(Yubin5, ken_font, Brushes.Black, ken_rec5, sFormat1B3)
+            CardGraphics.DrawString(Yubin6, ken_font, Brushes.Black, ken_rec6, sFormat1B3)
+            CardGraphics.DrawString(Yubin7, ken_font, Brushes.Black, ken_rec7, sFormat1B3)
         End If
 
         ' The printed box outlines appear only on envelopes. Postcards show only the digits.
         If Yousi = "Fuutou" Then
-            Pab.DrawRectangle(New Pen(Color.Crimson, 2), waku_rec1)
-            Pab.DrawRectangle(New Pen(Color.Crimson, 2), waku_rec2)
-            Pab.DrawRectangle(New Pen(Color.Crimson, 2), waku_rec3)
-            Pab.DrawRectangle(New Pen(Color.Crimson, 1.5), waku_rec4)
-            Pab.DrawRectangle(New Pen(Color.Crimson, 1.5), waku_rec5)
-            Pab.DrawRectangle(New Pen(Color.Crimson, 1.5), waku_rec6)
-            Pab.DrawRectangle(New Pen(Color.Crimson, 1.5), waku_rec7)
-            Pab.DrawRectangle(New Pen(Color.Crimson, 1.5), Rec差異)
+            CardGraphics.DrawRectangle(New Pen(Color.Crimson, 2), waku_rec1)
+            CardGraphics.DrawRectangle(New Pen(Color.Crimson, 2), waku_rec2)
+            CardGraphics.DrawRectangle(New Pen(Color.Crimson, 2), waku_rec3)
+            CardGraphics.DrawRectangle(New Pen(Color.Crimson, 1.5), waku_rec4)
+            CardGraphics.DrawRectangle(New Pen(Color.Crimson, 1.5), waku_rec5)
+            CardGraphics.DrawRectangle(New Pen(Color.Crimson, 1.5), waku_rec6)
+            CardGraphics.DrawRectangle(New Pen(Color.Crimson, 1.5), waku_rec7)
+            CardGraphics.DrawRectangle(New Pen(Color.Crimson, 1.5), Hyphen_Rec)
         End If
 
 
         '宛名
-        Dim Kaisyamei, Ikou, Katagaki As String
+        Dim NameType, Busyo, Katagaki As String
 
         ' Missing values are written back into the DataRow, not just into locals. A preview
         ' therefore changes the table's data, and a row that was Unchanged becomes Modified.
-        If Not IsDBNull(NewDRow1(21)) Then
-            Kaisyamei = NewDRow1(21)
+        If Not IsDBNull(CardRow(21)) Then
+            NameType = CardRow(21)
         Else
-            Kaisyamei = "名前"
-            NewDRow1(21) = "名前"
+            NameType = "名前"
+            CardRow(21) = "名前"
         End If
-        If Not IsDBNull(NewDRow1(22)) Then
-            Ikou = NewDRow1(22)
+        If Not IsDBNull(CardRow(22)) Then
+            Busyo = CardRow(22)
         Else
-            Ikou = ""
-            NewDRow1(22) = ""
+            Busyo = ""
+            CardRow(22) = ""
         End If
-        If Not IsDBNull(NewDRow1(23)) Then
-            Katagaki = NewDRow1(23)
+        If Not IsDBNull(CardRow(23)) Then
+            Katagaki = CardRow(23)
         Else
             Katagaki = ""
-            NewDRow1(23) = ""
+            CardRow(23) = ""
         End If
 
         Dim Mojisuu, KeisyoSuu, SeiSuu, MeiSuu As Integer
         Dim Rensya1_Mojisuu, Rensya1_SeiSuu, Rensya1_MeiSuu, Rensya1_KeisyoSuu As Integer
         Dim Rensya2_Mojisuu, Rensya2_SeiSuu, Rensya2_MeiSuu, Rensya2_KeisyoSuu As Integer
         Dim Rensya3_Mojisuu, Rensya3_SeiSuu, Rensya3_MeiSuu, Rensya3_KeisyoSuu As Integer
-        Dim IkouSuu, KatagakiSuu As Integer
-        Dim D51, E21, D21, E31, D31, D41, E41 As Integer
-        Dim JotaiMojiW, JotaiMojiH, JotaiMojiH_Sakidasi, JotaiMojiH_Mado2 As Integer
-        Dim JotaiMojiW_Hosei_Mado11, JotaiMojiW_Hosei_Sakidasi1, JotaiMojiW_Hosei_Mado2 As Integer
-        Dim JotaiMojiHimmar1, JotaiMojiHimmar_Sakidasi1, JotaiMojiHimmar2 As Integer
-        Dim KatagakiMojiDaiki, Midasisisa As Integer
+        Dim BusyoSuu, KatagakiSuu As Integer
+        Dim NameGyou, MaxSei, MaxMei, MaxKeisyo, MaxMoji, MaxMoji1, MaxMojiK As Integer
+        Dim Bairitu, SizeA1, SizeA2, SizeA3 As Integer
+        Dim SizeB1, SizeB2, SizeB3 As Integer
+        Dim NameSize, NameSize1, BusyoSize As Integer
+        Dim KatagakiMojiDaiki, NameHaba As Integer
 
         ' Columns 2, 6 to 8 and 10 to 13 are read with CStr, so they must hold strings, not
         ' DBNull. Columns 14 to 16 are read with CBool and flag the three joint names.
-        Mojisuu = CStr(NewDRow1(2)).Length
+        Mojisuu = CStr(CardRow(2)).Length
         ' An empty honorific still reserves one cell, and a one-character honorific reserves two.
         ' This keeps the honorific space from collapsing.
-        If CStr(NewDRow1(10)) = "" Then
+        If CStr(CardRow(10)) = "" Then
             KeisyoSuu = 1
-        ElseIf CStr(NewDRow1(10)).Length = 1 Then
+        ElseIf CStr(CardRow(10)).Length = 1 Then
             KeisyoSuu = 2
         Else
-            KeisyoSuu = CStr(NewDRow1(10)).Length
+            KeisyoSuu = CStr(CardRow(10)).Length
         End If
 
         ' SeiSuu becomes the surname length including the full-width space that follows it. The
-        ' name is split this way only when Kaisyamei is "名前". A company name is treated as one
+        ' name is split this way only when NameType is "名前". A company name is treated as one
         ' run, with both counts 0.
-        SeiSuu = CStr(NewDRow1(2)).IndexOf("　")
-        If Kaisyamei = "名前" AndAlso SeiSuu <> -1 Then
+        SeiSuu = CStr(CardRow(2)).IndexOf("　")
+        If NameType = "名前" AndAlso SeiSuu <> -1 Then
             SeiSuu = SeiSuu + 1
             MeiSuu = Mojisuu - SeiSuu
         Else
@@ -383,10 +383,10 @@ Partial Public Class Form1
             MeiSuu = 0
         End If
 
-        Rensya1_Mojisuu = CStr(NewDRow1(6)).Length
-        Rensya1_SeiSuu = CStr(NewDRow1(6)).IndexOf("　")
-        If CBool(NewDRow1(14)) Then
-            Rensya1_KeisyoSuu = CStr(NewDRow1(11)).Length
+        Rensya1_Mojisuu = CStr(CardRow(6)).Length
+        Rensya1_SeiSuu = CStr(CardRow(6)).IndexOf("　")
+        If CBool(CardRow(14)) Then
+            Rensya1_KeisyoSuu = CStr(CardRow(11)).Length
             ' A joint name without a full-width space is taken as given name only. Its surname
             ' count borrows the main name's, so after padding its given name starts in the same
             ' cell as the main given name.
@@ -403,10 +403,10 @@ Partial Public Class Form1
             Rensya1_KeisyoSuu = 0
         End If
 
-        Rensya2_Mojisuu = CStr(NewDRow1(7)).Length
-        Rensya2_SeiSuu = CStr(NewDRow1(7)).IndexOf("　")
-        If CBool(NewDRow1(15)) Then
-            Rensya2_KeisyoSuu = CStr(NewDRow1(12)).Length
+        Rensya2_Mojisuu = CStr(CardRow(7)).Length
+        Rensya2_SeiSuu = CStr(CardRow(7)).IndexOf("　")
+        If CBool(CardRow(15)) Then
+            Rensya2_KeisyoSuu = CStr(CardRow(12)).Length
             If Rensya2_SeiSuu = -1 Then
                 Rensya2_SeiSuu = SeiSuu
                 Rensya2_MeiSuu = Rensya2_Mojisuu
@@ -420,10 +420,10 @@ Partial Public Class Form1
             Rensya2_KeisyoSuu = 0
         End If
 
-        Rensya3_Mojisuu = CStr(NewDRow1(8)).Length
-        Rensya3_SeiSuu = CStr(NewDRow1(8)).IndexOf("　")
-        If CBool(NewDRow1(16)) Then
-            Rensya3_KeisyoSuu = CStr(NewDRow1(13)).Length
+        Rensya3_Mojisuu = CStr(CardRow(8)).Length
+        Rensya3_SeiSuu = CStr(CardRow(8)).IndexOf("　")
+        If CBool(CardRow(16)) Then
+            Rensya3_KeisyoSuu = CStr(CardRow(13)).Length
             If Rensya3_SeiSuu = -1 Then
                 Rensya3_SeiSuu = SeiSuu
                 Rensya3_MeiSuu = Rensya3_Mojisuu
@@ -437,79 +437,79 @@ Partial Public Class Form1
             Rensya3_KeisyoSuu = 0
         End If
 
-        IkouSuu = Ikou.Length
+        BusyoSuu = Busyo.Length
         KatagakiSuu = Katagaki.Length
-        ' D51 counts the name columns or lines: one per joint name flagged in columns 14 to 16.
-        ' The third joint name counts only for "名前". A "会社名" entry with an Ikou text gets one
+        ' NameGyou counts the name columns or lines: one per joint name flagged in columns 14 to 16.
+        ' The third joint name counts only for "名前". A "会社名" entry with a Busyo text gets one
         ' more.
-        D51 = IIf(CBool(NewDRow1(14)), 1, 0)
-        If CBool(NewDRow1(15)) Then D51 = D51 + 1
-        If CBool(NewDRow1(16)) AndAlso Kaisyamei = "名前" Then D51 = D51 + 1
-        If Kaisyamei = "会社名" AndAlso Ikou.Length > 0 Then D51 = D51 + 1
-        ' Both branches add one, so D51 is at least 1 from here on, whatever column 1 holds.
-        D51 = IIf(CBool(NewDRow1(1)), D51 + 1, D51 + 1)
-        E21 = 0 : D21 = 0 : D31 = 0 : D41 = 0 : E41 = 0 : E31 = 0
-        ' E21 is the longest surname and D21 the longest given name over all shown names. E31 is
-        ' the longest honorific. Padding every name to E21 + D21 lines up surnames and given names
+        NameGyou = IIf(CBool(CardRow(14)), 1, 0)
+        If CBool(CardRow(15)) Then NameGyou = NameGyou + 1
+        If CBool(CardRow(16)) AndAlso NameType = "名前" Then NameGyou = NameGyou + 1
+        If NameType = "会社名" AndAlso Busyo.Length > 0 Then NameGyou = NameGyou + 1
+        ' Both branches add one, so NameGyou is at least 1 from here on, whatever column 1 holds.
+        NameGyou = IIf(CBool(CardRow(1)), NameGyou + 1, NameGyou + 1)
+        MaxSei = 0 : MaxMei = 0 : MaxMoji = 0 : MaxMoji1 = 0 : MaxMojiK = 0 : MaxKeisyo = 0
+        ' MaxSei is the longest surname and MaxMei the longest given name over all shown names. MaxKeisyo is
+        ' the longest honorific. Padding every name to MaxSei + MaxMei lines up surnames and given names
         ' across columns.
-        E21 = Max(SeiSuu, Rensya1_SeiSuu) '1行目の大きい方
-        E21 = Max(E21, Rensya2_SeiSuu)
-        E21 = Max(E21, Rensya3_SeiSuu)
-        D21 = Max(MeiSuu, Rensya1_MeiSuu) '2行目の大きい方
-        D21 = Max(D21, Rensya2_MeiSuu)
-        D21 = Max(D21, Rensya3_MeiSuu)
-        E31 = Max(KeisyoSuu, Rensya1_KeisyoSuu)
-        E31 = Max(E31, Rensya2_KeisyoSuu)
-        E31 = Max(E31, Rensya3_KeisyoSuu)
-        D31 = E21 + D21 + E31
+        MaxSei = Max(SeiSuu, Rensya1_SeiSuu) '1行目の大きい方
+        MaxSei = Max(MaxSei, Rensya2_SeiSuu)
+        MaxSei = Max(MaxSei, Rensya3_SeiSuu)
+        MaxMei = Max(MeiSuu, Rensya1_MeiSuu) '2行目の大きい方
+        MaxMei = Max(MaxMei, Rensya2_MeiSuu)
+        MaxMei = Max(MaxMei, Rensya3_MeiSuu)
+        MaxKeisyo = Max(KeisyoSuu, Rensya1_KeisyoSuu)
+        MaxKeisyo = Max(MaxKeisyo, Rensya2_KeisyoSuu)
+        MaxKeisyo = Max(MaxKeisyo, Rensya3_KeisyoSuu)
+        MaxMoji = MaxSei + MaxMei + MaxKeisyo
         ' More than 60 cells stops the method here. The 速達 image, the envelope text and the postal
         ' code are already drawn; the name, address and sender are not.
-        If D31 > 60 Then Pab.Dispose() : Exit Sub
+        If MaxMoji > 60 Then CardGraphics.Dispose() : Exit Sub
         ' With a single name line, the cell count is raised to cover the whole name plus
         ' honorific, including names with no full-width space.
-        If D31 < Mojisuu + KeisyoSuu AndAlso D51 = 1 Then D31 = Mojisuu + KeisyoSuu
-        D41 = IIf(D31 < Mojisuu, Mojisuu, D31)
-        E41 = IIf(D31 < IkouSuu, IkouSuu, D31)
-        ' Stored as Integer, so the scale rounds half to even. Example: Tokki3 = 150 gives 2, and
+        If MaxMoji < Mojisuu + KeisyoSuu AndAlso NameGyou = 1 Then MaxMoji = Mojisuu + KeisyoSuu
+        MaxMoji1 = IIf(MaxMoji < Mojisuu, Mojisuu, MaxMoji)
+        MaxMojiK = IIf(MaxMoji < BusyoSuu, BusyoSuu, MaxMoji)
+        ' Stored as Integer, so the scale rounds half to even. Example: ShortSide = 150 gives 2, and
         ' 250 also gives 2. IIf evaluates both arms, but division by 100 cannot fail.
-        JotaiMojiW = IIf(Tokki3 < 100, 1, Tokki3 / 100)
+        Bairitu = IIf(ShortSide < 100, 1, ShortSide / 100)
 
         If TateYoko = 1 Then
-            ' D31, D41 and E41 are all at least 1, because KeisyoSuu is at least 1, so these
-            ' divisions cannot divide by zero. Example: a 400-unit span, D31 = 10 and JotaiMojiW =
+            ' MaxMoji, MaxMoji1 and MaxMojiK are all at least 1, because KeisyoSuu is at least 1, so these
+            ' divisions cannot divide by zero. Example: a 400-unit span, MaxMoji = 10 and Bairitu =
             ' 1 give 400 * 0.775 / 10 * 0.5 = 15.5, stored as 16.
-            JotaiMojiH = (Atena_Y2 - Atena_Y1) * 0.775 / D31 * 0.5 * JotaiMojiW
-            JotaiMojiH_Sakidasi = (Atena_Y2 - Atena_Y1) * 0.775 / D41 * 0.5 * JotaiMojiW
-            JotaiMojiH_Mado2 = (Atena_Y2 - Atena_Y1) * 0.775 / E41 * 0.5 * JotaiMojiW
+            SizeA1 = (Atena_Y2 - Atena_Y1) * 0.775 / MaxMoji * 0.5 * Bairitu
+            SizeA2 = (Atena_Y2 - Atena_Y1) * 0.775 / MaxMoji1 * 0.5 * Bairitu
+            SizeA3 = (Atena_Y2 - Atena_Y1) * 0.775 / MaxMojiK * 0.5 * Bairitu
         ElseIf TateYoko = 2 Or TateYoko = 3 Then
-            JotaiMojiH = (Atena_X2 - Atena_X1) * 0.775 / D31 * 0.5 * JotaiMojiW
-            JotaiMojiH_Sakidasi = (Atena_X2 - Atena_X1) * 0.775 / D41 * 0.5 * JotaiMojiW
-            JotaiMojiH_Mado2 = (Atena_X2 - Atena_X1) * 0.775 / E41 * 0.5 * JotaiMojiW
+            SizeA1 = (Atena_X2 - Atena_X1) * 0.775 / MaxMoji * 0.5 * Bairitu
+            SizeA2 = (Atena_X2 - Atena_X1) * 0.775 / MaxMoji1 * 0.5 * Bairitu
+            SizeA3 = (Atena_X2 - Atena_X1) * 0.775 / MaxMojiK * 0.5 * Bairitu
         End If
 
-        ' This caps the font size by column count. Example: D51 = 2, Tokki3 = 100 and JotaiMojiW =
+        ' This caps the font size by column count. Example: NameGyou = 2, ShortSide = 100 and Bairitu =
         ' 1 give (23 - 4) * 1 * 1 = 19. The three caps use the same formula and differ only in the
         ' value they are compared with.
-        JotaiMojiW_Hosei_Mado11 = (23 - D51 * 2) * (Tokki3 * 0.01) * JotaiMojiW
-        JotaiMojiW_Hosei_Sakidasi1 = (23 - D51 * 2) * (Tokki3 * 0.01) * JotaiMojiW
-        JotaiMojiW_Hosei_Mado2 = (23 - D51 * 2) * (Tokki3 * 0.01) * JotaiMojiW
+        SizeB1 = (23 - NameGyou * 2) * (ShortSide * 0.01) * Bairitu
+        SizeB2 = (23 - NameGyou * 2) * (ShortSide * 0.01) * Bairitu
+        SizeB3 = (23 - NameGyou * 2) * (ShortSide * 0.01) * Bairitu
         ' The name font size is the smaller of the span-based size and the column cap.
-        JotaiMojiHimmar1 = IIf(JotaiMojiH < JotaiMojiW_Hosei_Mado11, JotaiMojiH, JotaiMojiW_Hosei_Mado11)
-        JotaiMojiHimmar_Sakidasi1 = IIf(JotaiMojiH_Sakidasi < JotaiMojiW_Hosei_Sakidasi1, JotaiMojiH_Sakidasi, JotaiMojiW_Hosei_Sakidasi1)
-        JotaiMojiHimmar2 = IIf(JotaiMojiH_Mado2 < JotaiMojiW_Hosei_Mado2, JotaiMojiH_Mado2, JotaiMojiW_Hosei_Mado2)
+        NameSize = IIf(SizeA1 < SizeB1, SizeA1, SizeB1)
+        NameSize1 = IIf(SizeA2 < SizeB2, SizeA2, SizeB2)
+        BusyoSize = IIf(SizeA3 < SizeB3, SizeA3, SizeB3)
 
         KatagakiMojiDaiki = 7
         ' This is the width of one name column. Example: a font size of 16 gives 28.
-        Midasisisa = JotaiMojiHimmar1 * 1.75
+        NameHaba = NameSize * 1.75
 
-        Dim DillystFont As Font
-        DillystFont = New Font(ComboBox10.Text, JotaiMojiHimmar1)
-        If CheckBox19.Checked = True Then DillystFont = New Font(ComboBox10.Text, JotaiMojiHimmar1, FontStyle.Bold)
+        Dim NameFont As Font
+        NameFont = New Font(ComboBox10.Text, NameSize)
+        If CheckBox19.Checked = True Then NameFont = New Font(ComboBox10.Text, NameSize, FontStyle.Bold)
 
         Dim sFormatNamae As New StringFormat
         Dim Sei_Kugiri As Integer
         Dim Mado2_Daikei As Rectangle
-        Sei_Kugiri = CStr(NewDRow1(2)).IndexOf("　")
+        Sei_Kugiri = CStr(CardRow(2)).IndexOf("　")
 
         If TateYoko = 1 Then
             sFormatNamae.FormatFlags = StringFormatFlags.DirectionRightToLeft Or StringFormatFlags.DirectionVertical
@@ -517,15 +517,15 @@ Partial Public Class Form1
             sFormatNamae.LineAlignment = StringAlignment.Near
             ' This area is painted white before any name, honorific or title is drawn. It must
             ' stay ahead of those draws, or it covers them.
-            Mado2_Daikei = New Rectangle((Atena_X1 + 10) * 0.775 - Tokki3 * 0.54 * JotaiMojiW, (Atena_Y1 + 10) * 0.775 * 0.8, Tokki3 * 0.54 * 2 * JotaiMojiW, (Atena_Y2 - Atena_Y1) * 0.85)
+            Mado2_Daikei = New Rectangle((Atena_X1 + 10) * 0.775 - ShortSide * 0.54 * Bairitu, (Atena_Y1 + 10) * 0.775 * 0.8, ShortSide * 0.54 * 2 * Bairitu, (Atena_Y2 - Atena_Y1) * 0.85)
         ElseIf TateYoko = 2 Or TateYoko = 3 Then
             sFormatNamae.Alignment = StringAlignment.Center
             sFormatNamae.LineAlignment = StringAlignment.Near
-            Mado2_Daikei = New Rectangle((Atena_X1 + 10) * 0.775 * 0.8 - 10, (Atena_Y1 + 10) * 0.775, (Atena_X2 - Atena_X1) * 0.85, Tokki3 * 0.54 * 2 * JotaiMojiW)
+            Mado2_Daikei = New Rectangle((Atena_X1 + 10) * 0.775 * 0.8 - 10, (Atena_Y1 + 10) * 0.775, (Atena_X2 - Atena_X1) * 0.85, ShortSide * 0.54 * 2 * Bairitu)
         End If
 
-        Pab.FillRectangle(Brushes.White, Mado2_Daikei)
-        If CheckBox8.Checked = True Then Pab.DrawRectangle(Pens.Red, Mado2_Daikei)
+        CardGraphics.FillRectangle(Brushes.White, Mado2_Daikei)
+        If CheckBox8.Checked = True Then CardGraphics.DrawRectangle(Pens.Red, Mado2_Daikei)
 
         '敬称
         Dim Keisyo1, Keisyo2, Keisyo3, Keisyo4 As String
@@ -534,98 +534,98 @@ Partial Public Class Form1
 
         ' With several lines and a main name that has no full-width space, or with a "会社名" entry,
         ' the first line gets no honorific.
-        If Sei_Kugiri = -1 AndAlso D51 > 1 Then
+        If Sei_Kugiri = -1 AndAlso NameGyou > 1 Then
             Keisyo1 = ""
-        ElseIf Kaisyamei = "会社名" AndAlso D51 > 1 Then
+        ElseIf NameType = "会社名" AndAlso NameGyou > 1 Then
             Keisyo1 = ""
         Else
-            Keisyo1 = CStr(NewDRow1(10))
+            Keisyo1 = CStr(CardRow(10))
         End If
         If TateYoko = 1 Then
-            ' Honorifics sit at the end of the span, in a slot JotaiMojiHimmar1 * E31 * 2.1 long.
-            ' Name cells are sized to stop before that slot. The column shift Midasisisa / 2 *
-            ' (D51 - 1) centres the group of D51 columns on the name position.
-            Keisyo1_Rec = New Rectangle((Atena_X2 + 10) * 0.775 - Midasisisa / 2 + Midasisisa / 2 * (D51 - 1), (Atena_Y2 + 10) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1, Midasisisa, JotaiMojiHimmar1 * E31 * 2.1)
+            ' Honorifics sit at the end of the span, in a slot NameSize * MaxKeisyo * 2.1 long.
+            ' Name cells are sized to stop before that slot. The column shift NameHaba / 2 *
+            ' (NameGyou - 1) centres the group of NameGyou columns on the name position.
+            Keisyo1_Rec = New Rectangle((Atena_X2 + 10) * 0.775 - NameHaba / 2 + NameHaba / 2 * (NameGyou - 1), (Atena_Y2 + 10) * 0.775 - NameSize * MaxKeisyo * 2.1, NameHaba, NameSize * MaxKeisyo * 2.1)
         ElseIf TateYoko = 2 Or TateYoko = 3 Then
-            Keisyo1_Rec = New Rectangle((Atena_X2 + 10) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1, (Atena_Y2 + 10) * 0.775, JotaiMojiHimmar1 * E31 * 2.1, Midasisisa)
+            Keisyo1_Rec = New Rectangle((Atena_X2 + 10) * 0.775 - NameSize * MaxKeisyo * 2.1, (Atena_Y2 + 10) * 0.775, NameSize * MaxKeisyo * 2.1, NameHaba)
         End If
-        Pab.DrawString(Keisyo1, DillystFont, Brushes.Black, Keisyo1_Rec, sFormatNamae)
+        CardGraphics.DrawString(Keisyo1, NameFont, Brushes.Black, Keisyo1_Rec, sFormatNamae)
 
-        ' For "会社名" with an Ikou text, the second line is the Ikou. It takes the main honorific,
+        ' For "会社名" with a Busyo text, the second line is the Busyo. It takes the main honorific,
         ' which is drawn only when neither column 14 nor column 15 is flagged.
-        If Kaisyamei = "名前" OrElse Ikou.Length = 0 Then
-            If CBool(NewDRow1(14)) Then
-                Keisyo2 = CStr(NewDRow1(11))
+        If NameType = "名前" OrElse Busyo.Length = 0 Then
+            If CBool(CardRow(14)) Then
+                Keisyo2 = CStr(CardRow(11))
                 If TateYoko = 1 Then
-                    Keisyo2_Rec = New Rectangle((Atena_X2 + 10) * 0.775 - Midasisisa + Midasisisa / 2 * (D51 - 2), (Atena_Y2 + 10) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1, Midasisisa, JotaiMojiHimmar1 * E31 * 2.1)
+                    Keisyo2_Rec = New Rectangle((Atena_X2 + 10) * 0.775 - NameHaba + NameHaba / 2 * (NameGyou - 2), (Atena_Y2 + 10) * 0.775 - NameSize * MaxKeisyo * 2.1, NameHaba, NameSize * MaxKeisyo * 2.1)
                 ElseIf TateYoko = 2 Or TateYoko = 3 Then
-                    Keisyo2_Rec = New Rectangle((Atena_X2 + 10) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1, (Atena_Y2 + 10) * 0.775 + Midasisisa, JotaiMojiHimmar1 * E31 * 2.1, Midasisisa)
+                    Keisyo2_Rec = New Rectangle((Atena_X2 + 10) * 0.775 - NameSize * MaxKeisyo * 2.1, (Atena_Y2 + 10) * 0.775 + NameHaba, NameSize * MaxKeisyo * 2.1, NameHaba)
                 End If
-                Pab.DrawString(Keisyo2, DillystFont, Brushes.Black, Keisyo2_Rec, sFormatNamae)
+                CardGraphics.DrawString(Keisyo2, NameFont, Brushes.Black, Keisyo2_Rec, sFormatNamae)
             End If
-        ElseIf Kaisyamei = "会社名" AndAlso Ikou.Length > 0 Then
-            Keisyo2 = CStr(NewDRow1(10))
+        ElseIf NameType = "会社名" AndAlso Busyo.Length > 0 Then
+            Keisyo2 = CStr(CardRow(10))
             If TateYoko = 1 Then
-                Keisyo2_Rec = New Rectangle((Atena_X2 + 10) * 0.775 - Midasisisa + Midasisisa / 2 * (D51 - 2), (Atena_Y2 + 10) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1, Midasisisa, JotaiMojiHimmar1 * E31 * 2.1)
+                Keisyo2_Rec = New Rectangle((Atena_X2 + 10) * 0.775 - NameHaba + NameHaba / 2 * (NameGyou - 2), (Atena_Y2 + 10) * 0.775 - NameSize * MaxKeisyo * 2.1, NameHaba, NameSize * MaxKeisyo * 2.1)
             ElseIf TateYoko = 2 Or TateYoko = 3 Then
-                Keisyo2_Rec = New Rectangle((Atena_X2 + 10) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1, (Atena_Y2 + 10) * 0.775 + Midasisisa, JotaiMojiHimmar1 * E31 * 2.1, Midasisisa)
+                Keisyo2_Rec = New Rectangle((Atena_X2 + 10) * 0.775 - NameSize * MaxKeisyo * 2.1, (Atena_Y2 + 10) * 0.775 + NameHaba, NameSize * MaxKeisyo * 2.1, NameHaba)
             End If
-            If Not CBool(NewDRow1(14)) AndAlso Not CBool(NewDRow1(15)) Then Pab.DrawString(Keisyo2, DillystFont, Brushes.Black, Keisyo2_Rec, sFormatNamae)
+            If Not CBool(CardRow(14)) AndAlso Not CBool(CardRow(15)) Then CardGraphics.DrawString(Keisyo2, NameFont, Brushes.Black, Keisyo2_Rec, sFormatNamae)
         End If
 
         ' P_status gives the column offset of the third line. It is 3 when the first joint name is
         ' shown and 2 when it is not.
-        P_status = IIf(CBool(NewDRow1(14)), 3, 2)
-        If Kaisyamei = "名前" OrElse Ikou.Length = 0 Then
-            If CBool(NewDRow1(15)) Then
-                Keisyo3 = CStr(NewDRow1(12))
-                If D51 = 3 Then
+        P_status = IIf(CBool(CardRow(14)), 3, 2)
+        If NameType = "名前" OrElse Busyo.Length = 0 Then
+            If CBool(CardRow(15)) Then
+                Keisyo3 = CStr(CardRow(12))
+                If NameGyou = 3 Then
                     If TateYoko = 1 Then
-                        Keisyo3_Rec = New Rectangle((Atena_X2 + 10) * 0.775 + Midasisisa / 2 * 3 - Midasisisa * P_status, (Atena_Y2 + 10) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1, Midasisisa, JotaiMojiHimmar1 * E31 * 2.1)
+                        Keisyo3_Rec = New Rectangle((Atena_X2 + 10) * 0.775 + NameHaba / 2 * 3 - NameHaba * P_status, (Atena_Y2 + 10) * 0.775 - NameSize * MaxKeisyo * 2.1, NameHaba, NameSize * MaxKeisyo * 2.1)
                     ElseIf TateYoko = 2 Or TateYoko = 3 Then
-                        Keisyo3_Rec = New Rectangle((Atena_X2 + 10) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1, (Atena_Y2 + 10) * 0.775 + Midasisisa * (P_status - 1), JotaiMojiHimmar1 * E31 * 2.1, Midasisisa)
+                        Keisyo3_Rec = New Rectangle((Atena_X2 + 10) * 0.775 - NameSize * MaxKeisyo * 2.1, (Atena_Y2 + 10) * 0.775 + NameHaba * (P_status - 1), NameSize * MaxKeisyo * 2.1, NameHaba)
                     End If
                 ElseIf TateYoko = 1 Then
-                    Keisyo3_Rec = New Rectangle((Atena_X2 + 10) * 0.775 - Midasisisa, (Atena_Y2 + 10) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1, Midasisisa, JotaiMojiHimmar1 * E31 * 2.1)
+                    Keisyo3_Rec = New Rectangle((Atena_X2 + 10) * 0.775 - NameHaba, (Atena_Y2 + 10) * 0.775 - NameSize * MaxKeisyo * 2.1, NameHaba, NameSize * MaxKeisyo * 2.1)
                 ElseIf TateYoko = 2 Or TateYoko = 3 Then
-                    Keisyo3_Rec = New Rectangle((Atena_X2 + 10) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1, (Atena_Y2 + 10) * 0.775 + Midasisisa * (P_status - 1), JotaiMojiHimmar1 * E31 * 2.1, Midasisisa)
+                    Keisyo3_Rec = New Rectangle((Atena_X2 + 10) * 0.775 - NameSize * MaxKeisyo * 2.1, (Atena_Y2 + 10) * 0.775 + NameHaba * (P_status - 1), NameSize * MaxKeisyo * 2.1, NameHaba)
                 End If
-                Pab.DrawString(Keisyo3, DillystFont, Brushes.Black, Keisyo3_Rec, sFormatNamae)
+                CardGraphics.DrawString(Keisyo3, NameFont, Brushes.Black, Keisyo3_Rec, sFormatNamae)
             End If
-        ElseIf Kaisyamei = "会社名" AndAlso Ikou.Length > 0 AndAlso CBool(NewDRow1(14)) Then
-            Keisyo3 = CStr(NewDRow1(11))
-            If D51 = 3 Then
+        ElseIf NameType = "会社名" AndAlso Busyo.Length > 0 AndAlso CBool(CardRow(14)) Then
+            Keisyo3 = CStr(CardRow(11))
+            If NameGyou = 3 Then
                 If TateYoko = 1 Then
-                    Keisyo3_Rec = New Rectangle((Atena_X2 + 10) * 0.775 + Midasisisa / 2 * 3 - Midasisisa * P_status, (Atena_Y2 + 10) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1, Midasisisa, JotaiMojiHimmar1 * E31 * 2.1)
+                    Keisyo3_Rec = New Rectangle((Atena_X2 + 10) * 0.775 + NameHaba / 2 * 3 - NameHaba * P_status, (Atena_Y2 + 10) * 0.775 - NameSize * MaxKeisyo * 2.1, NameHaba, NameSize * MaxKeisyo * 2.1)
                 ElseIf TateYoko = 2 Or TateYoko = 3 Then
-                    Keisyo3_Rec = New Rectangle((Atena_X2 + 10) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1, (Atena_Y2 + 10) * 0.775 + Midasisisa * (P_status - 1), JotaiMojiHimmar1 * E31 * 2.1, Midasisisa)
+                    Keisyo3_Rec = New Rectangle((Atena_X2 + 10) * 0.775 - NameSize * MaxKeisyo * 2.1, (Atena_Y2 + 10) * 0.775 + NameHaba * (P_status - 1), NameSize * MaxKeisyo * 2.1, NameHaba)
                 End If
             ElseIf TateYoko = 1 Then
-                Keisyo3_Rec = New Rectangle((Atena_X2 + 10) * 0.775 - Midasisisa, (Atena_Y2 + 10) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1, Midasisisa, JotaiMojiHimmar1 * E31 * 2.1)
+                Keisyo3_Rec = New Rectangle((Atena_X2 + 10) * 0.775 - NameHaba, (Atena_Y2 + 10) * 0.775 - NameSize * MaxKeisyo * 2.1, NameHaba, NameSize * MaxKeisyo * 2.1)
             ElseIf TateYoko = 2 Or TateYoko = 3 Then
-                Keisyo3_Rec = New Rectangle((Atena_X2 + 10) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1, (Atena_Y2 + 10) * 0.775 + Midasisisa * (P_status - 1), JotaiMojiHimmar1 * E31 * 2.1, Midasisisa)
+                Keisyo3_Rec = New Rectangle((Atena_X2 + 10) * 0.775 - NameSize * MaxKeisyo * 2.1, (Atena_Y2 + 10) * 0.775 + NameHaba * (P_status - 1), NameSize * MaxKeisyo * 2.1, NameHaba)
             End If
-            Pab.DrawString(Keisyo3, DillystFont, Brushes.Black, Keisyo3_Rec, sFormatNamae)
+            CardGraphics.DrawString(Keisyo3, NameFont, Brushes.Black, Keisyo3_Rec, sFormatNamae)
         End If
 
-        If Kaisyamei = "名前" Then
-            If CBool(NewDRow1(16)) Then
-                Keisyo4 = CStr(NewDRow1(13))
+        If NameType = "名前" Then
+            If CBool(CardRow(16)) Then
+                Keisyo4 = CStr(CardRow(13))
                 If TateYoko = 1 Then
-                    Keisyo4_Rec = New Rectangle((Atena_X2 + 10) * 0.775 - Midasisisa / 2 * D51, (Atena_Y2 + 10) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1, Midasisisa, JotaiMojiHimmar1 * E31 * 2.1)
+                    Keisyo4_Rec = New Rectangle((Atena_X2 + 10) * 0.775 - NameHaba / 2 * NameGyou, (Atena_Y2 + 10) * 0.775 - NameSize * MaxKeisyo * 2.1, NameHaba, NameSize * MaxKeisyo * 2.1)
                 ElseIf TateYoko = 2 Or TateYoko = 3 Then
-                    Keisyo4_Rec = New Rectangle((Atena_X2 + 10) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1, (Atena_Y2 + 10) * 0.775 + Midasisisa * (D51 - 1), JotaiMojiHimmar1 * E31 * 2.1, Midasisisa)
+                    Keisyo4_Rec = New Rectangle((Atena_X2 + 10) * 0.775 - NameSize * MaxKeisyo * 2.1, (Atena_Y2 + 10) * 0.775 + NameHaba * (NameGyou - 1), NameSize * MaxKeisyo * 2.1, NameHaba)
                 End If
-                Pab.DrawString(Keisyo4, DillystFont, Brushes.Black, Keisyo4_Rec, sFormatNamae)
+                CardGraphics.DrawString(Keisyo4, NameFont, Brushes.Black, Keisyo4_Rec, sFormatNamae)
             End If
-        ElseIf Kaisyamei = "会社名" AndAlso Ikou.Length > 0 AndAlso CBool(NewDRow1(15)) Then
-            Keisyo4 = CStr(NewDRow1(12))
+        ElseIf NameType = "会社名" AndAlso Busyo.Length > 0 AndAlso CBool(CardRow(15)) Then
+            Keisyo4 = CStr(CardRow(12))
             If TateYoko = 1 Then
-                Keisyo4_Rec = New Rectangle((Atena_X2 + 10) * 0.775 - Midasisisa / 2 * D51, (Atena_Y2 + 10) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1, Midasisisa, JotaiMojiHimmar1 * E31 * 2.1)
+                Keisyo4_Rec = New Rectangle((Atena_X2 + 10) * 0.775 - NameHaba / 2 * NameGyou, (Atena_Y2 + 10) * 0.775 - NameSize * MaxKeisyo * 2.1, NameHaba, NameSize * MaxKeisyo * 2.1)
             ElseIf TateYoko = 2 Or TateYoko = 3 Then
-                Keisyo4_Rec = New Rectangle((Atena_X2 + 10) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1, (Atena_Y2 + 10) * 0.775 + Midasisisa * (D51 - 1), JotaiMojiHimmar1 * E31 * 2.1, Midasisisa)
+                Keisyo4_Rec = New Rectangle((Atena_X2 + 10) * 0.775 - NameSize * MaxKeisyo * 2.1, (Atena_Y2 + 10) * 0.775 + NameHaba * (NameGyou - 1), NameSize * MaxKeisyo * 2.1, NameHaba)
             End If
-            Pab.DrawString(Keisyo4, DillystFont, Brushes.Black, Keisyo4_Rec, sFormatNamae)
+            CardGraphics.DrawString(Keisyo4, NameFont, Brushes.Black, Keisyo4_Rec, sFormatNamae)
         End If
 
         '姓と名をそろえる
@@ -636,75 +636,75 @@ Partial Public Class Form1
         Dim Rensya3_Sei, Rensya3_Sei_Pad, Rensya3_Mei, Rensya3_Mei_Pad As String
 
         ' A company name, or a name without a full-width space, is drawn unpadded and unsplit.
-        If Kaisyamei = "会社名" OrElse Sei_Kugiri = -1 Then
-            Namae_Sei_Pad = CStr(NewDRow1(2))
+        If NameType = "会社名" OrElse Sei_Kugiri = -1 Then
+            Namae_Sei_Pad = CStr(CardRow(2))
             Namae_Mei_Pad = ""
         Else
-            ' The surname part keeps its trailing full-width space. PadRight(E21) and
-            ' PadRight(D21) then make the string exactly E21 + D21 long.
-            Namae_Sei = CStr(NewDRow1(2)).Substring(0, SeiSuu)
-            Namae_Sei_Pad = Namae_Sei.PadRight(E21)
-            Namae_Mei = CStr(NewDRow1(2)).Substring(SeiSuu, Mojisuu - SeiSuu)
-            Namae_Mei_Pad = Namae_Mei.PadRight(D21)
+            ' The surname part keeps its trailing full-width space. PadRight(MaxSei) and
+            ' PadRight(MaxMei) then make the string exactly MaxSei + MaxMei long.
+            Namae_Sei = CStr(CardRow(2)).Substring(0, SeiSuu)
+            Namae_Sei_Pad = Namae_Sei.PadRight(MaxSei)
+            Namae_Mei = CStr(CardRow(2)).Substring(SeiSuu, Mojisuu - SeiSuu)
+            Namae_Mei_Pad = Namae_Mei.PadRight(MaxMei)
         End If
-        If CBool(NewDRow1(14)) Then
-            Rensya1_Kugiri = CStr(NewDRow1(6)).IndexOf("　")
+        If CBool(CardRow(14)) Then
+            Rensya1_Kugiri = CStr(CardRow(6)).IndexOf("　")
             If Rensya1_Kugiri = -1 Then
                 Rensya1_Sei = ""
-                Rensya1_Sei_Pad = Rensya1_Sei.PadRight(E21)
-                Rensya1_Mei = CStr(NewDRow1(6))
-                Rensya1_Mei_Pad = Rensya1_Mei.PadRight(D21)
+                Rensya1_Sei_Pad = Rensya1_Sei.PadRight(MaxSei)
+                Rensya1_Mei = CStr(CardRow(6))
+                Rensya1_Mei_Pad = Rensya1_Mei.PadRight(MaxMei)
             Else
-                Rensya1_Sei = CStr(NewDRow1(6)).Substring(0, Rensya1_SeiSuu)
-                Rensya1_Sei_Pad = Rensya1_Sei.PadRight(E21)
-                Rensya1_Mei = CStr(NewDRow1(6)).Substring(Rensya1_SeiSuu, Rensya1_Mojisuu - Rensya1_SeiSuu)
-                Rensya1_Mei_Pad = Rensya1_Mei.PadRight(D21)
+                Rensya1_Sei = CStr(CardRow(6)).Substring(0, Rensya1_SeiSuu)
+                Rensya1_Sei_Pad = Rensya1_Sei.PadRight(MaxSei)
+                Rensya1_Mei = CStr(CardRow(6)).Substring(Rensya1_SeiSuu, Rensya1_Mojisuu - Rensya1_SeiSuu)
+                Rensya1_Mei_Pad = Rensya1_Mei.PadRight(MaxMei)
             End If
         Else
             Rensya1_Sei_Pad = ""
             Rensya1_Mei_Pad = ""
         End If
-        If CBool(NewDRow1(15)) Then
-            Rensya2_Kugiri = CStr(NewDRow1(7)).IndexOf("　")
+        If CBool(CardRow(15)) Then
+            Rensya2_Kugiri = CStr(CardRow(7)).IndexOf("　")
             If Rensya2_Kugiri = -1 Then
                 Rensya2_Sei = ""
-                Rensya2_Sei_Pad = Rensya2_Sei.PadRight(E21)
-                Rensya2_Mei = CStr(NewDRow1(7))
-                Rensya2_Mei_Pad = Rensya2_Mei.PadRight(D21)
+                Rensya2_Sei_Pad = Rensya2_Sei.PadRight(MaxSei)
+                Rensya2_Mei = CStr(CardRow(7))
+                Rensya2_Mei_Pad = Rensya2_Mei.PadRight(MaxMei)
             Else
-                Rensya2_Sei = CStr(NewDRow1(7)).Substring(0, Rensya2_SeiSuu)
-                Rensya2_Sei_Pad = Rensya2_Sei.PadRight(E21)
-                Rensya2_Mei = CStr(NewDRow1(7)).Substring(Rensya2_SeiSuu, Rensya2_Mojisuu - Rensya2_SeiSuu)
-                Rensya2_Mei_Pad = Rensya2_Mei.PadRight(D21)
+                Rensya2_Sei = CStr(CardRow(7)).Substring(0, Rensya2_SeiSuu)
+                Rensya2_Sei_Pad = Rensya2_Sei.PadRight(MaxSei)
+                Rensya2_Mei = CStr(CardRow(7)).Substring(Rensya2_SeiSuu, Rensya2_Mojisuu - Rensya2_SeiSuu)
+                Rensya2_Mei_Pad = Rensya2_Mei.PadRight(MaxMei)
             End If
         Else
             Rensya2_Sei_Pad = ""
             Rensya2_Mei_Pad = ""
         End If
-        If CBool(NewDRow1(16)) Then
-            Rensya3_Kugiri = CStr(NewDRow1(8)).IndexOf("　")
+        If CBool(CardRow(16)) Then
+            Rensya3_Kugiri = CStr(CardRow(8)).IndexOf("　")
             If Rensya3_Kugiri = -1 Then
                 Rensya3_Sei = ""
-                Rensya3_Sei_Pad = Rensya3_Sei.PadRight(E21)
-                Rensya3_Mei = CStr(NewDRow1(8))
-                Rensya3_Mei_Pad = Rensya3_Mei.PadRight(D21)
+                Rensya3_Sei_Pad = Rensya3_Sei.PadRight(MaxSei)
+                Rensya3_Mei = CStr(CardRow(8))
+                Rensya3_Mei_Pad = Rensya3_Mei.PadRight(MaxMei)
             Else
-                Rensya3_Sei = CStr(NewDRow1(8)).Substring(0, Rensya3_SeiSuu)
-                Rensya3_Sei_Pad = Rensya3_Sei.PadRight(E21)
-                Rensya3_Mei = CStr(NewDRow1(8)).Substring(Rensya3_SeiSuu, Rensya3_Mojisuu - Rensya3_SeiSuu)
-                Rensya3_Mei_Pad = Rensya3_Mei.PadRight(D21)
+                Rensya3_Sei = CStr(CardRow(8)).Substring(0, Rensya3_SeiSuu)
+                Rensya3_Sei_Pad = Rensya3_Sei.PadRight(MaxSei)
+                Rensya3_Mei = CStr(CardRow(8)).Substring(Rensya3_SeiSuu, Rensya3_Mojisuu - Rensya3_SeiSuu)
+                Rensya3_Mei_Pad = Rensya3_Mei.PadRight(MaxMei)
             End If
         Else
             Rensya3_Sei_Pad = ""
             Rensya3_Mei_Pad = ""
         End If
 
-        Dim Bunkatu_moji1, Bunkatu_moji2, Bunkatu_moji3, Bunkatu_moji4, Ikou_Moji, Katagaki_Moji As String
+        Dim Bunkatu_moji1, Bunkatu_moji2, Bunkatu_moji3, Bunkatu_moji4, Busyo_Moji, Katagaki_Moji As String
         Bunkatu_moji1 = ""
         Bunkatu_moji2 = ""
         Bunkatu_moji3 = ""
         Bunkatu_moji4 = ""
-        Ikou_Moji = ""
+        Busyo_Moji = ""
         Katagaki_Moji = ""
         ' Only vertical layouts pass through Henkan. Every string indexed below must still have at
         ' least Ryou characters afterwards, because each loop takes one character per cell.
@@ -713,14 +713,14 @@ Partial Public Class Form1
             Bunkatu_moji2 = Henkan(Rensya1_Sei_Pad & Rensya1_Mei_Pad)
             Bunkatu_moji3 = Henkan(Rensya2_Sei_Pad & Rensya2_Mei_Pad)
             Bunkatu_moji4 = Henkan(Rensya3_Sei_Pad & Rensya3_Mei_Pad)
-            Ikou_Moji = Henkan(Ikou)
+            Busyo_Moji = Henkan(Busyo)
             Katagaki_Moji = Henkan(Katagaki)
         ElseIf TateYoko = 2 Or TateYoko = 3 Then
             Bunkatu_moji1 = Namae_Sei_Pad & Namae_Mei_Pad
             Bunkatu_moji2 = Rensya1_Sei_Pad & Rensya1_Mei_Pad
             Bunkatu_moji3 = Rensya2_Sei_Pad & Rensya2_Mei_Pad
             Bunkatu_moji4 = Rensya3_Sei_Pad & Rensya3_Mei_Pad
-            Ikou_Moji = Ikou
+            Busyo_Moji = Busyo
             Katagaki_Moji = Katagaki
         End If
 
@@ -751,65 +751,65 @@ Partial Public Class Form1
         Dim Sikaku As Integer
         Sikaku = KatagakiSuu
         ' A title is drawn only for "会社名" with a non-empty Katagaki and at least one of columns 14
-        ' or 15 flagged. Its column depends on D51 and on whether an Ikou line exists. With any
-        ' other D51 the title is not drawn.
-        If Kaisyamei = "会社名" AndAlso Katagaki.Length > 0 Then
-            If D51 = 2 Then
-                If CBool(NewDRow1(14)) OrElse CBool(NewDRow1(15)) Then
+        ' or 15 flagged. Its column depends on NameGyou and on whether a Busyo line exists. With any
+        ' other NameGyou the title is not drawn.
+        If NameType = "会社名" AndAlso Katagaki.Length > 0 Then
+            If NameGyou = 2 Then
+                If CBool(CardRow(14)) OrElse CBool(CardRow(15)) Then
                     If TateYoko = 1 Then
                         For i = 1 To Sikaku
                             ' One character per 13 px cell. Moving every cell back by KatagakiSuu
                             ' units starts longer titles slightly earlier.
-                            DaigakiMojiRec = New Rectangle((Atena_X1 + 10) * 0.775 - Midasisisa / 2 - 6, Atena_Y1 * 0.775 + KatagakiMojiDaiki * 1.4 * (i - 1) - KatagakiSuu, 13, KatagakiMojiDaiki * 1.4)
-                            Pab.DrawString(Katagaki_Moji.Substring(i - 1, 1), DaigakiMojiFont, Brushes.Black, DaigakiMojiRec, sFormatGomiFirst)
+                            DaigakiMojiRec = New Rectangle((Atena_X1 + 10) * 0.775 - NameHaba / 2 - 6, Atena_Y1 * 0.775 + KatagakiMojiDaiki * 1.4 * (i - 1) - KatagakiSuu, 13, KatagakiMojiDaiki * 1.4)
+                            CardGraphics.DrawString(Katagaki_Moji.Substring(i - 1, 1), DaigakiMojiFont, Brushes.Black, DaigakiMojiRec, sFormatGomiFirst)
                         Next
 
                     ElseIf TateYoko > 1 Then
                         For i = 1 To Sikaku
-                            DaigakiMojiRec = New Rectangle(Atena_X1 * 0.775 + KatagakiMojiDaiki * 1.4 * (i - 1) - KatagakiSuu, (Atena_Y1 + 10) * 0.775 + Midasisisa, KatagakiMojiDaiki * 1.4, Midasisisa)
-                            Pab.DrawString(Katagaki_Moji.Substring(i - 1, 1), DaigakiMojiFont, Brushes.Black, DaigakiMojiRec, sFormatGomiFirst)
+                            DaigakiMojiRec = New Rectangle(Atena_X1 * 0.775 + KatagakiMojiDaiki * 1.4 * (i - 1) - KatagakiSuu, (Atena_Y1 + 10) * 0.775 + NameHaba, KatagakiMojiDaiki * 1.4, NameHaba)
+                            CardGraphics.DrawString(Katagaki_Moji.Substring(i - 1, 1), DaigakiMojiFont, Brushes.Black, DaigakiMojiRec, sFormatGomiFirst)
                         Next
                     End If
                 End If
-            ElseIf D51 = 3 Then
-                If CBool(NewDRow1(14)) Or CBool(NewDRow1(15)) Then
-                    If Ikou.Length > 0 Then
+            ElseIf NameGyou = 3 Then
+                If CBool(CardRow(14)) Or CBool(CardRow(15)) Then
+                    If Busyo.Length > 0 Then
                         If TateYoko = 1 Then
                             For i = 1 To Sikaku
-                                DaigakiMojiRec = New Rectangle((Atena_X1 + 10) * 0.775 - Midasisisa - 6, Atena_Y1 * 0.775 + KatagakiMojiDaiki * 1.4 * (i - 1) - KatagakiSuu, 13, KatagakiMojiDaiki * 1.4)
-                                Pab.DrawString(Katagaki_Moji.Substring(i - 1, 1), DaigakiMojiFont, Brushes.Black, DaigakiMojiRec, sFormatGomiFirst)
+                                DaigakiMojiRec = New Rectangle((Atena_X1 + 10) * 0.775 - NameHaba - 6, Atena_Y1 * 0.775 + KatagakiMojiDaiki * 1.4 * (i - 1) - KatagakiSuu, 13, KatagakiMojiDaiki * 1.4)
+                                CardGraphics.DrawString(Katagaki_Moji.Substring(i - 1, 1), DaigakiMojiFont, Brushes.Black, DaigakiMojiRec, sFormatGomiFirst)
                             Next
                         ElseIf TateYoko > 1 Then
                             For i = 1 To Sikaku
-                                DaigakiMojiRec = New Rectangle(Atena_X1 * 0.775 + KatagakiMojiDaiki * 1.4 * (i - 1) - KatagakiSuu, (Atena_Y1 + 10) * 0.775 + Midasisisa * 2, KatagakiMojiDaiki * 1.4, Midasisisa)
-                                Pab.DrawString(Katagaki_Moji.Substring(i - 1, 1), DaigakiMojiFont, Brushes.Black, DaigakiMojiRec, sFormatGomiFirst)
+                                DaigakiMojiRec = New Rectangle(Atena_X1 * 0.775 + KatagakiMojiDaiki * 1.4 * (i - 1) - KatagakiSuu, (Atena_Y1 + 10) * 0.775 + NameHaba * 2, KatagakiMojiDaiki * 1.4, NameHaba)
+                                CardGraphics.DrawString(Katagaki_Moji.Substring(i - 1, 1), DaigakiMojiFont, Brushes.Black, DaigakiMojiRec, sFormatGomiFirst)
                             Next
                         End If
-                    ElseIf Ikou.Length = 0 Then
+                    ElseIf Busyo.Length = 0 Then
                         If TateYoko = 1 Then
                             For i = 1 To Sikaku
                                 DaigakiMojiRec = New Rectangle((Atena_X1 + 10) * 0.775 - 6, Atena_Y1 * 0.775 + KatagakiMojiDaiki * 1.4 * (i - 1) - KatagakiSuu, 13, KatagakiMojiDaiki * 1.4)
-                                Pab.DrawString(Katagaki_Moji.Substring(i - 1, 1), DaigakiMojiFont, Brushes.Black, DaigakiMojiRec, sFormatGomiFirst)
+                                CardGraphics.DrawString(Katagaki_Moji.Substring(i - 1, 1), DaigakiMojiFont, Brushes.Black, DaigakiMojiRec, sFormatGomiFirst)
                             Next
                         ElseIf TateYoko > 1 Then
                             For i = 1 To Sikaku
-                                DaigakiMojiRec = New Rectangle(Atena_X1 * 0.775 + KatagakiMojiDaiki * 1.4 * (i - 1) - KatagakiSuu, (Atena_Y1 + 10) * 0.775 + Midasisisa * (P_status - 2), KatagakiMojiDaiki * 1.4, Midasisisa)
-                                Pab.DrawString(Katagaki_Moji.Substring(i - 1, 1), DaigakiMojiFont, Brushes.Black, DaigakiMojiRec, sFormatGomiFirst)
+                                DaigakiMojiRec = New Rectangle(Atena_X1 * 0.775 + KatagakiMojiDaiki * 1.4 * (i - 1) - KatagakiSuu, (Atena_Y1 + 10) * 0.775 + NameHaba * (P_status - 2), KatagakiMojiDaiki * 1.4, NameHaba)
+                                CardGraphics.DrawString(Katagaki_Moji.Substring(i - 1, 1), DaigakiMojiFont, Brushes.Black, DaigakiMojiRec, sFormatGomiFirst)
                             Next
                         End If
                     End If
                 End If
-            ElseIf D51 = 4 Then
-                If CBool(NewDRow1(14)) OrElse CBool(NewDRow1(15)) Then
+            ElseIf NameGyou = 4 Then
+                If CBool(CardRow(14)) OrElse CBool(CardRow(15)) Then
                     If TateYoko = 1 Then
                         For i = 1 To Sikaku
-                            DaigakiMojiRec = New Rectangle((Atena_X1 + 10) * 0.775 - Midasisisa / 2 - 6, Atena_Y1 * 0.775 + KatagakiMojiDaiki * 1.4 * (i - 1) - KatagakiSuu, 13, KatagakiMojiDaiki * 1.4)
-                            Pab.DrawString(Katagaki_Moji.Substring(i - 1, 1), DaigakiMojiFont, Brushes.Black, DaigakiMojiRec, sFormatGomiFirst)
+                            DaigakiMojiRec = New Rectangle((Atena_X1 + 10) * 0.775 - NameHaba / 2 - 6, Atena_Y1 * 0.775 + KatagakiMojiDaiki * 1.4 * (i - 1) - KatagakiSuu, 13, KatagakiMojiDaiki * 1.4)
+                            CardGraphics.DrawString(Katagaki_Moji.Substring(i - 1, 1), DaigakiMojiFont, Brushes.Black, DaigakiMojiRec, sFormatGomiFirst)
                         Next
                     ElseIf TateYoko > 1 Then
                         For i = 1 To Sikaku
-                            DaigakiMojiRec = New Rectangle(Atena_X1 * 0.775 + KatagakiMojiDaiki * 1.4 * (i - 1) - KatagakiSuu, (Atena_Y1 + 10) * 0.775 + Midasisisa * (P_status - 1), KatagakiMojiDaiki * 1.4, Midasisisa)
-                            Pab.DrawString(Katagaki_Moji.Substring(i - 1, 1), DaigakiMojiFont, Brushes.Black, DaigakiMojiRec, sFormatGomiFirst)
+                            DaigakiMojiRec = New Rectangle(Atena_X1 * 0.775 + KatagakiMojiDaiki * 1.4 * (i - 1) - KatagakiSuu, (Atena_Y1 + 10) * 0.775 + NameHaba * (P_status - 1), KatagakiMojiDaiki * 1.4, NameHaba)
+                            CardGraphics.DrawString(Katagaki_Moji.Substring(i - 1, 1), DaigakiMojiFont, Brushes.Black, DaigakiMojiRec, sFormatGomiFirst)
                         Next
                     End If
                 End If
@@ -820,11 +820,11 @@ Partial Public Class Form1
             Katagaki_Zurasi = 0
         End If
 
-        ' Ryou and Jn are the padded row length E21 + D21. Every row loop below draws exactly that
+        ' Ryou and Jn are the padded row length MaxSei + MaxMei. Every row loop below draws exactly that
         ' many cells.
         Dim Ryou, Jn As Integer
-        Ryou = E21 + D21
-        Jn = E21 + D21
+        Ryou = MaxSei + MaxMei
+        Jn = MaxSei + MaxMei
 
         '1行目
         Dim Namae_Suu, Namae_Suu2 As Integer
@@ -832,39 +832,39 @@ Partial Public Class Form1
         Dim KaisyaMojiFont As Font
         Dim Kugiri_Zure, Kugiri_Zure2 As Integer
 
-        If Sei_Kugiri = -1 OrElse Kaisyamei = "会社名" Then
-            If D51 = 1 Then
+        If Sei_Kugiri = -1 OrElse NameType = "会社名" Then
+            If NameGyou = 1 Then
                 Namae_Suu = Mojisuu
                 If TateYoko = 1 Then
                     For i = 1 To Namae_Suu
                         ' A single line spreads its Mojisuu characters evenly over the span minus
                         ' the honorific slot. Example: a 310-unit span, a 40-unit slot and 9
                         ' characters give 30-unit cells.
-                        mado2_Rec_dillenyst = New Rectangle((Atena_X1 + 10) * 0.775 - Midasisisa / 2, (Atena_Y1 + 10) * 0.775 + ((Atena_Y2 - Atena_Y1) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1) / Namae_Suu * (i - 1), Midasisisa, ((Atena_Y2 - Atena_Y1) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1) / Namae_Suu)
-                        Pab.DrawString(Bunkatu_moji1.Substring(i - 1, 1), DillystFont, Brushes.Black, mado2_Rec_dillenyst, sFormatNamae)
+                        mado2_Rec_dillenyst = New Rectangle((Atena_X1 + 10) * 0.775 - NameHaba / 2, (Atena_Y1 + 10) * 0.775 + ((Atena_Y2 - Atena_Y1) * 0.775 - NameSize * MaxKeisyo * 2.1) / Namae_Suu * (i - 1), NameHaba, ((Atena_Y2 - Atena_Y1) * 0.775 - NameSize * MaxKeisyo * 2.1) / Namae_Suu)
+                        CardGraphics.DrawString(Bunkatu_moji1.Substring(i - 1, 1), NameFont, Brushes.Black, mado2_Rec_dillenyst, sFormatNamae)
                     Next
                 ElseIf TateYoko = 2 Or TateYoko = 3 Then
                     For i = 1 To Namae_Suu
-                        mado2_Rec_dillenyst = New Rectangle((Atena_X1 + 10) * 0.775 + ((Atena_X2 - Atena_X1) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1) / Namae_Suu * (i - 1), (Atena_Y1 + 10) * 0.775, ((Atena_X2 - Atena_X1) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1) / Namae_Suu, Midasisisa)
-                        Pab.DrawString(Bunkatu_moji1.Substring(i - 1, 1), DillystFont, Brushes.Black, mado2_Rec_dillenyst, sFormatNamae)
+                        mado2_Rec_dillenyst = New Rectangle((Atena_X1 + 10) * 0.775 + ((Atena_X2 - Atena_X1) * 0.775 - NameSize * MaxKeisyo * 2.1) / Namae_Suu * (i - 1), (Atena_Y1 + 10) * 0.775, ((Atena_X2 - Atena_X1) * 0.775 - NameSize * MaxKeisyo * 2.1) / Namae_Suu, NameHaba)
+                        CardGraphics.DrawString(Bunkatu_moji1.Substring(i - 1, 1), NameFont, Brushes.Black, mado2_Rec_dillenyst, sFormatNamae)
                     Next
                 End If
-            ElseIf D51 > 1 Then
+            ElseIf NameGyou > 1 Then
                 Namae_Suu2 = Mojisuu
                 ' A company name on a multi-line layout uses 80 % of the font size and 80 % of the
                 ' span. Starting at i - 1.5 moves the first cell back half a cell.
-                JotaiMojiHimmar_Sakidasi1 = JotaiMojiHimmar_Sakidasi1 * 0.8
-                KaisyaMojiFont = New Font(ComboBox10.Text, JotaiMojiHimmar_Sakidasi1)
-                If CheckBox19.Checked = True Then KaisyaMojiFont = New Font(ComboBox10.Text, JotaiMojiHimmar_Sakidasi1, FontStyle.Bold)
+                NameSize1 = NameSize1 * 0.8
+                KaisyaMojiFont = New Font(ComboBox10.Text, NameSize1)
+                If CheckBox19.Checked = True Then KaisyaMojiFont = New Font(ComboBox10.Text, NameSize1, FontStyle.Bold)
                 If TateYoko = 1 Then
                     For i = 1 To Namae_Suu2
-                        mado2_Rec_dillenyst = New Rectangle((Atena_X1 + 10) * 0.775 - Midasisisa / 2 + Midasisisa / 2 * (D51 - 1), (Atena_Y1 + 10) * 0.775 + ((Atena_Y2 - Atena_Y1) * 0.775 * 0.8 - JotaiMojiHimmar_Sakidasi1 * E31 * 2.1) / Namae_Suu2 * (i - 1.5), Midasisisa, ((Atena_Y2 - Atena_Y1) * 0.775 * 0.8 - JotaiMojiHimmar_Sakidasi1 * E31 * 2.1) / Namae_Suu2)
-                        Pab.DrawString(Bunkatu_moji1.Substring(i - 1, 1), KaisyaMojiFont, Brushes.Black, mado2_Rec_dillenyst, sFormatNamae)
+                        mado2_Rec_dillenyst = New Rectangle((Atena_X1 + 10) * 0.775 - NameHaba / 2 + NameHaba / 2 * (NameGyou - 1), (Atena_Y1 + 10) * 0.775 + ((Atena_Y2 - Atena_Y1) * 0.775 * 0.8 - NameSize1 * MaxKeisyo * 2.1) / Namae_Suu2 * (i - 1.5), NameHaba, ((Atena_Y2 - Atena_Y1) * 0.775 * 0.8 - NameSize1 * MaxKeisyo * 2.1) / Namae_Suu2)
+                        CardGraphics.DrawString(Bunkatu_moji1.Substring(i - 1, 1), KaisyaMojiFont, Brushes.Black, mado2_Rec_dillenyst, sFormatNamae)
                     Next
                 ElseIf TateYoko = 2 Or TateYoko = 3 Then
                     For i = 1 To Namae_Suu2
-                        mado2_Rec_dillenyst = New Rectangle((Atena_X1 + 10) * 0.775 + ((Atena_X2 - Atena_X1) * 0.775 * 0.8 - JotaiMojiHimmar_Sakidasi1 * E31 * 2.1) / Namae_Suu2 * (i - 1.5), (Atena_Y1 + 10) * 0.775, ((Atena_X2 - Atena_X1) * 0.775 * 0.8 - JotaiMojiHimmar_Sakidasi1 * E31 * 2.1) / Namae_Suu2, Midasisisa)
-                        Pab.DrawString(Bunkatu_moji1.Substring(i - 1, 1), KaisyaMojiFont, Brushes.Black, mado2_Rec_dillenyst, sFormatNamae)
+                        mado2_Rec_dillenyst = New Rectangle((Atena_X1 + 10) * 0.775 + ((Atena_X2 - Atena_X1) * 0.775 * 0.8 - NameSize1 * MaxKeisyo * 2.1) / Namae_Suu2 * (i - 1.5), (Atena_Y1 + 10) * 0.775, ((Atena_X2 - Atena_X1) * 0.775 * 0.8 - NameSize1 * MaxKeisyo * 2.1) / Namae_Suu2, NameHaba)
+                        CardGraphics.DrawString(Bunkatu_moji1.Substring(i - 1, 1), KaisyaMojiFont, Brushes.Black, mado2_Rec_dillenyst, sFormatNamae)
                     Next
                 End If
             End If
@@ -875,104 +875,104 @@ Partial Public Class Form1
                 ' half a cell. Jn cells of 2u minus that u fill the span exactly. Example: span
                 ' 300 and Jn = 5 give u = 33.3 and cells of 66.7. Jn = 0 would make the divisor
                 ' -1.
-                Kugiri_Zure = IIf(i <= E21, 0, ((Atena_Y2 - Atena_Y1) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1) / (Jn * 2 - 1))
-                mado2_Rec_dillenyst = New Rectangle((Atena_X1 + 10) * 0.775 - Midasisisa / 2 + Midasisisa / 2 * (D51 - 1), (Atena_Y1 + 10) * 0.775 + ((Atena_Y2 - Atena_Y1) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1) / (Jn * 2 - 1) * 2 * (i - 1) - Kugiri_Zure, Midasisisa, ((Atena_Y2 - Atena_Y1) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1) / (Jn * 2 - 1) * 2)
-                Pab.DrawString(Bunkatu_moji1.Substring(i - 1, 1), DillystFont, Brushes.Black, mado2_Rec_dillenyst, sFormatNamae)
+                Kugiri_Zure = IIf(i <= MaxSei, 0, ((Atena_Y2 - Atena_Y1) * 0.775 - NameSize * MaxKeisyo * 2.1) / (Jn * 2 - 1))
+                mado2_Rec_dillenyst = New Rectangle((Atena_X1 + 10) * 0.775 - NameHaba / 2 + NameHaba / 2 * (NameGyou - 1), (Atena_Y1 + 10) * 0.775 + ((Atena_Y2 - Atena_Y1) * 0.775 - NameSize * MaxKeisyo * 2.1) / (Jn * 2 - 1) * 2 * (i - 1) - Kugiri_Zure, NameHaba, ((Atena_Y2 - Atena_Y1) * 0.775 - NameSize * MaxKeisyo * 2.1) / (Jn * 2 - 1) * 2)
+                CardGraphics.DrawString(Bunkatu_moji1.Substring(i - 1, 1), NameFont, Brushes.Black, mado2_Rec_dillenyst, sFormatNamae)
             Next
         ElseIf TateYoko = 2 Or TateYoko = 3 Then
             For i = 1 To Ryou
-                Kugiri_Zure = IIf(i <= E21, 0, ((Atena_X2 - Atena_X1) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1) / (Jn * 2 - 1))
-                mado2_Rec_dillenyst = New Rectangle((Atena_X1 + 10) * 0.775 + ((Atena_X2 - Atena_X1) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1) / (Jn * 2 - 1) * 2 * (i - 1) - Kugiri_Zure, (Atena_Y1 + 10) * 0.775, ((Atena_X2 - Atena_X1) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1) / (Jn * 2 - 1) * 2, Midasisisa)
-                Pab.DrawString(Bunkatu_moji1.Substring(i - 1, 1), DillystFont, Brushes.Black, mado2_Rec_dillenyst, sFormatNamae)
+                Kugiri_Zure = IIf(i <= MaxSei, 0, ((Atena_X2 - Atena_X1) * 0.775 - NameSize * MaxKeisyo * 2.1) / (Jn * 2 - 1))
+                mado2_Rec_dillenyst = New Rectangle((Atena_X1 + 10) * 0.775 + ((Atena_X2 - Atena_X1) * 0.775 - NameSize * MaxKeisyo * 2.1) / (Jn * 2 - 1) * 2 * (i - 1) - Kugiri_Zure, (Atena_Y1 + 10) * 0.775, ((Atena_X2 - Atena_X1) * 0.775 - NameSize * MaxKeisyo * 2.1) / (Jn * 2 - 1) * 2, NameHaba)
+                CardGraphics.DrawString(Bunkatu_moji1.Substring(i - 1, 1), NameFont, Brushes.Black, mado2_Rec_dillenyst, sFormatNamae)
             Next
         End If
 
         '2行目
         Dim Heiretu2行目_Rec, Heiretu3行目_Rec, Heiretu4行目_Rec As Rectangle
-        Dim Ikou_Font1, Ikou_Font2 As Font
-        Dim IkouSuu2, IkouSuu3 As Integer
+        Dim Busyo_Font1, Busyo_Font2 As Font
+        Dim BusyoSuu2, BusyoSuu3 As Integer
 
         If TateYoko = 1 Then
-            If Kaisyamei = "名前" OrElse Ikou.Length = 0 Then
-                If CBool(NewDRow1(14)) Then
+            If NameType = "名前" OrElse Busyo.Length = 0 Then
+                If CBool(CardRow(14)) Then
                     For i = 1 To Ryou
                         ' When neither the main name nor the first joint name has a full-width
                         ' space, nothing moves back. Instead the span is shortened by one u, so
                         ' the cells still end at the same place.
                         If Sei_Kugiri = -1 AndAlso Rensya1_Kugiri = -1 Then
                             Kugiri_Zure = 0
-                            Kugiri_Zure2 = ((Atena_Y2 - Atena_Y1) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1) / (Jn * 2 - 1)
-                        ElseIf i <= E21 Then
+                            Kugiri_Zure2 = ((Atena_Y2 - Atena_Y1) * 0.775 - NameSize * MaxKeisyo * 2.1) / (Jn * 2 - 1)
+                        ElseIf i <= MaxSei Then
                             Kugiri_Zure = 0
                             Kugiri_Zure2 = 0
                         Else
-                            Kugiri_Zure = ((Atena_Y2 - Atena_Y1) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1) / (Jn * 2 - 1)
+                            Kugiri_Zure = ((Atena_Y2 - Atena_Y1) * 0.775 - NameSize * MaxKeisyo * 2.1) / (Jn * 2 - 1)
                             Kugiri_Zure2 = 0
                         End If
                         ' Joint-name lines start Katagaki_Zurasi further along and lose that much
                         ' span, so they clear the title drawn beside them.
-                        Heiretu2行目_Rec = New Rectangle((Atena_X1 + 10) * 0.775 - Midasisisa + Midasisisa / 2 * (D51 - 2), (Atena_Y1 + Katagaki_Zurasi + 10) * 0.775 + ((Atena_Y2 - Atena_Y1 - Katagaki_Zurasi) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1 - Kugiri_Zure2) / (Jn * 2 - 1) * 2 * (i - 1) - Kugiri_Zure, Midasisisa, ((Atena_Y2 - Atena_Y1 - Katagaki_Zurasi) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1) / (Jn * 2 - 1) * 2)
-                        Pab.DrawString(Bunkatu_moji2.Substring(i - 1, 1), DillystFont, Brushes.Black, Heiretu2行目_Rec, sFormatNamae)
+                        Heiretu2行目_Rec = New Rectangle((Atena_X1 + 10) * 0.775 - NameHaba + NameHaba / 2 * (NameGyou - 2), (Atena_Y1 + Katagaki_Zurasi + 10) * 0.775 + ((Atena_Y2 - Atena_Y1 - Katagaki_Zurasi) * 0.775 - NameSize * MaxKeisyo * 2.1 - Kugiri_Zure2) / (Jn * 2 - 1) * 2 * (i - 1) - Kugiri_Zure, NameHaba, ((Atena_Y2 - Atena_Y1 - Katagaki_Zurasi) * 0.775 - NameSize * MaxKeisyo * 2.1) / (Jn * 2 - 1) * 2)
+                        CardGraphics.DrawString(Bunkatu_moji2.Substring(i - 1, 1), NameFont, Brushes.Black, Heiretu2行目_Rec, sFormatNamae)
                     Next
                 End If
-            ElseIf Kaisyamei = "会社名" AndAlso Ikou.Length > 0 Then
-                Ikou_Font1 = New Font(ComboBox10.Text, CInt(JotaiMojiHimmar2 * 0.8))
-                Ikou_Font2 = New Font(ComboBox10.Text, JotaiMojiHimmar2)
-                If CheckBox19.Checked = True Then Ikou_Font1 = New Font(ComboBox10.Text, CInt(JotaiMojiHimmar2 * 0.8), FontStyle.Bold)
-                If CheckBox19.Checked = True Then Ikou_Font2 = New Font(ComboBox10.Text, JotaiMojiHimmar2, FontStyle.Bold)
-                IkouSuu2 = IkouSuu
-                ' A one-character Ikou is treated as two, so the divisor 2 * IkouSuu2 - 1 is at
+            ElseIf NameType = "会社名" AndAlso Busyo.Length > 0 Then
+                Busyo_Font1 = New Font(ComboBox10.Text, CInt(BusyoSize * 0.8))
+                Busyo_Font2 = New Font(ComboBox10.Text, BusyoSize)
+                If CheckBox19.Checked = True Then Busyo_Font1 = New Font(ComboBox10.Text, CInt(BusyoSize * 0.8), FontStyle.Bold)
+                If CheckBox19.Checked = True Then Busyo_Font2 = New Font(ComboBox10.Text, BusyoSize, FontStyle.Bold)
+                BusyoSuu2 = BusyoSuu
+                ' A one-character Busyo is treated as two, so the divisor 2 * BusyoSuu2 - 1 is at
                 ' least 3.
-                If IkouSuu2 < 2 Then IkouSuu2 = 2
-                IkouSuu3 = Ikou.Length
-                For i = 1 To IkouSuu3
-                    Kugiri_Zure2 = ((Atena_Y2 - Atena_Y1) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1) / (IkouSuu2 * 2 - 1)
-                    ' When joint names follow, the Ikou is drawn smaller and over 80 % of the
+                If BusyoSuu2 < 2 Then BusyoSuu2 = 2
+                BusyoSuu3 = Busyo.Length
+                For i = 1 To BusyoSuu3
+                    Kugiri_Zure2 = ((Atena_Y2 - Atena_Y1) * 0.775 - NameSize * MaxKeisyo * 2.1) / (BusyoSuu2 * 2 - 1)
+                    ' When joint names follow, the Busyo is drawn smaller and over 80 % of the
                     ' span. Otherwise it uses the full name size and the whole span, with no
                     ' offset.
-                    If CBool(NewDRow1(14)) OrElse CBool(NewDRow1(15)) Then
-                        Heiretu2行目_Rec = New Rectangle((Atena_X1 + 10) * 0.775 - Midasisisa + Midasisisa / 2 * (D51 - 2), (Atena_Y1 + 10) * 0.775 + ((Atena_Y2 - Atena_Y1) * 0.775 * 0.8 - JotaiMojiHimmar2 * E31 * 2.1) / IkouSuu3 * (i - 1.5) + Kugiri_Zure2, Midasisisa, ((Atena_Y2 - Atena_Y1) * 0.775 * 0.8 - JotaiMojiHimmar2 * E31 * 2.1) / IkouSuu3)
-                        Pab.DrawString(Ikou.Substring(i - 1, 1), Ikou_Font1, Brushes.Black, Heiretu2行目_Rec, sFormatNamae)
+                    If CBool(CardRow(14)) OrElse CBool(CardRow(15)) Then
+                        Heiretu2行目_Rec = New Rectangle((Atena_X1 + 10) * 0.775 - NameHaba + NameHaba / 2 * (NameGyou - 2), (Atena_Y1 + 10) * 0.775 + ((Atena_Y2 - Atena_Y1) * 0.775 * 0.8 - BusyoSize * MaxKeisyo * 2.1) / BusyoSuu3 * (i - 1.5) + Kugiri_Zure2, NameHaba, ((Atena_Y2 - Atena_Y1) * 0.775 * 0.8 - BusyoSize * MaxKeisyo * 2.1) / BusyoSuu3)
+                        CardGraphics.DrawString(Busyo.Substring(i - 1, 1), Busyo_Font1, Brushes.Black, Heiretu2行目_Rec, sFormatNamae)
                     Else
-                        Heiretu2行目_Rec = New Rectangle((Atena_X1 + 10) * 0.775 - Midasisisa + Midasisisa / 2 * (D51 - 2), (Atena_Y1 + 10) * 0.775 + ((Atena_Y2 - Atena_Y1) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1) / IkouSuu3 * (i - 1), Midasisisa, ((Atena_Y2 - Atena_Y1) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1) / IkouSuu3)
-                        Pab.DrawString(Ikou.Substring(i - 1, 1), Ikou_Font2, Brushes.Black, Heiretu2行目_Rec, sFormatNamae)
+                        Heiretu2行目_Rec = New Rectangle((Atena_X1 + 10) * 0.775 - NameHaba + NameHaba / 2 * (NameGyou - 2), (Atena_Y1 + 10) * 0.775 + ((Atena_Y2 - Atena_Y1) * 0.775 - NameSize * MaxKeisyo * 2.1) / BusyoSuu3 * (i - 1), NameHaba, ((Atena_Y2 - Atena_Y1) * 0.775 - NameSize * MaxKeisyo * 2.1) / BusyoSuu3)
+                        CardGraphics.DrawString(Busyo.Substring(i - 1, 1), Busyo_Font2, Brushes.Black, Heiretu2行目_Rec, sFormatNamae)
                     End If
                 Next
             End If
         ElseIf TateYoko = 2 Or TateYoko = 3 Then
-            If Kaisyamei = "名前" OrElse Ikou.Length = 0 Then
-                If CBool(NewDRow1(14)) Then
+            If NameType = "名前" OrElse Busyo.Length = 0 Then
+                If CBool(CardRow(14)) Then
                     For i = 1 To Ryou
                         If Sei_Kugiri = -1 AndAlso Rensya1_Kugiri = -1 Then
                             Kugiri_Zure = 0
-                            Kugiri_Zure2 = ((Atena_X2 - Atena_X1) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1) / (Jn * 2 - 1)
-                        ElseIf i <= E21 Then
+                            Kugiri_Zure2 = ((Atena_X2 - Atena_X1) * 0.775 - NameSize * MaxKeisyo * 2.1) / (Jn * 2 - 1)
+                        ElseIf i <= MaxSei Then
                             Kugiri_Zure = 0
                             Kugiri_Zure2 = 0
                         Else
-                            Kugiri_Zure = ((Atena_X2 - Atena_X1) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1) / (Jn * 2 - 1)
+                            Kugiri_Zure = ((Atena_X2 - Atena_X1) * 0.775 - NameSize * MaxKeisyo * 2.1) / (Jn * 2 - 1)
                             Kugiri_Zure2 = 0
                         End If
-                        Heiretu2行目_Rec = New Rectangle((Atena_X1 + Katagaki_Zurasi + 10) * 0.775 + ((Atena_X2 - Atena_X1 - Katagaki_Zurasi) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1 - Kugiri_Zure2) / (Jn * 2 - 1) * 2 * (i - 1) - Kugiri_Zure, (Atena_Y1 + 10) * 0.775 + Midasisisa, ((Atena_X2 - Atena_X1 - Katagaki_Zurasi) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1) / (Jn * 2 - 1) * 2, Midasisisa)
-                        Pab.DrawString(Bunkatu_moji2.Substring(i - 1, 1), DillystFont, Brushes.Black, Heiretu2行目_Rec, sFormatNamae)
+                        Heiretu2行目_Rec = New Rectangle((Atena_X1 + Katagaki_Zurasi + 10) * 0.775 + ((Atena_X2 - Atena_X1 - Katagaki_Zurasi) * 0.775 - NameSize * MaxKeisyo * 2.1 - Kugiri_Zure2) / (Jn * 2 - 1) * 2 * (i - 1) - Kugiri_Zure, (Atena_Y1 + 10) * 0.775 + NameHaba, ((Atena_X2 - Atena_X1 - Katagaki_Zurasi) * 0.775 - NameSize * MaxKeisyo * 2.1) / (Jn * 2 - 1) * 2, NameHaba)
+                        CardGraphics.DrawString(Bunkatu_moji2.Substring(i - 1, 1), NameFont, Brushes.Black, Heiretu2行目_Rec, sFormatNamae)
                     Next
                 End If
-            ElseIf Kaisyamei = "会社名" AndAlso Ikou.Length > 0 Then
-                Ikou_Font1 = New Font(ComboBox10.Text, CInt(JotaiMojiHimmar2 * 0.8))
-                Ikou_Font2 = New Font(ComboBox10.Text, JotaiMojiHimmar2)
-                If CheckBox19.Checked = True Then Ikou_Font1 = New Font(ComboBox10.Text, CInt(JotaiMojiHimmar2 * 0.8), FontStyle.Bold)
-                If CheckBox19.Checked = True Then Ikou_Font2 = New Font(ComboBox10.Text, JotaiMojiHimmar2, FontStyle.Bold)
-                IkouSuu2 = IkouSuu
-                If IkouSuu2 < 2 Then IkouSuu2 = 2
-                IkouSuu3 = Ikou.Length
-                For i = 1 To IkouSuu3
-                    Kugiri_Zure2 = ((Atena_X2 - Atena_X1) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1) / (IkouSuu2 * 2 - 1)
-                    If CBool(NewDRow1(14)) OrElse CBool(NewDRow1(15)) Then
-                        Heiretu2行目_Rec = New Rectangle((Atena_X1 + 10) * 0.775 + ((Atena_X2 - Atena_X1) * 0.775 * 0.8 - JotaiMojiHimmar2 * E31 * 2.1) / IkouSuu3 * (i - 1.5) + Kugiri_Zure2, (Atena_Y1 + 10) * 0.775 + Midasisisa, ((Atena_X2 - Atena_X1) * 0.775 * 0.8 - JotaiMojiHimmar2 * E31 * 2.1) / IkouSuu3, Midasisisa)
-                        Pab.DrawString(Ikou.Substring(i - 1, 1), Ikou_Font1, Brushes.Black, Heiretu2行目_Rec, sFormatNamae)
+            ElseIf NameType = "会社名" AndAlso Busyo.Length > 0 Then
+                Busyo_Font1 = New Font(ComboBox10.Text, CInt(BusyoSize * 0.8))
+                Busyo_Font2 = New Font(ComboBox10.Text, BusyoSize)
+                If CheckBox19.Checked = True Then Busyo_Font1 = New Font(ComboBox10.Text, CInt(BusyoSize * 0.8), FontStyle.Bold)
+                If CheckBox19.Checked = True Then Busyo_Font2 = New Font(ComboBox10.Text, BusyoSize, FontStyle.Bold)
+                BusyoSuu2 = BusyoSuu
+                If BusyoSuu2 < 2 Then BusyoSuu2 = 2
+                BusyoSuu3 = Busyo.Length
+                For i = 1 To BusyoSuu3
+                    Kugiri_Zure2 = ((Atena_X2 - Atena_X1) * 0.775 - NameSize * MaxKeisyo * 2.1) / (BusyoSuu2 * 2 - 1)
+                    If CBool(CardRow(14)) OrElse CBool(CardRow(15)) Then
+                        Heiretu2行目_Rec = New Rectangle((Atena_X1 + 10) * 0.775 + ((Atena_X2 - Atena_X1) * 0.775 * 0.8 - BusyoSize * MaxKeisyo * 2.1) / BusyoSuu3 * (i - 1.5) + Kugiri_Zure2, (Atena_Y1 + 10) * 0.775 + NameHaba, ((Atena_X2 - Atena_X1) * 0.775 * 0.8 - BusyoSize * MaxKeisyo * 2.1) / BusyoSuu3, NameHaba)
+                        CardGraphics.DrawString(Busyo.Substring(i - 1, 1), Busyo_Font1, Brushes.Black, Heiretu2行目_Rec, sFormatNamae)
                     Else
-                        Heiretu2行目_Rec = New Rectangle((Atena_X1 + 10) * 0.775 + ((Atena_X2 - Atena_X1) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1) / IkouSuu3 * (i - 1), (Atena_Y1 + 10) * 0.775 + Midasisisa, ((Atena_X2 - Atena_X1) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1) / IkouSuu3, Midasisisa)
-                        Pab.DrawString(Ikou.Substring(i - 1, 1), Ikou_Font2, Brushes.Black, Heiretu2行目_Rec, sFormatNamae)
+                        Heiretu2行目_Rec = New Rectangle((Atena_X1 + 10) * 0.775 + ((Atena_X2 - Atena_X1) * 0.775 - NameSize * MaxKeisyo * 2.1) / BusyoSuu3 * (i - 1), (Atena_Y1 + 10) * 0.775 + NameHaba, ((Atena_X2 - Atena_X1) * 0.775 - NameSize * MaxKeisyo * 2.1) / BusyoSuu3, NameHaba)
+                        CardGraphics.DrawString(Busyo.Substring(i - 1, 1), Busyo_Font2, Brushes.Black, Heiretu2行目_Rec, sFormatNamae)
                     End If
                 Next
             End If
@@ -980,214 +980,214 @@ Partial Public Class Form1
 
         '3行目
         ' For the third and fourth lines the given-name shift is left out when no line has a
-        ' surname part (E21 = 0).
-        If D51 = 3 Then
+        ' surname part (MaxSei = 0).
+        If NameGyou = 3 Then
             ' With three lines the column comes from P_status. With any other count the second
-            ' joint name takes the column one Midasisisa before the name position.
+            ' joint name takes the column one NameHaba before the name position.
             If TateYoko = 1 Then
-                If Kaisyamei = "名前" OrElse Ikou.Length = 0 Then
-                    If CBool(NewDRow1(15)) Then
+                If NameType = "名前" OrElse Busyo.Length = 0 Then
+                    If CBool(CardRow(15)) Then
                         For i = 1 To Ryou
-                            If E21 = 0 Then
+                            If MaxSei = 0 Then
                                 Kugiri_Zure = 0
-                                Kugiri_Zure2 = ((Atena_Y2 - Atena_Y1) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1) / (Jn * 2 - 1)
-                            ElseIf i <= E21 Then
+                                Kugiri_Zure2 = ((Atena_Y2 - Atena_Y1) * 0.775 - NameSize * MaxKeisyo * 2.1) / (Jn * 2 - 1)
+                            ElseIf i <= MaxSei Then
                                 Kugiri_Zure = 0
                                 Kugiri_Zure2 = 0
                             Else
-                                Kugiri_Zure = ((Atena_Y2 - Atena_Y1) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1) / (Jn * 2 - 1)
+                                Kugiri_Zure = ((Atena_Y2 - Atena_Y1) * 0.775 - NameSize * MaxKeisyo * 2.1) / (Jn * 2 - 1)
                                 Kugiri_Zure2 = 0
                             End If
-                            Heiretu3行目_Rec = New Rectangle((Atena_X1 + 10) * 0.775 + Midasisisa / 2 * 3 - Midasisisa * P_status, (Atena_Y1 + Katagaki_Zurasi + 10) * 0.775 + ((Atena_Y2 - Atena_Y1 - Katagaki_Zurasi) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1 - Kugiri_Zure2) / (Jn * 2 - 1) * 2 * (i - 1) - Kugiri_Zure, Midasisisa, ((Atena_Y2 - Atena_Y1 - Katagaki_Zurasi) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1) / (Jn * 2 - 1) * 2)
-                            Pab.DrawString(Bunkatu_moji3.Substring(i - 1, 1), DillystFont, Brushes.Black, Heiretu3行目_Rec, sFormatNamae)
+                            Heiretu3行目_Rec = New Rectangle((Atena_X1 + 10) * 0.775 + NameHaba / 2 * 3 - NameHaba * P_status, (Atena_Y1 + Katagaki_Zurasi + 10) * 0.775 + ((Atena_Y2 - Atena_Y1 - Katagaki_Zurasi) * 0.775 - NameSize * MaxKeisyo * 2.1 - Kugiri_Zure2) / (Jn * 2 - 1) * 2 * (i - 1) - Kugiri_Zure, NameHaba, ((Atena_Y2 - Atena_Y1 - Katagaki_Zurasi) * 0.775 - NameSize * MaxKeisyo * 2.1) / (Jn * 2 - 1) * 2)
+                            CardGraphics.DrawString(Bunkatu_moji3.Substring(i - 1, 1), NameFont, Brushes.Black, Heiretu3行目_Rec, sFormatNamae)
                         Next
                     End If
-                ElseIf Kaisyamei = "会社名" AndAlso Ikou.Length > 0 AndAlso CBool(NewDRow1(14)) Then
+                ElseIf NameType = "会社名" AndAlso Busyo.Length > 0 AndAlso CBool(CardRow(14)) Then
                     For i = 1 To Ryou
                         If Sei_Kugiri = -1 AndAlso Rensya1_Kugiri = -1 Then
                             Kugiri_Zure = 0
-                            Kugiri_Zure2 = ((Atena_Y2 - Atena_Y1) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1) / (Jn * 2 - 1)
-                        ElseIf i <= E21 Then
+                            Kugiri_Zure2 = ((Atena_Y2 - Atena_Y1) * 0.775 - NameSize * MaxKeisyo * 2.1) / (Jn * 2 - 1)
+                        ElseIf i <= MaxSei Then
                             Kugiri_Zure = 0
                             Kugiri_Zure2 = 0
                         Else
-                            Kugiri_Zure = ((Atena_Y2 - Atena_Y1) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1) / (Jn * 2 - 1)
+                            Kugiri_Zure = ((Atena_Y2 - Atena_Y1) * 0.775 - NameSize * MaxKeisyo * 2.1) / (Jn * 2 - 1)
                             Kugiri_Zure2 = 0
                         End If
-                        Heiretu3行目_Rec = New Rectangle((Atena_X1 + 10) * 0.775 + Midasisisa / 2 * 3 - Midasisisa * P_status, (Atena_Y1 + Katagaki_Zurasi + 10) * 0.775 + ((Atena_Y2 - Atena_Y1 - Katagaki_Zurasi) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1 - Kugiri_Zure2) / (Jn * 2 - 1) * 2 * (i - 1) - Kugiri_Zure, Midasisisa, ((Atena_Y2 - Atena_Y1 - Katagaki_Zurasi) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1) / (Jn * 2 - 1) * 2)
-                        Pab.DrawString(Bunkatu_moji2.Substring(i - 1, 1), DillystFont, Brushes.Black, Heiretu3行目_Rec, sFormatNamae)
+                        Heiretu3行目_Rec = New Rectangle((Atena_X1 + 10) * 0.775 + NameHaba / 2 * 3 - NameHaba * P_status, (Atena_Y1 + Katagaki_Zurasi + 10) * 0.775 + ((Atena_Y2 - Atena_Y1 - Katagaki_Zurasi) * 0.775 - NameSize * MaxKeisyo * 2.1 - Kugiri_Zure2) / (Jn * 2 - 1) * 2 * (i - 1) - Kugiri_Zure, NameHaba, ((Atena_Y2 - Atena_Y1 - Katagaki_Zurasi) * 0.775 - NameSize * MaxKeisyo * 2.1) / (Jn * 2 - 1) * 2)
+                        CardGraphics.DrawString(Bunkatu_moji2.Substring(i - 1, 1), NameFont, Brushes.Black, Heiretu3行目_Rec, sFormatNamae)
                     Next
                 End If
             ElseIf TateYoko = 2 Or TateYoko = 3 Then
-                If Kaisyamei = "名前" OrElse Ikou.Length = 0 Then
-                    If CBool(NewDRow1(15)) Then
+                If NameType = "名前" OrElse Busyo.Length = 0 Then
+                    If CBool(CardRow(15)) Then
                         For i = 1 To Ryou
-                            If E21 = 0 Then
+                            If MaxSei = 0 Then
                                 Kugiri_Zure = 0
-                                Kugiri_Zure2 = ((Atena_X2 - Atena_X1) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1) / (Jn * 2 - 1)
-                            ElseIf i <= E21 Then
+                                Kugiri_Zure2 = ((Atena_X2 - Atena_X1) * 0.775 - NameSize * MaxKeisyo * 2.1) / (Jn * 2 - 1)
+                            ElseIf i <= MaxSei Then
                                 Kugiri_Zure = 0
                                 Kugiri_Zure2 = 0
                             Else
-                                Kugiri_Zure = ((Atena_X2 - Atena_X1) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1) / (Jn * 2 - 1)
+                                Kugiri_Zure = ((Atena_X2 - Atena_X1) * 0.775 - NameSize * MaxKeisyo * 2.1) / (Jn * 2 - 1)
                                 Kugiri_Zure2 = 0
                             End If
-                            Heiretu3行目_Rec = New Rectangle((Atena_X1 + Katagaki_Zurasi + 10) * 0.775 + ((Atena_X2 - Atena_X1 - Katagaki_Zurasi) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1 - Kugiri_Zure2) / (Jn * 2 - 1) * 2 * (i - 1) - Kugiri_Zure, (Atena_Y1 + 10) * 0.775 + Midasisisa * (P_status - 1), ((Atena_X2 - Atena_X1 - Katagaki_Zurasi) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1) / (Jn * 2 - 1) * 2, Midasisisa)
-                            Pab.DrawString(Bunkatu_moji3.Substring(i - 1, 1), DillystFont, Brushes.Black, Heiretu3行目_Rec, sFormatNamae)
+                            Heiretu3行目_Rec = New Rectangle((Atena_X1 + Katagaki_Zurasi + 10) * 0.775 + ((Atena_X2 - Atena_X1 - Katagaki_Zurasi) * 0.775 - NameSize * MaxKeisyo * 2.1 - Kugiri_Zure2) / (Jn * 2 - 1) * 2 * (i - 1) - Kugiri_Zure, (Atena_Y1 + 10) * 0.775 + NameHaba * (P_status - 1), ((Atena_X2 - Atena_X1 - Katagaki_Zurasi) * 0.775 - NameSize * MaxKeisyo * 2.1) / (Jn * 2 - 1) * 2, NameHaba)
+                            CardGraphics.DrawString(Bunkatu_moji3.Substring(i - 1, 1), NameFont, Brushes.Black, Heiretu3行目_Rec, sFormatNamae)
                         Next
                     End If
-                ElseIf Kaisyamei = "会社名" AndAlso Ikou.Length > 0 AndAlso CBool(NewDRow1(14)) Then
+                ElseIf NameType = "会社名" AndAlso Busyo.Length > 0 AndAlso CBool(CardRow(14)) Then
                     For i = 1 To Ryou
                         If Sei_Kugiri = -1 AndAlso Rensya1_Kugiri = -1 Then
                             Kugiri_Zure = 0
-                            Kugiri_Zure2 = ((Atena_X2 - Atena_X1) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1) / (Jn * 2 - 1)
-                        ElseIf i <= E21 Then
+                            Kugiri_Zure2 = ((Atena_X2 - Atena_X1) * 0.775 - NameSize * MaxKeisyo * 2.1) / (Jn * 2 - 1)
+                        ElseIf i <= MaxSei Then
                             Kugiri_Zure = 0
                             Kugiri_Zure2 = 0
                         Else
-                            Kugiri_Zure = ((Atena_X2 - Atena_X1) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1) / (Jn * 2 - 1)
+                            Kugiri_Zure = ((Atena_X2 - Atena_X1) * 0.775 - NameSize * MaxKeisyo * 2.1) / (Jn * 2 - 1)
                             Kugiri_Zure2 = 0
                         End If
-                        Heiretu3行目_Rec = New Rectangle((Atena_X1 + Katagaki_Zurasi + 10) * 0.775 + ((Atena_X2 - Atena_X1 - Katagaki_Zurasi) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1 - Kugiri_Zure2) / (Jn * 2 - 1) * 2 * (i - 1) - Kugiri_Zure, (Atena_Y1 + 10) * 0.775 + Midasisisa * (P_status - 1), ((Atena_X2 - Atena_X1 - Katagaki_Zurasi) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1) / (Jn * 2 - 1) * 2, Midasisisa)
-                        Pab.DrawString(Bunkatu_moji2.Substring(i - 1, 1), DillystFont, Brushes.Black, Heiretu3行目_Rec, sFormatNamae)
+                        Heiretu3行目_Rec = New Rectangle((Atena_X1 + Katagaki_Zurasi + 10) * 0.775 + ((Atena_X2 - Atena_X1 - Katagaki_Zurasi) * 0.775 - NameSize * MaxKeisyo * 2.1 - Kugiri_Zure2) / (Jn * 2 - 1) * 2 * (i - 1) - Kugiri_Zure, (Atena_Y1 + 10) * 0.775 + NameHaba * (P_status - 1), ((Atena_X2 - Atena_X1 - Katagaki_Zurasi) * 0.775 - NameSize * MaxKeisyo * 2.1) / (Jn * 2 - 1) * 2, NameHaba)
+                        CardGraphics.DrawString(Bunkatu_moji2.Substring(i - 1, 1), NameFont, Brushes.Black, Heiretu3行目_Rec, sFormatNamae)
                     Next
                 End If
             End If
         ElseIf TateYoko = 1 Then
-            If Kaisyamei = "名前" OrElse Ikou.Length = 0 Then
-                If CBool(NewDRow1(15)) Then
+            If NameType = "名前" OrElse Busyo.Length = 0 Then
+                If CBool(CardRow(15)) Then
                     For i = 1 To Ryou
-                        If E21 = 0 Then
+                        If MaxSei = 0 Then
                             Kugiri_Zure = 0
-                            Kugiri_Zure2 = ((Atena_Y2 - Atena_Y1) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1) / (Jn * 2 - 1)
-                        ElseIf i <= E21 Then
+                            Kugiri_Zure2 = ((Atena_Y2 - Atena_Y1) * 0.775 - NameSize * MaxKeisyo * 2.1) / (Jn * 2 - 1)
+                        ElseIf i <= MaxSei Then
                             Kugiri_Zure = 0
                             Kugiri_Zure2 = 0
                         Else
-                            Kugiri_Zure = ((Atena_Y2 - Atena_Y1) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1) / (Jn * 2 - 1)
+                            Kugiri_Zure = ((Atena_Y2 - Atena_Y1) * 0.775 - NameSize * MaxKeisyo * 2.1) / (Jn * 2 - 1)
                             Kugiri_Zure2 = 0
                         End If
-                        Heiretu3行目_Rec = New Rectangle((Atena_X1 + 10) * 0.775 - Midasisisa, (Atena_Y1 + Katagaki_Zurasi + 10) * 0.775 + ((Atena_Y2 - Atena_Y1 - Katagaki_Zurasi) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1 - Kugiri_Zure2) / (Jn * 2 - 1) * 2 * (i - 1) - Kugiri_Zure, Midasisisa, ((Atena_Y2 - Atena_Y1 - Katagaki_Zurasi) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1) / (Jn * 2 - 1) * 2)
-                        Pab.DrawString(Bunkatu_moji3.Substring(i - 1, 1), DillystFont, Brushes.Black, Heiretu3行目_Rec, sFormatNamae)
+                        Heiretu3行目_Rec = New Rectangle((Atena_X1 + 10) * 0.775 - NameHaba, (Atena_Y1 + Katagaki_Zurasi + 10) * 0.775 + ((Atena_Y2 - Atena_Y1 - Katagaki_Zurasi) * 0.775 - NameSize * MaxKeisyo * 2.1 - Kugiri_Zure2) / (Jn * 2 - 1) * 2 * (i - 1) - Kugiri_Zure, NameHaba, ((Atena_Y2 - Atena_Y1 - Katagaki_Zurasi) * 0.775 - NameSize * MaxKeisyo * 2.1) / (Jn * 2 - 1) * 2)
+                        CardGraphics.DrawString(Bunkatu_moji3.Substring(i - 1, 1), NameFont, Brushes.Black, Heiretu3行目_Rec, sFormatNamae)
                     Next
                 End If
-            ElseIf Kaisyamei = "会社名" AndAlso Ikou.Length > 0 AndAlso CBool(NewDRow1(14)) Then
+            ElseIf NameType = "会社名" AndAlso Busyo.Length > 0 AndAlso CBool(CardRow(14)) Then
                 For i = 1 To Ryou
                     If Sei_Kugiri = -1 AndAlso Rensya1_Kugiri = -1 Then
                         Kugiri_Zure = 0
-                        Kugiri_Zure2 = ((Atena_Y2 - Atena_Y1) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1) / (Jn * 2 - 1)
-                    ElseIf i <= E21 Then
+                        Kugiri_Zure2 = ((Atena_Y2 - Atena_Y1) * 0.775 - NameSize * MaxKeisyo * 2.1) / (Jn * 2 - 1)
+                    ElseIf i <= MaxSei Then
                         Kugiri_Zure = 0
                         Kugiri_Zure2 = 0
                     Else
-                        Kugiri_Zure = ((Atena_Y2 - Atena_Y1) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1) / (Jn * 2 - 1)
+                        Kugiri_Zure = ((Atena_Y2 - Atena_Y1) * 0.775 - NameSize * MaxKeisyo * 2.1) / (Jn * 2 - 1)
                         Kugiri_Zure2 = 0
                     End If
-                    Heiretu3行目_Rec = New Rectangle((Atena_X1 + 10) * 0.775 - Midasisisa, (Atena_Y1 + Katagaki_Zurasi + 10) * 0.775 + ((Atena_Y2 - Atena_Y1 - Katagaki_Zurasi) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1 - Kugiri_Zure2) / (Jn * 2 - 1) * 2 * (i - 1) - Kugiri_Zure, Midasisisa, ((Atena_Y2 - Atena_Y1 - Katagaki_Zurasi) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1) / (Jn * 2 - 1) * 2)
-                    Pab.DrawString(Bunkatu_moji2.Substring(i - 1, 1), DillystFont, Brushes.Black, Heiretu3行目_Rec, sFormatNamae)
+                    Heiretu3行目_Rec = New Rectangle((Atena_X1 + 10) * 0.775 - NameHaba, (Atena_Y1 + Katagaki_Zurasi + 10) * 0.775 + ((Atena_Y2 - Atena_Y1 - Katagaki_Zurasi) * 0.775 - NameSize * MaxKeisyo * 2.1 - Kugiri_Zure2) / (Jn * 2 - 1) * 2 * (i - 1) - Kugiri_Zure, NameHaba, ((Atena_Y2 - Atena_Y1 - Katagaki_Zurasi) * 0.775 - NameSize * MaxKeisyo * 2.1) / (Jn * 2 - 1) * 2)
+                    CardGraphics.DrawString(Bunkatu_moji2.Substring(i - 1, 1), NameFont, Brushes.Black, Heiretu3行目_Rec, sFormatNamae)
                 Next
             End If
         ElseIf TateYoko = 2 Or TateYoko = 3 Then
-            If Kaisyamei = "名前" OrElse Ikou.Length = 0 Then
-                If CBool(NewDRow1(15)) Then
+            If NameType = "名前" OrElse Busyo.Length = 0 Then
+                If CBool(CardRow(15)) Then
                     For i = 1 To Ryou
-                        If E21 = 0 Then
+                        If MaxSei = 0 Then
                             Kugiri_Zure = 0
-                            Kugiri_Zure2 = ((Atena_X2 - Atena_X1) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1) / (Jn * 2 - 1)
-                        ElseIf i <= E21 Then
+                            Kugiri_Zure2 = ((Atena_X2 - Atena_X1) * 0.775 - NameSize * MaxKeisyo * 2.1) / (Jn * 2 - 1)
+                        ElseIf i <= MaxSei Then
                             Kugiri_Zure = 0
                             Kugiri_Zure2 = 0
                         Else
-                            Kugiri_Zure = ((Atena_X2 - Atena_X1) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1) / (Jn * 2 - 1)
+                            Kugiri_Zure = ((Atena_X2 - Atena_X1) * 0.775 - NameSize * MaxKeisyo * 2.1) / (Jn * 2 - 1)
                             Kugiri_Zure2 = 0
                         End If
-                        Heiretu3行目_Rec = New Rectangle((Atena_X1 + Katagaki_Zurasi + 10) * 0.775 + ((Atena_X2 - Atena_X1 - Katagaki_Zurasi) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1 - Kugiri_Zure2) / (Jn * 2 - 1) * 2 * (i - 1) - Kugiri_Zure, (Atena_Y1 + 10) * 0.775 + Midasisisa * (P_status - 1), ((Atena_X2 - Atena_X1 - Katagaki_Zurasi) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1) / (Jn * 2 - 1) * 2, Midasisisa)
-                        Pab.DrawString(Bunkatu_moji3.Substring(i - 1, 1), DillystFont, Brushes.Black, Heiretu3行目_Rec, sFormatNamae)
+                        Heiretu3行目_Rec = New Rectangle((Atena_X1 + Katagaki_Zurasi + 10) * 0.775 + ((Atena_X2 - Atena_X1 - Katagaki_Zurasi) * 0.775 - NameSize * MaxKeisyo * 2.1 - Kugiri_Zure2) / (Jn * 2 - 1) * 2 * (i - 1) - Kugiri_Zure, (Atena_Y1 + 10) * 0.775 + NameHaba * (P_status - 1), ((Atena_X2 - Atena_X1 - Katagaki_Zurasi) * 0.775 - NameSize * MaxKeisyo * 2.1) / (Jn * 2 - 1) * 2, NameHaba)
+                        CardGraphics.DrawString(Bunkatu_moji3.Substring(i - 1, 1), NameFont, Brushes.Black, Heiretu3行目_Rec, sFormatNamae)
                     Next
                 End If
-            ElseIf Kaisyamei = "会社名" AndAlso Ikou.Length > 0 AndAlso CBool(NewDRow1(14)) Then
+            ElseIf NameType = "会社名" AndAlso Busyo.Length > 0 AndAlso CBool(CardRow(14)) Then
                 For i = 1 To Ryou
                     If Sei_Kugiri = -1 AndAlso Rensya1_Kugiri = -1 Then
                         Kugiri_Zure = 0
-                        Kugiri_Zure2 = ((Atena_X2 - Atena_X1) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1) / (Jn * 2 - 1)
-                    ElseIf i <= E21 Then
+                        Kugiri_Zure2 = ((Atena_X2 - Atena_X1) * 0.775 - NameSize * MaxKeisyo * 2.1) / (Jn * 2 - 1)
+                    ElseIf i <= MaxSei Then
                         Kugiri_Zure = 0
                         Kugiri_Zure2 = 0
                     Else
-                        Kugiri_Zure = ((Atena_X2 - Atena_X1) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1) / (Jn * 2 - 1)
+                        Kugiri_Zure = ((Atena_X2 - Atena_X1) * 0.775 - NameSize * MaxKeisyo * 2.1) / (Jn * 2 - 1)
                         Kugiri_Zure2 = 0
                     End If
-                    Heiretu3行目_Rec = New Rectangle((Atena_X1 + Katagaki_Zurasi + 10) * 0.775 + ((Atena_X2 - Atena_X1 - Katagaki_Zurasi) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1 - Kugiri_Zure2) / (Jn * 2 - 1) * 2 * (i - 1) - Kugiri_Zure, (Atena_Y1 + 10) * 0.775 + Midasisisa * (P_status - 1), ((Atena_X2 - Atena_X1 - Katagaki_Zurasi) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1) / (Jn * 2 - 1) * 2, Midasisisa)
-                    Pab.DrawString(Bunkatu_moji2.Substring(i - 1, 1), DillystFont, Brushes.Black, Heiretu3行目_Rec, sFormatNamae)
+                    Heiretu3行目_Rec = New Rectangle((Atena_X1 + Katagaki_Zurasi + 10) * 0.775 + ((Atena_X2 - Atena_X1 - Katagaki_Zurasi) * 0.775 - NameSize * MaxKeisyo * 2.1 - Kugiri_Zure2) / (Jn * 2 - 1) * 2 * (i - 1) - Kugiri_Zure, (Atena_Y1 + 10) * 0.775 + NameHaba * (P_status - 1), ((Atena_X2 - Atena_X1 - Katagaki_Zurasi) * 0.775 - NameSize * MaxKeisyo * 2.1) / (Jn * 2 - 1) * 2, NameHaba)
+                    CardGraphics.DrawString(Bunkatu_moji2.Substring(i - 1, 1), NameFont, Brushes.Black, Heiretu3行目_Rec, sFormatNamae)
                 Next
             End If
         End If
 
         '4行目
         If TateYoko = 1 Then
-            ' Line four holds the third joint name only for "名前". For "会社名" with an Ikou text it
+            ' Line four holds the third joint name only for "名前". For "会社名" with a Busyo text it
             ' holds the second joint name, Bunkatu_moji3.
-            If Kaisyamei = "名前" AndAlso CBool(NewDRow1(16)) Then
+            If NameType = "名前" AndAlso CBool(CardRow(16)) Then
                 For i = 1 To Ryou
-                    If E21 = 0 Then
+                    If MaxSei = 0 Then
                         Kugiri_Zure = 0
-                        Kugiri_Zure2 = ((Atena_Y2 - Atena_Y1) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1) / (Jn * 2 - 1)
-                    ElseIf i <= E21 Then
+                        Kugiri_Zure2 = ((Atena_Y2 - Atena_Y1) * 0.775 - NameSize * MaxKeisyo * 2.1) / (Jn * 2 - 1)
+                    ElseIf i <= MaxSei Then
                         Kugiri_Zure = 0
                         Kugiri_Zure2 = 0
                     Else
-                        Kugiri_Zure = ((Atena_Y2 - Atena_Y1) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1) / (Jn * 2 - 1)
+                        Kugiri_Zure = ((Atena_Y2 - Atena_Y1) * 0.775 - NameSize * MaxKeisyo * 2.1) / (Jn * 2 - 1)
                         Kugiri_Zure2 = 0
                     End If
-                    Heiretu4行目_Rec = New Rectangle((Atena_X1 + 10) * 0.775 - Midasisisa / 2 * D51, (Atena_Y1 + Katagaki_Zurasi + 10) * 0.775 + ((Atena_Y2 - Atena_Y1 - Katagaki_Zurasi) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1 - Kugiri_Zure2) / (Jn * 2 - 1) * 2 * (i - 1) - Kugiri_Zure, Midasisisa, ((Atena_Y2 - Atena_Y1 - Katagaki_Zurasi) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1) / (Jn * 2 - 1) * 2)
-                    Pab.DrawString(Bunkatu_moji4.Substring(i - 1, 1), DillystFont, Brushes.Black, Heiretu4行目_Rec, sFormatNamae)
+                    Heiretu4行目_Rec = New Rectangle((Atena_X1 + 10) * 0.775 - NameHaba / 2 * NameGyou, (Atena_Y1 + Katagaki_Zurasi + 10) * 0.775 + ((Atena_Y2 - Atena_Y1 - Katagaki_Zurasi) * 0.775 - NameSize * MaxKeisyo * 2.1 - Kugiri_Zure2) / (Jn * 2 - 1) * 2 * (i - 1) - Kugiri_Zure, NameHaba, ((Atena_Y2 - Atena_Y1 - Katagaki_Zurasi) * 0.775 - NameSize * MaxKeisyo * 2.1) / (Jn * 2 - 1) * 2)
+                    CardGraphics.DrawString(Bunkatu_moji4.Substring(i - 1, 1), NameFont, Brushes.Black, Heiretu4行目_Rec, sFormatNamae)
                 Next
-            ElseIf Kaisyamei = "会社名" AndAlso Ikou.Length > 0 AndAlso CBool(NewDRow1(15)) Then
+            ElseIf NameType = "会社名" AndAlso Busyo.Length > 0 AndAlso CBool(CardRow(15)) Then
                 For i = 1 To Ryou
-                    If E21 = 0 Then
+                    If MaxSei = 0 Then
                         Kugiri_Zure = 0
-                        Kugiri_Zure2 = ((Atena_Y2 - Atena_Y1) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1) / (Jn * 2 - 1)
-                    ElseIf i <= E21 Then
+                        Kugiri_Zure2 = ((Atena_Y2 - Atena_Y1) * 0.775 - NameSize * MaxKeisyo * 2.1) / (Jn * 2 - 1)
+                    ElseIf i <= MaxSei Then
                         Kugiri_Zure = 0
                         Kugiri_Zure2 = 0
                     Else
-                        Kugiri_Zure = ((Atena_Y2 - Atena_Y1) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1) / (Jn * 2 - 1)
+                        Kugiri_Zure = ((Atena_Y2 - Atena_Y1) * 0.775 - NameSize * MaxKeisyo * 2.1) / (Jn * 2 - 1)
                         Kugiri_Zure2 = 0
                     End If
-                    Heiretu4行目_Rec = New Rectangle((Atena_X1 + 10) * 0.775 - Midasisisa / 2 * D51, (Atena_Y1 + Katagaki_Zurasi + 10) * 0.775 + ((Atena_Y2 - Atena_Y1 - Katagaki_Zurasi) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1 - Kugiri_Zure2) / (Jn * 2 - 1) * 2 * (i - 1) - Kugiri_Zure, Midasisisa, ((Atena_Y2 - Atena_Y1 - Katagaki_Zurasi) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1) / (Jn * 2 - 1) * 2)
-                    Pab.DrawString(Bunkatu_moji3.Substring(i - 1, 1), DillystFont, Brushes.Black, Heiretu4行目_Rec, sFormatNamae)
+                    Heiretu4行目_Rec = New Rectangle((Atena_X1 + 10) * 0.775 - NameHaba / 2 * NameGyou, (Atena_Y1 + Katagaki_Zurasi + 10) * 0.775 + ((Atena_Y2 - Atena_Y1 - Katagaki_Zurasi) * 0.775 - NameSize * MaxKeisyo * 2.1 - Kugiri_Zure2) / (Jn * 2 - 1) * 2 * (i - 1) - Kugiri_Zure, NameHaba, ((Atena_Y2 - Atena_Y1 - Katagaki_Zurasi) * 0.775 - NameSize * MaxKeisyo * 2.1) / (Jn * 2 - 1) * 2)
+                    CardGraphics.DrawString(Bunkatu_moji3.Substring(i - 1, 1), NameFont, Brushes.Black, Heiretu4行目_Rec, sFormatNamae)
                 Next
             End If
         ElseIf TateYoko = 2 Or TateYoko = 3 Then
-            If Kaisyamei = "名前" AndAlso CBool(NewDRow1(16)) Then
+            If NameType = "名前" AndAlso CBool(CardRow(16)) Then
                 For i = 1 To Ryou
-                    If E21 = 0 Then
+                    If MaxSei = 0 Then
                         Kugiri_Zure = 0
-                        Kugiri_Zure2 = ((Atena_X2 - Atena_X1) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1) / (Jn * 2 - 1)
-                    ElseIf i <= E21 Then
+                        Kugiri_Zure2 = ((Atena_X2 - Atena_X1) * 0.775 - NameSize * MaxKeisyo * 2.1) / (Jn * 2 - 1)
+                    ElseIf i <= MaxSei Then
                         Kugiri_Zure = 0
                         Kugiri_Zure2 = 0
                     Else
-                        Kugiri_Zure = ((Atena_X2 - Atena_X1) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1) / (Jn * 2 - 1)
+                        Kugiri_Zure = ((Atena_X2 - Atena_X1) * 0.775 - NameSize * MaxKeisyo * 2.1) / (Jn * 2 - 1)
                         Kugiri_Zure2 = 0
                     End If
-                    Heiretu4行目_Rec = New Rectangle((Atena_X1 + Katagaki_Zurasi + 10) * 0.775 + ((Atena_X2 - Atena_X1 - Katagaki_Zurasi) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1 - Kugiri_Zure2) / (Jn * 2 - 1) * 2 * (i - 1) - Kugiri_Zure, (Atena_Y1 + 10) * 0.775 + Midasisisa * (D51 - 1), ((Atena_X2 - Atena_X1 - Katagaki_Zurasi) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1) / (Jn * 2 - 1) * 2, Midasisisa)
-                    Pab.DrawString(Bunkatu_moji4.Substring(i - 1, 1), DillystFont, Brushes.Black, Heiretu4行目_Rec, sFormatNamae)
+                    Heiretu4行目_Rec = New Rectangle((Atena_X1 + Katagaki_Zurasi + 10) * 0.775 + ((Atena_X2 - Atena_X1 - Katagaki_Zurasi) * 0.775 - NameSize * MaxKeisyo * 2.1 - Kugiri_Zure2) / (Jn * 2 - 1) * 2 * (i - 1) - Kugiri_Zure, (Atena_Y1 + 10) * 0.775 + NameHaba * (NameGyou - 1), ((Atena_X2 - Atena_X1 - Katagaki_Zurasi) * 0.775 - NameSize * MaxKeisyo * 2.1) / (Jn * 2 - 1) * 2, NameHaba)
+                    CardGraphics.DrawString(Bunkatu_moji4.Substring(i - 1, 1), NameFont, Brushes.Black, Heiretu4行目_Rec, sFormatNamae)
                 Next
-            ElseIf Kaisyamei = "会社名" AndAlso Ikou.Length > 0 AndAlso CBool(NewDRow1(15)) Then
+            ElseIf NameType = "会社名" AndAlso Busyo.Length > 0 AndAlso CBool(CardRow(15)) Then
                 For i = 1 To Ryou
-                    If E21 = 0 Then
+                    If MaxSei = 0 Then
                         Kugiri_Zure = 0
-                        Kugiri_Zure2 = ((Atena_X2 - Atena_X1) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1) / (Jn * 2 - 1)
-                    ElseIf i <= E21 Then
+                        Kugiri_Zure2 = ((Atena_X2 - Atena_X1) * 0.775 - NameSize * MaxKeisyo * 2.1) / (Jn * 2 - 1)
+                    ElseIf i <= MaxSei Then
                         Kugiri_Zure = 0
                         Kugiri_Zure2 = 0
                     Else
-                        Kugiri_Zure = ((Atena_X2 - Atena_X1) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1) / (Jn * 2 - 1)
+                        Kugiri_Zure = ((Atena_X2 - Atena_X1) * 0.775 - NameSize * MaxKeisyo * 2.1) / (Jn * 2 - 1)
                         Kugiri_Zure2 = 0
                     End If
-                    Heiretu4行目_Rec = New Rectangle((Atena_X1 + Katagaki_Zurasi + 10) * 0.775 + ((Atena_X2 - Atena_X1 - Katagaki_Zurasi) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1 - Kugiri_Zure2) / (Jn * 2 - 1) * 2 * (i - 1) - Kugiri_Zure, (Atena_Y1 + 10) * 0.775 + Midasisisa * (D51 - 1), ((Atena_X2 - Atena_X1 - Katagaki_Zurasi) * 0.775 - JotaiMojiHimmar1 * E31 * 2.1) / (Jn * 2 - 1) * 2, Midasisisa)
-                    Pab.DrawString(Bunkatu_moji3.Substring(i - 1, 1), DillystFont, Brushes.Black, Heiretu4行目_Rec, sFormatNamae)
+                    Heiretu4行目_Rec = New Rectangle((Atena_X1 + Katagaki_Zurasi + 10) * 0.775 + ((Atena_X2 - Atena_X1 - Katagaki_Zurasi) * 0.775 - NameSize * MaxKeisyo * 2.1 - Kugiri_Zure2) / (Jn * 2 - 1) * 2 * (i - 1) - Kugiri_Zure, (Atena_Y1 + 10) * 0.775 + NameHaba * (NameGyou - 1), ((Atena_X2 - Atena_X1 - Katagaki_Zurasi) * 0.775 - NameSize * MaxKeisyo * 2.1) / (Jn * 2 - 1) * 2, NameHaba)
+                    CardGraphics.DrawString(Bunkatu_moji3.Substring(i - 1, 1), NameFont, Brushes.Black, Heiretu4行目_Rec, sFormatNamae)
                 Next
             End If
         End If
@@ -1202,21 +1202,21 @@ Partial Public Class Form1
         Mado2_Harainobango_Daigaki = ""
         ' IndexOf returns -1 for a missing marker. Column 4 is split into at most two lines at one
         ' of these markers.
-        BanntiGominikaku = CStr(NewDRow1(4)).Length
-        Ka = CStr(NewDRow1(4)).IndexOf("条")
-        Cyoume = CStr(NewDRow1(4)).IndexOf("丁目")
-        Si = CStr(NewDRow1(4)).IndexOf("市")
-        Ku = CStr(NewDRow1(4)).IndexOf("区")
-        Tyou = CStr(NewDRow1(4)).IndexOf("町")
-        Mura = CStr(NewDRow1(4)).IndexOf("村")
-        Hosikaku = CStr(NewDRow1(4)).IndexOf("＠")
-        A6 = CStr(NewDRow1(5)).Length
+        BanntiGominikaku = CStr(CardRow(4)).Length
+        Ka = CStr(CardRow(4)).IndexOf("条")
+        Cyoume = CStr(CardRow(4)).IndexOf("丁目")
+        Si = CStr(CardRow(4)).IndexOf("市")
+        Ku = CStr(CardRow(4)).IndexOf("区")
+        Tyou = CStr(CardRow(4)).IndexOf("町")
+        Mura = CStr(CardRow(4)).IndexOf("村")
+        Hosikaku = CStr(CardRow(4)).IndexOf("＠")
+        A6 = CStr(CardRow(5)).Length
 
 
-        ' Tate_hali32 serves as the target line length in characters, and the marker nearest that
+        ' Jyusyo_Mojisuu serves as the target line length in characters, and the marker nearest that
         ' position is picked. Example: target 15, 市 at 3 and 区 absent (-1) give distances 12 and
         ' 16, so 市 is picked. A tie picks 区.
-        If Math.Abs(Tate_hali32 - Si) < Math.Abs(Tate_hali32 - Ku) Then
+        If Math.Abs(Jyusyo_Mojisuu - Si) < Math.Abs(Jyusyo_Mojisuu - Ku) Then
             XM = Si
             CodeTokei = "市"
         Else
@@ -1226,19 +1226,19 @@ Partial Public Class Form1
 
         ' The markers are tried in this order. The first one closer than the current pick replaces
         ' it, and the rest are not compared. A ＠ closer than the 市/区 pick therefore always wins.
-        If Math.Abs(Tate_hali32 - Hosikaku) < Math.Abs(Tate_hali32 - XM) Then
+        If Math.Abs(Jyusyo_Mojisuu - Hosikaku) < Math.Abs(Jyusyo_Mojisuu - XM) Then
             XM = Hosikaku
             CodeTokei = "＠"
-        ElseIf Math.Abs(Tate_hali32 - Cyoume) < Math.Abs(Tate_hali32 - XM) Then
+        ElseIf Math.Abs(Jyusyo_Mojisuu - Cyoume) < Math.Abs(Jyusyo_Mojisuu - XM) Then
             XM = Cyoume
             CodeTokei = "丁目"
-        ElseIf Math.Abs(Tate_hali32 - Ka) < Math.Abs(Tate_hali32 - XM) Then
+        ElseIf Math.Abs(Jyusyo_Mojisuu - Ka) < Math.Abs(Jyusyo_Mojisuu - XM) Then
             XM = Ka
             CodeTokei = "条"
-        ElseIf Math.Abs(Tate_hali32 - Mura) < Math.Abs(Tate_hali32 - XM) Then
+        ElseIf Math.Abs(Jyusyo_Mojisuu - Mura) < Math.Abs(Jyusyo_Mojisuu - XM) Then
             XM = Mura
             CodeTokei = "村"
-        ElseIf Math.Abs(Tate_hali32 - Tyou) < Math.Abs(Tate_hali32 - XM) Then
+        ElseIf Math.Abs(Jyusyo_Mojisuu - Tyou) < Math.Abs(Jyusyo_Mojisuu - XM) Then
             XM = Tyou
             CodeTokei = "町"
         End If
@@ -1251,31 +1251,31 @@ Partial Public Class Form1
                 Ja = Hosikaku
                 HosikakuGomilen = BanntiGominikaku - Hosikaku - 1
 
-                Mado2dill = CStr(NewDRow1(4)).Substring(0, Ja) & CStr(NewDRow1(4)).Substring(Ja + 1, HosikakuGomilen)
+                Mado2dill = CStr(CardRow(4)).Substring(0, Ja) & CStr(CardRow(4)).Substring(Ja + 1, HosikakuGomilen)
                 Mado2_Daigaki = ""
             Else
-                Mado2dill = CStr(NewDRow1(4))
+                Mado2dill = CStr(CardRow(4))
                 Mado2_Daigaki = ""
             End If
         Else 'チェック入っていない時
             If Hosikaku <> -1 Then '＠有り
                 Ja = Hosikaku
                 HosikakuGomilen = BanntiGominikaku - Hosikaku - 1
-                Mado2dill = CStr(NewDRow1(4)).Substring(0, Ja)
-                Mado2_Daigaki = CStr(NewDRow1(4)).Substring(Ja + 1, HosikakuGomilen)
-                ' PadLeft takes an Integer, so Tate_hali32 * 0.8 is rounded. Example: 20 gives 16,
+                Mado2dill = CStr(CardRow(4)).Substring(0, Ja)
+                Mado2_Daigaki = CStr(CardRow(4)).Substring(Ja + 1, HosikakuGomilen)
+                ' PadLeft takes an Integer, so Jyusyo_Mojisuu * 0.8 is rounded. Example: 20 gives 16,
                 ' so a 6-character second line gets 10 leading spaces.
-                Mado2_Daigaki = Mado2_Daigaki.PadLeft(Tate_hali32 * 0.8)
-            ElseIf BanntiGominikaku < Tate_hali32 * 0.9 Then
-                Mado2dill = "　" & CStr(NewDRow1(4))
+                Mado2_Daigaki = Mado2_Daigaki.PadLeft(Jyusyo_Mojisuu * 0.8)
+            ElseIf BanntiGominikaku < Jyusyo_Mojisuu * 0.9 Then
+                Mado2dill = "　" & CStr(CardRow(4))
                 Mado2_Daigaki = ""
-            ElseIf BanntiGominikaku < Tate_hali32 + 1 Then
-                Mado2dill = CStr(NewDRow1(4))
+            ElseIf BanntiGominikaku < Jyusyo_Mojisuu + 1 Then
+                Mado2dill = CStr(CardRow(4))
                 Mado2_Daigaki = ""
             ElseIf Ka + Cyoume + Si + Ku + Tyou + Mura = -6 Then
-                Mado2dill = CStr(NewDRow1(4))
+                Mado2dill = CStr(CardRow(4))
                 Mado2_Daigaki = ""
-            ElseIf BanntiGominikaku > Tate_hali32 Then
+            ElseIf BanntiGominikaku > Jyusyo_Mojisuu Then
                 ' Splitting after a one-character marker takes XM + 1 characters for the first
                 ' line. 丁目 is two characters, so that case uses XM + 2. Example: XM = 4 gives a
                 ' first line of 5 characters, or 6 for 丁目.
@@ -1285,13 +1285,13 @@ Partial Public Class Form1
                 JiyusyoG2 = BanntiGominikaku - XM - 2
 
                 If CodeTokei = "丁目" Then
-                    Mado2dill = CStr(NewDRow1(4)).Substring(0, JiyusyoG1)
-                    Mado2_Daigaki = CStr(NewDRow1(4)).Substring(JiyusyoG1, JiyusyoG2)
-                    Mado2_Daigaki = Mado2_Daigaki.PadLeft(Tate_hali32 * 0.8)
+                    Mado2dill = CStr(CardRow(4)).Substring(0, JiyusyoG1)
+                    Mado2_Daigaki = CStr(CardRow(4)).Substring(JiyusyoG1, JiyusyoG2)
+                    Mado2_Daigaki = Mado2_Daigaki.PadLeft(Jyusyo_Mojisuu * 0.8)
                 Else
-                    Mado2dill = CStr(NewDRow1(4)).Substring(0, Tokui)
-                    Mado2_Daigaki = CStr(NewDRow1(4)).Substring(Tokui, HosikakuGomi)
-                    Mado2_Daigaki = Mado2_Daigaki.PadLeft(Tate_hali32 * 0.8)
+                    Mado2dill = CStr(CardRow(4)).Substring(0, Tokui)
+                    Mado2_Daigaki = CStr(CardRow(4)).Substring(Tokui, HosikakuGomi)
+                    Mado2_Daigaki = Mado2_Daigaki.PadLeft(Jyusyo_Mojisuu * 0.8)
                 End If
 
             End If
@@ -1301,17 +1301,17 @@ Partial Public Class Form1
         ' Column 5 is an extra address line. RadioButton16 indents it by two full-width spaces,
         ' RadioButton17 centres it and RadioButton18 pads it to 80 % of the target. With none
         ' checked it is not shown.
-        If CStr(NewDRow1(5)) = "" Then
+        If CStr(CardRow(5)) = "" Then
             Mado2_Harainobango_Daigaki = ""
         ElseIf RadioButton16.Checked = True Then
-            Mado2_Harainobango_Daigaki = "　　" & CStr(NewDRow1(5))
+            Mado2_Harainobango_Daigaki = "　　" & CStr(CardRow(5))
         ElseIf RadioButton17.Checked = True Then
             ' Pads to (target - length) / 2 + length, rounded half to even. Example: target 20 and
             ' 6 characters give 13, so 7 leading spaces; 5 characters give 12.5, which rounds to
             ' 12.
-            Mado2_Harainobango_Daigaki = CStr(NewDRow1(5)).PadLeft((Tate_hali32 - A6) / 2 + A6)
+            Mado2_Harainobango_Daigaki = CStr(CardRow(5)).PadLeft((Jyusyo_Mojisuu - A6) / 2 + A6)
         ElseIf RadioButton18.Checked = True Then
-            Mado2_Harainobango_Daigaki = CStr(NewDRow1(5)).PadLeft(Tate_hali32 * 0.8)
+            Mado2_Harainobango_Daigaki = CStr(CardRow(5)).PadLeft(Jyusyo_Mojisuu * 0.8)
         End If
 
         '住所のフォント大きさ決定
@@ -1321,7 +1321,7 @@ Partial Public Class Form1
         ' Uses the longer of the two split parts, or the column-5 text plus 2 to allow for the
         ' two-space indent.
         DillystSuu = Math.Max(Mado2dill.Length, BanntiGominikaku - Mado2dill.Length)
-        DillystSuu = Math.Max(DillystSuu, CStr(NewDRow1(5)).Length + 2)
+        DillystSuu = Math.Max(DillystSuu, CStr(CardRow(5)).Length + 2)
 
         MojiFontDailSisa = 9
 
@@ -1330,10 +1330,10 @@ Partial Public Class Form1
         ' The base size is 9, or 8 with RadioButton12. Short text is enlarged by 1.2. Text longer
         ' than the target shrinks in proportion. Example: target 20 and 24 characters give 9 * 18
         ' / 24 = 6.75.
-        If DillystSuu < Tate_hali32 * 0.95 Then
+        If DillystSuu < Jyusyo_Mojisuu * 0.95 Then
             MojiFontDailSisa = MojiFontDailSisa * 1.2
-        ElseIf DillystSuu > Tate_hali32 Then
-            MojiFontDailSisa = MojiFontDailSisa * (Tate_hali32 - 2) / DillystSuu
+        ElseIf DillystSuu > Jyusyo_Mojisuu Then
+            MojiFontDailSisa = MojiFontDailSisa * (Jyusyo_Mojisuu - 2) / DillystSuu
         End If
 
         Mado2_Daifont = New Font(ComboBox10.Text, MojiFontDailSisa)
@@ -1377,8 +1377,8 @@ Partial Public Class Form1
             Jyusyo_Rec2 = New Rectangle((Jyusyo_Yk + 10) * 0.775, (Jyusyo_Ty + 10) * 0.775 + 24, Jyusyo_Nagasa * 0.78, 35)
             Jyusyo_Rec3 = New Rectangle((Jyusyo_Yk + 10) * 0.775, (Jyusyo_Ty + 10) * 0.775 + 40, Jyusyo_Nagasa * 0.78, 35)
         End If
-        Pab.FillRectangle(Brushes.White, 縦書き住所枠)
-        If CheckBox8.Checked = True Then Pab.DrawRectangle(Pens.Red, 縦書き住所枠)
+        CardGraphics.FillRectangle(Brushes.White, 縦書き住所枠)
+        If CheckBox8.Checked = True Then CardGraphics.DrawRectangle(Pens.Red, 縦書き住所枠)
 
         Dim sFormatJyusyo As New StringFormat
         sFormatJyusyo.Alignment = StringAlignment.Near
@@ -1386,29 +1386,29 @@ Partial Public Class Form1
         If TateYoko = 1 Then sFormatJyusyo.FormatFlags = CType(-1, StringFormatFlags)
 
         If Daigaki = "" AndAlso Daigaki2 = "" Then
-            Pab.DrawString(JiyusyoD1, Mado2_Daifont, Brushes.Black, Jyusyo_Rec2, sFormatJyusyo)
+            CardGraphics.DrawString(JiyusyoD1, Mado2_Daifont, Brushes.Black, Jyusyo_Rec2, sFormatJyusyo)
         ElseIf Daigaki = "" AndAlso Daigaki2 <> "" Then
-            Pab.DrawString(JiyusyoD1, Mado2_Daifont, Brushes.Black, Jyusyo_Rec1, sFormatJyusyo)
-            Pab.DrawString(Daigaki2, Mado2_Daifont, Brushes.Black, Jyusyo_Rec2, sFormatJyusyo)
+            CardGraphics.DrawString(JiyusyoD1, Mado2_Daifont, Brushes.Black, Jyusyo_Rec1, sFormatJyusyo)
+            CardGraphics.DrawString(Daigaki2, Mado2_Daifont, Brushes.Black, Jyusyo_Rec2, sFormatJyusyo)
         ElseIf Daigaki <> "" AndAlso Daigaki2 = "" Then
-            Pab.DrawString(JiyusyoD1, Mado2_Daifont, Brushes.Black, Jyusyo_Rec1, sFormatJyusyo)
-            Pab.DrawString(Daigaki, Mado2_Daifont, Brushes.Black, Jyusyo_Rec2, sFormatJyusyo)
+            CardGraphics.DrawString(JiyusyoD1, Mado2_Daifont, Brushes.Black, Jyusyo_Rec1, sFormatJyusyo)
+            CardGraphics.DrawString(Daigaki, Mado2_Daifont, Brushes.Black, Jyusyo_Rec2, sFormatJyusyo)
         Else
-            Pab.DrawString(JiyusyoD1, Mado2_Daifont, Brushes.Black, Jyusyo_Rec1, sFormatJyusyo)
-            Pab.DrawString(Daigaki, Mado2_Daifont, Brushes.Black, Jyusyo_Rec2, sFormatJyusyo)
-            Pab.DrawString(Daigaki2, Mado2_Daifont, Brushes.Black, Jyusyo_Rec3, sFormatJyusyo)
+            CardGraphics.DrawString(JiyusyoD1, Mado2_Daifont, Brushes.Black, Jyusyo_Rec1, sFormatJyusyo)
+            CardGraphics.DrawString(Daigaki, Mado2_Daifont, Brushes.Black, Jyusyo_Rec2, sFormatJyusyo)
+            CardGraphics.DrawString(Daigaki2, Mado2_Daifont, Brushes.Black, Jyusyo_Rec3, sFormatJyusyo)
         End If
 
         ' Envelopes have no sender block.
-        If Yousi = "Fuutou" Then Pab.Dispose() : Exit Sub
+        If Yousi = "Fuutou" Then CardGraphics.Dispose() : Exit Sub
 
 
         '差し出し人
         Dim Sasidasihitojoho As String
         ' The first three characters of column 17 are dropped. The rest must convert to a 1-based
         ' row number of 差出人; otherwise the conversion or the Rows lookup throws.
-        Sasidasihitojoho = CStr(NewDRow1(17)).Remove(0, 3)
-        SakidasiDRow1 = DataSet1B.差出人.Rows(Sasidasihitojoho - 1)
+        Sasidasihitojoho = CStr(CardRow(17)).Remove(0, 3)
+        SenderRow = DataSet1B.差出人.Rows(Sasidasihitojoho - 1)
         Dim Dillyst_Rec1, Dillyst_Rec2, Dillyst_Rec3, Dillyst_Rec4, Dillyst_Rec5, Dillyst_Rec6, Dillyst_Rec7 As Rectangle
 
         Dillyst_Rec1 = New Rectangle((Yusibangou_Yk + 10) * 0.8, (Yusibangou_Ty + 10) * 0.775, 10, 18)
@@ -1423,56 +1423,56 @@ Partial Public Class Form1
         ' If none of RadioButton10 to 12 is checked, this stays an empty Rectangle, and the fills
         ' and outlines of it below draw nothing.
         If RadioButton10.Checked = True Or RadioButton11.Checked = True Then
-            印欄_Rec = New Rectangle(25, CInt((小印座標 + 10) * 0.775), 95, 190)
+            印欄_Rec = New Rectangle(25, CInt((SasiJyusyo_Ty + 10) * 0.775), 95, 190)
         ElseIf RadioButton12.Checked = True Then
-            印欄_Rec = New Rectangle((小印座標Yoko + 10) * 0.775, (小印座標 + 10) * 0.775, 190, 75)
+            印欄_Rec = New Rectangle((SasiJyusyo_Yk + 10) * 0.775, (SasiJyusyo_Ty + 10) * 0.775, 190, 75)
         End If
         ' The sender postal boxes are cleared even when no digits follow. Digits are drawn only
         ' when column 18 is set and the sender postcode has exactly 7 characters.
-        Pab.FillRectangle(Brushes.White, Dillyst_Rec1)
-        Pab.FillRectangle(Brushes.White, Dillyst_Rec2)
-        Pab.FillRectangle(Brushes.White, Dillyst_Rec3)
-        Pab.FillRectangle(Brushes.White, Dillyst_Rec4)
-        Pab.FillRectangle(Brushes.White, Dillyst_Rec5)
-        Pab.FillRectangle(Brushes.White, Dillyst_Rec6)
-        Pab.FillRectangle(Brushes.White, Dillyst_Rec7)
+        CardGraphics.FillRectangle(Brushes.White, Dillyst_Rec1)
+        CardGraphics.FillRectangle(Brushes.White, Dillyst_Rec2)
+        CardGraphics.FillRectangle(Brushes.White, Dillyst_Rec3)
+        CardGraphics.FillRectangle(Brushes.White, Dillyst_Rec4)
+        CardGraphics.FillRectangle(Brushes.White, Dillyst_Rec5)
+        CardGraphics.FillRectangle(Brushes.White, Dillyst_Rec6)
+        CardGraphics.FillRectangle(Brushes.White, Dillyst_Rec7)
 
 
-        If CBool(NewDRow1(18)) AndAlso CStr(SakidasiDRow1(3)).Length = 7 Then
+        If CBool(CardRow(18)) AndAlso CStr(SenderRow(3)).Length = 7 Then
             Dim Dillyst_Font2 As New Font(ComboBox9.Text, 7)
             If CheckBox20.Checked = True Then Dillyst_Font2 = New Font(ComboBox9.Text, 7, FontStyle.Bold)
 
             Dim Mado_saki_Left, Mado_saki_atgoy, Mado_saki_Kanameyo, Mado_saki_Kaname, Mado_saki_Enddph, Mado_saki_bannyu, Mado_saki_Kanameyo2 As String
-            Mado_saki_Left = CStr(SakidasiDRow1(3)).Substring(0, 1)
-            Mado_saki_atgoy = CStr(SakidasiDRow1(3)).Substring(1, 1)
-            Mado_saki_Kanameyo = CStr(SakidasiDRow1(3)).Substring(2, 1)
+            Mado_saki_Left = CStr(SenderRow(3)).Substring(0, 1)
+            Mado_saki_atgoy = CStr(SenderRow(3)).Substring(1, 1)
+            Mado_saki_Kanameyo = CStr(SenderRow(3)).Substring(2, 1)
 
-            Mado_saki_Kaname = CStr(SakidasiDRow1(3)).Substring(3, 1)
-            Mado_saki_Enddph = CStr(SakidasiDRow1(3)).Substring(4, 1)
-            Mado_saki_bannyu = CStr(SakidasiDRow1(3)).Substring(5, 1)
-            Mado_saki_Kanameyo2 = CStr(SakidasiDRow1(3)).Substring(6, 1)
+            Mado_saki_Kaname = CStr(SenderRow(3)).Substring(3, 1)
+            Mado_saki_Enddph = CStr(SenderRow(3)).Substring(4, 1)
+            Mado_saki_bannyu = CStr(SenderRow(3)).Substring(5, 1)
+            Mado_saki_Kanameyo2 = CStr(SenderRow(3)).Substring(6, 1)
 
             If CheckBox8.Checked = True Then
-                Pab.DrawRectangle(Pens.Red, Dillyst_Rec1)
-                Pab.DrawRectangle(Pens.Red, Dillyst_Rec2)
-                Pab.DrawRectangle(Pens.Red, Dillyst_Rec3)
-                Pab.DrawRectangle(Pens.Red, Dillyst_Rec4)
-                Pab.DrawRectangle(Pens.Red, Dillyst_Rec5)
-                Pab.DrawRectangle(Pens.Red, Dillyst_Rec6)
-                Pab.DrawRectangle(Pens.Red, Dillyst_Rec7)
+                CardGraphics.DrawRectangle(Pens.Red, Dillyst_Rec1)
+                CardGraphics.DrawRectangle(Pens.Red, Dillyst_Rec2)
+                CardGraphics.DrawRectangle(Pens.Red, Dillyst_Rec3)
+                CardGraphics.DrawRectangle(Pens.Red, Dillyst_Rec4)
+                CardGraphics.DrawRectangle(Pens.Red, Dillyst_Rec5)
+                CardGraphics.DrawRectangle(Pens.Red, Dillyst_Rec6)
+                CardGraphics.DrawRectangle(Pens.Red, Dillyst_Rec7)
             End If
 
             Dim sFormat1B320 As New StringFormat
             sFormat1B320.Alignment = StringAlignment.Center              '中央揃え(表示位置の水平位置)
             sFormat1B320.LineAlignment = StringAlignment.Center         '中央揃え(表示位置の垂直位置)
 
-            Pab.DrawString(Mado_saki_Left, Dillyst_Font2, Brushes.Black, Dillyst_Rec1, sFormat1B320)
-            Pab.DrawString(Mado_saki_atgoy, Dillyst_Font2, Brushes.Black, Dillyst_Rec2, sFormat1B320)
-            Pab.DrawString(Mado_saki_Kanameyo, Dillyst_Font2, Brushes.Black, Dillyst_Rec3, sFormat1B320)
-            Pab.DrawString(Mado_saki_Kaname, Dillyst_Font2, Brushes.Black, Dillyst_Rec4, sFormat1B320)
-            Pab.DrawString(Mado_saki_Enddph, Dillyst_Font2, Brushes.Black, Dillyst_Rec5, sFormat1B320)
-            Pab.DrawString(Mado_saki_bannyu, Dillyst_Font2, Brushes.Black, Dillyst_Rec6, sFormat1B320)
-            Pab.DrawString(Mado_saki_Kanameyo2, Dillyst_Font2, Brushes.Black, Dillyst_Rec7, sFormat1B320)
+            CardGraphics.DrawString(Mado_saki_Left, Dillyst_Font2, Brushes.Black, Dillyst_Rec1, sFormat1B320)
+            CardGraphics.DrawString(Mado_saki_atgoy, Dillyst_Font2, Brushes.Black, Dillyst_Rec2, sFormat1B320)
+            CardGraphics.DrawString(Mado_saki_Kanameyo, Dillyst_Font2, Brushes.Black, Dillyst_Rec3, sFormat1B320)
+            CardGraphics.DrawString(Mado_saki_Kaname, Dillyst_Font2, Brushes.Black, Dillyst_Rec4, sFormat1B320)
+            CardGraphics.DrawString(Mado_saki_Enddph, Dillyst_Font2, Brushes.Black, Dillyst_Rec5, sFormat1B320)
+            CardGraphics.DrawString(Mado_saki_bannyu, Dillyst_Font2, Brushes.Black, Dillyst_Rec6, sFormat1B320)
+            CardGraphics.DrawString(Mado_saki_Kanameyo2, Dillyst_Font2, Brushes.Black, Dillyst_Rec7, sFormat1B320)
         End If
 
         Dim Sakidasiyubino, Sakidasihitoyubino, Sakidasihitojuusyo1, Sakidasihitojuusyo2 As Integer
@@ -1491,10 +1491,10 @@ Partial Public Class Form1
 
         ' Column 18 switches the whole sender block. When it is off, only the sender area is
         ' painted white.
-        If CBool(NewDRow1(18)) Then
-            Sakidasiyubino = CStr(SakidasiDRow1(2)).Length
+        If CBool(CardRow(18)) Then
+            Sakidasiyubino = CStr(SenderRow(2)).Length
 
-            HaitiMojisu1 = CStr(SakidasiDRow1(2)).IndexOf("　")
+            HaitiMojisu1 = CStr(SenderRow(2)).IndexOf("　")
             If HaitiMojisu1 <> -1 Then
                 HaitiMojisu1 = HaitiMojisu1 + 1
                 HaitiMojisu2 = Sakidasiyubino - HaitiMojisu1
@@ -1503,9 +1503,9 @@ Partial Public Class Form1
                 HaitiMojisu2 = 0
             End If
 
-            Sakidasihitoyubino = CStr(SakidasiDRow1(6)).Length
-            HaitiMojisu2_1 = CStr(SakidasiDRow1(6)).IndexOf("　")
-            If CStr(SakidasiDRow1(6)) = "" Then
+            Sakidasihitoyubino = CStr(SenderRow(6)).Length
+            HaitiMojisu2_1 = CStr(SenderRow(6)).IndexOf("　")
+            If CStr(SenderRow(6)) = "" Then
                 HaitiMojisu2_1 = 0
                 HaitiMojisu2_2 = 0
             ElseIf HaitiMojisu2_1 = -1 Then
@@ -1519,10 +1519,10 @@ Partial Public Class Form1
             End If
 
 
-            Sakidasihitojuusyo1 = CStr(SakidasiDRow1(7)).Length
-            HaitiMojisu3_1 = CStr(SakidasiDRow1(7)).IndexOf("　")
+            Sakidasihitojuusyo1 = CStr(SenderRow(7)).Length
+            HaitiMojisu3_1 = CStr(SenderRow(7)).IndexOf("　")
 
-            If CStr(SakidasiDRow1(7)) = "" Then
+            If CStr(SenderRow(7)) = "" Then
                 HaitiMojisu3_1 = 0
                 HaitiMojisu3_2 = 0
             ElseIf HaitiMojisu3_1 = -1 Then
@@ -1533,9 +1533,9 @@ Partial Public Class Form1
                 HaitiMojisu3_2 = Sakidasihitojuusyo1 - HaitiMojisu3_1
             End If
 
-            Sakidasihitojuusyo2 = CStr(SakidasiDRow1(8)).Length
-            HaitiMojisu4_1 = CStr(SakidasiDRow1(8)).IndexOf("　")
-            If CStr(SakidasiDRow1(8)) = "" Then
+            Sakidasihitojuusyo2 = CStr(SenderRow(8)).Length
+            HaitiMojisu4_1 = CStr(SenderRow(8)).IndexOf("　")
+            If CStr(SenderRow(8)) = "" Then
                 HaitiMojisu4_1 = 0
                 HaitiMojisu4_2 = 0
             ElseIf HaitiMojisu4_1 = -1 Then
@@ -1566,27 +1566,27 @@ Partial Public Class Form1
             End If
             ' HaitiMojisu4_1_x and HaitiMojisu4_2_y count the sender lines. The count starts with
             ' each non-empty joint name, and the main name adds one in the branch below.
-            If CStr(SakidasiDRow1(6)) = "" Then
+            If CStr(SenderRow(6)) = "" Then
                 HaitiMojisu4_1_x = 0
                 HaitiMojisu4_2_y = 0
             Else
                 HaitiMojisu4_1_x = 1
                 HaitiMojisu4_2_y = 1
             End If
-            If CStr(SakidasiDRow1(7)) <> "" Then
+            If CStr(SenderRow(7)) <> "" Then
                 HaitiMojisu4_1_x = HaitiMojisu4_1_x + 1
                 HaitiMojisu4_2_y = HaitiMojisu4_2_y + 1
             End If
-            If CStr(SakidasiDRow1(8)) <> "" Then
+            If CStr(SenderRow(8)) <> "" Then
                 HaitiMojisu4_1_x = HaitiMojisu4_1_x + 1
                 HaitiMojisu4_2_y = HaitiMojisu4_2_y + 1
             End If
 
             ' An empty sender name skips every sender name line, but the sender address is still
             ' drawn.
-            If CStr(SakidasiDRow1(2)) = "" Then
-                Pab.FillRectangle(Brushes.White, 印欄_Rec)
-                If CheckBox8.Checked = True Then Pab.DrawRectangle(Pens.Red, 印欄_Rec)
+            If CStr(SenderRow(2)) = "" Then
+                CardGraphics.FillRectangle(Brushes.White, 印欄_Rec)
+                If CheckBox8.Checked = True Then CardGraphics.DrawRectangle(Pens.Red, 印欄_Rec)
             Else
                 HaitiMojisu4_1_x = HaitiMojisu4_1_x + 1
                 HaitiMojisu4_2_y = HaitiMojisu4_2_y + 1
@@ -1603,64 +1603,64 @@ Partial Public Class Form1
                 Sasi_MojiSize = IIf(Sasi_Size1 < Sasi_Size2, Sasi_Size1, Sasi_Size2)
                 If Sasi_MojiSize > 10.5 Then Sasi_MojiSize = 10.5
                 Sasi_Haba = Sasi_MojiSize * 1.6
-                Sasi_Kugiri = CStr(SakidasiDRow1(2)).IndexOf("　")
+                Sasi_Kugiri = CStr(SenderRow(2)).IndexOf("　")
                 If Sasi_Kugiri = -1 Then
-                    Sasi_Sei_Pad = CStr(SakidasiDRow1(2))
+                    Sasi_Sei_Pad = CStr(SenderRow(2))
                     Sasi_Mei_Pad = ""
                 Else
-                    Sasi_Sei = CStr(SakidasiDRow1(2)).Substring(0, HaitiMojisu1)
+                    Sasi_Sei = CStr(SenderRow(2)).Substring(0, HaitiMojisu1)
                     Sasi_Sei_Pad = Sasi_Sei.PadRight(HaitiMojisuMax1)
-                    Sasi_Mei = CStr(SakidasiDRow1(2)).Substring(HaitiMojisu1, Sakidasiyubino - HaitiMojisu1)
+                    Sasi_Mei = CStr(SenderRow(2)).Substring(HaitiMojisu1, Sakidasiyubino - HaitiMojisu1)
                     Sasi_Mei_Pad = Sasi_Mei.PadRight(HaitiMojisuMax2)
                 End If
-                If CStr(SakidasiDRow1(6)) = "" Then
+                If CStr(SenderRow(6)) = "" Then
                     Sasi2_Sei_Pad = ""
                     Sasi2_Mei_Pad = ""
                 Else
-                    Sasi2_Kugiri = CStr(SakidasiDRow1(6)).IndexOf("　")
+                    Sasi2_Kugiri = CStr(SenderRow(6)).IndexOf("　")
                     If Sasi2_Kugiri = -1 Then
                         Sasi2_Sei = ""
                         Sasi2_Sei_Pad = Sasi2_Sei.PadRight(HaitiMojisuMax1)
-                        Sasi2_Mei = CStr(SakidasiDRow1(6))
+                        Sasi2_Mei = CStr(SenderRow(6))
                         Sasi2_Mei_Pad = Sasi2_Mei.PadRight(HaitiMojisuMax2)
                     Else
-                        Sasi2_Sei = CStr(SakidasiDRow1(6)).Substring(0, HaitiMojisu2_1)
+                        Sasi2_Sei = CStr(SenderRow(6)).Substring(0, HaitiMojisu2_1)
                         Sasi2_Sei_Pad = Sasi2_Sei.PadRight(HaitiMojisuMax1)
-                        Sasi2_Mei = CStr(SakidasiDRow1(6)).Substring(HaitiMojisu2_1, Sakidasihitoyubino - HaitiMojisu2_1)
+                        Sasi2_Mei = CStr(SenderRow(6)).Substring(HaitiMojisu2_1, Sakidasihitoyubino - HaitiMojisu2_1)
                         Sasi2_Mei_Pad = Sasi2_Mei.PadRight(HaitiMojisuMax2)
                     End If
                 End If
-                If CStr(SakidasiDRow1(7)) = "" Then
+                If CStr(SenderRow(7)) = "" Then
                     Sasi3_Sei_Pad = ""
                     Sasi3_Mei_Pad = ""
                 Else
-                    Sasi3_Kugiri = CStr(SakidasiDRow1(7)).IndexOf("　")
+                    Sasi3_Kugiri = CStr(SenderRow(7)).IndexOf("　")
                     If Sasi3_Kugiri = -1 Then
                         Sasi3_Sei = ""
                         Sasi3_Sei_Pad = Sasi3_Sei.PadRight(HaitiMojisuMax1)
-                        Sasi3_Mei = CStr(SakidasiDRow1(7))
+                        Sasi3_Mei = CStr(SenderRow(7))
                         Sasi3_Mei_Pad = Sasi3_Mei.PadRight(HaitiMojisuMax2)
                     Else
-                        Sasi3_Sei = CStr(SakidasiDRow1(7)).Substring(0, HaitiMojisu3_1)
+                        Sasi3_Sei = CStr(SenderRow(7)).Substring(0, HaitiMojisu3_1)
                         Sasi3_Sei_Pad = Sasi3_Sei.PadRight(HaitiMojisuMax1)
-                        Sasi3_Mei = CStr(SakidasiDRow1(7)).Substring(HaitiMojisu3_1, Sakidasihitojuusyo1 - HaitiMojisu3_1)
+                        Sasi3_Mei = CStr(SenderRow(7)).Substring(HaitiMojisu3_1, Sakidasihitojuusyo1 - HaitiMojisu3_1)
                         Sasi3_Mei_Pad = Sasi3_Mei.PadRight(HaitiMojisuMax2)
                     End If
                 End If
-                If CStr(SakidasiDRow1(8)) = "" Then
+                If CStr(SenderRow(8)) = "" Then
                     Sasi4_Sei_Pad = ""
                     Sasi4_Mei_Pad = ""
                 Else
-                    Sasi4_Kugiri = CStr(SakidasiDRow1(8)).IndexOf("　")
+                    Sasi4_Kugiri = CStr(SenderRow(8)).IndexOf("　")
                     If Sasi4_Kugiri = -1 Then
                         Sasi4_Sei = ""
                         Sasi4_Sei_Pad = Sasi4_Sei.PadRight(HaitiMojisuMax1)
-                        Sasi4_Mei = CStr(SakidasiDRow1(8))
+                        Sasi4_Mei = CStr(SenderRow(8))
                         Sasi4_Mei_Pad = Sasi4_Mei.PadRight(HaitiMojisuMax2)
                     Else
-                        Sasi4_Sei = CStr(SakidasiDRow1(8)).Substring(0, HaitiMojisu4_1)
+                        Sasi4_Sei = CStr(SenderRow(8)).Substring(0, HaitiMojisu4_1)
                         Sasi4_Sei_Pad = Sasi4_Sei.PadRight(HaitiMojisuMax1)
-                        Sasi4_Mei = CStr(SakidasiDRow1(8)).Substring(HaitiMojisu4_1, Sakidasihitojuusyo2 - HaitiMojisu4_1)
+                        Sasi4_Mei = CStr(SenderRow(8)).Substring(HaitiMojisu4_1, Sakidasihitojuusyo2 - HaitiMojisu4_1)
                         Sasi4_Mei_Pad = Sasi4_Mei.PadRight(HaitiMojisuMax2)
                     End If
                 End If
@@ -1692,8 +1692,8 @@ Partial Public Class Form1
                 Else
                     Sasi_Takasa = 162
                 End If
-                Pab.FillRectangle(Brushes.White, 印欄_Rec)
-                If CheckBox8.Checked = True Then Pab.DrawRectangle(Pens.Red, 印欄_Rec)
+                CardGraphics.FillRectangle(Brushes.White, 印欄_Rec)
+                If CheckBox8.Checked = True Then CardGraphics.DrawRectangle(Pens.Red, 印欄_Rec)
                 ' A sender name without a full-width space is spread evenly. When other sender
                 ' lines exist, it is drawn at 80 % size over 80 % of the span, starting half a
                 ' cell early.
@@ -1703,12 +1703,12 @@ Partial Public Class Form1
                         If TateYoko = 1 Then
                             For i = 1 To Sasi_Suu
                                 Sasi_Rec1 = New Rectangle((Sasidasi_Yk + 10) * 0.775 - Sasi_Haba / 2 + Sasi_Haba / 2 * (HaitiMojisu4_1_x - 1), (Sasidasi_Ty + 10) * 0.775 + Sasi_Takasa / Sasi_Suu * (i - 1), Sasi_Haba + 3, Sasi_Takasa / Sasi_Suu)
-                                Pab.DrawString(Sasi_Gyou1.Substring(i - 1, 1), Sasi_Font, Brushes.Black, Sasi_Rec1, sFormatNamae)
+                                CardGraphics.DrawString(Sasi_Gyou1.Substring(i - 1, 1), Sasi_Font, Brushes.Black, Sasi_Rec1, sFormatNamae)
                             Next
                         ElseIf TateYoko = 2 Or TateYoko = 3 Then
                             For i = 1 To Sasi_Suu
                                 Sasi_Rec1 = New Rectangle((Sasidasi_Yk + 10) * 0.775 + Sasi_Takasa / Sasi_Suu * (i - 1), (Sasidasi_Ty + 10) * 0.775 + 36, Sasi_Takasa / Sasi_Suu, Sasi_Haba)
-                                Pab.DrawString(Sasi_Gyou1.Substring(i - 1, 1), Sasi_Font, Brushes.Black, Sasi_Rec1, sFormatNamae)
+                                CardGraphics.DrawString(Sasi_Gyou1.Substring(i - 1, 1), Sasi_Font, Brushes.Black, Sasi_Rec1, sFormatNamae)
                             Next
                         End If
                     ElseIf HaitiMojisu4_2_y > 1 Then
@@ -1719,12 +1719,12 @@ Partial Public Class Form1
                         If TateYoko = 1 Then
                             For i = 1 To Sasi_Suu2
                                 Sasi_Rec1 = New Rectangle((Sasidasi_Yk + 10) * 0.775 - Sasi_Haba / 2 + Sasi_Haba / 2 * (HaitiMojisu4_1_x - 1), (Sasidasi_Ty + 10) * 0.775 + Sasi_Takasa * 0.8 / Sasi_Suu2 * (i - 1.5), Sasi_Haba + 3, Sasi_Takasa * 0.8 / Sasi_Suu2)
-                                Pab.DrawString(Sasi_Gyou1.Substring(i - 1, 1), Sasi_Font2, Brushes.Black, Sasi_Rec1, sFormatNamae)
+                                CardGraphics.DrawString(Sasi_Gyou1.Substring(i - 1, 1), Sasi_Font2, Brushes.Black, Sasi_Rec1, sFormatNamae)
                             Next
                         ElseIf TateYoko = 2 Or TateYoko = 3 Then
                             For i = 1 To Sasi_Suu2
                                 Sasi_Rec1 = New Rectangle((Sasidasi_Yk + 10) * 0.775 + Sasi_Takasa * 0.8 / Sasi_Suu2 * (i - 1.5), (Sasidasi_Ty + 10) * 0.775 + 36, Sasi_Takasa * 0.8 / Sasi_Suu2, Sasi_Haba)
-                                Pab.DrawString(Sasi_Gyou1.Substring(i - 1, 1), Sasi_Font2, Brushes.Black, Sasi_Rec1, sFormatNamae)
+                                CardGraphics.DrawString(Sasi_Gyou1.Substring(i - 1, 1), Sasi_Font2, Brushes.Black, Sasi_Rec1, sFormatNamae)
                             Next
                         End If
                     End If
@@ -1734,27 +1734,27 @@ Partial Public Class Form1
                     For i = 1 To Sasi_Ryou
                         Sasi_Zure = IIf(i <= HaitiMojisuMax1, 0, Sasi_Takasa / (Sasi_Jn * 2 - 1))
                         Sasi_Rec1 = New Rectangle((Sasidasi_Yk + 10) * 0.775 - Sasi_Haba / 2 + Sasi_Haba / 2 * (HaitiMojisu4_1_x - 1), (Sasidasi_Ty + 10) * 0.775 + Sasi_Takasa / (Sasi_Jn * 2 - 1) * 2 * (i - 1) - Sasi_Zure, Sasi_Haba + 3, Sasi_Takasa / (Sasi_Jn * 2 - 1) * 2)
-                        Pab.DrawString(Sasi_Gyou1.Substring(i - 1, 1), Sasi_Font, Brushes.Black, Sasi_Rec1, sFormatNamae)
+                        CardGraphics.DrawString(Sasi_Gyou1.Substring(i - 1, 1), Sasi_Font, Brushes.Black, Sasi_Rec1, sFormatNamae)
                     Next
                 ElseIf TateYoko = 2 Or TateYoko = 3 Then
                     For i = 1 To Sasi_Ryou
                         Sasi_Zure = IIf(i <= HaitiMojisuMax1, 0, Sasi_Takasa / (Sasi_Jn * 2 - 1))
                         Sasi_Rec1 = New Rectangle((Sasidasi_Yk + 10) * 0.775 + Sasi_Takasa / (Sasi_Jn * 2 - 1) * 2 * (i - 1) - Sasi_Zure, (Sasidasi_Ty + 10) * 0.775 + 36, Sasi_Takasa / (Sasi_Jn * 2 - 1) * 2, Sasi_Haba)
-                        Pab.DrawString(Sasi_Gyou1.Substring(i - 1, 1), Sasi_Font, Brushes.Black, Sasi_Rec1, sFormatNamae)
+                        CardGraphics.DrawString(Sasi_Gyou1.Substring(i - 1, 1), Sasi_Font, Brushes.Black, Sasi_Rec1, sFormatNamae)
                     Next
                 End If
-                If CStr(SakidasiDRow1(6)) = "" Then
+                If CStr(SenderRow(6)) = "" Then
                 ElseIf TateYoko = 1 Then
                     For i = 1 To Sasi_Ryou
                         Sasi_Zure = IIf(i <= HaitiMojisuMax1, 0, Sasi_Takasa / (Sasi_Jn * 2 - 1))
                         Sasi_Rec2 = New Rectangle((Sasidasi_Yk + 10) * 0.775 - Sasi_Haba + Sasi_Haba / 2 * (HaitiMojisu4_1_x - 2), (Sasidasi_Ty + 10) * 0.775 + Sasi_Takasa / (Sasi_Jn * 2 - 1) * 2 * (i - 1) - Sasi_Zure, Sasi_Haba + 3, Sasi_Takasa / (Sasi_Jn * 2 - 1) * 2)
-                        Pab.DrawString(Sasi_Gyou2.Substring(i - 1, 1), Sasi_Font, Brushes.Black, Sasi_Rec2, sFormatNamae)
+                        CardGraphics.DrawString(Sasi_Gyou2.Substring(i - 1, 1), Sasi_Font, Brushes.Black, Sasi_Rec2, sFormatNamae)
                     Next
                 ElseIf TateYoko = 2 Or TateYoko = 3 Then
                     For i = 1 To Sasi_Ryou
                         Sasi_Zure = IIf(i <= HaitiMojisuMax1, 0, Sasi_Takasa / (Sasi_Jn * 2 - 1))
                         Sasi_Rec2 = New Rectangle((Sasidasi_Yk + 10) * 0.775 + Sasi_Takasa / (Sasi_Jn * 2 - 1) * 2 * (i - 1) - Sasi_Zure, (Sasidasi_Ty + 10) * 0.775 + 54, Sasi_Takasa / (Sasi_Jn * 2 - 1) * 2, Sasi_Haba)
-                        Pab.DrawString(Sasi_Gyou2.Substring(i - 1, 1), Sasi_Font, Brushes.Black, Sasi_Rec2, sFormatNamae)
+                        CardGraphics.DrawString(Sasi_Gyou2.Substring(i - 1, 1), Sasi_Font, Brushes.Black, Sasi_Rec2, sFormatNamae)
                     Next
                 End If
                 ' In the 横書き layouts (RadioButton11, 12) only the first two sender lines are
@@ -1762,26 +1762,26 @@ Partial Public Class Form1
                 If RadioButton11.Checked = False AndAlso RadioButton12.Checked = False Then
                     ' Sasi_Status shifts the third line one column further when the first joint
                     ' sender name exists.
-                    Sasi_Status = IIf(CStr(SakidasiDRow1(6)) = "", 2, 3)
-                    If CStr(SakidasiDRow1(7)) = "" Then
+                    Sasi_Status = IIf(CStr(SenderRow(6)) = "", 2, 3)
+                    If CStr(SenderRow(7)) = "" Then
                     ElseIf HaitiMojisu4_1_x = 3 Then
                         For i = 1 To Sasi_Ryou
                             Sasi_Zure = IIf(i <= HaitiMojisuMax1, 0, Sasi_Takasa / (Sasi_Jn * 2 - 1))
                             Sasi_Rec3 = New Rectangle((Sasidasi_Yk + 10) * 0.775 + Sasi_Haba / 2 * 3 - Sasi_Haba * Sasi_Status, (Sasidasi_Ty + 10) * 0.775 + Sasi_Takasa / (Sasi_Jn * 2 - 1) * 2 * (i - 1) - Sasi_Zure, Sasi_Haba + 3, Sasi_Takasa / (Sasi_Jn * 2 - 1) * 2)
-                            Pab.DrawString(Sasi_Gyou3.Substring(i - 1, 1), Sasi_Font, Brushes.Black, Sasi_Rec3, sFormatNamae)
+                            CardGraphics.DrawString(Sasi_Gyou3.Substring(i - 1, 1), Sasi_Font, Brushes.Black, Sasi_Rec3, sFormatNamae)
                         Next
                     Else
                         For i = 1 To Sasi_Ryou
                             Sasi_Zure = IIf(i <= HaitiMojisuMax1, 0, Sasi_Takasa / (Sasi_Jn * 2 - 1))
                             Sasi_Rec3 = New Rectangle((Sasidasi_Yk + 10) * 0.775 - Sasi_Haba, (Sasidasi_Ty + 10) * 0.775 + Sasi_Takasa / (Sasi_Jn * 2 - 1) * 2 * (i - 1) - Sasi_Zure, Sasi_Haba + 3, Sasi_Takasa / (Sasi_Jn * 2 - 1) * 2)
-                            Pab.DrawString(Sasi_Gyou3.Substring(i - 1, 1), Sasi_Font, Brushes.Black, Sasi_Rec3, sFormatNamae)
+                            CardGraphics.DrawString(Sasi_Gyou3.Substring(i - 1, 1), Sasi_Font, Brushes.Black, Sasi_Rec3, sFormatNamae)
                         Next
                     End If
-                    If CStr(SakidasiDRow1(8)) <> "" Then
+                    If CStr(SenderRow(8)) <> "" Then
                         For i = 1 To Sasi_Ryou
                             Sasi_Zure = IIf(i <= HaitiMojisuMax1, 0, Sasi_Takasa / (Sasi_Jn * 2 - 1))
                             Sasi_Rec4 = New Rectangle((Sasidasi_Yk + 10) * 0.775 - Sasi_Haba / 2 * HaitiMojisu4_1_x, (Sasidasi_Ty + 10) * 0.775 + Sasi_Takasa / (Sasi_Jn * 2 - 1) * 2 * (i - 1) - Sasi_Zure, Sasi_Haba + 3, Sasi_Takasa / (Sasi_Jn * 2 - 1) * 2)
-                            Pab.DrawString(Sasi_Gyou4.Substring(i - 1, 1), Sasi_Font, Brushes.Black, Sasi_Rec4, sFormatNamae)
+                            CardGraphics.DrawString(Sasi_Gyou4.Substring(i - 1, 1), Sasi_Font, Brushes.Black, Sasi_Rec4, sFormatNamae)
                         Next
                     End If
                 End If
@@ -1797,18 +1797,18 @@ Partial Public Class Form1
             Sasi_Mado2dill = ""
             Sasi_Daigaki = ""
             Sasi_Harainobango_Daigaki = ""
-            ' The sender address always uses a target of 19 characters instead of Tate_hali32. The
+            ' The sender address always uses a target of 19 characters instead of Jyusyo_Mojisuu. The
             ' ＠ and marker rules match the recipient address.
             Sasi_Jyusyo_Mojisuu = 19
-            Sasi_BanntiGominikaku = CStr(SakidasiDRow1(4)).Length
-            Sasi_Ka = CStr(SakidasiDRow1(4)).IndexOf("条")
-            Sasi_Cyoume = CStr(SakidasiDRow1(4)).IndexOf("丁目")
-            Sasi_Si = CStr(SakidasiDRow1(4)).IndexOf("市")
-            Sasi_Ku = CStr(SakidasiDRow1(4)).IndexOf("区")
-            Sasi_Tyou = CStr(SakidasiDRow1(4)).IndexOf("町")
-            Sasi_Mura = CStr(SakidasiDRow1(4)).IndexOf("村")
-            Sasi_Hosikaku = CStr(SakidasiDRow1(4)).IndexOf("＠")
-            Sasi_A6 = CStr(SakidasiDRow1(5)).Length
+            Sasi_BanntiGominikaku = CStr(SenderRow(4)).Length
+            Sasi_Ka = CStr(SenderRow(4)).IndexOf("条")
+            Sasi_Cyoume = CStr(SenderRow(4)).IndexOf("丁目")
+            Sasi_Si = CStr(SenderRow(4)).IndexOf("市")
+            Sasi_Ku = CStr(SenderRow(4)).IndexOf("区")
+            Sasi_Tyou = CStr(SenderRow(4)).IndexOf("町")
+            Sasi_Mura = CStr(SenderRow(4)).IndexOf("村")
+            Sasi_Hosikaku = CStr(SenderRow(4)).IndexOf("＠")
+            Sasi_A6 = CStr(SenderRow(5)).Length
             If Math.Abs(Sasi_Jyusyo_Mojisuu - Sasi_Si) < Math.Abs(Sasi_Jyusyo_Mojisuu - Sasi_Ku) Then
                 Sasi_XM = Sasi_Si
                 Sasi_CodeTokei = "市"
@@ -1836,27 +1836,27 @@ Partial Public Class Form1
                 If Sasi_Hosikaku <> -1 Then
                     Sasi_Ja = Sasi_Hosikaku
                     Sasi_HosikakuGomilen = Sasi_BanntiGominikaku - Sasi_Hosikaku - 1
-                    Sasi_Mado2dill = CStr(SakidasiDRow1(4)).Substring(0, Sasi_Ja) & CStr(SakidasiDRow1(4)).Substring(Sasi_Ja + 1, Sasi_HosikakuGomilen)
+                    Sasi_Mado2dill = CStr(SenderRow(4)).Substring(0, Sasi_Ja) & CStr(SenderRow(4)).Substring(Sasi_Ja + 1, Sasi_HosikakuGomilen)
                     Sasi_Daigaki = ""
                 Else
-                    Sasi_Mado2dill = CStr(SakidasiDRow1(4))
+                    Sasi_Mado2dill = CStr(SenderRow(4))
                     Sasi_Daigaki = ""
                 End If
             ElseIf Sasi_Hosikaku <> -1 Then
                 Sasi_Ja = Sasi_Hosikaku
                 Sasi_HosikakuGomilen = Sasi_BanntiGominikaku - Sasi_Hosikaku - 1
-                Sasi_Mado2dill = CStr(SakidasiDRow1(4)).Substring(0, Sasi_Ja)
-                Sasi_Daigaki = CStr(SakidasiDRow1(4)).Substring(Sasi_Ja + 1, Sasi_HosikakuGomilen)
+                Sasi_Mado2dill = CStr(SenderRow(4)).Substring(0, Sasi_Ja)
+                Sasi_Daigaki = CStr(SenderRow(4)).Substring(Sasi_Ja + 1, Sasi_HosikakuGomilen)
                 ' 19 * 0.8 = 15.2, so the second line is padded to 15 characters.
                 Sasi_Daigaki = Sasi_Daigaki.PadLeft(Sasi_Jyusyo_Mojisuu * 0.8)
             ElseIf Sasi_BanntiGominikaku < Sasi_Jyusyo_Mojisuu * 0.9 Then
-                Sasi_Mado2dill = "　" & CStr(SakidasiDRow1(4))
+                Sasi_Mado2dill = "　" & CStr(SenderRow(4))
                 Sasi_Daigaki = ""
             ElseIf Sasi_BanntiGominikaku < Sasi_Jyusyo_Mojisuu + 1 Then
-                Sasi_Mado2dill = CStr(SakidasiDRow1(4))
+                Sasi_Mado2dill = CStr(SenderRow(4))
                 Sasi_Daigaki = ""
             ElseIf Sasi_Ka + Sasi_Cyoume + Sasi_Si + Sasi_Ku + Sasi_Tyou + Sasi_Mura = -6 Then
-                Sasi_Mado2dill = CStr(SakidasiDRow1(4))
+                Sasi_Mado2dill = CStr(SenderRow(4))
                 Sasi_Daigaki = ""
             ElseIf Sasi_BanntiGominikaku > Sasi_Jyusyo_Mojisuu Then
                 Sasi_Tokui = Sasi_XM + 1
@@ -1864,27 +1864,27 @@ Partial Public Class Form1
                 Sasi_JiyusyoG1 = Sasi_XM + 2
                 Sasi_JiyusyoG2 = Sasi_BanntiGominikaku - Sasi_XM - 2
                 If Sasi_CodeTokei = "丁目" Then
-                    Sasi_Mado2dill = CStr(SakidasiDRow1(4)).Substring(0, Sasi_JiyusyoG1)
-                    Sasi_Daigaki = CStr(SakidasiDRow1(4)).Substring(Sasi_JiyusyoG1, Sasi_JiyusyoG2)
+                    Sasi_Mado2dill = CStr(SenderRow(4)).Substring(0, Sasi_JiyusyoG1)
+                    Sasi_Daigaki = CStr(SenderRow(4)).Substring(Sasi_JiyusyoG1, Sasi_JiyusyoG2)
                     Sasi_Daigaki = Sasi_Daigaki.PadLeft(Sasi_Jyusyo_Mojisuu * 0.8)
                 Else
-                    Sasi_Mado2dill = CStr(SakidasiDRow1(4)).Substring(0, Sasi_Tokui)
-                    Sasi_Daigaki = CStr(SakidasiDRow1(4)).Substring(Sasi_Tokui, Sasi_HosikakuGomi)
+                    Sasi_Mado2dill = CStr(SenderRow(4)).Substring(0, Sasi_Tokui)
+                    Sasi_Daigaki = CStr(SenderRow(4)).Substring(Sasi_Tokui, Sasi_HosikakuGomi)
                     Sasi_Daigaki = Sasi_Daigaki.PadLeft(Sasi_Jyusyo_Mojisuu * 0.8)
                 End If
             End If
-            If CStr(SakidasiDRow1(5)) = "" Then
+            If CStr(SenderRow(5)) = "" Then
                 Sasi_Harainobango_Daigaki = ""
             ElseIf RadioButton19.Checked = True Then
-                Sasi_Harainobango_Daigaki = "　　" & CStr(SakidasiDRow1(5))
+                Sasi_Harainobango_Daigaki = "　　" & CStr(SenderRow(5))
             ElseIf RadioButton20.Checked = True Then
                 ' Centres column 5 in 19 characters. Example: 7 characters give 6 + 7 = 13.
-                Sasi_Harainobango_Daigaki = CStr(SakidasiDRow1(5)).PadLeft((Sasi_Jyusyo_Mojisuu - Sasi_A6) / 2 + Sasi_A6)
+                Sasi_Harainobango_Daigaki = CStr(SenderRow(5)).PadLeft((Sasi_Jyusyo_Mojisuu - Sasi_A6) / 2 + Sasi_A6)
             ElseIf RadioButton21.Checked = True Then
-                Sasi_Harainobango_Daigaki = CStr(SakidasiDRow1(5)).PadLeft(Sasi_Jyusyo_Mojisuu * 0.8)
+                Sasi_Harainobango_Daigaki = CStr(SenderRow(5)).PadLeft(Sasi_Jyusyo_Mojisuu * 0.8)
             End If
             Sasi_DillystSuu = Math.Max(Sasi_Mado2dill.Length, Sasi_BanntiGominikaku - Sasi_Mado2dill.Length)
-            Sasi_DillystSuu = Math.Max(Sasi_DillystSuu, CStr(SakidasiDRow1(5)).Length + 2)
+            Sasi_DillystSuu = Math.Max(Sasi_DillystSuu, CStr(SenderRow(5)).Length + 2)
             Sasi_MojiFontDailSisa = 6.8
             If RadioButton12.Checked = True Then Sasi_MojiFontDailSisa = 6.8
             ' Short sender text keeps the base size of 6.8, with no enlargement. Longer text
@@ -1919,43 +1919,43 @@ Partial Public Class Form1
             Sasi_Jyusyo_Rec2 = Nothing
             Sasi_Jyusyo_Rec3 = Nothing
             If TateYoko = 1 Then
-                Sasi_Jyusyo_Rec0 = New Rectangle((小印座標Yoko + 10) * 0.775, (小印座標 + 10) * 0.775, 45, 190)
-                Sasi_Jyusyo_Rec1 = New Rectangle((小印座標Yoko + 10) * 0.775 + 17, (小印座標 + 10) * 0.775, 25, 190)
-                Sasi_Jyusyo_Rec2 = New Rectangle((小印座標Yoko + 10) * 0.775 + 5, (小印座標 + 10) * 0.775, 25, 190)
-                Sasi_Jyusyo_Rec3 = New Rectangle((小印座標Yoko + 10) * 0.775 - 7, (小印座標 + 10) * 0.775, 25, 190)
+                Sasi_Jyusyo_Rec0 = New Rectangle((SasiJyusyo_Yk + 10) * 0.775, (SasiJyusyo_Ty + 10) * 0.775, 45, 190)
+                Sasi_Jyusyo_Rec1 = New Rectangle((SasiJyusyo_Yk + 10) * 0.775 + 17, (SasiJyusyo_Ty + 10) * 0.775, 25, 190)
+                Sasi_Jyusyo_Rec2 = New Rectangle((SasiJyusyo_Yk + 10) * 0.775 + 5, (SasiJyusyo_Ty + 10) * 0.775, 25, 190)
+                Sasi_Jyusyo_Rec3 = New Rectangle((SasiJyusyo_Yk + 10) * 0.775 - 7, (SasiJyusyo_Ty + 10) * 0.775, 25, 190)
             ElseIf TateYoko = 2 Or TateYoko = 3 Then
-                Sasi_Jyusyo_Rec0 = New Rectangle((小印座標Yoko + 10) * 0.775, (小印座標 + 10) * 0.76, 190, 45)
-                Sasi_Jyusyo_Rec1 = New Rectangle((小印座標Yoko + 10) * 0.775, (小印座標 + 10) * 0.76 + 6, 190, 23)
-                Sasi_Jyusyo_Rec2 = New Rectangle((小印座標Yoko + 10) * 0.775, (小印座標 + 10) * 0.76 + 17, 190, 23)
-                Sasi_Jyusyo_Rec3 = New Rectangle((小印座標Yoko + 10) * 0.775, (小印座標 + 10) * 0.76 + 28, 190, 23)
+                Sasi_Jyusyo_Rec0 = New Rectangle((SasiJyusyo_Yk + 10) * 0.775, (SasiJyusyo_Ty + 10) * 0.76, 190, 45)
+                Sasi_Jyusyo_Rec1 = New Rectangle((SasiJyusyo_Yk + 10) * 0.775, (SasiJyusyo_Ty + 10) * 0.76 + 6, 190, 23)
+                Sasi_Jyusyo_Rec2 = New Rectangle((SasiJyusyo_Yk + 10) * 0.775, (SasiJyusyo_Ty + 10) * 0.76 + 17, 190, 23)
+                Sasi_Jyusyo_Rec3 = New Rectangle((SasiJyusyo_Yk + 10) * 0.775, (SasiJyusyo_Ty + 10) * 0.76 + 28, 190, 23)
             End If
 
             Dim sFormatSasiJyusyo As New StringFormat
             sFormatSasiJyusyo.Alignment = StringAlignment.Near
             sFormatSasiJyusyo.LineAlignment = StringAlignment.Near
             If TateYoko = 1 Then sFormatSasiJyusyo.FormatFlags = CType(-1, StringFormatFlags)
-            If CheckBox8.Checked = True Then Pab.DrawRectangle(Pens.Red, Sasi_Jyusyo_Rec0)
+            If CheckBox8.Checked = True Then CardGraphics.DrawRectangle(Pens.Red, Sasi_Jyusyo_Rec0)
             ' A lone sender address line goes in the last of the three lines. Two lines use the
             ' second and third, and three use all.
             If Sasi_Daigaki1 = "" AndAlso Sasi_Daigaki2 = "" Then
-                Pab.DrawString(Sasi_JiyusyoD1, Sasi_Daifont, Brushes.Black, Sasi_Jyusyo_Rec3, sFormatSasiJyusyo)
+                CardGraphics.DrawString(Sasi_JiyusyoD1, Sasi_Daifont, Brushes.Black, Sasi_Jyusyo_Rec3, sFormatSasiJyusyo)
             ElseIf Sasi_Daigaki1 = "" AndAlso Sasi_Daigaki2 <> "" Then
-                Pab.DrawString(Sasi_JiyusyoD1, Sasi_Daifont, Brushes.Black, Sasi_Jyusyo_Rec2, sFormatSasiJyusyo)
-                Pab.DrawString(Sasi_Daigaki2, Sasi_Daifont, Brushes.Black, Sasi_Jyusyo_Rec3, sFormatSasiJyusyo)
+                CardGraphics.DrawString(Sasi_JiyusyoD1, Sasi_Daifont, Brushes.Black, Sasi_Jyusyo_Rec2, sFormatSasiJyusyo)
+                CardGraphics.DrawString(Sasi_Daigaki2, Sasi_Daifont, Brushes.Black, Sasi_Jyusyo_Rec3, sFormatSasiJyusyo)
             ElseIf Sasi_Daigaki1 <> "" AndAlso Sasi_Daigaki2 = "" Then
-                Pab.DrawString(Sasi_JiyusyoD1, Sasi_Daifont, Brushes.Black, Sasi_Jyusyo_Rec2, sFormatSasiJyusyo)
-                Pab.DrawString(Sasi_Daigaki1, Sasi_Daifont, Brushes.Black, Sasi_Jyusyo_Rec3, sFormatSasiJyusyo)
+                CardGraphics.DrawString(Sasi_JiyusyoD1, Sasi_Daifont, Brushes.Black, Sasi_Jyusyo_Rec2, sFormatSasiJyusyo)
+                CardGraphics.DrawString(Sasi_Daigaki1, Sasi_Daifont, Brushes.Black, Sasi_Jyusyo_Rec3, sFormatSasiJyusyo)
             Else
-                Pab.DrawString(Sasi_JiyusyoD1, Sasi_Daifont, Brushes.Black, Sasi_Jyusyo_Rec1, sFormatSasiJyusyo)
-                Pab.DrawString(Sasi_Daigaki1, Sasi_Daifont, Brushes.Black, Sasi_Jyusyo_Rec2, sFormatSasiJyusyo)
-                Pab.DrawString(Sasi_Daigaki2, Sasi_Daifont, Brushes.Black, Sasi_Jyusyo_Rec3, sFormatSasiJyusyo)
+                CardGraphics.DrawString(Sasi_JiyusyoD1, Sasi_Daifont, Brushes.Black, Sasi_Jyusyo_Rec1, sFormatSasiJyusyo)
+                CardGraphics.DrawString(Sasi_Daigaki1, Sasi_Daifont, Brushes.Black, Sasi_Jyusyo_Rec2, sFormatSasiJyusyo)
+                CardGraphics.DrawString(Sasi_Daigaki2, Sasi_Daifont, Brushes.Black, Sasi_Jyusyo_Rec3, sFormatSasiJyusyo)
             End If
         Else
-            Pab.FillRectangle(Brushes.White, 印欄_Rec)
-            If CheckBox8.Checked = True Then Pab.DrawRectangle(Pens.Red, 印欄_Rec)
+            CardGraphics.FillRectangle(Brushes.White, 印欄_Rec)
+            If CheckBox8.Checked = True Then CardGraphics.DrawRectangle(Pens.Red, 印欄_Rec)
         End If
 
-        Pab.Dispose()
+        CardGraphics.Dispose()
     End Sub
 
 End Class
