@@ -8,17 +8,17 @@ Partial Public Class Form1
 
 #Region "CartPrintModeカートリッジ印刷モードプレビュー印刷設定を区別する"
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
-        HenSB = "プレビュー"
+        PrintMode = "プレビュー"
         CartPrintMode()
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        HenSB = "設定"
+        PrintMode = "設定"
         CartPrintMode()
     End Sub
 
     Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
-        HenSB = "印刷"
+        PrintMode = "印刷"
         CartPrintMode()
     End Sub
 
@@ -103,40 +103,26 @@ Partial Public Class Form1
                 Next ps
 
             Case "長形5号"
-                Dim ps As PaperSize
-                ps = New PaperSize("長形5号", 354, 728)
-                PrintDocument1.DefaultPageSettings.PaperSize = ps
+                PrintDocument1.DefaultPageSettings.PaperSize = New PaperSize("長形5号", 354, 728)
 
             Case "長形8号"
-                Dim ps As PaperSize
-                ps = New PaperSize("長形8号", 468, 775)
-                PrintDocument1.DefaultPageSettings.PaperSize = ps
+                PrintDocument1.DefaultPageSettings.PaperSize = New PaperSize("長形8号", 468, 775)
 
             Case "角形8号"
-                Dim ps As PaperSize
                 ' Same 468 x 775 size as 長形8号.
-                ps = New PaperSize("角形8号", 468, 775)
-                PrintDocument1.DefaultPageSettings.PaperSize = ps
+                PrintDocument1.DefaultPageSettings.PaperSize = New PaperSize("角形8号", 468, 775)
 
             Case "長形13号"
-                Dim ps As PaperSize
-                ps = New PaperSize("長形13号", 413, 925)
-                PrintDocument1.DefaultPageSettings.PaperSize = ps
+                PrintDocument1.DefaultPageSettings.PaperSize = New PaperSize("長形13号", 413, 925)
 
             Case "長形14号"
-                Dim ps As PaperSize
-                ps = New PaperSize("長形14号", 374, 854)
-                PrintDocument1.DefaultPageSettings.PaperSize = ps
+                PrintDocument1.DefaultPageSettings.PaperSize = New PaperSize("長形14号", 374, 854)
 
             Case "長形30号"
-                Dim ps As PaperSize
-                ps = New PaperSize("長形30号", 362, 925)
-                PrintDocument1.DefaultPageSettings.PaperSize = ps
+                PrintDocument1.DefaultPageSettings.PaperSize = New PaperSize("長形30号", 362, 925)
 
             Case "長形40号"
-                Dim ps As PaperSize
-                ps = New PaperSize("長形40号", 354, 885)
-                PrintDocument1.DefaultPageSettings.PaperSize = ps
+                PrintDocument1.DefaultPageSettings.PaperSize = New PaperSize("長形40号", 354, 885)
 
             Case "洋形1号"
                 Dim ps As PaperSize
@@ -175,21 +161,15 @@ Partial Public Class Form1
                 Next ps
 
             Case "洋形5号"
-                Dim ps As PaperSize
-                ps = New PaperSize("洋形5号", 374, 854)
-                PrintDocument1.DefaultPageSettings.PaperSize = ps
+                PrintDocument1.DefaultPageSettings.PaperSize = New PaperSize("洋形5号", 374, 854)
 
             Case "洋形7号"
-                Dim ps As PaperSize
-                ps = New PaperSize("洋形7号", 362, 649)
-                PrintDocument1.DefaultPageSettings.PaperSize = ps
+                PrintDocument1.DefaultPageSettings.PaperSize = New PaperSize("洋形7号", 362, 649)
 
             Case "洋形8号"
-                Dim ps As PaperSize
                 ' The paper name stands as given and differs from the Case text. 472 x 925 is
                 ' about 120 x 235 mm.
-                ps = New PaperSize("ユーザー定義用紙", 472, 925)
-                PrintDocument1.DefaultPageSettings.PaperSize = ps
+                PrintDocument1.DefaultPageSettings.PaperSize = New PaperSize("ユーザー定義用紙", 472, 925)
 
         End Select
 
@@ -218,9 +198,9 @@ Partial Public Class Form1
         '余白を設定する
         PrintDocument1.DefaultPageSettings.Margins = New Printing.Margins(5, 5, 5, 5)
 
-        ' HenSB must hold exactly one of the three strings set by the button handlers. Any other
+        ' PrintMode must hold exactly one of the three strings set by the button handlers. Any other
         ' value does nothing after the checks.
-        If HenSB = "プレビュー" Then
+        If PrintMode = "プレビュー" Then
             ' Mono's preview leaves its own controller on the document: the printer's is put back.
             Dim Controller As PrintController = PrintDocument1.PrintController
             PrintPreviewDialog1.Document = PrintDocument1
@@ -228,10 +208,10 @@ Partial Public Class Form1
             PrintPreviewDialog1.Height = 600
             PrintPreviewDialog1.ShowDialog()
             PrintDocument1.PrintController = Controller
-        ElseIf HenSB = "設定" Then
+        ElseIf PrintMode = "設定" Then
             PrintDialog1.Document = PrintDocument1
             PrintDialog1.ShowDialog()
-        ElseIf HenSB = "印刷" Then
+        ElseIf PrintMode = "印刷" Then
             PrintDocument1.Print()
         End If
     End Sub
@@ -262,7 +242,7 @@ Partial Public Class Form1
             End If
         End If
 
-        Dim w13 As Integer = 0
+        Dim RangeCount As Integer = 0
         If RadioButton3.Checked Then
             Dim i1 As Integer = Convert.ToInt32(NumericUpDown10.Value)
             Dim i2 As Integer = Convert.ToInt32(NumericUpDown11.Value)
@@ -273,10 +253,10 @@ Partial Public Class Form1
                 ' Only rows whose column 1 is true count as printable. A range with no such row is
                 ' rejected.
                 If CBool(row.Item(1)) = True Then
-                    w13 = w13 + 1
+                    RangeCount = RangeCount + 1
                 End If
             Next i3
-            If w13 = 0 Then
+            If RangeCount = 0 Then
                 My.Computer.Audio.PlaySystemSound(Media.SystemSounds.Beep)
                 MessageBox.Show("該当するデータがありません")
                 PChecked = 1
@@ -284,7 +264,7 @@ Partial Public Class Form1
             End If
         End If
 
-        Dim w14 As Integer = 0
+        Dim SenderCount As Integer = 0
         If RadioButton9.Checked Then  '個人別チェックOnなら
             If ComboBox12.Text = "" Then
                 My.Computer.Audio.PlaySystemSound(Media.SystemSounds.Beep)
@@ -294,19 +274,17 @@ Partial Public Class Form1
             End If
             Dim row1 As DataRow
             Dim i5 As Integer
-            Dim i6 As Integer = 1
             ' Idrow1 must not exceed Tbl1A.Rows.Count, or Rows(i5 - 1) throws.
-            Dim i7 As Integer = Idrow1
-            For i5 = i6 To i7
+            For i5 = 1 To Idrow1
                 row1 = Tbl1A.Rows(i5 - 1)
                 ' The sender text must match column 17 exactly.
                 If ComboBox12.Text = CStr(row1.Item(17)) AndAlso _
                     CBool(row1.Item(1)) = True Then
-                    w14 = w14 + 1 '該当する個人のデータ件数
+                    SenderCount = SenderCount + 1 '該当する個人のデータ件数
                 End If
             Next i5
 
-            If w14 = 0 Then
+            If SenderCount = 0 Then
                 My.Computer.Audio.PlaySystemSound(Media.SystemSounds.Beep)
                 MessageBox.Show("該当するデータがありません")
                 PChecked = 1
@@ -314,7 +292,7 @@ Partial Public Class Form1
             End If
         End If
 
-        Dim w15 As Integer = 0
+        Dim GroupCount As Integer = 0
         If RadioButton4.Checked Then  'ｸﾞﾙｰﾌﾟ印刷チェックOnなら
             If ComboBox7.Text = "" Then
                 My.Computer.Audio.PlaySystemSound(Media.SystemSounds.Beep)
@@ -324,20 +302,18 @@ Partial Public Class Form1
             End If
             Dim row1 As DataRow
             Dim i5 As Integer
-            Dim i6 As Integer = 1
-            Dim i7 As Integer = Idrow1
-            For i5 = i6 To i7
+            For i5 = 1 To Idrow1
                 row1 = Tbl1A.Rows(i5 - 1)
                 ' Only the first character of the group entry is compared with column 19, so each
                 ' entry in ComboBox7 must begin with its code. The empty check above keeps
                 ' Substring from throwing.
                 If ComboBox7.Text.Substring(0, 1) = CStr(row1.Item(19)) AndAlso _
                     CBool(row1.Item(1)) = True Then
-                    w15 = w15 + 1 '該当するｸﾞﾙｰﾌﾟのデータ件数
+                    GroupCount = GroupCount + 1 '該当するｸﾞﾙｰﾌﾟのデータ件数
                 End If
             Next i5
 
-            If w15 = 0 Then
+            If GroupCount = 0 Then
                 My.Computer.Audio.PlaySystemSound(Media.SystemSounds.Beep)
                 MessageBox.Show("該当するデータがありません")
                 PChecked = 1
@@ -345,18 +321,16 @@ Partial Public Class Form1
             End If
         End If
 
-        Dim w16 As Integer = 0
+        Dim AllCount As Integer = 0
         If RadioButton2.Checked Then  '全印刷チェックOnなら
             Dim i5 As Integer
-            Dim i6 As Integer = 1
-            Dim i7 As Integer = Idrow1
-            For i5 = i6 To i7   '全データ件数
+            For i5 = 1 To Idrow1   '全データ件数
                 row = Tbl1A.Rows(i5 - 1)
                 If CBool(row.Item(1)) = True Then
-                    w16 = w16 + 1
+                    AllCount = AllCount + 1
                 End If
             Next i5
-            If w16 = 0 Then
+            If AllCount = 0 Then
                 ' This is the last check, so no Exit Sub is needed after the message.
                 PChecked = 1
                 My.Computer.Audio.PlaySystemSound(Media.SystemSounds.Beep)

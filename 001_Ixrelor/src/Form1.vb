@@ -213,7 +213,7 @@ Partial Public Class Form1
     Private HenD As Integer
     Private HenL As Integer
     Private HenSA As String
-    Private HenSB As String
+    Private PrintMode As String
     ''' <summary>
     ''' Second document with its own page loop. Its handlers and counters are separate from
     ''' PrintDocument1's, and the same reset-before-each-run rule applies.
