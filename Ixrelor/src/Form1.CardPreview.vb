@@ -132,8 +132,8 @@ Partial Public Class Form1
                 If TateYoko = 1 Then
                     ' Integer assignment rounds half to even. Example: Tate_Px = 327 gives
                     ' 163.5, so 164.
-                    Dim Bubusaisyo_Sisa_Zahyou_Y1 As Integer = Tate_Px / 2
-                    CardGraphics.FillRectangle(Brushes.White, 12, Bubusaisyo_Sisa_Zahyou_Y1 - 3, 48, Bubusaisyo_Sisa_Zahyou_Y1 + 3)
+                    Dim TextY As Integer = Tate_Px / 2
+                    CardGraphics.FillRectangle(Brushes.White, 12, TextY - 3, 48, TextY + 3)
                 ElseIf TateYoko = 2 Then
                     CardGraphics.FillRectangle(Brushes.White, 0, Yoko_Px - 63, CInt(Tate_Px / 2 + 3), 48)
                 ElseIf TateYoko = 3 Then
@@ -141,36 +141,36 @@ Partial Public Class Form1
                 End If
             Else
 
-                Dim Bubusiyo_MojiSuu As Integer = ComboBox20.Text.Length
-                Dim Bubusiyotoyokoubun_Rec1 As Rectangle = Nothing
-                Dim Bubusiyotoyokoubun_Rec2 As Rectangle = Nothing
+                Dim TextLen As Integer = ComboBox20.Text.Length
+                Dim TextRectT1 As Rectangle = Nothing
+                Dim TextRectTH As Rectangle = Nothing
 
                 If TateYoko = 1 Then
-                    Dim Bubusaisyo_Sisa_Zahyou_Y1 As Integer = Tate_Px / 2
-                    CardGraphics.FillRectangle(Brushes.White, 12, Bubusaisyo_Sisa_Zahyou_Y1 - 3, 48, Bubusaisyo_Sisa_Zahyou_Y1 + 3)
+                    Dim TextY As Integer = Tate_Px / 2
+                    CardGraphics.FillRectangle(Brushes.White, 12, TextY - 3, 48, TextY + 3)
 
                     ' Each character of the ComboBox20 text gets 25 px along the text direction.
                     ' Example: 4 characters give a 100 px long box.
-                    Bubusiyotoyokoubun_Rec1 = New Rectangle(15, Bubusaisyo_Sisa_Zahyou_Y1, 40, Bubusiyo_MojiSuu * 25)
-                    Bubusiyotoyokoubun_Rec2 = New Rectangle(8, Bubusaisyo_Sisa_Zahyou_Y1, 38, Bubusiyo_MojiSuu * 25)
+                    TextRectT1 = New Rectangle(15, TextY, 40, TextLen * 25)
+                    TextRectTH = New Rectangle(8, TextY, 38, TextLen * 25)
 
                 ElseIf TateYoko = 2 Then
-                    Dim Bubusaisyo_Sisa_Zahyou_X1 As Integer = Tate_Px / 2 - Bubusiyo_MojiSuu * 25
-                    Dim Bubusaisyo_Sisa_Zahyou_Y1 As Integer = Yoko_Px - 60
-                    CardGraphics.FillRectangle(Brushes.White, 0, Bubusaisyo_Sisa_Zahyou_Y1 - 3, CInt(Tate_Px / 2 + 3), 48)
+                    Dim TextX As Integer = Tate_Px / 2 - TextLen * 25
+                    Dim TextY As Integer = Yoko_Px - 60
+                    CardGraphics.FillRectangle(Brushes.White, 0, TextY - 3, CInt(Tate_Px / 2 + 3), 48)
 
-                    Bubusiyotoyokoubun_Rec1 = New Rectangle(Bubusaisyo_Sisa_Zahyou_X1, Bubusaisyo_Sisa_Zahyou_Y1, Bubusiyo_MojiSuu * 25, 35)
-                    Bubusiyotoyokoubun_Rec2 = New Rectangle(Bubusaisyo_Sisa_Zahyou_X1, Bubusaisyo_Sisa_Zahyou_Y1 + 6, Bubusiyo_MojiSuu * 25, 39)
+                    TextRectT1 = New Rectangle(TextX, TextY, TextLen * 25, 35)
+                    TextRectTH = New Rectangle(TextX, TextY + 6, TextLen * 25, 39)
 
                 ElseIf TateYoko = 3 Then
                     ' Centres the text across the width. Example: Yoko_Px = 324 and 4
                     ' characters give (324 - 100) / 2 = 112.
-                    Dim Bubusaisyo_Sisa_Zahyou_X1 As Integer = (Yoko_Px - Bubusiyo_MojiSuu * 25) / 2
-                    Dim Bubusaisyo_Sisa_Zahyou_Y1 As Integer = Tate_Px - 60
-                    CardGraphics.FillRectangle(Brushes.White, 0, Bubusaisyo_Sisa_Zahyou_Y1 - 3, Yoko_Px, 48)
+                    Dim TextX As Integer = (Yoko_Px - TextLen * 25) / 2
+                    Dim TextY As Integer = Tate_Px - 60
+                    CardGraphics.FillRectangle(Brushes.White, 0, TextY - 3, Yoko_Px, 48)
 
-                    Bubusiyotoyokoubun_Rec1 = New Rectangle(Bubusaisyo_Sisa_Zahyou_X1, Bubusaisyo_Sisa_Zahyou_Y1, Bubusiyo_MojiSuu * 25, 35)
-                    Bubusiyotoyokoubun_Rec2 = New Rectangle(Bubusaisyo_Sisa_Zahyou_X1, Bubusaisyo_Sisa_Zahyou_Y1 + 6, Bubusiyo_MojiSuu * 25, 39)
+                    TextRectT1 = New Rectangle(TextX, TextY, TextLen * 25, 35)
+                    TextRectTH = New Rectangle(TextX, TextY + 6, TextLen * 25, 39)
                 End If
 
                 Dim sf As New StringFormat()
@@ -179,16 +179,16 @@ Partial Public Class Form1
                 ' -1 sets every StringFormatFlags bit, including DirectionVertical and
                 ' DirectionRightToLeft, so the text runs top to bottom.
                 If TateYoko = 1 Then sf.FormatFlags = CType(-1, StringFormatFlags)
-                Dim Bubusiyo_Font As New Font(ComboBox10.Text, 14)
+                Dim TextFont As New Font(ComboBox10.Text, 14)
 
                 ' RadioButton5 draws in red and RadioButton6 in black. If neither is checked, the
                 ' area stays blank.
                 If RadioButton5.Checked = True Then
-                    If CheckBox25.Checked Then CardGraphics.DrawRectangle(New Pen(Color.Red, 2), Bubusiyotoyokoubun_Rec1)
-                    CardGraphics.DrawString(ComboBox20.Text, Bubusiyo_Font, Brushes.Red, Bubusiyotoyokoubun_Rec2, sf)
+                    If CheckBox25.Checked Then CardGraphics.DrawRectangle(New Pen(Color.Red, 2), TextRectT1)
+                    CardGraphics.DrawString(ComboBox20.Text, TextFont, Brushes.Red, TextRectTH, sf)
                 ElseIf RadioButton6.Checked = True Then
-                    If CheckBox25.Checked Then CardGraphics.DrawRectangle(Pens.Black, Bubusiyotoyokoubun_Rec1)
-                    CardGraphics.DrawString(ComboBox20.Text, Bubusiyo_Font, Brushes.Black, Bubusiyotoyokoubun_Rec2, sf)
+                    If CheckBox25.Checked Then CardGraphics.DrawRectangle(Pens.Black, TextRectT1)
+                    CardGraphics.DrawString(ComboBox20.Text, TextFont, Brushes.Black, TextRectTH, sf)
                 End If
             End If
         End If
@@ -203,19 +203,19 @@ Partial Public Class Form1
         Yubinbangou = CStr(CardRow(3))
 
         Dim sFormat1B3 As New StringFormat
-        Dim ken_rec1 As Rectangle = Nothing
+        Dim Yubin_Rec1 As Rectangle = Nothing
         Dim waku_rec1 As Rectangle = Nothing
-        Dim ken_rec2 As Rectangle = Nothing
+        Dim Yubin_Rec2 As Rectangle = Nothing
         Dim waku_rec2 As Rectangle = Nothing
-        Dim ken_rec3 As Rectangle = Nothing
+        Dim Yubin_Rec3 As Rectangle = Nothing
         Dim waku_rec3 As Rectangle = Nothing
-        Dim ken_rec4 As Rectangle = Nothing
+        Dim Yubin_Rec4 As Rectangle = Nothing
         Dim waku_rec4 As Rectangle = Nothing
-        Dim ken_rec5 As Rectangle = Nothing
+        Dim Yubin_Rec5 As Rectangle = Nothing
         Dim waku_rec5 As Rectangle = Nothing
-        Dim ken_rec6 As Rectangle = Nothing
+        Dim Yubin_Rec6 As Rectangle = Nothing
         Dim waku_rec6 As Rectangle = Nothing
-        Dim ken_rec7 As Rectangle = Nothing
+        Dim Yubin_Rec7 As Rectangle = Nothing
         Dim waku_rec7 As Rectangle = Nothing
         Dim Hyphen_Rec As Rectangle = Nothing
 
@@ -225,13 +225,13 @@ Partial Public Class Form1
             ' Example: Yubin_Yk = 100 gives 112 * 0.775 = 86.8, so 87. The first three boxes are
             ' spaced about 21 px apart. The gap before the fourth is wider, and the fourth box and
             ' those after it are smaller.
-            ken_rec1 = New Rectangle((Yubin_Yk + 12) * 0.775, (Yubin_Ty + 14) * 0.775 + 3, 14, 20)
-            ken_rec2 = New Rectangle((Yubin_Yk + 12) * 0.775 + 22, (Yubin_Ty + 14) * 0.775 + 3, 14, 20)
-            ken_rec3 = New Rectangle((Yubin_Yk + 12) * 0.775 + 43, (Yubin_Ty + 14) * 0.775 + 3, 14, 20)
-            ken_rec4 = New Rectangle((Yubin_Yk + 12) * 0.775 + 66.5, (Yubin_Ty + 14) * 0.775 + 3, 14, 20)
-            ken_rec5 = New Rectangle((Yubin_Yk + 12) * 0.775 + 87, (Yubin_Ty + 14) * 0.775 + 3, 14, 20)
-            ken_rec6 = New Rectangle((Yubin_Yk + 12) * 0.775 + 108.5, (Yubin_Ty + 14) * 0.775 + 3, 14, 20)
-            ken_rec7 = New Rectangle((Yubin_Yk + 12) * 0.775 + 129, (Yubin_Ty + 14) * 0.775 + 3, 14, 20)
+            Yubin_Rec1 = New Rectangle((Yubin_Yk + 12) * 0.775, (Yubin_Ty + 14) * 0.775 + 3, 14, 20)
+            Yubin_Rec2 = New Rectangle((Yubin_Yk + 12) * 0.775 + 22, (Yubin_Ty + 14) * 0.775 + 3, 14, 20)
+            Yubin_Rec3 = New Rectangle((Yubin_Yk + 12) * 0.775 + 43, (Yubin_Ty + 14) * 0.775 + 3, 14, 20)
+            Yubin_Rec4 = New Rectangle((Yubin_Yk + 12) * 0.775 + 66.5, (Yubin_Ty + 14) * 0.775 + 3, 14, 20)
+            Yubin_Rec5 = New Rectangle((Yubin_Yk + 12) * 0.775 + 87, (Yubin_Ty + 14) * 0.775 + 3, 14, 20)
+            Yubin_Rec6 = New Rectangle((Yubin_Yk + 12) * 0.775 + 108.5, (Yubin_Ty + 14) * 0.775 + 3, 14, 20)
+            Yubin_Rec7 = New Rectangle((Yubin_Yk + 12) * 0.775 + 129, (Yubin_Ty + 14) * 0.775 + 3, 14, 20)
             waku_rec1 = New Rectangle((Yubin_Yk + 10) * 0.775, (Yubin_Ty + 12) * 0.775, 18, 26)
             waku_rec2 = New Rectangle((Yubin_Yk + 10) * 0.775 + 22, (Yubin_Ty + 12) * 0.775, 18, 26)
             waku_rec3 = New Rectangle((Yubin_Yk + 10) * 0.775 + 43, (Yubin_Ty + 12) * 0.775, 18, 26)
@@ -246,13 +246,13 @@ Partial Public Class Form1
         ElseIf TateYoko = 2 Then
             ' For TateYoko 2 the same seven boxes are stacked vertically, so the width and height
             ' values are swapped.
-            ken_rec1 = New Rectangle((Yubin_Yk + 12) * 0.775, (Yubin_Ty + 14) * 0.775 - 2, 20, 14)
-            ken_rec2 = New Rectangle((Yubin_Yk + 12) * 0.775, (Yubin_Ty + 14) * 0.775 + 20, 20, 14)
-            ken_rec3 = New Rectangle((Yubin_Yk + 12) * 0.775, (Yubin_Ty + 14) * 0.775 + 41, 20, 14)
-            ken_rec4 = New Rectangle((Yubin_Yk + 12) * 0.775, (Yubin_Ty + 14) * 0.775 + 64, 20, 14)
-            ken_rec5 = New Rectangle((Yubin_Yk + 12) * 0.775, (Yubin_Ty + 14) * 0.775 + 85, 20, 14)
-            ken_rec6 = New Rectangle((Yubin_Yk + 12) * 0.775, (Yubin_Ty + 14) * 0.775 + 106, 20, 14)
-            ken_rec7 = New Rectangle((Yubin_Yk + 12) * 0.775, (Yubin_Ty + 14) * 0.775 + 127, 20, 14)
+            Yubin_Rec1 = New Rectangle((Yubin_Yk + 12) * 0.775, (Yubin_Ty + 14) * 0.775 - 2, 20, 14)
+            Yubin_Rec2 = New Rectangle((Yubin_Yk + 12) * 0.775, (Yubin_Ty + 14) * 0.775 + 20, 20, 14)
+            Yubin_Rec3 = New Rectangle((Yubin_Yk + 12) * 0.775, (Yubin_Ty + 14) * 0.775 + 41, 20, 14)
+            Yubin_Rec4 = New Rectangle((Yubin_Yk + 12) * 0.775, (Yubin_Ty + 14) * 0.775 + 64, 20, 14)
+            Yubin_Rec5 = New Rectangle((Yubin_Yk + 12) * 0.775, (Yubin_Ty + 14) * 0.775 + 85, 20, 14)
+            Yubin_Rec6 = New Rectangle((Yubin_Yk + 12) * 0.775, (Yubin_Ty + 14) * 0.775 + 106, 20, 14)
+            Yubin_Rec7 = New Rectangle((Yubin_Yk + 12) * 0.775, (Yubin_Ty + 14) * 0.775 + 127, 20, 14)
             waku_rec1 = New Rectangle((Yubin_Yk + 10) * 0.775, (Yubin_Ty + 12) * 0.775 - 2, 26, 18)
             waku_rec2 = New Rectangle((Yubin_Yk + 10) * 0.775, (Yubin_Ty + 12) * 0.775 + 19, 26, 18)
             waku_rec3 = New Rectangle((Yubin_Yk + 10) * 0.775, (Yubin_Ty + 12) * 0.775 + 41, 26, 18)
@@ -264,17 +264,17 @@ Partial Public Class Form1
         End If
 
 
-        CardGraphics.FillRectangle(Brushes.White, ken_rec1)
-        CardGraphics.FillRectangle(Brushes.White, ken_rec2)
-        CardGraphics.FillRectangle(Brushes.White, ken_rec3)
-        CardGraphics.FillRectangle(Brushes.White, ken_rec4)
-        CardGraphics.FillRectangle(Brushes.White, ken_rec5)
-        CardGraphics.FillRectangle(Brushes.White, ken_rec6)
-        CardGraphics.FillRectangle(Brushes.White, ken_rec7)
+        CardGraphics.FillRectangle(Brushes.White, Yubin_Rec1)
+        CardGraphics.FillRectangle(Brushes.White, Yubin_Rec2)
+        CardGraphics.FillRectangle(Brushes.White, Yubin_Rec3)
+        CardGraphics.FillRectangle(Brushes.White, Yubin_Rec4)
+        CardGraphics.FillRectangle(Brushes.White, Yubin_Rec5)
+        CardGraphics.FillRectangle(Brushes.White, Yubin_Rec6)
+        CardGraphics.FillRectangle(Brushes.White, Yubin_Rec7)
 
         If Yubinbangou.Length = 7 Then
-            Dim ken_font As New Font(ComboBox9.Text, 10)
-            If CheckBox17.Checked = True Then ken_font = New Font(ComboBox9.Text, 10, FontStyle.Bold)
+            Dim Yubin_Font As New Font(ComboBox9.Text, 10)
+            If CheckBox17.Checked = True Then Yubin_Font = New Font(ComboBox9.Text, 10, FontStyle.Bold)
             Dim Yubin1, Yubin2, Yubin3, Yubin4, Yubin5, Yubin6, Yubin7 As String
             Yubin1 = Yubinbangou.Substring(0, 1)
             Yubin2 = Yubinbangou.Substring(1, 1)
@@ -286,13 +286,13 @@ Partial Public Class Form1
             Yubin7 = Yubinbangou.Substring(6, 1)
 
             If CheckBox8.Checked = True Then
-                CardGraphics.DrawRectangle(Pens.Red, ken_rec1)
-                CardGraphics.DrawRectangle(Pens.Red, ken_rec2)
-                CardGraphics.DrawRectangle(Pens.Red, ken_rec3)
-                CardGraphics.DrawRectangle(Pens.Red, ken_rec4)
-                CardGraphics.DrawRectangle(Pens.Red, ken_rec5)
-                CardGraphics.DrawRectangle(Pens.Red, ken_rec6)
-                CardGraphics.DrawRectangle(Pens.Red, ken_rec7)
+                CardGraphics.DrawRectangle(Pens.Red, Yubin_Rec1)
+                CardGraphics.DrawRectangle(Pens.Red, Yubin_Rec2)
+                CardGraphics.DrawRectangle(Pens.Red, Yubin_Rec3)
+                CardGraphics.DrawRectangle(Pens.Red, Yubin_Rec4)
+                CardGraphics.DrawRectangle(Pens.Red, Yubin_Rec5)
+                CardGraphics.DrawRectangle(Pens.Red, Yubin_Rec6)
+                CardGraphics.DrawRectangle(Pens.Red, Yubin_Rec7)
             End If
 
             sFormat1B3.Alignment = StringAlignment.Center              '中央揃え(表示位置の水平位置)
@@ -301,13 +301,13 @@ Partial Public Class Form1
             ' written sideways to match the stacked boxes.
             If TateYoko = 2 Then sFormat1B3.FormatFlags = StringFormatFlags.DirectionVertical + StringFormatFlags.DirectionRightToLeft
 
-            CardGraphics.DrawString(Yubin1, ken_font, Brushes.Black, ken_rec1, sFormat1B3)
-            CardGraphics.DrawString(Yubin2, ken_font, Brushes.Black, ken_rec2, sFormat1B3)
-            CardGraphics.DrawString(Yubin3, ken_font, Brushes.Black, ken_rec3, sFormat1B3)
-            CardGraphics.DrawString(Yubin4, ken_font, Brushes.Black, ken_rec4, sFormat1B3)
-            CardGraphics.DrawString(Yubin5, ken_font, Brushes.Black, ken_rec5, sFormat1B3)
-            CardGraphics.DrawString(Yubin6, ken_font, Brushes.Black, ken_rec6, sFormat1B3)
-            CardGraphics.DrawString(Yubin7, ken_font, Brushes.Black, ken_rec7, sFormat1B3)
+            CardGraphics.DrawString(Yubin1, Yubin_Font, Brushes.Black, Yubin_Rec1, sFormat1B3)
+            CardGraphics.DrawString(Yubin2, Yubin_Font, Brushes.Black, Yubin_Rec2, sFormat1B3)
+            CardGraphics.DrawString(Yubin3, Yubin_Font, Brushes.Black, Yubin_Rec3, sFormat1B3)
+            CardGraphics.DrawString(Yubin4, Yubin_Font, Brushes.Black, Yubin_Rec4, sFormat1B3)
+            CardGraphics.DrawString(Yubin5, Yubin_Font, Brushes.Black, Yubin_Rec5, sFormat1B3)
+            CardGraphics.DrawString(Yubin6, Yubin_Font, Brushes.Black, Yubin_Rec6, sFormat1B3)
+            CardGraphics.DrawString(Yubin7, Yubin_Font, Brushes.Black, Yubin_Rec7, sFormat1B3)
         End If
 
         ' The printed box outlines appear only on envelopes. Postcards show only the digits.

@@ -237,7 +237,7 @@ Partial Public Class Form1
             Dim TextZen, TextBaiai As Single
 
             Dim TextLen As Integer
-            Dim TDC, KK As Integer
+            Dim TextY, TextX As Integer
 
             TextZen = NumericUpDown14.Value
             TextBaiai = NumericUpDown15.Value
@@ -254,25 +254,25 @@ Partial Public Class Form1
                 ' Layout 1: the note column starts LongSide * 2 units down and grows 30 units
                 ' per character. For example, 4 characters give a box 120 units tall. TextZen
                 ' moves it along y and TextBaiai along x.
-                TDC = (LongSide * 4) / 2
-                TextRectT1 = New Rectangle(30 + (TextBaiai * 4) - 10, TDC + (TextZen * 4) - 10, 45, TextLen * 30)
-                TextRectTH = New Rectangle(22 + (TextBaiai * 4) - 10, TDC + (TextZen * 4) - 10, 45, TextLen * 30)
+                TextY = (LongSide * 4) / 2
+                TextRectT1 = New Rectangle(30 + (TextBaiai * 4) - 10, TextY + (TextZen * 4) - 10, 45, TextLen * 30)
+                TextRectTH = New Rectangle(22 + (TextBaiai * 4) - 10, TextY + (TextZen * 4) - 10, 45, TextLen * 30)
             ElseIf TateYoko = 2 Then
                 ' Layout 2: the note ends at the middle of LongSide * 4, so its left edge moves
                 ' 30 units left for each character.
-                KK = LongSide * 4 / 2 - TextLen * 30 + (TextBaiai * 4) - 10
+                TextX = LongSide * 4 / 2 - TextLen * 30 + (TextBaiai * 4) - 10
 
-                TDC = ShortSide * 4 - 80 + (TextZen * 4) - 10
-                TextRectT1 = New Rectangle(KK, TDC - 10, TextLen * 30, 45)
-                TextRectTH = New Rectangle(KK, TDC, TextLen * 30, 55)
+                TextY = ShortSide * 4 - 80 + (TextZen * 4) - 10
+                TextRectT1 = New Rectangle(TextX, TextY - 10, TextLen * 30, 45)
+                TextRectTH = New Rectangle(TextX, TextY, TextLen * 30, 55)
             ElseIf TateYoko = 3 Then
                 ' Layout 3 centres the note across ShortSide * 4. With ShortSide 100 and 4 characters,
-                ' KK = (400 - 120) / 2 = 140, so before the user offsets the text spans 140 to
+                ' TextX = (400 - 120) / 2 = 140, so before the user offsets the text spans 140 to
                 ' 260, centred on 200.
-                KK = ((ShortSide * 4) - (TextLen * 30)) / 2 + (TextBaiai * 4) - 10
-                TDC = LongSide * 4 - 80 + (TextZen * 4) - 10
-                TextRectT1 = New Rectangle(KK, TDC - 10, TextLen * 30, 45)
-                TextRectTH = New Rectangle(KK, TDC, TextLen * 30, 55)
+                TextX = ((ShortSide * 4) - (TextLen * 30)) / 2 + (TextBaiai * 4) - 10
+                TextY = LongSide * 4 - 80 + (TextZen * 4) - 10
+                TextRectT1 = New Rectangle(TextX, TextY - 10, TextLen * 30, 45)
+                TextRectTH = New Rectangle(TextX, TextY, TextLen * 30, 55)
             End If
 
             Dim TextFormat As New StringFormat
