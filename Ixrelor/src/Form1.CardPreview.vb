@@ -1193,105 +1193,105 @@ Partial Public Class Form1
         End If
 
         '宛先住所
-        Dim Mado2dill, Mado2_Daigaki, Mado2_Harainobango_Daigaki, CodeTokei As String
-        Dim BanntiGominikaku, Ka, Cyoume, Si, Ku, Tyou, Mura, Hosikaku, A6, XM As Integer
-        Dim Ja, HosikakuGomilen, Tokui, HosikakuGomi, JiyusyoG1, JiyusyoG2 As Integer
+        Dim Jyusyo_L1Ato, Jyusyo_L2Ato, Jyusyo_L3Ato, Kugiri_Moji As String
+        Dim Jyusyo1_Mojisuu, Jyou, Cyoume, Si, Ku, Tyou, Mura, Atmark, Jyusyo2_Mojisuu, Kugiri_Iti As Integer
+        Dim AkiSpace, AkiLenn, Space1, Lenn1, Space2, Lenn2 As Integer
 
-        Mado2dill = ""
-        Mado2_Daigaki = ""
-        Mado2_Harainobango_Daigaki = ""
+        Jyusyo_L1Ato = ""
+        Jyusyo_L2Ato = ""
+        Jyusyo_L3Ato = ""
         ' IndexOf returns -1 for a missing marker. Column 4 is split into at most two lines at one
         ' of these markers.
-        BanntiGominikaku = CStr(CardRow(4)).Length
-        Ka = CStr(CardRow(4)).IndexOf("条")
+        Jyusyo1_Mojisuu = CStr(CardRow(4)).Length
+        Jyou = CStr(CardRow(4)).IndexOf("条")
         Cyoume = CStr(CardRow(4)).IndexOf("丁目")
         Si = CStr(CardRow(4)).IndexOf("市")
         Ku = CStr(CardRow(4)).IndexOf("区")
         Tyou = CStr(CardRow(4)).IndexOf("町")
         Mura = CStr(CardRow(4)).IndexOf("村")
-        Hosikaku = CStr(CardRow(4)).IndexOf("＠")
-        A6 = CStr(CardRow(5)).Length
+        Atmark = CStr(CardRow(4)).IndexOf("＠")
+        Jyusyo2_Mojisuu = CStr(CardRow(5)).Length
 
 
         ' Jyusyo_Mojisuu serves as the target line length in characters, and the marker nearest that
         ' position is picked. Example: target 15, 市 at 3 and 区 absent (-1) give distances 12 and
         ' 16, so 市 is picked. A tie picks 区.
         If Math.Abs(Jyusyo_Mojisuu - Si) < Math.Abs(Jyusyo_Mojisuu - Ku) Then
-            XM = Si
-            CodeTokei = "市"
+            Kugiri_Iti = Si
+            Kugiri_Moji = "市"
         Else
-            XM = Ku
-            CodeTokei = "区"
+            Kugiri_Iti = Ku
+            Kugiri_Moji = "区"
         End If
 
         ' The markers are tried in this order. The first one closer than the current pick replaces
         ' it, and the rest are not compared. A ＠ closer than the 市/区 pick therefore always wins.
-        If Math.Abs(Jyusyo_Mojisuu - Hosikaku) < Math.Abs(Jyusyo_Mojisuu - XM) Then
-            XM = Hosikaku
-            CodeTokei = "＠"
-        ElseIf Math.Abs(Jyusyo_Mojisuu - Cyoume) < Math.Abs(Jyusyo_Mojisuu - XM) Then
-            XM = Cyoume
-            CodeTokei = "丁目"
-        ElseIf Math.Abs(Jyusyo_Mojisuu - Ka) < Math.Abs(Jyusyo_Mojisuu - XM) Then
-            XM = Ka
-            CodeTokei = "条"
-        ElseIf Math.Abs(Jyusyo_Mojisuu - Mura) < Math.Abs(Jyusyo_Mojisuu - XM) Then
-            XM = Mura
-            CodeTokei = "村"
-        ElseIf Math.Abs(Jyusyo_Mojisuu - Tyou) < Math.Abs(Jyusyo_Mojisuu - XM) Then
-            XM = Tyou
-            CodeTokei = "町"
+        If Math.Abs(Jyusyo_Mojisuu - Atmark) < Math.Abs(Jyusyo_Mojisuu - Kugiri_Iti) Then
+            Kugiri_Iti = Atmark
+            Kugiri_Moji = "＠"
+        ElseIf Math.Abs(Jyusyo_Mojisuu - Cyoume) < Math.Abs(Jyusyo_Mojisuu - Kugiri_Iti) Then
+            Kugiri_Iti = Cyoume
+            Kugiri_Moji = "丁目"
+        ElseIf Math.Abs(Jyusyo_Mojisuu - Jyou) < Math.Abs(Jyusyo_Mojisuu - Kugiri_Iti) Then
+            Kugiri_Iti = Jyou
+            Kugiri_Moji = "条"
+        ElseIf Math.Abs(Jyusyo_Mojisuu - Mura) < Math.Abs(Jyusyo_Mojisuu - Kugiri_Iti) Then
+            Kugiri_Iti = Mura
+            Kugiri_Moji = "村"
+        ElseIf Math.Abs(Jyusyo_Mojisuu - Tyou) < Math.Abs(Jyusyo_Mojisuu - Kugiri_Iti) Then
+            Kugiri_Iti = Tyou
+            Kugiri_Moji = "町"
         End If
 
 
         ' With CheckBox13 checked, the ＠ is removed and the address stays on one line. Unchecked,
         ' the ＠ is where the line breaks.
         If CheckBox13.Checked = True Then
-            If Hosikaku <> -1 Then
-                Ja = Hosikaku
-                HosikakuGomilen = BanntiGominikaku - Hosikaku - 1
+            If Atmark <> -1 Then
+                AkiSpace = Atmark
+                AkiLenn = Jyusyo1_Mojisuu - Atmark - 1
 
-                Mado2dill = CStr(CardRow(4)).Substring(0, Ja) & CStr(CardRow(4)).Substring(Ja + 1, HosikakuGomilen)
-                Mado2_Daigaki = ""
+                Jyusyo_L1Ato = CStr(CardRow(4)).Substring(0, AkiSpace) & CStr(CardRow(4)).Substring(AkiSpace + 1, AkiLenn)
+                Jyusyo_L2Ato = ""
             Else
-                Mado2dill = CStr(CardRow(4))
-                Mado2_Daigaki = ""
+                Jyusyo_L1Ato = CStr(CardRow(4))
+                Jyusyo_L2Ato = ""
             End If
         Else 'チェック入っていない時
-            If Hosikaku <> -1 Then '＠有り
-                Ja = Hosikaku
-                HosikakuGomilen = BanntiGominikaku - Hosikaku - 1
-                Mado2dill = CStr(CardRow(4)).Substring(0, Ja)
-                Mado2_Daigaki = CStr(CardRow(4)).Substring(Ja + 1, HosikakuGomilen)
+            If Atmark <> -1 Then '＠有り
+                AkiSpace = Atmark
+                AkiLenn = Jyusyo1_Mojisuu - Atmark - 1
+                Jyusyo_L1Ato = CStr(CardRow(4)).Substring(0, AkiSpace)
+                Jyusyo_L2Ato = CStr(CardRow(4)).Substring(AkiSpace + 1, AkiLenn)
                 ' PadLeft takes an Integer, so Jyusyo_Mojisuu * 0.8 is rounded. Example: 20 gives 16,
                 ' so a 6-character second line gets 10 leading spaces.
-                Mado2_Daigaki = Mado2_Daigaki.PadLeft(Jyusyo_Mojisuu * 0.8)
-            ElseIf BanntiGominikaku < Jyusyo_Mojisuu * 0.9 Then
-                Mado2dill = "　" & CStr(CardRow(4))
-                Mado2_Daigaki = ""
-            ElseIf BanntiGominikaku < Jyusyo_Mojisuu + 1 Then
-                Mado2dill = CStr(CardRow(4))
-                Mado2_Daigaki = ""
-            ElseIf Ka + Cyoume + Si + Ku + Tyou + Mura = -6 Then
-                Mado2dill = CStr(CardRow(4))
-                Mado2_Daigaki = ""
-            ElseIf BanntiGominikaku > Jyusyo_Mojisuu Then
-                ' Splitting after a one-character marker takes XM + 1 characters for the first
-                ' line. 丁目 is two characters, so that case uses XM + 2. Example: XM = 4 gives a
+                Jyusyo_L2Ato = Jyusyo_L2Ato.PadLeft(Jyusyo_Mojisuu * 0.8)
+            ElseIf Jyusyo1_Mojisuu < Jyusyo_Mojisuu * 0.9 Then
+                Jyusyo_L1Ato = "　" & CStr(CardRow(4))
+                Jyusyo_L2Ato = ""
+            ElseIf Jyusyo1_Mojisuu < Jyusyo_Mojisuu + 1 Then
+                Jyusyo_L1Ato = CStr(CardRow(4))
+                Jyusyo_L2Ato = ""
+            ElseIf Jyou + Cyoume + Si + Ku + Tyou + Mura = -6 Then
+                Jyusyo_L1Ato = CStr(CardRow(4))
+                Jyusyo_L2Ato = ""
+            ElseIf Jyusyo1_Mojisuu > Jyusyo_Mojisuu Then
+                ' Splitting after a one-character marker takes Kugiri_Iti + 1 characters for the first
+                ' line. 丁目 is two characters, so that case uses Kugiri_Iti + 2. Example: Kugiri_Iti = 4 gives a
                 ' first line of 5 characters, or 6 for 丁目.
-                Tokui = XM + 1
-                HosikakuGomi = BanntiGominikaku - XM - 1
-                JiyusyoG1 = XM + 2
-                JiyusyoG2 = BanntiGominikaku - XM - 2
+                Space1 = Kugiri_Iti + 1
+                Lenn1 = Jyusyo1_Mojisuu - Kugiri_Iti - 1
+                Space2 = Kugiri_Iti + 2
+                Lenn2 = Jyusyo1_Mojisuu - Kugiri_Iti - 2
 
-                If CodeTokei = "丁目" Then
-                    Mado2dill = CStr(CardRow(4)).Substring(0, JiyusyoG1)
-                    Mado2_Daigaki = CStr(CardRow(4)).Substring(JiyusyoG1, JiyusyoG2)
-                    Mado2_Daigaki = Mado2_Daigaki.PadLeft(Jyusyo_Mojisuu * 0.8)
+                If Kugiri_Moji = "丁目" Then
+                    Jyusyo_L1Ato = CStr(CardRow(4)).Substring(0, Space2)
+                    Jyusyo_L2Ato = CStr(CardRow(4)).Substring(Space2, Lenn2)
+                    Jyusyo_L2Ato = Jyusyo_L2Ato.PadLeft(Jyusyo_Mojisuu * 0.8)
                 Else
-                    Mado2dill = CStr(CardRow(4)).Substring(0, Tokui)
-                    Mado2_Daigaki = CStr(CardRow(4)).Substring(Tokui, HosikakuGomi)
-                    Mado2_Daigaki = Mado2_Daigaki.PadLeft(Jyusyo_Mojisuu * 0.8)
+                    Jyusyo_L1Ato = CStr(CardRow(4)).Substring(0, Space1)
+                    Jyusyo_L2Ato = CStr(CardRow(4)).Substring(Space1, Lenn1)
+                    Jyusyo_L2Ato = Jyusyo_L2Ato.PadLeft(Jyusyo_Mojisuu * 0.8)
                 End If
 
             End If
@@ -1302,101 +1302,101 @@ Partial Public Class Form1
         ' RadioButton17 centres it and RadioButton18 pads it to 80 % of the target. With none
         ' checked it is not shown.
         If CStr(CardRow(5)) = "" Then
-            Mado2_Harainobango_Daigaki = ""
+            Jyusyo_L3Ato = ""
         ElseIf RadioButton16.Checked = True Then
-            Mado2_Harainobango_Daigaki = "　　" & CStr(CardRow(5))
+            Jyusyo_L3Ato = "　　" & CStr(CardRow(5))
         ElseIf RadioButton17.Checked = True Then
             ' Pads to (target - length) / 2 + length, rounded half to even. Example: target 20 and
             ' 6 characters give 13, so 7 leading spaces; 5 characters give 12.5, which rounds to
             ' 12.
-            Mado2_Harainobango_Daigaki = CStr(CardRow(5)).PadLeft((Jyusyo_Mojisuu - A6) / 2 + A6)
+            Jyusyo_L3Ato = CStr(CardRow(5)).PadLeft((Jyusyo_Mojisuu - Jyusyo2_Mojisuu) / 2 + Jyusyo2_Mojisuu)
         ElseIf RadioButton18.Checked = True Then
-            Mado2_Harainobango_Daigaki = CStr(CardRow(5)).PadLeft(Jyusyo_Mojisuu * 0.8)
+            Jyusyo_L3Ato = CStr(CardRow(5)).PadLeft(Jyusyo_Mojisuu * 0.8)
         End If
 
         '住所のフォント大きさ決定
-        Dim DillystSuu As Integer
-        Dim MojiFontDailSisa As Single
-        Dim Mado2_Daifont As Font
+        Dim Jyusyo_MaxMojisuu As Integer
+        Dim Jyusyo_Size As Single
+        Dim Jyusyo_Font As Font
         ' Uses the longer of the two split parts, or the column-5 text plus 2 to allow for the
         ' two-space indent.
-        DillystSuu = Math.Max(Mado2dill.Length, BanntiGominikaku - Mado2dill.Length)
-        DillystSuu = Math.Max(DillystSuu, CStr(CardRow(5)).Length + 2)
+        Jyusyo_MaxMojisuu = Math.Max(Jyusyo_L1Ato.Length, Jyusyo1_Mojisuu - Jyusyo_L1Ato.Length)
+        Jyusyo_MaxMojisuu = Math.Max(Jyusyo_MaxMojisuu, CStr(CardRow(5)).Length + 2)
 
-        MojiFontDailSisa = 9
+        Jyusyo_Size = 9
 
-        If RadioButton12.Checked = True Then MojiFontDailSisa = 8
+        If RadioButton12.Checked = True Then Jyusyo_Size = 8
 
         ' The base size is 9, or 8 with RadioButton12. Short text is enlarged by 1.2. Text longer
         ' than the target shrinks in proportion. Example: target 20 and 24 characters give 9 * 18
         ' / 24 = 6.75.
-        If DillystSuu < Jyusyo_Mojisuu * 0.95 Then
-            MojiFontDailSisa = MojiFontDailSisa * 1.2
-        ElseIf DillystSuu > Jyusyo_Mojisuu Then
-            MojiFontDailSisa = MojiFontDailSisa * (Jyusyo_Mojisuu - 2) / DillystSuu
+        If Jyusyo_MaxMojisuu < Jyusyo_Mojisuu * 0.95 Then
+            Jyusyo_Size = Jyusyo_Size * 1.2
+        ElseIf Jyusyo_MaxMojisuu > Jyusyo_Mojisuu Then
+            Jyusyo_Size = Jyusyo_Size * (Jyusyo_Mojisuu - 2) / Jyusyo_MaxMojisuu
         End If
 
-        Mado2_Daifont = New Font(ComboBox10.Text, MojiFontDailSisa)
-        If CheckBox18.Checked = True Then Mado2_Daifont = New Font(ComboBox10.Text, MojiFontDailSisa, FontStyle.Bold)
+        Jyusyo_Font = New Font(ComboBox10.Text, Jyusyo_Size)
+        If CheckBox18.Checked = True Then Jyusyo_Font = New Font(ComboBox10.Text, Jyusyo_Size, FontStyle.Bold)
 
 
         '全角半角変換
-        Dim JiyusyoD1, Daigaki, Daigaki2 As String
+        Dim Jyusyo_L1, Jyusyo_L2, Jyusyo_L3 As String
         ' Vertical layout goes through Henkan unless CheckBox15 is checked. StrConv Wide turns
         ' half-width characters into full-width ones. TateYoko 2 is always widened, whatever
         ' CheckBox15 says.
         If TateYoko = 1 AndAlso CheckBox15.Checked = False Then
-            JiyusyoD1 = Henkan(Mado2dill)
-            Daigaki = Henkan(Mado2_Daigaki)
-            Daigaki2 = Henkan(Mado2_Harainobango_Daigaki)
+            Jyusyo_L1 = Henkan(Jyusyo_L1Ato)
+            Jyusyo_L2 = Henkan(Jyusyo_L2Ato)
+            Jyusyo_L3 = Henkan(Jyusyo_L3Ato)
         ElseIf TateYoko = 2 Or (TateYoko = 3 AndAlso CheckBox15.Checked = False) Then
-            JiyusyoD1 = StrConv(Mado2dill, VbStrConv.Wide)
-            Daigaki = StrConv(Mado2_Daigaki, VbStrConv.Wide)
-            Daigaki2 = StrConv(Mado2_Harainobango_Daigaki, VbStrConv.Wide)
+            Jyusyo_L1 = StrConv(Jyusyo_L1Ato, VbStrConv.Wide)
+            Jyusyo_L2 = StrConv(Jyusyo_L2Ato, VbStrConv.Wide)
+            Jyusyo_L3 = StrConv(Jyusyo_L3Ato, VbStrConv.Wide)
         Else
-            JiyusyoD1 = Mado2dill
-            Daigaki = Mado2_Daigaki
-            Daigaki2 = Mado2_Harainobango_Daigaki
+            Jyusyo_L1 = Jyusyo_L1Ato
+            Jyusyo_L2 = Jyusyo_L2Ato
+            Jyusyo_L3 = Jyusyo_L3Ato
         End If
 
-        Dim 縦書き住所枠, Jyusyo_Rec1, Jyusyo_Rec2, Jyusyo_Rec3 As Rectangle
-        縦書き住所枠 = Nothing
+        Dim Jyusyo_Waku, Jyusyo_Rec1, Jyusyo_Rec2, Jyusyo_Rec3 As Rectangle
+        Jyusyo_Waku = Nothing
         Jyusyo_Rec1 = Nothing
         Jyusyo_Rec2 = Nothing
         Jyusyo_Rec3 = Nothing
         ' There are three parallel lines. A lone address line goes in the middle one, and two or
         ' three lines fill from the first.
         If TateYoko = 1 Then
-            縦書き住所枠 = New Rectangle((Jyusyo_Yk + 10) * 0.775, (Jyusyo_Ty + 10) * 0.775, 68, Jyusyo_Nagasa * 0.76)
+            Jyusyo_Waku = New Rectangle((Jyusyo_Yk + 10) * 0.775, (Jyusyo_Ty + 10) * 0.775, 68, Jyusyo_Nagasa * 0.76)
             Jyusyo_Rec1 = New Rectangle((Jyusyo_Yk + 10) * 0.775 + 26, (Jyusyo_Ty + 10) * 0.775, 35, Jyusyo_Nagasa * 0.76)
             Jyusyo_Rec2 = New Rectangle((Jyusyo_Yk + 10) * 0.775 + 10, (Jyusyo_Ty + 10) * 0.775, 35, Jyusyo_Nagasa * 0.76)
             Jyusyo_Rec3 = New Rectangle((Jyusyo_Yk + 10) * 0.775 - 6, (Jyusyo_Ty + 10) * 0.775, 35, Jyusyo_Nagasa * 0.76)
         ElseIf TateYoko = 2 Or TateYoko = 3 Then
-            縦書き住所枠 = New Rectangle((Jyusyo_Yk + 10) * 0.775, (Jyusyo_Ty + 10) * 0.775, Jyusyo_Nagasa * 0.78, 68)
+            Jyusyo_Waku = New Rectangle((Jyusyo_Yk + 10) * 0.775, (Jyusyo_Ty + 10) * 0.775, Jyusyo_Nagasa * 0.78, 68)
             Jyusyo_Rec1 = New Rectangle((Jyusyo_Yk + 10) * 0.775, (Jyusyo_Ty + 10) * 0.775 + 8, Jyusyo_Nagasa * 0.78, 35)
             Jyusyo_Rec2 = New Rectangle((Jyusyo_Yk + 10) * 0.775, (Jyusyo_Ty + 10) * 0.775 + 24, Jyusyo_Nagasa * 0.78, 35)
             Jyusyo_Rec3 = New Rectangle((Jyusyo_Yk + 10) * 0.775, (Jyusyo_Ty + 10) * 0.775 + 40, Jyusyo_Nagasa * 0.78, 35)
         End If
-        CardGraphics.FillRectangle(Brushes.White, 縦書き住所枠)
-        If CheckBox8.Checked = True Then CardGraphics.DrawRectangle(Pens.Red, 縦書き住所枠)
+        CardGraphics.FillRectangle(Brushes.White, Jyusyo_Waku)
+        If CheckBox8.Checked = True Then CardGraphics.DrawRectangle(Pens.Red, Jyusyo_Waku)
 
         Dim sFormatJyusyo As New StringFormat
         sFormatJyusyo.Alignment = StringAlignment.Near
         sFormatJyusyo.LineAlignment = StringAlignment.Near
         If TateYoko = 1 Then sFormatJyusyo.FormatFlags = CType(-1, StringFormatFlags)
 
-        If Daigaki = "" AndAlso Daigaki2 = "" Then
-            CardGraphics.DrawString(JiyusyoD1, Mado2_Daifont, Brushes.Black, Jyusyo_Rec2, sFormatJyusyo)
-        ElseIf Daigaki = "" AndAlso Daigaki2 <> "" Then
-            CardGraphics.DrawString(JiyusyoD1, Mado2_Daifont, Brushes.Black, Jyusyo_Rec1, sFormatJyusyo)
-            CardGraphics.DrawString(Daigaki2, Mado2_Daifont, Brushes.Black, Jyusyo_Rec2, sFormatJyusyo)
-        ElseIf Daigaki <> "" AndAlso Daigaki2 = "" Then
-            CardGraphics.DrawString(JiyusyoD1, Mado2_Daifont, Brushes.Black, Jyusyo_Rec1, sFormatJyusyo)
-            CardGraphics.DrawString(Daigaki, Mado2_Daifont, Brushes.Black, Jyusyo_Rec2, sFormatJyusyo)
+        If Jyusyo_L2 = "" AndAlso Jyusyo_L3 = "" Then
+            CardGraphics.DrawString(Jyusyo_L1, Jyusyo_Font, Brushes.Black, Jyusyo_Rec2, sFormatJyusyo)
+        ElseIf Jyusyo_L2 = "" AndAlso Jyusyo_L3 <> "" Then
+            CardGraphics.DrawString(Jyusyo_L1, Jyusyo_Font, Brushes.Black, Jyusyo_Rec1, sFormatJyusyo)
+            CardGraphics.DrawString(Jyusyo_L3, Jyusyo_Font, Brushes.Black, Jyusyo_Rec2, sFormatJyusyo)
+        ElseIf Jyusyo_L2 <> "" AndAlso Jyusyo_L3 = "" Then
+            CardGraphics.DrawString(Jyusyo_L1, Jyusyo_Font, Brushes.Black, Jyusyo_Rec1, sFormatJyusyo)
+            CardGraphics.DrawString(Jyusyo_L2, Jyusyo_Font, Brushes.Black, Jyusyo_Rec2, sFormatJyusyo)
         Else
-            CardGraphics.DrawString(JiyusyoD1, Mado2_Daifont, Brushes.Black, Jyusyo_Rec1, sFormatJyusyo)
-            CardGraphics.DrawString(Daigaki, Mado2_Daifont, Brushes.Black, Jyusyo_Rec2, sFormatJyusyo)
-            CardGraphics.DrawString(Daigaki2, Mado2_Daifont, Brushes.Black, Jyusyo_Rec3, sFormatJyusyo)
+            CardGraphics.DrawString(Jyusyo_L1, Jyusyo_Font, Brushes.Black, Jyusyo_Rec1, sFormatJyusyo)
+            CardGraphics.DrawString(Jyusyo_L2, Jyusyo_Font, Brushes.Black, Jyusyo_Rec2, sFormatJyusyo)
+            CardGraphics.DrawString(Jyusyo_L3, Jyusyo_Font, Brushes.Black, Jyusyo_Rec3, sFormatJyusyo)
         End If
 
         ' Envelopes have no sender block.
@@ -1404,20 +1404,20 @@ Partial Public Class Form1
 
 
         '差し出し人
-        Dim Sasidasihitojoho As String
+        Dim SasiNo As String
         ' The first three characters of column 17 are dropped. The rest must convert to a 1-based
         ' row number of 差出人; otherwise the conversion or the Rows lookup throws.
-        Sasidasihitojoho = CStr(CardRow(17)).Remove(0, 3)
-        SenderRow = DataSet1B.差出人.Rows(Sasidasihitojoho - 1)
-        Dim Dillyst_Rec1, Dillyst_Rec2, Dillyst_Rec3, Dillyst_Rec4, Dillyst_Rec5, Dillyst_Rec6, Dillyst_Rec7 As Rectangle
+        SasiNo = CStr(CardRow(17)).Remove(0, 3)
+        SenderRow = DataSet1B.差出人.Rows(SasiNo - 1)
+        Dim Sasi_Yubin_Rec1, Sasi_Yubin_Rec2, Sasi_Yubin_Rec3, Sasi_Yubin_Rec4, Sasi_Yubin_Rec5, Sasi_Yubin_Rec6, Sasi_Yubin_Rec7 As Rectangle
 
-        Dillyst_Rec1 = New Rectangle((Yusibangou_Yk + 10) * 0.8, (Yusibangou_Ty + 10) * 0.775, 10, 18)
-        Dillyst_Rec2 = New Rectangle((Yusibangou_Yk + 10) * 0.8 + 12, (Yusibangou_Ty + 10) * 0.775, 10, 18)
-        Dillyst_Rec3 = New Rectangle((Yusibangou_Yk + 10) * 0.8 + 24, (Yusibangou_Ty + 10) * 0.775, 10, 18)
-        Dillyst_Rec4 = New Rectangle((Yusibangou_Yk + 10) * 0.8 + 40, (Yusibangou_Ty + 10) * 0.775, 10, 18)
-        Dillyst_Rec5 = New Rectangle((Yusibangou_Yk + 10) * 0.8 + 52, (Yusibangou_Ty + 10) * 0.775, 10, 18)
-        Dillyst_Rec6 = New Rectangle((Yusibangou_Yk + 10) * 0.8 + 64, (Yusibangou_Ty + 10) * 0.775, 10, 18)
-        Dillyst_Rec7 = New Rectangle((Yusibangou_Yk + 10) * 0.8 + 76, (Yusibangou_Ty + 10) * 0.775, 10, 18)
+        Sasi_Yubin_Rec1 = New Rectangle((Yusibangou_Yk + 10) * 0.8, (Yusibangou_Ty + 10) * 0.775, 10, 18)
+        Sasi_Yubin_Rec2 = New Rectangle((Yusibangou_Yk + 10) * 0.8 + 12, (Yusibangou_Ty + 10) * 0.775, 10, 18)
+        Sasi_Yubin_Rec3 = New Rectangle((Yusibangou_Yk + 10) * 0.8 + 24, (Yusibangou_Ty + 10) * 0.775, 10, 18)
+        Sasi_Yubin_Rec4 = New Rectangle((Yusibangou_Yk + 10) * 0.8 + 40, (Yusibangou_Ty + 10) * 0.775, 10, 18)
+        Sasi_Yubin_Rec5 = New Rectangle((Yusibangou_Yk + 10) * 0.8 + 52, (Yusibangou_Ty + 10) * 0.775, 10, 18)
+        Sasi_Yubin_Rec6 = New Rectangle((Yusibangou_Yk + 10) * 0.8 + 64, (Yusibangou_Ty + 10) * 0.775, 10, 18)
+        Sasi_Yubin_Rec7 = New Rectangle((Yusibangou_Yk + 10) * 0.8 + 76, (Yusibangou_Ty + 10) * 0.775, 10, 18)
 
         Dim 印欄_Rec As Rectangle
         ' If none of RadioButton10 to 12 is checked, this stays an empty Rectangle, and the fills
@@ -1429,50 +1429,50 @@ Partial Public Class Form1
         End If
         ' The sender postal boxes are cleared even when no digits follow. Digits are drawn only
         ' when column 18 is set and the sender postcode has exactly 7 characters.
-        CardGraphics.FillRectangle(Brushes.White, Dillyst_Rec1)
-        CardGraphics.FillRectangle(Brushes.White, Dillyst_Rec2)
-        CardGraphics.FillRectangle(Brushes.White, Dillyst_Rec3)
-        CardGraphics.FillRectangle(Brushes.White, Dillyst_Rec4)
-        CardGraphics.FillRectangle(Brushes.White, Dillyst_Rec5)
-        CardGraphics.FillRectangle(Brushes.White, Dillyst_Rec6)
-        CardGraphics.FillRectangle(Brushes.White, Dillyst_Rec7)
+        CardGraphics.FillRectangle(Brushes.White, Sasi_Yubin_Rec1)
+        CardGraphics.FillRectangle(Brushes.White, Sasi_Yubin_Rec2)
+        CardGraphics.FillRectangle(Brushes.White, Sasi_Yubin_Rec3)
+        CardGraphics.FillRectangle(Brushes.White, Sasi_Yubin_Rec4)
+        CardGraphics.FillRectangle(Brushes.White, Sasi_Yubin_Rec5)
+        CardGraphics.FillRectangle(Brushes.White, Sasi_Yubin_Rec6)
+        CardGraphics.FillRectangle(Brushes.White, Sasi_Yubin_Rec7)
 
 
         If CBool(CardRow(18)) AndAlso CStr(SenderRow(3)).Length = 7 Then
-            Dim Dillyst_Font2 As New Font(ComboBox9.Text, 7)
-            If CheckBox20.Checked = True Then Dillyst_Font2 = New Font(ComboBox9.Text, 7, FontStyle.Bold)
+            Dim Sasi_Yubin_Font As New Font(ComboBox9.Text, 7)
+            If CheckBox20.Checked = True Then Sasi_Yubin_Font = New Font(ComboBox9.Text, 7, FontStyle.Bold)
 
-            Dim Mado_saki_Left, Mado_saki_atgoy, Mado_saki_Kanameyo, Mado_saki_Kaname, Mado_saki_Enddph, Mado_saki_bannyu, Mado_saki_Kanameyo2 As String
-            Mado_saki_Left = CStr(SenderRow(3)).Substring(0, 1)
-            Mado_saki_atgoy = CStr(SenderRow(3)).Substring(1, 1)
-            Mado_saki_Kanameyo = CStr(SenderRow(3)).Substring(2, 1)
+            Dim Sasi_Yubin1, Sasi_Yubin2, Sasi_Yubin3, Sasi_Yubin4, Sasi_Yubin5, Sasi_Yubin6, Sasi_Yubin7 As String
+            Sasi_Yubin1 = CStr(SenderRow(3)).Substring(0, 1)
+            Sasi_Yubin2 = CStr(SenderRow(3)).Substring(1, 1)
+            Sasi_Yubin3 = CStr(SenderRow(3)).Substring(2, 1)
 
-            Mado_saki_Kaname = CStr(SenderRow(3)).Substring(3, 1)
-            Mado_saki_Enddph = CStr(SenderRow(3)).Substring(4, 1)
-            Mado_saki_bannyu = CStr(SenderRow(3)).Substring(5, 1)
-            Mado_saki_Kanameyo2 = CStr(SenderRow(3)).Substring(6, 1)
+            Sasi_Yubin4 = CStr(SenderRow(3)).Substring(3, 1)
+            Sasi_Yubin5 = CStr(SenderRow(3)).Substring(4, 1)
+            Sasi_Yubin6 = CStr(SenderRow(3)).Substring(5, 1)
+            Sasi_Yubin7 = CStr(SenderRow(3)).Substring(6, 1)
 
             If CheckBox8.Checked = True Then
-                CardGraphics.DrawRectangle(Pens.Red, Dillyst_Rec1)
-                CardGraphics.DrawRectangle(Pens.Red, Dillyst_Rec2)
-                CardGraphics.DrawRectangle(Pens.Red, Dillyst_Rec3)
-                CardGraphics.DrawRectangle(Pens.Red, Dillyst_Rec4)
-                CardGraphics.DrawRectangle(Pens.Red, Dillyst_Rec5)
-                CardGraphics.DrawRectangle(Pens.Red, Dillyst_Rec6)
-                CardGraphics.DrawRectangle(Pens.Red, Dillyst_Rec7)
+                CardGraphics.DrawRectangle(Pens.Red, Sasi_Yubin_Rec1)
+                CardGraphics.DrawRectangle(Pens.Red, Sasi_Yubin_Rec2)
+                CardGraphics.DrawRectangle(Pens.Red, Sasi_Yubin_Rec3)
+                CardGraphics.DrawRectangle(Pens.Red, Sasi_Yubin_Rec4)
+                CardGraphics.DrawRectangle(Pens.Red, Sasi_Yubin_Rec5)
+                CardGraphics.DrawRectangle(Pens.Red, Sasi_Yubin_Rec6)
+                CardGraphics.DrawRectangle(Pens.Red, Sasi_Yubin_Rec7)
             End If
 
             Dim sFormat1B320 As New StringFormat
             sFormat1B320.Alignment = StringAlignment.Center              '中央揃え(表示位置の水平位置)
             sFormat1B320.LineAlignment = StringAlignment.Center         '中央揃え(表示位置の垂直位置)
 
-            CardGraphics.DrawString(Mado_saki_Left, Dillyst_Font2, Brushes.Black, Dillyst_Rec1, sFormat1B320)
-            CardGraphics.DrawString(Mado_saki_atgoy, Dillyst_Font2, Brushes.Black, Dillyst_Rec2, sFormat1B320)
-            CardGraphics.DrawString(Mado_saki_Kanameyo, Dillyst_Font2, Brushes.Black, Dillyst_Rec3, sFormat1B320)
-            CardGraphics.DrawString(Mado_saki_Kaname, Dillyst_Font2, Brushes.Black, Dillyst_Rec4, sFormat1B320)
-            CardGraphics.DrawString(Mado_saki_Enddph, Dillyst_Font2, Brushes.Black, Dillyst_Rec5, sFormat1B320)
-            CardGraphics.DrawString(Mado_saki_bannyu, Dillyst_Font2, Brushes.Black, Dillyst_Rec6, sFormat1B320)
-            CardGraphics.DrawString(Mado_saki_Kanameyo2, Dillyst_Font2, Brushes.Black, Dillyst_Rec7, sFormat1B320)
+            CardGraphics.DrawString(Sasi_Yubin1, Sasi_Yubin_Font, Brushes.Black, Sasi_Yubin_Rec1, sFormat1B320)
+            CardGraphics.DrawString(Sasi_Yubin2, Sasi_Yubin_Font, Brushes.Black, Sasi_Yubin_Rec2, sFormat1B320)
+            CardGraphics.DrawString(Sasi_Yubin3, Sasi_Yubin_Font, Brushes.Black, Sasi_Yubin_Rec3, sFormat1B320)
+            CardGraphics.DrawString(Sasi_Yubin4, Sasi_Yubin_Font, Brushes.Black, Sasi_Yubin_Rec4, sFormat1B320)
+            CardGraphics.DrawString(Sasi_Yubin5, Sasi_Yubin_Font, Brushes.Black, Sasi_Yubin_Rec5, sFormat1B320)
+            CardGraphics.DrawString(Sasi_Yubin6, Sasi_Yubin_Font, Brushes.Black, Sasi_Yubin_Rec6, sFormat1B320)
+            CardGraphics.DrawString(Sasi_Yubin7, Sasi_Yubin_Font, Brushes.Black, Sasi_Yubin_Rec7, sFormat1B320)
         End If
 
         Dim Sakidasiyubino, Sakidasihitoyubino, Sakidasihitojuusyo1, Sakidasihitojuusyo2 As Integer
